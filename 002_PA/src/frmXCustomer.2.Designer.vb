@@ -1,0 +1,74 @@
+Namespace PA
+Partial Class frmXCustomer
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lbAddress As DevExpress.XtraEditors.ListBoxControl
+    Friend WithEvents btnEmail1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClipboard As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPostcode As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtEmail1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtContactName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPhone2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMobile As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPhone1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPostcode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCounty As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAddr2b As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAddr2a As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAddr2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAddr1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCompany As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtForename As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSurname As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbTitle As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCountry As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblState As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSuburb As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblAddr1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tab As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtContactTelno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtContact2Telno As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtContact2Name As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage4 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage7 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage8 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents chkHide As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkNoPromotion As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtCustRef As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDiscPercent As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtWarning As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtNotes As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents StandaloneBarDockControl1 As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barBookings As DevExpress.XtraBars.Bar
+    Friend WithEvents barPets As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents gcPets As DevExpress.XtraGrid.GridControl
+End Class
+End Namespace

@@ -1,0 +1,99 @@
+Namespace PA
+Partial Public Class frmXMainFiling
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+    ''' <summary>
+    ''' Every value is written under a section named after this form, so renaming the form leaves
+    ''' older saved settings in a section that is no longer written.
+    ''' </summary>
+    Private Sub frmXMainFiling_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+        ' Checkbox states are stored as "Y" when checked and as an empty string otherwise.
+        inifile.pr_ini_write(Name, "chkCheckedOut", IIf(mnuDailyOptionsShowCheckedOut.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "chkTimes", IIf(mnuDailyOptionsInOutTimes.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "chkCustomerName", IIf(mnuDailyOptionsCustomerNameFirst.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "chkMergeCells", IIf(mnuDailyOptionsMergeCells.Checked, "Y", ""))
+
+        inifile.pr_ini_write(Name, "runViewSpan", cmbDailySpan.SelectedItem)
+
+        ' Row height is written only when sRunViewRowHeight is non-empty.
+        If sRunViewRowHeight <> "" Then
+            ' Row height is kept per animal type: the key gets the selected animal's comboPair
+            ' Value as a suffix. This needs a comboPair selected in cmbDailyViewAnimal, or the
+            ' cast and .Value fail.
+            inifile.pr_ini_write(Name, "runViewRowHeight_" & CType(cmbDailyViewAnimal.SelectedItem, common.comboPair).Value, viewDaily.RowHeight)
+        End If
+
+        ' This setting stores the words "Allocations" or "Counts", not a "Y" flag.
+        If mnuDailyViewAllocations.Checked Then
+            inifile.pr_ini_write(Name, "viewAllocs", "Allocations")
+        Else
+            inifile.pr_ini_write(Name, "viewAllocs", "Counts")
+        End If
+
+        inifile.pr_ini_write(Name, "btnBookings", IIf(btnBookings.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnConfirmed", IIf(btnConfirmed.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnCancelled", IIf(btnCancelled.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnNoShow", IIf(btnNoShow.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnProvisional", IIf(btnProvisional.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnStandBy", IIf(btnStandBy.Checked, "Y", ""))
+        inifile.pr_ini_write(Name, "btnOnline", IIf(btnOnline.Checked, "Y", ""))
+
+        ' Each record type saves three values: the last search text, the field it searched, and
+        ' the search option.
+        inifile.pr_ini_write(Name, "bookingsSearch", sBookingsSearch)
+        inifile.pr_ini_write(Name, "bookingsFieldName", sBookingsFieldName)
+        ' The option button's caption itself is saved as the search option, so changing the
+        ' captions changes the values written here.
+        inifile.pr_ini_write(Name, "bookingsSearchOption", btnSearchBookingsOptions.Text)
+
+        inifile.pr_ini_write(Name, "customersSearch", sCustomersSearch)
+        inifile.pr_ini_write(Name, "customersFieldName", sCustomersFieldName)
+        inifile.pr_ini_write(Name, "customersSearchOption", btnSearchCustomersOptions.Text)
+
+        inifile.pr_ini_write(Name, "petsSearch", sPetsSearch)
+        inifile.pr_ini_write(Name, "petsFieldName", sPetsFieldName)
+        inifile.pr_ini_write(Name, "petsSearchOption", btnSearchPetsOptions.Text)
+
+        inifile.pr_ini_write(Name, "invoicesSearch", sInvoicesSearch)
+        inifile.pr_ini_write(Name, "invoicesFieldName", sInvoicesFieldName)
+        inifile.pr_ini_write(Name, "invoicesSearchOption", btnSearchInvoicesOptions.Text)
+
+        inifile.pr_ini_write(Name, "adhocsSearch", sAdhocsSearch)
+        inifile.pr_ini_write(Name, "adhocsFieldName", sAdhocsFieldName)
+        inifile.pr_ini_write(Name, "adhocsSearchOption", btnSearchAdhocsOptions.Text)
+
+        ' The keys here are the names existing settings files already contain. Renaming one, such
+        ' as the "pmts" prefix, leaves its old value behind under the old key.
+        inifile.pr_ini_write(Name, "pmtsSearch", sPmtsSearch)
+        inifile.pr_ini_write(Name, "pmtsFieldName", sPmtsFieldName)
+        inifile.pr_ini_write(Name, "pmtsSearchOption", btnSearchPaymentsOptions.Text)
+
+        inifile.pr_ini_write(Name, "vetsSearch", sVetsSearch)
+        inifile.pr_ini_write(Name, "vetsFieldName", sVetsFieldName)
+        inifile.pr_ini_write(Name, "vetsSearchOption", btnSearchVetsOptions.Text)
+
+        inifile.pr_ini_write(Name, "addrSearch", sAddrSearch)
+        inifile.pr_ini_write(Name, "addrFieldName", sAddrFieldName)
+        inifile.pr_ini_write(Name, "addrSearchOption", btnSearchAddressOptions.Text)
+
+        inifile.pr_ini_write(Name, "insurerSearch", sInsurerSearch)
+        inifile.pr_ini_write(Name, "insurerFieldName", sInsurerFieldName)
+        inifile.pr_ini_write(Name, "insurerSearchOption", btnSearchInsurersOptions.Text)
+
+        ' Grid layouts are saved last, while the form's views still exist during closing.
+        inifile.pr_save_grid(Me, viewAddress, "")
+        inifile.pr_save_grid(Me, viewAdhocs, "")
+        inifile.pr_save_grid(Me, viewBookings, "")
+        inifile.pr_save_grid(Me, viewCustomers, "")
+        inifile.pr_save_grid(Me, viewDaily, "")
+        inifile.pr_save_grid(Me, viewInvoices, "")
+        inifile.pr_save_grid(Me, viewInsurers, "")
+        inifile.pr_save_grid(Me, viewPayments, "")
+        inifile.pr_save_grid(Me, viewPets, "")
+        inifile.pr_save_grid(Me, viewVets, "")
+    End Sub
+
+
+End Class
+End Namespace

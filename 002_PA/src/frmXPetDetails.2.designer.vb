@@ -1,0 +1,70 @@
+Namespace PA
+Partial Class frmXPetDetails
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbBreed As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbColour As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbVet As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbSex As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbSpeyed As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbIsolate As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbAnimal As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblPetNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtWarning As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtWeight As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCustomer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents tab As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabdetails As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabinoc As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents chkDeceased As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dtpDOB As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tabfeed As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabmedic As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabweight As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabscores As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabgroom As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabnotes As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabbookings As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCollarSize As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnImage As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtImage As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cmbPins As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtMicrochip As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barWeight As DevExpress.XtraBars.Bar
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents pbPhoto As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents lstInoc As DevExpress.XtraEditors.CheckedListBoxControl
+    Friend WithEvents gcInoc As DevExpress.XtraGrid.GridControl
+    Friend WithEvents viewInoc As DevExpress.XtraGrid.Views.Grid.GridView
+End Class
+End Namespace

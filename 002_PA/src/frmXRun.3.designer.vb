@@ -1,0 +1,6 @@
+Namespace PA
+Partial Class frmXRun
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
+End Namespace

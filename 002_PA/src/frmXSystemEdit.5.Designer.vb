@@ -1,0 +1,76 @@
+Namespace PA
+Partial Class frmXSystemEdit
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents sfService As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents btnOK As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCancel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmbVat2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbVat As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbBillingType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbBookingType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtSrvDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSrvCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblSystem As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVatRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVat2Rate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTaxName2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTaxName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents chkInactive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents sfVat As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtVatDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVatCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVatPercentage As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents sfMSWord As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtMswDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMswName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnBrowse As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtMswPath As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents dlgBrowse As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents sfBreed As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbCategory As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbAnimal As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtBreed As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sfPickup As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents chkZoneInactive As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents cmbRateType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtZoneCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sfExtra As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbExVat2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbExVat As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtExtraNetAmt As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtExtraDesc As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExVatRate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExVat2Rate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExTaxName2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExTaxName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVat As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sfPayRef As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtPayRefText As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents sfSMS As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSMSText As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtSMSCode As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+End Class
+End Namespace
