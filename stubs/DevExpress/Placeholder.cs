@@ -1,0 +1,2 @@
+// Stand-in for the DevExpress WinForms suite: see README.md.
+namespace DevExpress { }
