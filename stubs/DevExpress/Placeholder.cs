@@ -1,2 +1,0 @@
-// Stand-in for the DevExpress WinForms suite: see README.md.
-namespace DevExpress { }

@@ -1,0 +1,84 @@
+// Stand-in for the DevExpress skin manager (see README.md): keeps the registered skin names and which one is
+// current. A skin's data is an embedded resource "<prefix><name>..." of the registering assembly.
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Reflection;
+
+namespace DevExpress.Skins.Info {
+    public partial class SkinXmlCreator {
+        public SkinXmlCreator(string skinName) { SkinName = skinName; }
+        public string SkinName { get; }
+        /// <summary>True when the skin's data can be read.</summary>
+        public virtual bool HasData => true;
+    }
+
+    public partial class SkinBlobXmlCreator : SkinXmlCreator {
+        readonly string prefix; readonly Assembly assembly;
+        public SkinBlobXmlCreator(string skinName, string skinResourceName, Assembly skinAssembly) : base(skinName) {
+            prefix = skinResourceName; assembly = skinAssembly;
+        }
+        public override bool HasData =>
+            assembly.GetManifestResourceNames().Any(n => n.StartsWith(prefix + SkinName + ".", StringComparison.Ordinal));
+    }
+}
+
+namespace DevExpress.Skins {
+    using DevExpress.Skins.Info;
+
+    public static partial class SkinStyle {
+        public const string Coffee = "Coffee", LiquidSky = "Liquid Sky", LondonLiquidSky = "London Liquid Sky",
+            GlassOceans = "Glass Oceans", Stardust = "Stardust", Xmas2008Blue = "Xmas 2008 Blue", Valentine = "Valentine",
+            McSkin = "McSkin", Summer2008 = "Summer 2008", Pumpkin = "Pumpkin", DarkSide = "Dark Side",
+            Springtime = "Springtime", Foggy = "Foggy", HighContrast = "High Contrast", Seven = "Seven", Sharp = "Sharp",
+            SharpPlus = "Sharp Plus", TheAsphaltWorld = "The Asphalt World", Whiteprint = "Whiteprint", Caramel = "Caramel",
+            MoneyTwins = "Money Twins", Lilian = "Lilian", iMaginary = "iMaginary", Black = "Black",
+            Office2007Blue = "Office 2007 Blue", Office2007Black = "Office 2007 Black", Office2007Silver = "Office 2007 Silver",
+            Office2007Green = "Office 2007 Green", Office2007Pink = "Office 2007 Pink", Blue = "Blue", Darkroom = "Darkroom",
+            Blueprint = "Blueprint", MetropolisDark = "Metropolis Dark", Metropolis = "Metropolis";
+    }
+
+    public partial class SkinManager {
+        public const string DefaultSkinName = "DevExpress Style";
+        public static SkinManager Default { get; } = new SkinManager();
+        readonly List<SkinXmlCreator> skins = new List<SkinXmlCreator> { new SkinXmlCreator(DefaultSkinName) };
+
+        /// <summary>The registered skins; a name registered again replaces the earlier one.</summary>
+        public IList<SkinXmlCreator> Skins => skins.AsReadOnly();
+
+        public void RegisterSkin(SkinXmlCreator creator) {
+            skins.RemoveAll(s => s.SkinName == creator.SkinName);
+            skins.Add(creator);
+        }
+
+        /// <summary>Registers every skin whose data the assembly holds under "SkinData.".</summary>
+        public void RegisterAssembly(Assembly assembly) {
+            foreach (var name in assembly.GetManifestResourceNames().Where(n => n.StartsWith("SkinData.", StringComparison.Ordinal))) {
+                var rest = name.Substring("SkinData.".Length);
+                var skinName = rest.Contains(".") ? rest.Substring(0, rest.IndexOf('.')) : rest;
+                if (!skins.Any(s => s.SkinName == skinName)) RegisterSkin(new SkinBlobXmlCreator(skinName, "SkinData.", assembly));
+            }
+        }
+
+        public SkinXmlCreator GetSkin(string name) => skins.FirstOrDefault(s => s.SkinName == name);
+    }
+}
+
+namespace DevExpress.LookAndFeel {
+    using DevExpress.Skins;
+
+    public partial class UserLookAndFeel {
+        public static UserLookAndFeel Default { get; } = new UserLookAndFeel();
+        public string SkinName { get; private set; } = SkinManager.DefaultSkinName;
+        public string ActiveSkinName => SkinName;
+        public event EventHandler StyleChanged;
+
+        /// <summary>Makes a registered skin whose data can be read current; any other name leaves the current skin.</summary>
+        public void SetSkinStyle(string skinName) {
+            var skin = SkinManager.Default.GetSkin(skinName);
+            if (skin == null || !skin.HasData || skinName == SkinName) return;
+            SkinName = skinName;
+            StyleChanged?.Invoke(this, EventArgs.Empty);
+        }
+    }
+}
