@@ -27,19 +27,19 @@ namespace DevExpress.Skins {
     using DevExpress.Skins.Info;
 
     public static partial class SkinStyle {
-        public const string Coffee = "Coffee", LiquidSky = "Liquid Sky", LondonLiquidSky = "London Liquid Sky",
-            GlassOceans = "Glass Oceans", Stardust = "Stardust", Xmas2008Blue = "Xmas 2008 Blue", Valentine = "Valentine",
-            McSkin = "McSkin", Summer2008 = "Summer 2008", Pumpkin = "Pumpkin", DarkSide = "Dark Side",
-            Springtime = "Springtime", Foggy = "Foggy", HighContrast = "High Contrast", Seven = "Seven", Sharp = "Sharp",
-            SharpPlus = "Sharp Plus", TheAsphaltWorld = "The Asphalt World", Whiteprint = "Whiteprint", Caramel = "Caramel",
-            MoneyTwins = "Money Twins", Lilian = "Lilian", iMaginary = "iMaginary", Black = "Black",
-            Office2007Blue = "Office 2007 Blue", Office2007Black = "Office 2007 Black", Office2007Silver = "Office 2007 Silver",
-            Office2007Green = "Office 2007 Green", Office2007Pink = "Office 2007 Pink", Blue = "Blue", Darkroom = "Darkroom",
-            Blueprint = "Blueprint", MetropolisDark = "Metropolis Dark", Metropolis = "Metropolis";
+        public const string Coffee = "Coffee", LiquidSky = "LiquidSky", LondonLiquidSky = "LondonLiquidSky",
+            GlassOceans = "GlassOceans", Stardust = "Stardust", Xmas2008Blue = "Xmas2008Blue", Valentine = "Valentine",
+            McSkin = "McSkin", Summer2008 = "Summer2008", Pumpkin = "Pumpkin", DarkSide = "DarkSide",
+            Springtime = "Springtime", Foggy = "Foggy", HighContrast = "HighContrast", Seven = "Seven", Sharp = "Sharp",
+            SharpPlus = "SharpPlus", TheAsphaltWorld = "TheAsphaltWorld", Whiteprint = "Whiteprint", Caramel = "Caramel",
+            MoneyTwins = "MoneyTwins", Lilian = "Lilian", iMaginary = "iMaginary", Black = "Black",
+            Office2007Blue = "Office2007Blue", Office2007Black = "Office2007Black", Office2007Silver = "Office2007Silver",
+            Office2007Green = "Office2007Green", Office2007Pink = "Office2007Pink", Blue = "Blue", Darkroom = "Darkroom",
+            Blueprint = "Blueprint", MetropolisDark = "MetropolisDark", Metropolis = "Metropolis";
     }
 
     public partial class SkinManager {
-        public const string DefaultSkinName = "DevExpress Style";
+        public const string DefaultSkinName = "Default";
         public static SkinManager Default { get; } = new SkinManager();
         readonly List<SkinXmlCreator> skins = new List<SkinXmlCreator> { new SkinXmlCreator(DefaultSkinName) };
 

@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Installs from Debian what the build, the tests and the program need when it is missing, and starts the
+# services they use (CUPS with the cups-pdf printer as the default).
+set -euo pipefail
+need=()
+command -v mono >/dev/null || need+=(mono-complete)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+command -v sqlite3 >/dev/null || need+=(sqlite3)
+command -v cupsd >/dev/null || need+=(cups cups-client)
+[ -e /usr/lib/cups/backend/cups-pdf ] || need+=(printer-driver-cups-pdf)
+if [ ${#need[@]} -gt 0 ]; then
+  export DEBIAN_FRONTEND=noninteractive
+  apt-get update -q >/dev/null
+  apt-get install -y -q --no-install-recommends "${need[@]}" >/dev/null
+fi
+# Mono's printing reaches printers through CUPS: a page printed here becomes a PDF file.
+if ! lpstat -r >/dev/null 2>&1; then (cupsd || /usr/sbin/cupsd) >/dev/null 2>&1 || true; sleep 1; fi
+if ! lpstat -p PDF >/dev/null 2>&1; then
+  lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd >/dev/null 2>&1 || true
+  lpadmin -d PDF >/dev/null 2>&1 || true
+fi

@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Builds every part and runs all tests under Mono; ends with one line "N passed, N failed".
+set -uo pipefail
+cd "$(dirname "$0")"
+bash scripts/setup.sh || exit 1
+dotnet build Enterprise.slnx -clp:NoSummary -v q || exit 1
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+export MONO_IOMAP=all
+passed=0; failed=0; status=0
+for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
+  out=$(xvfb-run -a mono "$runner" "$dll" -noshadow 2>&1); rc=$?
+  echo "$out"
+  line=$(echo "$out" | grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" | tail -1)
+  total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); errors=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')
+  fail=$(echo "$line" | sed -E 's/.*Failed: ([0-9]+).*/\1/'); skip=$(echo "$line" | sed -E 's/.*Skipped: ([0-9]+).*/\1/')
+  if [ -z "$line" ]; then failed=$((failed + 1)); status=1; continue; fi
+  passed=$((passed + total - fail - skip)); failed=$((failed + fail + errors))
+  [ $rc -eq 0 ] || status=1
+done
+echo "$passed passed, $failed failed"
+[ $failed -eq 0 ] && [ $passed -gt 0 ] && [ $status -eq 0 ]
