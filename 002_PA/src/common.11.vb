@@ -9,8 +9,6 @@ Imports System.Net
 Namespace PA
 Partial Module common
 
-    Public Const Tls11 As SecurityProtocolType = CType(768, SecurityProtocolType)
-    Public Const Tls12 As SecurityProtocolType = CType(3072, SecurityProtocolType)
     Public Const C_AUDIT_NULL As String = "1970-01-01"
 
     Function fn_calc_invoice_vat(ByVal iBkNo As Integer) As String

@@ -21,12 +21,6 @@ Partial Public Module common
 
 
     'globals
-    Public gComm As OleDb.OleDbCommand           'database command 
-    Public gCommNested As OleDb.OleDbCommand           'database command 
-    Public gCommNestedNested As OleDb.OleDbCommand           'database command 
-    Public gCommWrite As OleDb.OleDbCommand           'database command 
-    Public gCommConnection As OleDb.OleDbCommand           'database command 
-    Public gInsideTrans As Boolean
 
 
 
@@ -249,7 +243,7 @@ Partial Public Module common
 
     Public Function fn_GetParentFolderName(sPath As String) As String
         Dim iPos As Integer
-        iPos = sPath.LastIndexOf("\")
+        iPos = sPath.LastIndexOfAny(New Char() {"\"c, "/"c})
         Return sPath.Substring(0, iPos)
     End Function
 

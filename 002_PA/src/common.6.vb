@@ -1,7 +1,6 @@
 Namespace PA
 Partial Public Module common
 
-    Public gRate2 As String
 
     Public Sub pr_checkout_noshows()
         ' Zeroed first so a service whose preferences are off, or which has no rows, reports 0

@@ -13,9 +13,7 @@ Namespace PA
 Partial Module common
 
     Public Const _Tls11 As SslProtocols = &H300 'SecurityProtocolType.Tls11 'Orcas, VS2008, .NET 3.0, 3.5 or greater
-    Public Const Tls11 As SecurityProtocolType = &H300 'SslProtocols.Tls11 'Orcas, VS2008, .NET 3.0, 3.5 or greater
     Public Const _Tls12 As SslProtocols = &HC00 'SecurityProtocolType.Tls12 'Orcas, VS2008, .NET 3.0, 3.5 or greater
-    Public Const Tls12 As SecurityProtocolType = &HC00 'SslProtocols.Tls12 'Orcas, VS2008, .NET 3.0, 3.5 or greater
 
     'GLOBALS
     Public gConn As New OleDb.OleDbConnection
@@ -30,8 +28,8 @@ Partial Module common
     Public gPCName As String = "", gPID As Integer = -1, gPAName As String, gWebcamImagePath As String
     Public Const C_UNALLOCATED_RUN_KEY = -1
 
-    Public defaultCulture As New Globalization.CultureInfo(Threading.Thread.CurrentThread.CurrentCulture.Name) ' used to preserve the current culture
-    Public myCulture As New Globalization.CultureInfo(Threading.Thread.CurrentThread.CurrentCulture.Name) 'My culture;
+    Public defaultCulture As New System.Globalization.CultureInfo(Threading.Thread.CurrentThread.CurrentCulture.Name) ' used to preserve the current culture
+    Public myCulture As New System.Globalization.CultureInfo(Threading.Thread.CurrentThread.CurrentCulture.Name) 'My culture;
 
     Public Const C_NULL_DATE As Date = #1/1/1970#
     Public Const C_DISGUISE_TEXT = "<<< W >>>"

@@ -92,7 +92,7 @@ Public Class frmXAutoSMS
         ' 42<br>" gives "your balance is 42".
         If InStr(sSendResult, "your balance") > 0 Then
             balance = Mid(sSendResult, InStr(sSendResult, "your balance"))
-            balance = Left(balance, InStr(balance, "<") - 1)
+            balance = Strings.Left(balance, InStr(balance, "<") - 1)
         End If
         If MsgBox("OK: " & ok_sent & "   failed: " & arSendBkNo.Count - ok_sent & "   " & balance & vbNewLine & "Would you like to see the log ?", vbYesNo) = vbYes Then
             frmXHistory.ShowDialog("S")

@@ -328,7 +328,7 @@ Public Class frmXCheckOut
                 '----------------------------------
                 'compare old and new schedule to look for out time threshold
                 '-----------------------------------
-                iTimeCompAdj = DateDiff(DateInterval.Second, sEstCheckOutTime, gTimeThreshold)
+                iTimeCompAdj = DateDiff(DateInterval.Second, CDate(sEstCheckOutTime), CDate(gTimeThreshold))
                 iTimeCheckOutAdj = DateDiff(DateInterval.Second, dteCheckOut.Text, gTimeThreshold)
 
                 ' The day count is corrected against the time threshold. If the estimated out time

@@ -98,7 +98,7 @@ Partial Public Class frmXMainToDo
                 ' mode. The offset preference is converted to a number by DateAdd and must be
                 ' numeric.
                 If InStr(gPrefs(142), "after") > 0 Then
-                    dAlertTime = DateAdd(DateInterval.Day, gPrefs(141), Today)
+                    dAlertTime = DateAdd(DateInterval.Day, CDbl(gPrefs(141)), Today)
                     If dAlertTime >= dStart Then Exit Sub
                 Else
                     dAlertTime = DateAdd(DateInterval.Day, -gPrefs(141), dStart)
@@ -107,7 +107,7 @@ Partial Public Class frmXMainToDo
                 sSubject = "Provisional booking reminder for " & sCustomer & ", Bk ID = " & iBkNo
             Case "V"
                 If InStr(gPrefs(151), "after") > 0 Then
-                    dAlertTime = DateAdd(DateInterval.Day, gPrefs(150), Today)
+                    dAlertTime = DateAdd(DateInterval.Day, CDbl(gPrefs(150)), Today)
                     If dAlertTime >= dStart Then Exit Sub
                 Else
                     dAlertTime = DateAdd(DateInterval.Day, -gPrefs(150), dStart)
@@ -116,7 +116,7 @@ Partial Public Class frmXMainToDo
                 sSubject = "Confirmed booking reminder for " & sCustomer & ", Bk ID = " & iBkNo
             Case "O"
                 If InStr(gPrefs(154), "after") > 0 Then
-                    dAlertTime = DateAdd(DateInterval.Day, gPrefs(153), Today)
+                    dAlertTime = DateAdd(DateInterval.Day, CDbl(gPrefs(153)), Today)
                     If dAlertTime >= dStart Then Exit Sub
                 Else
                     dAlertTime = DateAdd(DateInterval.Day, -gPrefs(153), dStart)
@@ -125,7 +125,7 @@ Partial Public Class frmXMainToDo
                 sSubject = "Online booking reminder for " & sCustomer & ", Bk ID = " & iBkNo
             Case Else
                 If InStr(gPrefs(148), "after") > 0 Then
-                    dAlertTime = DateAdd(DateInterval.Day, gPrefs(147), Today)
+                    dAlertTime = DateAdd(DateInterval.Day, CDbl(gPrefs(147)), Today)
                     If dAlertTime >= dStart Then Exit Sub
                 Else
                     dAlertTime = DateAdd(DateInterval.Day, -gPrefs(147), dStart)

@@ -78,7 +78,7 @@ Partial Public Class frmXRecurring
             Dim lRun As Integer
             Dim bLastNight As Boolean
 
-            If gPrefs(137) = "Y" AndAlso DateDiff(DateInterval.Second, CDate(sEndTime), gTimeThreshold) > 0 And lBookingDays > 1 Then
+            If gPrefs(137) = "Y" AndAlso DateDiff(DateInterval.Second, CDate(sEndTime), CDate(gTimeThreshold)) > 0 And lBookingDays > 1 Then
                 bLastNight = False
             Else
                 bLastNight = True

@@ -17,7 +17,6 @@ Partial Public Class frmXReports
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents custom As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents mnuTemplateModify As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents mnuTemplateDelete As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents popupTriggers As DevExpress.XtraEditors.PopupContainerControl

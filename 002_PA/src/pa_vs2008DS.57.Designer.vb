@@ -46,6 +46,32 @@ Partial Public Class pa_vs2008DS
     
     Public Delegate Sub dtRepInvoiceRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepInvoiceRowChangeEvent)
     
+    Public Delegate Sub dtRepQuoteRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepQuoteRowChangeEvent)
+    
+    Public Delegate Sub dtRepRunCardRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepRunCardRowChangeEvent)
+    
+    Public Delegate Sub dtRepRunOverloadRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepRunOverloadRowChangeEvent)
+    
+    Public Delegate Sub dtRepRunSummaryRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepRunSummaryRowChangeEvent)
+    
+    Public Delegate Sub dtRepSalesRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepSalesRowChangeEvent)
+    
+    Public Delegate Sub dtRepServiceSummaryRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepServiceSummaryRowChangeEvent)
+    
+    Public Delegate Sub dtRepServicesRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepServicesRowChangeEvent)
+    
+    Public Delegate Sub dtRepStandbyRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepStandbyRowChangeEvent)
+    
+    Public Delegate Sub dtRepStatementRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepStatementRowChangeEvent)
+    
+    Public Delegate Sub dtRepTasksRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepTasksRowChangeEvent)
+    
+    Public Delegate Sub dtRepTestRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepTestRowChangeEvent)
+    
+    Public Delegate Sub dtRepTrainingRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepTrainingRowChangeEvent)
+    
+    Public Delegate Sub dtRepVetsRowChangeEventHandler(ByVal sender As Object, ByVal e As dtRepVetsRowChangeEvent)
+    
     Partial Public Class dtRepBookingsUnconfirmedRowChangeEvent
         Inherits Global.System.EventArgs
         

@@ -309,7 +309,7 @@ Partial Public Module reports
                     ' the threshold preference is "Y".
                     If DateDiff(DateInterval.Day, drTemp("ro_date"), drTemp("bi_checkout_date")) = 1 Then
                         If gPrefs(prefENUM.enableTimethreshold) = "Y" Then
-                            If DateDiff(DateInterval.Second, drTemp("bi_est_checkout_time"), gTimeThreshold) > 0 Then
+                            If DateDiff(DateInterval.Second, CDate(drTemp("bi_est_checkout_time")), CDate(gTimeThreshold)) > 0 Then
                                 sData &= vbCrLf & " [out " & WeekdayName(Weekday(drTemp("bi_checkout_date")), True, vbSunday) & "] "
                             End If
                         End If

@@ -10,14 +10,10 @@ Imports DevExpress.UserSkins
 Imports DevExpress.Skins
 Imports DevExpress.XtraNavBar
 
-Namespace BRAVIREN
+Namespace PA
 Partial Public Class frmXMainCheckOut
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim sMenuAction As String
-    Friend WithEvents tabCheckIn As DevExpress.XtraTab.XtraTabControl
-    Friend WithEvents dtpCheckIn As DevExpress.XtraEditors.DateEdit
-    Friend WithEvents viewCheckIn As DevExpress.XtraGrid.Views.Grid.GridView
 
     ''' <summary>
     ''' Runs the document, report or template chosen from the menu. The item's Tag picks the kind,
