@@ -517,7 +517,7 @@ Partial Public Module common
             Next
         Next
     End Sub
-    Public Sub pr_initialise_run_dates(ByVal sGap As String)
+    Public Sub pr_initialise_run_dates(Optional ByVal sGap As String = "")
         Dim i As Integer, j As Integer
         Dim dDate As Date
 

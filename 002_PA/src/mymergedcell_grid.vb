@@ -118,4 +118,57 @@ Public Class MyGridPainter
 
     End Sub
 End Class
+''' <summary>
+''' Keeps the merged cells of one grid view and paints each pair as one cell through MyGridPainter.
+''' </summary>
+Public Class MyCellMergeHelper
+    Private _View As GridView
+    Private _Painter As MyGridPainter
+    Private _MergedCells As New List(Of MyMergedCell)
+
+    Public Sub New(ByVal view As GridView)
+        _View = view
+        _Painter = New MyGridPainter(view)
+        AddHandler _View.CustomDrawCell, AddressOf view_CustomDrawCell
+        AddHandler _View.GridControl.Paint, AddressOf grid_Paint
+    End Sub
+
+    Public ReadOnly Property MergedCells() As List(Of MyMergedCell)
+        Get
+            Return _MergedCells
+        End Get
+    End Property
+
+    'merge the cells of two neighbouring columns (by column index) of a row, showing value in both
+    Public Function AddMergedCell(ByVal rowHandle As Integer, ByVal col1 As Integer, ByVal col2 As Integer, ByVal value As Object) As MyMergedCell
+        Return AddMergedCell(rowHandle, _View.Columns(col1), _View.Columns(col2), value)
+    End Function
+
+    Public Function AddMergedCell(ByVal rowHandle As Integer, ByVal col1 As GridColumn, ByVal col2 As GridColumn, ByVal value As Object) As MyMergedCell
+        Dim cell As New MyMergedCell(rowHandle, col1, col2)
+        _MergedCells.Add(cell)
+        If Not Object.Equals(_View.GetRowCellValue(rowHandle, col1), value) Then _View.SetRowCellValue(rowHandle, col1, value)
+        If Not Object.Equals(_View.GetRowCellValue(rowHandle, col2), value) Then _View.SetRowCellValue(rowHandle, col2, value)
+        Return cell
+    End Function
+
+    Private Function fn_is_merged(ByVal rowHandle As Integer, ByVal col As GridColumn) As Boolean
+        For Each cell As MyMergedCell In _MergedCells
+            If cell.RowHandle = rowHandle And (cell.Column1 Is col Or cell.Column2 Is col) Then Return True
+        Next
+        Return False
+    End Function
+
+    'the cells of a merged pair are left to grid_Paint, which draws them as one
+    Private Sub view_CustomDrawCell(ByVal sender As Object, ByVal e As RowCellCustomDrawEventArgs)
+        If _Painter.IsCustomPainting Then Exit Sub
+        If fn_is_merged(e.RowHandle, e.Column) Then e.Handled = True
+    End Sub
+
+    Private Sub grid_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+        For Each cell As MyMergedCell In _MergedCells
+            _Painter.DrawMergedCell(cell, e)
+        Next
+    End Sub
+End Class
 End Namespace
