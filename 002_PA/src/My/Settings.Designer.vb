@@ -43,6 +43,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        'The table adapters' connection: the same database as gConn (common.pr_connect builds its string).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)> _
+        Public ReadOnly Property pa_vs2008ConnectionString() As String
+            Get
+                Return Global.PA.common.gConn.ConnectionString
+            End Get
+        End Property
     End Class
 End Namespace
 
