@@ -3,6 +3,12 @@ Public Class frmXEmailText
     Dim sType As String
     Dim iKey As Integer
     Dim iEmailNo As Integer
+
+    Public Sub New()
+        ' This call is required by the designer.
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' pEmailNo of 0 means no stored email yet, so the form opens empty.
     ''' </summary>

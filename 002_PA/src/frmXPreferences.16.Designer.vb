@@ -39,6 +39,7 @@ Partial Class frmXPreferences
     Friend WithEvents txtFTPUsername As DevExpress.XtraEditors.TextEdit
     Friend WithEvents LabelControl122 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents hyperOnlinePetAdmin As DevExpress.XtraEditors.HyperLinkEdit
+    Friend WithEvents hyperOnlineLanreLix As DevExpress.XtraEditors.HyperLinkEdit
     Friend WithEvents chkHorizLines As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents lblCallerID As DevExpress.XtraEditors.LabelControl
     Friend WithEvents cmbCallerID As DevExpress.XtraEditors.ComboBoxEdit
