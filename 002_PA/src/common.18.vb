@@ -136,5 +136,26 @@ Partial Public Module common
 
 #End Region
 
+#Region "parameterised select"
+
+    'like fn_select, with the values of the ? place holders of sSQL passed in order
+    Public Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbDataReader
+        Dim oCmd As New OleDb.OleDbCommand
+        Dim i As Integer
+
+        pr_dump_sql(sSQL)
+        If gConn.State <> ConnectionState.Open Then gConn.Open()
+        oCmd.Connection = gConn
+        oCmd.CommandType = CommandType.Text
+        oCmd.CommandText = sSQL
+        For i = 0 To UBound(aValues)
+            oCmd.Parameters.AddWithValue("p" & i, aValues(i))
+        Next
+        If gInsideTrans Then oCmd.Transaction = oleDBTrans
+        Return oCmd.ExecuteReader
+    End Function
+
+#End Region
+
 End Module
 End Namespace
