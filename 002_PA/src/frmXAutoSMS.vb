@@ -54,7 +54,7 @@ Public Class frmXAutoSMS
             sBody = msword.fn_scan_email(arSendMsg(icount))
 
             ' The Boolean is concatenated as "True" or "False".
-            link = "https://www.sms-gateway.example/email.php?sms_to=" & URLEncode(sPhoneNumber) & "&sms_from=" & URLEncode(gPrefs(754)) & "&sms_msg=" & URLEncode(sBody) & "&sms_apikey=" & URLEncode(gPrefs(752)) & "&sms_sandbox=" & bSandbox
+            link = inifile.fn_service_url("SMSGatewayURL", "https://www.sms-gateway.example") & "/email.php?sms_to=" & URLEncode(sPhoneNumber) & "&sms_from=" & URLEncode(gPrefs(754)) & "&sms_msg=" & URLEncode(sBody) & "&sms_apikey=" & URLEncode(gPrefs(752)) & "&sms_sandbox=" & bSandbox
 
             sSendResult = fn_send_sms(link) 'returns "Success"
             ' Any reply containing "Success" counts as sent; anything else is logged as failed.

@@ -439,7 +439,7 @@ Public Class frmXDatabase
             Dim sRequest As String
             Dim wrResponse As System.Net.WebResponse
             Dim swReadStream As StreamReader
-            sSource = "http://www.vendor.example/serial.asp?Source=LanreLix2"
+            sSource = inifile.fn_service_url("VendorURL", "http://www.vendor.example") & "/serial.asp?Source=LanreLix2"
 
             Dim wrReq As WebRequest = WebRequest.Create(sSource)
             wrReq.Timeout = 5000
@@ -476,7 +476,7 @@ Public Class frmXDatabase
             sBase64 = Replace(sBase64, "&", "_")
             sBase64 = Replace(sBase64, vbCrLf, "|")
 
-            sRequest = String.Format("http://www.vendor.example/customers6.asp?serial={0}&unlock={1}&data={2}&vers={3}&mguid={4}&bios={5}&pcname={6}",
+            sRequest = String.Format(inifile.fn_service_url("VendorURL", "http://www.vendor.example") & "/customers6.asp?serial={0}&unlock={1}&data={2}&vers={3}&mguid={4}&bios={5}&pcname={6}",
                                      gRegSerial, gUnlock, sBase64, inifile.fn_version(), common.fn_get_mguid(), sBIOS, Environment.MachineName)
 
             Dim wrReq1 As WebRequest = WebRequest.Create(sRequest)

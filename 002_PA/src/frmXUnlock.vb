@@ -19,7 +19,7 @@ Public Class frmXUnlock
             Dim rawreq As WebRequest
             Dim rawstring As String
 
-            rawstring = "http://activation.example/validserial6.asp?Source=LanreLix6"
+            rawstring = inifile.fn_service_url("ActivationURL", "http://activation.example") & "/validserial6.asp?Source=LanreLix6"
             rawstring = rawstring & "&mguid=" & fn_get_mguid()
             rawreq = WebRequest.Create(rawstring)
             rawreq.Timeout = 12000
@@ -59,7 +59,7 @@ Public Class frmXUnlock
                     ' tell the server of the new activation
                     Dim rawresp2 As WebResponse
 
-                    rawstring = String.Format("http://activation.example/activate6.asp?serial={0}&unlock={1}&vers={2}&mguid={3}&pcname={4}",
+                    rawstring = String.Format(inifile.fn_service_url("ActivationURL", "http://activation.example") & "/activate6.asp?serial={0}&unlock={1}&vers={2}&mguid={3}&pcname={4}",
                                    gRegSerial,
                                    gUnlock,
                                    inifile.fn_version(),

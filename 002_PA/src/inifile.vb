@@ -315,6 +315,13 @@ Module inifile
             fn_ini_read = ""
         End Try
     End Function
+    ''' <summary>
+    ''' The address of an outside service: the Global ini value sName, or sDefault when none is set.
+    ''' </summary>
+    Function fn_service_url(sName As String, sDefault As String) As String
+        Dim sUrl As String = fn_ini_read("Global", sName)
+        Return If(sUrl = "", sDefault, sUrl)
+    End Function
     Sub pr_ini_write(sForm As String, sName As String, sValue As String)
         Try
             If gIniDoc Is Nothing Then pr_ini_loadfile()

@@ -109,7 +109,7 @@ Module online
     Private Sub pr_online_get_checkin()
         Dim sUrl As String
 
-        sUrl = "https://lanrelix.example/checkin/export_checkin.php?source=lanrelix&user=" & gPrefs(31)
+        sUrl = inifile.fn_service_url("OnlineURL", "https://lanrelix.example") & "/checkin/export_checkin.php?source=lanrelix&user=" & gPrefs(31)
         Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(sUrl)
         req.Timeout = 5000
         Dim res As System.Net.WebResponse
@@ -346,7 +346,7 @@ Module online
     Private Sub pr_get_bookings()
         Dim sUrl As String
 
-        sUrl = "https://lanrelix.example/online/export.php?source=lanrelix&user=" & gPrefs(31)
+        sUrl = inifile.fn_service_url("OnlineURL", "https://lanrelix.example") & "/online/export.php?source=lanrelix&user=" & gPrefs(31)
         Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(sUrl)
         req.Timeout = 5000
         Dim res As System.Net.WebResponse
@@ -730,7 +730,7 @@ Module online
     Private Sub pr_get_newinfo()
         Dim sUrl As String
 
-        sUrl = "https://lanrelix.example/online/export_newinfo.php?source=lanrelix&user=" & gPrefs(31)
+        sUrl = inifile.fn_service_url("OnlineURL", "https://lanrelix.example") & "/online/export_newinfo.php?source=lanrelix&user=" & gPrefs(31)
         Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(sUrl)
         req.Timeout = 5000
         Dim res As System.Net.WebResponse
@@ -1730,7 +1730,7 @@ Module online
         End If
 
         Dim sUrl As String
-        sUrl = String.Format("https://lanrelix.example/checkin/import_checkin.php?source=lanrelix&user=" & gPrefs(31))
+        sUrl = String.Format(inifile.fn_service_url("OnlineURL", "https://lanrelix.example") & "/checkin/import_checkin.php?source=lanrelix&user=" & gPrefs(31))
         Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(sUrl)
         req.Timeout = 5000
         Dim res As System.Net.WebResponse
@@ -1754,7 +1754,7 @@ Module online
         End If
 
         Dim sUrl As String
-        sUrl = String.Format("https://lanrelix.example/online/import.php?source=lanrelix&user=" & gPrefs(31))
+        sUrl = String.Format(inifile.fn_service_url("OnlineURL", "https://lanrelix.example") & "/online/import.php?source=lanrelix&user=" & gPrefs(31))
         Dim req As System.Net.WebRequest = System.Net.WebRequest.Create(sUrl)
         req.Timeout = 5000
         Dim res As System.Net.WebResponse

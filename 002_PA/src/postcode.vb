@@ -30,7 +30,7 @@ Module postcode
         Else
             bPremise = False
         End If
-        sReturn = "https://pcls1.craftyclicks.co.uk/xml/" & IIf(bPremise, "rapid", "basic") & "address?postcode=" & sReturn & "&key=" & sKey & "&response=data_formatted&lines=2"
+        sReturn = inifile.fn_service_url("PostcodeURL", "https://pcls1.craftyclicks.co.uk") & "/xml/" & IIf(bPremise, "rapid", "basic") & "address?postcode=" & sReturn & "&key=" & sKey & "&response=data_formatted&lines=2"
         ' TLS 1.2 is forced only for this request. The previous protocol is put back afterwards so
         ' other connections in the process keep their setting.
         Dim iProtocol As Integer = ServicePointManager.SecurityProtocol
