@@ -347,7 +347,8 @@ namespace DevExpress.XtraRichEdit.API.Native {
             var hex = BitConverter.ToString(png).Replace("-", "").ToLowerInvariant();
             var sb = new StringBuilder();
             for (int i = 0; i < hex.Length; i += 128) sb.Append(hex, i, Math.Min(128, hex.Length - i)).Append("\r\n");
-            int tw = (int)(image.Width * 1440 / Math.Max(1f, image.HorizontalResolution)), th = (int)(image.Height * 1440 / Math.Max(1f, image.VerticalResolution));
+            float dx = image.HorizontalResolution > 1 ? image.HorizontalResolution : 96, dy = image.VerticalResolution > 1 ? image.VerticalResolution : 96;
+            int tw = (int)(image.Width * 1440 / dx), th = (int)(image.Height * 1440 / dy);
             var group = "{\\pict\\pngblip\\picw" + image.Width + "\\pich" + image.Height + "\\picwgoal" + tw + "\\pichgoal" + th + "\r\n" + sb + "}";
             var rtf = owner.DocRtf;
             owner.Change(rtf.Insert(Math.Min(pos.Offset, rtf.Length), group));
