@@ -155,6 +155,27 @@ Partial Public Module common
         Return oCmd.ExecuteReader
     End Function
 
+    'like fn_select_da, with the values of the ? place holders of sSQL passed in order
+    Public Function fn_select_da_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
+        Dim oCmd As New OleDb.OleDbCommand
+        Dim da As OleDb.OleDbDataAdapter
+        Dim dt As New DataTable
+        Dim i As Integer
+
+        pr_dump_sql(sSQL)
+        If gConn.State <> ConnectionState.Open Then gConn.Open()
+        oCmd.Connection = gConn
+        oCmd.CommandType = CommandType.Text
+        oCmd.CommandText = sSQL
+        For i = 0 To UBound(aValues)
+            oCmd.Parameters.AddWithValue("p" & i, aValues(i))
+        Next
+        If gInsideTrans Then oCmd.Transaction = oleDBTrans
+        da = New OleDb.OleDbDataAdapter(oCmd)
+        da.Fill(dt)
+        Return dt
+    End Function
+
 #End Region
 
 End Module
