@@ -133,6 +133,8 @@ namespace DevExpress.XtraRichEdit {
 
     /// <summary>Reads RTF: its plain text and where each text character sits in the RTF.</summary>
     static class RtfScanner {
+        static readonly Encoding Ansi = AnsiEncoding();
+        static Encoding AnsiEncoding() { try { return Encoding.GetEncoding(1252); } catch (Exception) { return Encoding.GetEncoding(28591); } }
         static readonly HashSet<string> Skip = new HashSet<string> { "fonttbl", "colortbl", "stylesheet", "info", "pict", "header", "footer", "listtable", "listoverridetable", "rsidtbl", "generator", "xmlnstbl", "themedata", "datastore", "latentstyles" };
         /// <summary>For each text character, its offset in the RTF; the last entry is the end of the body.</summary>
         internal static List<int> Map(string rtf, StringBuilder text) {
@@ -146,7 +148,7 @@ namespace DevExpress.XtraRichEdit {
                 if (c == '\\' && i + 1 < rtf.Length) {
                     char n = rtf[i + 1];
                     if (n == '\\' || n == '{' || n == '}') { i++; Emit(n, i - 1); continue; }
-                    if (n == '\'') { var hex = rtf.Substring(i + 2, Math.Min(2, rtf.Length - i - 2)); int at = i; i += 3; if (drop > 0) { drop--; continue; } try { Emit(Encoding.Default.GetString(new[] { Convert.ToByte(hex, 16) })[0], at); } catch (Exception) { } continue; }
+                    if (n == '\'') { var hex = rtf.Substring(i + 2, Math.Min(2, rtf.Length - i - 2)); int at = i; i += 3; if (drop > 0) { drop--; continue; } try { Emit(Ansi.GetString(new[] { Convert.ToByte(hex, 16) })[0], at); } catch (Exception) { } continue; }
                     if (!char.IsLetter(n)) { i++; if (n == '~') Emit(' ', i - 1); continue; }
                     int j = i + 1; while (j < rtf.Length && char.IsLetter(rtf[j])) j++;
                     var word = rtf.Substring(i + 1, j - i - 1); int k = j;
@@ -296,7 +298,7 @@ namespace DevExpress.XtraRichEdit.API.Native {
                 int start = at, end = GroupEnd(rtf, at);
                 var non = rtf.LastIndexOf("{\\nonshppict", at, StringComparison.Ordinal);
                 if (non >= 0 && GroupEnd(rtf, non) > at) { at = GroupEnd(rtf, non); continue; }
-                if (start >= 9 && rtf.Substring(start - 9, 9) == "\\shppict{") { var outer = rtf.LastIndexOf("{\\*\\shppict", start, StringComparison.Ordinal); if (outer >= 0) { start = outer; end = GroupEnd(rtf, outer); } }
+                if (start >= 8 && rtf.Substring(start - 8, 8) == "\\shppict") { var outer = rtf.LastIndexOf("{\\*\\shppict", start, StringComparison.Ordinal); if (outer >= 0) { start = outer; end = GroupEnd(rtf, outer); } }
                 int next = end; while (next < rtf.Length && char.IsWhiteSpace(rtf[next])) next++;
                 if (string.CompareOrdinal(rtf, next, "{\\nonshppict", 0, 12) == 0) end = GroupEnd(rtf, next);
                 var head = rtf.Substring(at, GroupEnd(rtf, at) - at);
