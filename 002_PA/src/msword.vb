@@ -20,9 +20,9 @@ Module msword
     ''' <summary>
     ''' All three take the template, data file and log file paths, in that order.
     ''' </summary>
-    Public Declare Ansi Function parsemsword_RTF Lib "PA_RTF.dll" (ByRef x As String, ByRef y As String, ByRef z As String) As Integer
-    Public Declare Ansi Function parsemsword_RTF_64 Lib "PA_RTF_64.dll" (ByRef x As String, ByRef y As String, ByRef z As String) As Integer
-    Private Declare Ansi Function parse_msword Lib "papmsword.dll" Alias "_parsemsword@12" (ByRef rtffile As String, ByRef datafile As String, ByRef logfile As String) As Integer
+    Public Declare Ansi Function parsemsword_RTF Lib "PA_RTF.dll" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef x As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef y As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef z As String) As Integer
+    Public Declare Ansi Function parsemsword_RTF_64 Lib "PA_RTF_64.dll" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef x As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef y As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef z As String) As Integer
+    Private Declare Ansi Function parse_msword Lib "papmsword.dll" Alias "_parsemsword@12" (<Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef rtffile As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef datafile As String, <Runtime.InteropServices.MarshalAs(Runtime.InteropServices.UnmanagedType.LPStr)> ByRef logfile As String) As Integer
 
     Dim sDateLong As String = ""
     Dim sDateShort As String = ""
