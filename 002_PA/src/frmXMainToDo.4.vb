@@ -13,7 +13,7 @@ Partial Public Class frmXMainToDo
         lstTodayServices.Items.Clear()
         rdr = fn_select("select srv_code from tblservice order by srv_position")
         Do While rdr.Read
-            lstTodayServices.Items.Add(New DevExpress.XtraEditors.Controls.CheckedListBoxItem(rdr("srv_code"), CStr(rdr("srv_code"))))
+            lstTodayServices.Items.Add(rdr("srv_code"), CStr(rdr("srv_code")), CheckState.Unchecked, True)
         Loop
         rdr.Close()
         bIgnoreServices = False
