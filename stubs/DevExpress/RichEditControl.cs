@@ -107,28 +107,11 @@ namespace DevExpress.XtraRichEdit {
                 if (d.ShowDialog(FindForm()) == DialogResult.OK) LoadDocument(d.FileName);
         }
 
-        /// <summary>A print document of the text, with the page set-up of the first section.</summary>
-        public PrintDocument CreatePrintDocument() {
-            var text = Text; int pos = 0; var sect = Document.Sections[0];
-            var doc = new PrintDocument { DocumentName = FileName ?? Name };
-            doc.DefaultPageSettings.Landscape = sect.Page.Landscape;
-            doc.DefaultPageSettings.Margins = new Margins((int)(sect.Margins.Left / 3), (int)(sect.Margins.Right / 3), (int)(sect.Margins.Top / 3), (int)(sect.Margins.Bottom / 3));
-            doc.PrintPage += (s, e) => {
-                using (var f = new Font(Font.FontFamily, Font.Size)) {
-                    var rest = text.Substring(pos);
-                    e.Graphics.MeasureString(rest, f, e.MarginBounds.Size, StringFormat.GenericTypographic, out int chars, out _);
-                    if (chars == 0 && rest.Length > 0) chars = rest.Length;
-                    e.Graphics.DrawString(rest.Substring(0, chars), f, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic);
-                    pos += chars;
-                }
-                e.HasMorePages = pos < text.Length;
-                if (!e.HasMorePages) pos = 0;
-            };
-            return doc;
-        }
-        public void Print() => CreatePrintDocument().Print();
-        public void ShowPrintDialog() { using (var d = new PrintDialog { Document = CreatePrintDocument() }) if (d.ShowDialog(FindForm()) == DialogResult.OK) d.Document.Print(); }
-        public void ShowPrintPreview() { using (var d = new PrintPreviewDialog { Document = CreatePrintDocument() }) d.ShowDialog(FindForm()); }
+        /// <summary>Printing goes through a printing link of this control.</summary>
+        DevExpress.XtraPrinting.PrintableComponentLink Link() => new DevExpress.XtraPrinting.PrintableComponentLink(new DevExpress.XtraPrinting.PrintingSystem()) { Component = this };
+        public void Print() => Link().Print();
+        public void ShowPrintDialog() => Link().PrintDlg();
+        public void ShowPrintPreview() => Link().ShowPreviewDialog();
     }
 
     /// <summary>Reads RTF: its plain text and where each text character sits in the RTF.</summary>
