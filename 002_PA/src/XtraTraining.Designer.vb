@@ -1,0 +1,345 @@
+Namespace PA
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class XtraTraining
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    ' NOTE: The following procedure is required by the Report Designer
+    ' It can be modified using the Report Designer.  
+    ' Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.cellCustomer = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cellPet = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cellBreed = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cellAge = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cellOutstanding = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.logo = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.lblTitle = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.hCustomer = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hPet = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hBreed = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hAge = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.hOutstanding = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.lblCourse = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblStart = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblPlaces = New DevExpress.XtraReports.UI.XRLabel()
+        Me.lblDateList = New DevExpress.XtraReports.UI.XRLabel()
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
+        Me.lblTimestamp = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable2})
+        Me.Detail.HeightF = 22.0!
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrTable2
+        '
+        Me.XrTable2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable2.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.XrTable2.Name = "XrTable2"
+        Me.XrTable2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTable2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow2})
+        Me.XrTable2.SizeF = New System.Drawing.SizeF(650.0!, 20.0!)
+        Me.XrTable2.StylePriority.UseFont = False
+        Me.XrTable2.StylePriority.UsePadding = False
+        '
+        'XrTableRow2
+        '
+        Me.XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.cellCustomer, Me.cellPet, Me.cellBreed, Me.cellAge, Me.cellOutstanding})
+        Me.XrTableRow2.Name = "XrTableRow2"
+        Me.XrTableRow2.Weight = 1.0R
+        '
+        'cellCustomer
+        '
+        Me.cellCustomer.Multiline = True
+        Me.cellCustomer.Name = "cellCustomer"
+        Me.cellCustomer.Text = ""
+        Me.cellCustomer.Weight = 1.5R
+        '
+        'cellPet
+        '
+        Me.cellPet.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "pet_name")})
+        Me.cellPet.Multiline = True
+        Me.cellPet.Name = "cellPet"
+        Me.cellPet.Text = "pet_name"
+        Me.cellPet.Weight = 1.0R
+        '
+        'cellBreed
+        '
+        Me.cellBreed.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "breed_desc")})
+        Me.cellBreed.Multiline = True
+        Me.cellBreed.Name = "cellBreed"
+        Me.cellBreed.Text = "breed_desc"
+        Me.cellBreed.Weight = 1.2R
+        '
+        'cellAge
+        '
+        Me.cellAge.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "pet_age")})
+        Me.cellAge.Multiline = True
+        Me.cellAge.Name = "cellAge"
+        Me.cellAge.Text = "pet_age"
+        Me.cellAge.Weight = 0.6R
+        '
+        'cellOutstanding
+        '
+        Me.cellOutstanding.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "bk_amt_outstanding", "{0:c}")})
+        Me.cellOutstanding.Multiline = True
+        Me.cellOutstanding.Name = "cellOutstanding"
+        Me.cellOutstanding.StylePriority.UseTextAlignment = False
+        Me.cellOutstanding.Text = "bk_amt_outstanding"
+        Me.cellOutstanding.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.cellOutstanding.Weight = 0.8R
+        '
+        'TopMargin
+        '
+        Me.TopMargin.HeightF = 50.0!
+        Me.TopMargin.Name = "TopMargin"
+        Me.TopMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.TopMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.HeightF = 50.0!
+        Me.BottomMargin.Name = "BottomMargin"
+        Me.BottomMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.BottomMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.logo, Me.lblTitle, Me.XrTable1})
+        Me.PageHeader.HeightF = 82.5!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'logo
+        '
+        Me.logo.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.logo.Name = "logo"
+        Me.logo.SizeF = New System.Drawing.SizeF(650.0!, 7.2917!)
+        Me.logo.Sizing = DevExpress.XtraPrinting.ImageSizeMode.AutoSize
+        '
+        'lblTitle
+        '
+        Me.lblTitle.BackColor = System.Drawing.Color.Silver
+        Me.lblTitle.Borders = CType((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.lblTitle.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTitle.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 25.0!)
+        Me.lblTitle.Multiline = True
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblTitle.SizeF = New System.Drawing.SizeF(650.0!, 30.0!)
+        Me.lblTitle.StylePriority.UseBackColor = False
+        Me.lblTitle.StylePriority.UseBorders = False
+        Me.lblTitle.StylePriority.UseFont = False
+        Me.lblTitle.StylePriority.UseTextAlignment = False
+        Me.lblTitle.Text = "Training Course Register"
+        Me.lblTitle.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        '
+        'XrTable1
+        '
+        Me.XrTable1.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTable1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 62.5!)
+        Me.XrTable1.Name = "XrTable1"
+        Me.XrTable1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow1})
+        Me.XrTable1.SizeF = New System.Drawing.SizeF(650.0!, 18.0!)
+        Me.XrTable1.StylePriority.UseBorders = False
+        Me.XrTable1.StylePriority.UseFont = False
+        Me.XrTable1.StylePriority.UsePadding = False
+        '
+        'XrTableRow1
+        '
+        Me.XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.hCustomer, Me.hPet, Me.hBreed, Me.hAge, Me.hOutstanding})
+        Me.XrTableRow1.Name = "XrTableRow1"
+        Me.XrTableRow1.Weight = 1.0R
+        '
+        'hCustomer
+        '
+        Me.hCustomer.Multiline = True
+        Me.hCustomer.Name = "hCustomer"
+        Me.hCustomer.Text = "Customer"
+        Me.hCustomer.Weight = 1.5R
+        '
+        'hPet
+        '
+        Me.hPet.Multiline = True
+        Me.hPet.Name = "hPet"
+        Me.hPet.Tag = "pet_name"
+        Me.hPet.Text = "Pet"
+        Me.hPet.Weight = 1.0R
+        '
+        'hBreed
+        '
+        Me.hBreed.Multiline = True
+        Me.hBreed.Name = "hBreed"
+        Me.hBreed.Tag = "breed_desc"
+        Me.hBreed.Text = "Breed"
+        Me.hBreed.Weight = 1.2R
+        '
+        'hAge
+        '
+        Me.hAge.Multiline = True
+        Me.hAge.Name = "hAge"
+        Me.hAge.Tag = "pet_age"
+        Me.hAge.Text = "Age"
+        Me.hAge.Weight = 0.6R
+        '
+        'hOutstanding
+        '
+        Me.hOutstanding.Multiline = True
+        Me.hOutstanding.Name = "hOutstanding"
+        Me.hOutstanding.Tag = "bk_amt_outstanding"
+        Me.hOutstanding.Text = "Outstanding"
+        Me.hOutstanding.Weight = 0.8R
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblCourse, Me.lblStart, Me.lblPlaces, Me.lblDateList})
+        Me.ReportHeader.HeightF = 75.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'lblCourse
+        '
+        Me.lblCourse.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tr_name")})
+        Me.lblCourse.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCourse.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 5.0!)
+        Me.lblCourse.Multiline = True
+        Me.lblCourse.Name = "lblCourse"
+        Me.lblCourse.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblCourse.SizeF = New System.Drawing.SizeF(400.0!, 20.0!)
+        Me.lblCourse.StylePriority.UseFont = False
+        Me.lblCourse.Text = "lblCourse"
+        '
+        'lblStart
+        '
+        Me.lblStart.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ti_startdate", "Starts {0:d}")})
+        Me.lblStart.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblStart.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 27.0!)
+        Me.lblStart.Multiline = True
+        Me.lblStart.Name = "lblStart"
+        Me.lblStart.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblStart.SizeF = New System.Drawing.SizeF(400.0!, 20.0!)
+        Me.lblStart.StylePriority.UseFont = False
+        Me.lblStart.Text = "lblStart"
+        '
+        'lblPlaces
+        '
+        Me.lblPlaces.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPlaces.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 49.0!)
+        Me.lblPlaces.Multiline = True
+        Me.lblPlaces.Name = "lblPlaces"
+        Me.lblPlaces.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblPlaces.SizeF = New System.Drawing.SizeF(400.0!, 20.0!)
+        Me.lblPlaces.StylePriority.UseFont = False
+        Me.lblPlaces.Text = ""
+        '
+        'lblDateList
+        '
+        Me.lblDateList.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDateList.LocationFloat = New DevExpress.Utils.PointFloat(420.0!, 5.0!)
+        Me.lblDateList.Multiline = True
+        Me.lblDateList.Name = "lblDateList"
+        Me.lblDateList.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblDateList.SizeF = New System.Drawing.SizeF(230.0!, 64.0!)
+        Me.lblDateList.StylePriority.UseFont = False
+        Me.lblDateList.Text = ""
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblTimestamp, Me.XrPageInfo1})
+        Me.PageFooter.HeightF = 30.8333!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'lblTimestamp
+        '
+        Me.lblTimestamp.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTimestamp.Format = "{0:dd MMMM yyyy HH:mm}"
+        Me.lblTimestamp.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 10.0!)
+        Me.lblTimestamp.Name = "lblTimestamp"
+        Me.lblTimestamp.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblTimestamp.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
+        Me.lblTimestamp.SizeF = New System.Drawing.SizeF(178.125!, 20.8333!)
+        Me.lblTimestamp.StylePriority.UseFont = False
+        Me.lblTimestamp.StylePriority.UseTextAlignment = False
+        Me.lblTimestamp.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrPageInfo1
+        '
+        Me.XrPageInfo1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrPageInfo1.Format = "Page {0} of {1}"
+        Me.XrPageInfo1.LocationFloat = New DevExpress.Utils.PointFloat(471.875!, 10.0!)
+        Me.XrPageInfo1.Name = "XrPageInfo1"
+        Me.XrPageInfo1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrPageInfo1.SizeF = New System.Drawing.SizeF(178.125!, 20.8333!)
+        Me.XrPageInfo1.StylePriority.UseFont = False
+        Me.XrPageInfo1.StylePriority.UseTextAlignment = False
+        Me.XrPageInfo1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        '
+        'XtraTraining
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin, Me.PageHeader, Me.ReportHeader, Me.PageFooter})
+        Me.Margins = New System.Drawing.Printing.Margins(75, 75, 50, 50)
+        Me.Version = "12.2"
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents cellCustomer As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellPet As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellBreed As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellAge As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellOutstanding As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents logo As DevExpress.XtraReports.UI.XRPictureBox
+    Friend WithEvents lblTitle As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable1 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents hCustomer As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hPet As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hBreed As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hAge As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents hOutstanding As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents lblCourse As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblStart As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblPlaces As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDateList As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents lblTimestamp As DevExpress.XtraReports.UI.XRPageInfo
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
+End Class
+End Namespace
