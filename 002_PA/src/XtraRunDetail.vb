@@ -6,6 +6,7 @@ Namespace PA
 ''' </summary>
 Public Class XtraRunDetail
     Dim bLoaded As Boolean = False
+    Dim bBound As Boolean = False
 
     Public Sub New()
         MyBase.New()
@@ -63,7 +64,7 @@ Public Class XtraRunDetail
         DataSource = alRows
         DataMember = DataMember
         ' The same bindings and groups as pr_runreport_run_detail gives, made once.
-        If lblResource.DataBindings.Count = 0 Then
+        If Not bBound Then
             lblResource.DataBindings.Add("Text", Nothing, "RES")
             lbl1.DataBindings.Add("Text", Nothing, "F1")
             lbl2.DataBindings.Add("Text", Nothing, "F2")
@@ -72,8 +73,13 @@ Public Class XtraRunDetail
             lbl5.DataBindings.Add("Text", Nothing, "F5")
             lbl6.DataBindings.Add("Text", Nothing, "F6")
             lbl7.DataBindings.Add("Text", Nothing, "F7")
-            GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("RES"))
-            GroupHeader2.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("SPEC"))
+            Dim gf1 As New DevExpress.XtraReports.UI.GroupField()
+            gf1.FieldName = "RES"
+            GroupHeader1.GroupFields.Add(gf1)
+            Dim gf As New DevExpress.XtraReports.UI.GroupField()
+            gf.FieldName = "SPEC"
+            GroupHeader2.GroupFields.Add(gf)
+            bBound = True
         End If
         Me.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.Parameters, New Object() {False})
     End Sub

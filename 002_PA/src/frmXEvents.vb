@@ -30,18 +30,22 @@ Public Class frmXEvents
         gcEvents.DataSource = dt
     End Sub
 
+    Private Function fn_number(ByVal sColumn As String) As Decimal
+        Dim oValue As Object = viewEvents.GetFocusedRowCellValue(sColumn)
+        If oValue Is Nothing OrElse IsDBNull(oValue) Then Return 0
+        Return CDec(oValue)
+    End Function
+
     Private Sub viewEvents_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles viewEvents.FocusedRowChanged
         If viewEvents.RowCount = 0 Then Exit Sub
-        Dim row As DataRow = viewEvents.GetDataRow(viewEvents.FocusedRowHandle)
-        If row Is Nothing Then Exit Sub
-        txtName.Text = row("ev_name").ToString
-        If Not IsDBNull(row("ev_date")) Then dteDate.DateTime = row("ev_date")
-        txtTime.Text = row("ev_time").ToString
-        spinPlaces.Value = IIf(IsDBNull(row("ev_places")), 0, row("ev_places"))
-        spinRate.Value = IIf(IsDBNull(row("ev_rate")), 0, row("ev_rate"))
-        spinVat.Value = IIf(IsDBNull(row("ev_vat_percentage")), 0, row("ev_vat_percentage"))
+        txtName.Text = Convert.ToString(viewEvents.GetFocusedRowCellValue("ev_name"))
+        If IsDate(viewEvents.GetFocusedRowCellValue("ev_date")) Then dteDate.DateTime = viewEvents.GetFocusedRowCellValue("ev_date")
+        txtTime.Text = Convert.ToString(viewEvents.GetFocusedRowCellValue("ev_time"))
+        spinPlaces.Value = fn_number("ev_places")
+        spinRate.Value = fn_number("ev_rate")
+        spinVat.Value = fn_number("ev_vat_percentage")
         cmbLocation.SelectedIndex = -1
-        pr_set_combo_value(cmbLocation, IIf(IsDBNull(row("ev_loc_no")), 0, row("ev_loc_no")), -1)
+        pr_set_combo_value(cmbLocation, fn_number("ev_loc_no"), -1)
     End Sub
 
     Private Function fn_check() As Boolean

@@ -65,12 +65,9 @@ Public Class frmXHistory
             memoMsg.Text = ""
             Exit Sub
         End If
-        Dim row As DataRow = viewHistory.GetDataRow(viewHistory.FocusedRowHandle)
-        If row Is Nothing Then
-            memoMsg.Text = ""
-        Else
-            memoMsg.Text = row("hist_msg").ToString
-            If row("hist_attachments").ToString <> "" Then memoMsg.Text &= vbCrLf & vbCrLf & "Attachments: " & row("hist_attachments").ToString
+        memoMsg.Text = Convert.ToString(viewHistory.GetFocusedRowCellValue("hist_msg"))
+        If Convert.ToString(viewHistory.GetFocusedRowCellValue("hist_attachments")) <> "" Then
+            memoMsg.Text &= vbCrLf & vbCrLf & "Attachments: " & Convert.ToString(viewHistory.GetFocusedRowCellValue("hist_attachments"))
         End If
     End Sub
 

@@ -62,7 +62,7 @@ Public Class frmXPayments
         End If
         Try
             fn_command("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_type, pay_ref, pay_surcharge, pay_total) values (?, ?, ?, ?, ?, ?, ?, ?)",
-                       iBkNo, iCustNo, dtePayDate.DateTime.Date, CDec(spinAmount.Value), cmbType.Text, Left(cmbRef.Text, 25), 0D, CDec(spinAmount.Value)).ExecuteNonQuery()
+                       iBkNo, iCustNo, dtePayDate.DateTime.Date, CDec(spinAmount.Value), cmbType.Text, Strings.Left(cmbRef.Text, 25), 0D, CDec(spinAmount.Value)).ExecuteNonQuery()
             pr_update_booking_paid_amt(iBkNo)
             spinAmount.Value = 0
             pr_load_payments()
