@@ -554,11 +554,13 @@ namespace DevExpress.XtraPrinting {
 
     /// <summary>A small PDF writer: the pages' text (standard Helvetica fonts), lines, borders and pictures.</summary>
     static partial class PdfWriter {
+        static readonly Encoding Ansi = AnsiEncoding();
+        static Encoding AnsiEncoding() { try { return Encoding.GetEncoding(1252); } catch (Exception) { return Encoding.GetEncoding(28591); } }
         static string N(float f) => f.ToString("0.##", System.Globalization.CultureInfo.InvariantCulture);
         static string Str(string s) {
             var sb = new StringBuilder("(");
             foreach (char c in s) {
-                int b = Encoding.GetEncoding(1252).GetBytes(new[] { c })[0];
+                int b = Ansi.GetBytes(new[] { c })[0];
                 if (c == '(' || c == ')' || c == '\\') sb.Append('\\').Append(c);
                 else if (b < 32 || b > 126) sb.Append('\\').Append(Convert.ToString(b, 8).PadLeft(3, '0'));
                 else sb.Append((char)b);
@@ -609,7 +611,7 @@ namespace DevExpress.XtraPrinting {
                         if ((it.Borders & BorderSide.Bottom) != 0) cs.AppendFormat("{0} {1} m {2} {1} l S\n", N(x0), N(y0), N(x0 + w));
                     }
                 }
-                var content = Encoding.GetEncoding(1252).GetBytes(cs.ToString());
+                var content = Ansi.GetBytes(cs.ToString());
                 objs.Add(Encoding.ASCII.GetBytes("<< /Length " + content.Length + " >>\nstream\n").Concat(content).Concat(Encoding.ASCII.GetBytes("\nendstream")).ToArray());
                 int cid = objs.Count;
                 kids.Add(add("<< /Type /Page /Parent 2 0 R /MediaBox [0 0 " + N(p.Size.Width * 0.72f) + " " + N(H) + "] /Contents " + cid + " 0 R /Resources << /Font << /F3 3 0 R /F4 4 0 R /F5 5 0 R /F6 6 0 R >> /XObject << " + xobj + ">> >> >>"));
