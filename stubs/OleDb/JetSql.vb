@@ -383,8 +383,10 @@ Namespace System.Data.OleDb
                     bAlias = False
                     seg.Clear()
                 End Sub
-            For Each nd As Node In lst
-                If fn_is_boundary(nd) Then
+            For i As Integer = 0 To lst.Count - 1
+                Dim nd As Node = lst(i)
+                ' LEFT and RIGHT are keywords, but for the functions Left() and Right()
+                If fn_is_boundary(nd) AndAlso Not ((nd.IsWord("left") OrElse nd.IsWord("right")) AndAlso i + 1 < lst.Count AndAlso lst(i + 1).K = "g"c) Then
                     flush()
                     lstOut.Add(nd)
                     If nd.IsWord("select") AndAlso Not bSeenSelect Then

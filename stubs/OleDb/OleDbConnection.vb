@@ -68,10 +68,9 @@ Namespace System.Data.OleDb
         Public Overrides Sub Open()
             Dim sFile As String = fn_setting("Data Source").Replace("\"c, IO.Path.DirectorySeparatorChar)
             If Not IO.File.Exists(sFile) Then Throw New InvalidOperationException("Could not find file '" & fn_setting("Data Source") & "'.")
-            cn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & sFile & ";Version=3")
+            ' WAL and a busy timeout: a second connection (another thread) reads beside the first and waits for its writes
+            cn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & sFile & ";Version=3;Journal Mode=WAL;Default Timeout=30")
             cn.Open()
-            ' a second connection (another thread) waits for the first one's writes instead of failing
-            JetSql.fn_exec(cn, "PRAGMA journal_mode=WAL")
             JetSql.fn_exec(cn, "PRAGMA busy_timeout=30000")
             iIdentity = 0
         End Sub
