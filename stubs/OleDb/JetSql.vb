@@ -432,7 +432,7 @@ Namespace System.Data.OleDb
             While i < seg.Count
                 Dim nd As Node = seg(i)
                 Dim it As New Item
-                If nd.K = "i"c AndAlso i + 1 < seg.Count AndAlso seg(i + 1).K = "g"c AndAlso Not nd.T.Contains(".") Then
+                If nd.K = "i"c AndAlso i + 1 < seg.Count AndAlso seg(i + 1).K = "g"c AndAlso Not nd.T.Contains(".") AndAlso Not nd.IsWord("mod") Then
                     it.T = fn_call(nd.T, seg(i + 1).Kids, it.Ty, fLookup, iIdentity)
                     i += 1
                 ElseIf nd.K = "g"c Then
@@ -690,6 +690,8 @@ Namespace System.Data.OleDb
                         pr_rebuild(cn, sTable, "", sDef)
                     Else
                         fn_exec(cn, "ALTER TABLE " & sTable & " ADD COLUMN " & sDef)
+                        ' Jet gives the rows already there Null, not the default
+                        If sDef.Contains(" DEFAULT ") Then fn_exec(cn, "UPDATE " & sTable & " SET " & lstDef(0).T & " = NULL")
                     End If
                 Case "alter"
                     Dim bCounter As Boolean
