@@ -382,7 +382,8 @@ Public Class frmXDatabase
             MsgBox("This database is used for the backup process." & vbCrLf & vbCrLf & "To use this database: copy the file, rename the copy and then connect to it.", vbExclamation)
         ElseIf My.Computer.FileSystem.GetName(txtDatabase.Text) = "pa_backup.mdb" Then
             MsgBox("This database is used for the backup process." & vbCrLf & vbCrLf & "To use this database: copy the file, rename the copy and then connect to it.", vbExclamation)
-        ElseIf Environment.Is64BitProcess Then
+        ElseIf Environment.Is64BitProcess AndAlso Type.GetType("Mono.Runtime") Is Nothing Then
+            ' Jet is 32-bit only; under Mono the OleDb stand-in (README.md) serves Access databases in 64-bit too.
             MsgBox("Cannot connect to Access database with 64-bit LanreLix.", vbExclamation)
         Else
             gDBName = txtDatabase.Text
