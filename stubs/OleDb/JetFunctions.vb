@@ -8,8 +8,12 @@ Namespace System.Data.OleDb
         Sub pr_register()
             If bRegistered Then Return
             bRegistered = True
-            For Each ty As Type In GetType(JetFunctions).Assembly.GetTypes
-                If ty.IsSubclassOf(GetType(JetFn)) Then Mono.Data.Sqlite.SqliteFunction.RegisterFunction(ty)
+            For Each ty As Type In {GetType(JetFnCat), GetType(JetFnAdd), GetType(JetFnSub), GetType(JetFnIdiv), GetType(JetFnRight), GetType(JetFnToday),
+                                    GetType(JetFnNow), GetType(JetFnNz), GetType(JetFnLcase), GetType(JetFnUcase), GetType(JetFnCstr), GetType(JetFnLen),
+                                    GetType(JetFnMid), GetType(JetFnCint), GetType(JetFnClng), GetType(JetFnCdbl), GetType(JetFnCcur), GetType(JetFnVal),
+                                    GetType(JetFnInt), GetType(JetFnFix), GetType(JetFnCdate), GetType(JetFnYear), GetType(JetFnMonth), GetType(JetFnDay),
+                                    GetType(JetFnWeekday), GetType(JetFnFormat), GetType(JetFnDateAdd), GetType(JetFnDateDiff), GetType(JetFnDatePart)}
+                Mono.Data.Sqlite.SqliteFunction.RegisterFunction(ty)
             Next
         End Sub
 

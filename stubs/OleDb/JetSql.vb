@@ -501,9 +501,12 @@ Namespace System.Data.OleDb
                 Dim sRight As String = fn_binary(items, p, iLevel + 1, ty2)
                 Select Case sOp
                     Case "&"
-                        sLeft = "jet_cat(" & sLeft & ", " & sRight & ")" : ty = GetType(String)
+                        sLeft = "(jet_cat(" & sLeft & ", " & sRight & ") COLLATE NOCASE)" : ty = GetType(String)
                     Case "+"
-                        sLeft = "jet_add(" & sLeft & ", " & sRight & ")" : ty = fn_mix(ty, ty2)
+                        ty = fn_mix(ty, ty2)
+                        sLeft = "jet_add(" & sLeft & ", " & sRight & ")"
+                        ' text made here compares and sorts without regard to case, as Jet's does
+                        If ty Is GetType(String) Then sLeft = "(" & sLeft & " COLLATE NOCASE)"
                     Case "-"
                         If ty Is GetType(DateTime) OrElse ty2 Is GetType(DateTime) Then
                             sLeft = "jet_sub(" & sLeft & ", " & sRight & ")"
