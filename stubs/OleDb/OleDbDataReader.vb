@@ -32,7 +32,12 @@ Namespace System.Data.OleDb
                 While rdr.Read
                     Dim a(n - 1) As Object
                     For i As Integer = 0 To n - 1
-                        a(i) = rdr.GetValue(i)
+                        Try
+                            a(i) = rdr.GetValue(i)
+                        Catch ex As Exception
+                            ' text that does not fit the declared type (SQLite stores it all the same)
+                            a(i) = rdr.GetString(i)
+                        End Try
                     Next
                     lstRows.Add(a)
                 End While
@@ -77,9 +82,11 @@ Namespace System.Data.OleDb
             Try
                 If ty Is GetType(String) Then Return If(TypeOf v Is DateTime, CStr(v), JetFunctions.fn_str(v))
                 If ty Is GetType(DateTime) Then
+                    If TypeOf v Is String AndAlso CStr(v) = "" Then Return DBNull.Value
                     Dim o As Object = JetFunctions.fn_date(v)
                     Return If(o Is Nothing, v, o)
                 End If
+                If TypeOf v Is String AndAlso CStr(v) = "" Then Return DBNull.Value
                 If TypeOf v Is String AndAlso Not IsNumeric(v) Then Return v
                 If ty Is GetType(Integer) Then Return CInt(v)
                 If ty Is GetType(Decimal) Then Return Math.Round(CDec(v), 4)
