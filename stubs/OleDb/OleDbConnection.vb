@@ -72,6 +72,8 @@ Namespace System.Data.OleDb
             cn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & sFile & ";Version=3;Journal Mode=WAL;Default Timeout=30")
             cn.Open()
             JetSql.fn_exec(cn, "PRAGMA busy_timeout=30000")
+            ' every commit reaches the .mdb file itself, which the program's backups copy
+            JetSql.fn_exec(cn, "PRAGMA wal_autocheckpoint=1")
             iIdentity = 0
         End Sub
 
