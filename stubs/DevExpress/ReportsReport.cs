@@ -125,10 +125,11 @@ namespace DevExpress.XtraReports.UI {
     public partial class XtraReport : XtraReportBase, ISupportInitialize, IComponent {
         public XtraReport() {
             PrintingSystem = new PrintingSystem();
-            PrintingSystem.Rebuild = () => { if (built) { if (building) rebuildAfter = true; else BuildDocument(); } };
+            // page settings changed in the preview lay the report out again, unless other reports' pages were appended to it
+            PrintingSystem.Rebuild = () => { if (built && PrintingSystem.Pages.Count == ownPages) { if (building) rebuildAfter = true; else BuildDocument(); } };
             PrintingSystem.EnsureDocument = () => EnsureDocument(true);
         }
-        bool built, building, rebuildAfter;
+        bool built, building, rebuildAfter; int ownPages;
         public PrintingSystem PrintingSystem { get; }
         public ParameterCollection Parameters { get; } = new ParameterCollection();
         public CalculatedFieldCollection CalculatedFields { get; } = new CalculatedFieldCollection();
@@ -224,7 +225,7 @@ namespace DevExpress.XtraReports.UI {
                     landscape = ps.PageSettings.Landscape; paperKind = ps.PageSettings.PaperKind;
                     var run = new ReportRun(this);
                     ps.Pages.AddRange(run.Build());
-                    built = true;
+                    built = true; ownPages = ps.Pages.Count;
                     ps.OnDocumentChanged();
                 } while (rebuildAfter);
             } finally { building = false; }
