@@ -754,7 +754,7 @@ Namespace System.Data.OleDb
                 Dim sName As String = fn_unbracket(lstDefs(i).Split(" "c)(0))
                 lstCols.Add(sName)
                 If String.Equals(sName, sColumn, StringComparison.OrdinalIgnoreCase) Then
-                    lstDefs(i) = sName & sDef.Substring(sDef.IndexOf(" "c) + If(sDef.Contains(" "), 0, sDef.Length))
+                    lstDefs(i) = sDef
                     bFound = True
                 End If
             Next
