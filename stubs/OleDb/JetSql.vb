@@ -31,6 +31,9 @@ Namespace System.Data.OleDb
             Public Ty As Type
         End Class
 
+        ' the statement is SQL Server's T-SQL (a SQLOLEDB connection), not Jet's
+        <ThreadStatic> Private bTSql As Boolean
+
         Private ReadOnly aBoundary As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
             "select", "distinct", "from", "where", "and", "or", "not", "as", "on", "join", "inner", "left", "right", "outer",
             "full", "cross", "group", "order", "by", "having", "union", "all", "between", "in", "is", "like", "exists", "asc",
@@ -44,7 +47,11 @@ Namespace System.Data.OleDb
                 Dim c As Char = s(i)
                 If Char.IsWhiteSpace(c) Then
                     i += 1
-                ElseIf c = "'"c OrElse c = """"c Then
+                ElseIf c = "'"c OrElse c = """"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso i + 1 < n AndAlso s(i + 1) = "'"c) Then
+                    If c = "N"c OrElse c = "n"c Then
+                        i += 1
+                        c = "'"c
+                    End If
                     Dim sb As New Text.StringBuilder
                     j = i + 1
                     Do While j < n
@@ -215,19 +222,19 @@ Namespace System.Data.OleDb
         Function fn_sqlite_type(ByVal sType As String, ByVal sSize As String) As String
             Select Case sType.ToLowerInvariant
                 Case "varchar", "char", "text", "nvarchar", "nchar", "string", "alphanumeric", "character", "varying"
-                    If sSize <> "" Then Return "VARCHAR" & sSize & " COLLATE NOCASE"
+                    If sSize <> "" AndAlso Not sSize.ToLowerInvariant.Contains("max") Then Return "VARCHAR" & sSize & " COLLATE NOCASE"
                     Return "TEXT COLLATE NOCASE"
                 Case "memo", "longtext", "longchar", "note", "ntext"
                     Return "TEXT COLLATE NOCASE"
-                Case "long", "integer", "int", "integer4", "smallint", "short", "integer2", "byte", "tinyint", "integer1"
+                Case "long", "integer", "int", "integer4", "smallint", "short", "integer2", "byte", "tinyint", "integer1", "bigint"
                     Return "INTEGER"
-                Case "currency", "money"
+                Case "currency", "money", "smallmoney"
                     Return "CURRENCY"
                 Case "decimal", "numeric", "dec"
                     Return "DECIMAL" & sSize
                 Case "double", "float", "float8", "real", "single", "float4", "ieeedouble", "ieeesingle", "number"
                     Return "DOUBLE"
-                Case "datetime", "date", "time", "timestamp"
+                Case "datetime", "date", "time", "timestamp", "smalldatetime", "datetime2"
                     Return "DATETIME"
                 Case "yesno", "bit", "logical", "logical1", "boolean"
                     Return "YESNO"
@@ -274,8 +281,9 @@ Namespace System.Data.OleDb
 #Region "expressions"
 
         ' translates one statement of Jet DML into SQLite; lstTypes gets the select list's types
-        Function fn_translate(ByVal sSql As String, ByVal fLookup As Func(Of String, String), ByVal iIdentity As Long, ByVal lstTypes As List(Of ColType), ByRef sIntoTable As String) As String
+        Function fn_translate(ByVal sSql As String, ByVal fLookup As Func(Of String, String), ByVal iIdentity As Long, ByVal lstTypes As List(Of ColType), ByRef sIntoTable As String, Optional ByVal bServer As Boolean = False) As String
             Dim lst As List(Of Node) = fn_parse(sSql)
+            bTSql = bServer
             sIntoTable = ""
             If lst.Count > 0 AndAlso lst(0).IsWord("select") Then
                 For i As Integer = 1 To lst.Count - 2
@@ -287,9 +295,11 @@ Namespace System.Data.OleDb
                     End If
                 Next
             ElseIf lst.Count > 0 AndAlso lst(0).IsWord("update") Then
-                lst = fn_update_join(lst)
+                lst = If(bServer, fn_update_from(lst), fn_update_join(lst))
             End If
-            Return fn_text(fn_rewrite(lst, lstTypes, fLookup, iIdentity))
+            Dim sOut As String = fn_text(fn_rewrite(lst, lstTypes, fLookup, iIdentity))
+            If bServer Then sOut = Text.RegularExpressions.Regex.Replace(sOut, "\bn?varchar\s*\(\s*max\s*\)", "TEXT", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Return sOut
         End Function
 
         ' Jet's UPDATE t JOIN x ON c SET ... WHERE w becomes SQLite's UPDATE t SET ... FROM x WHERE c AND w
@@ -341,6 +351,41 @@ Namespace System.Data.OleDb
                 g.Kids = lst.GetRange(iWhere + 1, lst.Count - iWhere - 1)
                 lstOut.Add(New Node("i"c, "and"))
                 lstOut.Add(g)
+            End If
+            Return lstOut
+        End Function
+
+        ' T-SQL's UPDATE a SET ... FROM t a JOIN x b ON c WHERE w becomes SQLite's UPDATE t AS a SET ... FROM x b WHERE c AND w
+        Private Function fn_update_from(ByVal lst As List(Of Node)) As List(Of Node)
+            Dim iSet As Integer = -1, iFrom As Integer = -1, iJoin As Integer = -1, iOn As Integer = -1, iWhere As Integer = -1
+            For i As Integer = 0 To lst.Count - 1
+                If iSet < 0 AndAlso lst(i).IsWord("set") Then iSet = i
+                If iSet >= 0 AndAlso iFrom < 0 AndAlso lst(i).IsWord("from") Then iFrom = i
+                If iFrom >= 0 AndAlso iJoin < 0 AndAlso lst(i).IsWord("join") Then iJoin = i
+                If iJoin >= 0 AndAlso iOn < 0 AndAlso lst(i).IsWord("on") Then iOn = i
+                If iFrom >= 0 AndAlso iWhere < 0 AndAlso lst(i).IsWord("where") Then iWhere = i
+            Next
+            If iSet < 0 OrElse iFrom < 0 OrElse iJoin < 0 OrElse iOn < 0 Then Return lst
+            Dim lstSet As List(Of Node) = lst.GetRange(iSet + 1, iFrom - iSet - 1)
+            For i As Integer = 0 To lstSet.Count - 1
+                If lstSet(i).K = "i"c AndAlso (i = 0 OrElse (lstSet(i - 1).K = "o"c AndAlso lstSet(i - 1).T = ",")) AndAlso lstSet(i).T.Contains(".") Then
+                    lstSet(i) = New Node("i"c, lstSet(i).T.Substring(lstSet(i).T.LastIndexOf("."c) + 1))
+                End If
+            Next
+            Dim iEnd As Integer = If(iWhere < 0, lst.Count, iWhere)
+            Dim lstOut As New List(Of Node) From {New Node("i"c, "update"), lst(iFrom + 1), New Node("i"c, "as"), New Node("i"c, lst(1).T), New Node("i"c, "set")}
+            lstOut.AddRange(lstSet)
+            lstOut.Add(New Node("i"c, "from"))
+            lstOut.AddRange(lst.GetRange(iJoin + 1, iOn - iJoin - 1))
+            lstOut.Add(New Node("i"c, "where"))
+            Dim g As New Node("g"c, "")
+            g.Kids = lst.GetRange(iOn + 1, iEnd - iOn - 1)
+            lstOut.Add(g)
+            If iWhere >= 0 Then
+                Dim g2 As New Node("g"c, "")
+                g2.Kids = lst.GetRange(iWhere + 1, lst.Count - iWhere - 1)
+                lstOut.Add(New Node("i"c, "and"))
+                lstOut.Add(g2)
             End If
             Return lstOut
         End Function
@@ -521,7 +566,11 @@ Namespace System.Data.OleDb
                     Case "*"
                         sLeft = "(" & sLeft & " * " & sRight & ")" : ty = fn_mix(ty, ty2)
                     Case "/"
-                        sLeft = "(CAST(" & sLeft & " AS REAL) / " & sRight & ")" : ty = GetType(Double)
+                        If bTSql Then
+                            sLeft = "(" & sLeft & " / " & sRight & ")" : ty = fn_mix(ty, ty2)
+                        Else
+                            sLeft = "(CAST(" & sLeft & " AS REAL) / " & sRight & ")" : ty = GetType(Double)
+                        End If
                 End Select
             End While
             Return sLeft
@@ -535,6 +584,10 @@ Namespace System.Data.OleDb
             Dim sArgs As String = fn_text(lstOut)
             Dim t0 As Type = If(lstTypes.Count > 0, lstTypes(0).Ty, Nothing)
             Dim sLower As String = sName.ToLowerInvariant
+            If bTSql Then
+                Dim sT As String = fn_tsql_call(sLower, lstArgs, aArgs, lstTypes, ty)
+                If sT IsNot Nothing Then Return sT
+            End If
             Select Case sLower
                 Case "isnull"
                     ty = GetType(Boolean)
@@ -574,6 +627,73 @@ Namespace System.Data.OleDb
             Return sLower & "(" & sArgs & ")"
         End Function
 
+        ' T-SQL functions with no SQLite or VBA twin of the same form (Nothing: none of them)
+        Private Function fn_tsql_call(ByVal sLower As String, ByVal lstArgs As List(Of Node), ByVal aArgs As List(Of String), ByVal lstTypes As List(Of ColType), ByRef ty As Type) As String
+            Select Case sLower
+                Case "isnull"
+                    If aArgs.Count = 2 Then
+                        ty = If(lstTypes.Count = 2, fn_mix(lstTypes(0).Ty, lstTypes(1).Ty), Nothing)
+                        Return "coalesce(" & aArgs(0) & ", " & aArgs(1) & ")"
+                    End If
+                Case "getdate"
+                    ty = GetType(DateTime)
+                    Return "now()"
+                Case "convert", "cast"
+                    ' convert(type, x [, style]) and cast(x as type)
+                    Dim sType As String, sValue As String
+                    If sLower = "convert" Then
+                        sType = aArgs(0).ToLowerInvariant
+                        sValue = aArgs(1)
+                        If lstArgs.Count > 2 AndAlso lstArgs(2).K = "s"c Then sValue = fn_quote(fn_jet_date(lstArgs(2).T)) & " "
+                    Else
+                        Dim iAs As Integer = lstArgs.FindLastIndex(Function(x) x.IsWord("as"))
+                        If iAs < 0 Then Return Nothing
+                        sType = fn_text(lstArgs.GetRange(iAs + 1, lstArgs.Count - iAs - 1)).ToLowerInvariant
+                        sValue = fn_text(fn_rewrite(lstArgs.GetRange(0, iAs), Nothing, Nothing, 0))
+                    End If
+                    If sType.Contains("date") Then
+                        ty = GetType(DateTime)
+                        Return If(sValue.EndsWith("' "), sValue.Trim, "cdate(" & sValue & ")")
+                    ElseIf sType.Contains("char") OrElse sType.Contains("text") Then
+                        ty = GetType(String)
+                        Return "cstr(" & sValue & ")"
+                    ElseIf sType.Contains("int") Then
+                        ty = GetType(Integer)
+                        Return "clng(" & sValue & ")"
+                    End If
+                    ty = GetType(Double)
+                    Return "cdbl(" & sValue & ")"
+                Case "dateadd", "datediff", "datepart", "datename"
+                    ' bare intervals (d, m, ww, yyyy ...) are VBA's quoted ones
+                    Dim sInterval As String = aArgs(0).ToLowerInvariant
+                    Select Case sInterval
+                        Case "day", "dd" : sInterval = "d"
+                        Case "month", "mm" : sInterval = "m"
+                        Case "year", "yy" : sInterval = "yyyy"
+                        Case "week", "wk" : sInterval = "ww"
+                        Case "weekday", "dw" : sInterval = "w"
+                        Case "minute", "mi" : sInterval = "n"
+                        Case "hour", "hh" : sInterval = "h"
+                        Case "second", "ss" : sInterval = "s"
+                        Case "quarter", "qq" : sInterval = "q"
+                        Case "dayofyear", "dy" : sInterval = "y"
+                    End Select
+                    If sLower = "datename" Then
+                        ty = GetType(String)
+                        Return "format(" & aArgs(1) & ", '" & If(sInterval = "m", "mmmm", "dddd") & "')"
+                    End If
+                    ty = If(sLower = "dateadd", GetType(DateTime), GetType(Integer))
+                    Return sLower & "('" & sInterval & "', " & String.Join(", ", aArgs.Skip(1)) & ")"
+                Case "charindex"
+                    ty = GetType(Integer)
+                    Return "instr(" & aArgs(1) & ", " & aArgs(0) & ")"
+                Case "substring"
+                    ty = GetType(String)
+                    Return "substr(" & String.Join(", ", aArgs) & ")"
+            End Select
+            Return Nothing
+        End Function
+
 #End Region
 
 #Region "DDL"
@@ -591,12 +711,15 @@ Namespace System.Data.OleDb
                     i += 1
                 End If
             End If
-            bCounter = sType.ToLowerInvariant = "counter" OrElse sType.ToLowerInvariant = "autoincrement"
+            bCounter = sType.ToLowerInvariant = "counter" OrElse sType.ToLowerInvariant = "autoincrement" OrElse lst.Exists(Function(x) x.IsWord("identity"))
+            If bCounter Then sType = "counter"
             If sType <> "" Then sb.Append(" " & fn_sqlite_type(sType, If(bCounter, "", sSize)))
             While i < lst.Count
                 Dim nd As Node = lst(i)
                 If nd.IsWord("with") Then
                     i += 1                                  ' WITH COMPRESSION: Unicode compression, nothing to do
+                ElseIf nd.IsWord("identity") Then
+                    If i + 1 < lst.Count AndAlso lst(i + 1).K = "g"c Then i += 1
                 ElseIf nd.IsWord("default") AndAlso i + 1 < lst.Count Then
                     Dim nv As Node = lst(i + 1)
                     Dim sValue As String
@@ -636,8 +759,9 @@ Namespace System.Data.OleDb
         End Function
 
         ' runs sSql when it is Jet DDL; returns False when it is not
-        Function fn_ddl(ByVal cn As Mono.Data.Sqlite.SqliteConnection, ByVal sSql As String) As Boolean
+        Function fn_ddl(ByVal cn As Mono.Data.Sqlite.SqliteConnection, ByVal sSql As String, Optional ByVal bServer As Boolean = False) As Boolean
             Dim lst As List(Of Node) = fn_parse(sSql)
+            bTSql = bServer
             If lst.Count < 3 Then Return False
             Dim sTable As String
             If lst(0).IsWord("create") AndAlso lst(1).IsWord("table") AndAlso lst.Count >= 4 AndAlso lst(3).K = "g"c Then
@@ -694,7 +818,7 @@ Namespace System.Data.OleDb
                     Else
                         fn_exec(cn, "ALTER TABLE " & sTable & " ADD COLUMN " & sDef)
                         ' Jet gives the rows already there Null, not the default
-                        If sDef.Contains(" DEFAULT ") Then fn_exec(cn, "UPDATE " & sTable & " SET " & lstDef(0).T & " = NULL")
+                        If sDef.Contains(" DEFAULT ") AndAlso Not sDef.Contains("NOT NULL") Then fn_exec(cn, "UPDATE " & sTable & " SET " & lstDef(0).T & " = NULL")
                     End If
                 Case "alter"
                     Dim bCounter As Boolean

@@ -131,12 +131,17 @@ Namespace System.Data.OleDb
 
         Private Function fn_run(ByVal bQuery As Boolean, ByRef iChanges As Integer) As OleDbDataReader
             If oConn Is Nothing OrElse oConn.cn Is Nothing Then Throw New InvalidOperationException("ExecuteReader requires an open and available Connection. The connection's current state is closed.")
-            If JetSql.fn_ddl(oConn.cn, CommandText) Then
+            If oConn.bServer Then
+                ' SQL Server's own statements (databases, configuration, procedures) do their work on the files
+                Dim rdrServer As OleDbDataReader = Nothing
+                If SqlServer.fn_statement(oConn, CommandText, rdrServer) Then Return rdrServer
+            End If
+            If JetSql.fn_ddl(oConn.cn, CommandText, oConn.bServer) Then
                 oConn.pr_schema_changed()
                 Return Nothing
             End If
             Dim lstTypes As New List(Of JetSql.ColType), sInto As String = ""
-            Dim sSql As String = JetSql.fn_translate(CommandText, AddressOf oConn.fn_column_type, oConn.iIdentity, lstTypes, sInto)
+            Dim sSql As String = JetSql.fn_translate(CommandText, AddressOf oConn.fn_column_type, oConn.iIdentity, lstTypes, sInto, oConn.bServer)
             If sInto <> "" Then
                 ' SELECT ... INTO: a new table with the Jet types of the selected columns, then its rows
                 Dim rdr As OleDbDataReader

@@ -9,6 +9,24 @@ Namespace System.Data.OleDb
         Friend oTrans As OleDbTransaction
         ' @@identity: the last counter value this connection made
         Friend iIdentity As Long = 0
+        ' SQL Server (Provider=SQLOLEDB, or a .udl file naming it): its databases are SQLite files in a folder of this stand-in's own
+        Friend bServer As Boolean = False
+        Friend sServer As String = ""
+        Friend sDatabase As String = ""
+
+        Friend Shared Function fn_server_file(ByVal sServer As String, ByVal sDatabase As String) As String
+            Dim sDir As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "data", "sqlserver", fn_file_name(sServer)))
+            IO.Directory.CreateDirectory(sDir)
+            Return IO.Path.Combine(sDir, fn_file_name(sDatabase) & ".mdf")
+        End Function
+
+        Private Shared Function fn_file_name(ByVal s As String) As String
+            For Each c As Char In IO.Path.GetInvalidFileNameChars.Concat({"\"c, ":"c})
+                s = s.Replace(c, "_"c)
+            Next
+            Return If(s = "", "default", s)
+        End Function
+
         ' column name -> declared type, and the tables with a counter, read from the database when needed
         Private dicColumns As Dictionary(Of String, String)
         Private dicCounter As HashSet(Of String)
@@ -34,7 +52,11 @@ Namespace System.Data.OleDb
         End Property
 
         Private Function fn_setting(ByVal sKey As String) As String
-            For Each sPart As String In sConnectionString.Split(";"c)
+            Return fn_setting(sKey, sConnectionString)
+        End Function
+
+        Private Shared Function fn_setting(ByVal sKey As String, ByVal sFrom As String) As String
+            For Each sPart As String In sFrom.Split(";"c)
                 Dim i As Integer = sPart.IndexOf("="c)
                 If i > 0 AndAlso String.Equals(sPart.Substring(0, i).Trim, sKey, StringComparison.OrdinalIgnoreCase) Then Return sPart.Substring(i + 1).Trim
             Next
@@ -67,7 +89,23 @@ Namespace System.Data.OleDb
 
         Public Overrides Sub Open()
             Dim sFile As String = fn_setting("Data Source").Replace("\"c, IO.Path.DirectorySeparatorChar)
-            If Not IO.File.Exists(sFile) Then Throw New InvalidOperationException("Could not find file '" & fn_setting("Data Source") & "'.")
+            Dim sSettings As String = sConnectionString
+            ' a .udl file holds its connection string on its last line
+            If fn_setting("FILE NAME") <> "" Then
+                sSettings = IO.File.ReadAllLines(fn_setting("FILE NAME").Replace("\"c, IO.Path.DirectorySeparatorChar)).Last(Function(x) x.Trim <> "" AndAlso Not x.StartsWith(";") AndAlso Not x.StartsWith("["))
+            End If
+            bServer = fn_setting("Provider", sSettings).ToUpperInvariant.StartsWith("SQL")
+            If bServer Then
+                sServer = fn_setting("Server", sSettings)
+                If sServer = "" Then sServer = fn_setting("Data Source", sSettings)
+                sDatabase = fn_setting("Database", sSettings)
+                If sDatabase = "" Then sDatabase = fn_setting("Initial Catalog", sSettings)
+                If sDatabase = "" Then sDatabase = "master"
+                sFile = fn_server_file(sServer, sDatabase)
+                If Not IO.File.Exists(sFile) AndAlso Not sDatabase.Equals("master", StringComparison.OrdinalIgnoreCase) Then Throw New InvalidOperationException("Cannot open database """ & sDatabase & """ requested by the login. The login failed.")
+            ElseIf Not IO.File.Exists(sFile) Then
+                Throw New InvalidOperationException("Could not find file '" & fn_setting("Data Source") & "'.")
+            End If
             ' WAL and a busy timeout: a second connection (another thread) reads beside the first and waits for its writes
             cn = New Mono.Data.Sqlite.SqliteConnection("Data Source=" & sFile & ";Version=3;Journal Mode=WAL;Default Timeout=30")
             cn.Open()
