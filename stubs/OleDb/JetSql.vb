@@ -295,7 +295,9 @@ Namespace System.Data.OleDb
                     End If
                 Next
             ElseIf lst.Count > 0 AndAlso lst(0).IsWord("update") Then
-                lst = If(bServer, fn_update_from(lst), fn_update_join(lst))
+                ' (the SQLOLEDB path sends some of Jet's UPDATE ... JOIN as well)
+                Dim iJoin As Integer = lst.FindIndex(Function(x) x.IsWord("join")), iSet As Integer = lst.FindIndex(Function(x) x.IsWord("set"))
+                lst = If(bServer AndAlso iSet >= 0 AndAlso iSet < iJoin, fn_update_from(lst), fn_update_join(lst))
             End If
             Dim sOut As String = fn_text(fn_rewrite(lst, lstTypes, fLookup, iIdentity))
             If bServer Then sOut = Text.RegularExpressions.Regex.Replace(sOut, "\bn?varchar\s*\(\s*max\s*\)", "TEXT", Text.RegularExpressions.RegexOptions.IgnoreCase)
