@@ -51,9 +51,11 @@ namespace DevExpress.Utils {
     }
 
     public partial class TextOptions {
-        public HorzAlignment HAlignment { get; set; }
-        public VertAlignment VAlignment { get; set; }
-        public WordWrap WordWrap { get; set; }
+        HorzAlignment h; VertAlignment v; WordWrap w;
+        internal event EventHandler Changed;
+        public HorzAlignment HAlignment { get => h; set { h = value; Changed?.Invoke(this, EventArgs.Empty); } }
+        public VertAlignment VAlignment { get => v; set { v = value; Changed?.Invoke(this, EventArgs.Empty); } }
+        public WordWrap WordWrap { get => w; set { w = value; Changed?.Invoke(this, EventArgs.Empty); } }
         public Trimming Trimming { get; set; }
         public StringFormat GetStringFormat() {
             var sf = new StringFormat();
@@ -74,15 +76,19 @@ namespace DevExpress.Utils {
     }
 
     public partial class AppearanceObject : IDisposable {
-        public AppearanceObject() { }
-        public AppearanceObject(string name) { Name = name; }
+        public AppearanceObject() { TextOptions.Changed += (s, e) => OnChanged(); }
+        public AppearanceObject(string name) : this() { Name = name; }
         public string Name { get; set; }
+        /// <summary>Raised when a colour, the font, the image or the text options change, so the owner shows them.</summary>
+        public event EventHandler Changed;
+        protected void OnChanged() => Changed?.Invoke(this, EventArgs.Empty);
         Font font;
-        public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; } }
-        Color foreColor = Color.Empty, backColor = Color.Empty;
-        public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; } }
-        public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; } }
-        public Color BackColor2 { get; set; }
+        public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; OnChanged(); } }
+        Color foreColor = Color.Empty, backColor = Color.Empty, backColor2 = Color.Empty;
+        public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; OnChanged(); } }
+        public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; OnChanged(); } }
+        public Color BackColor2 { get => backColor2; set { backColor2 = value; OnChanged(); } }
+        public bool IsFontSet => font != null;
         public Color BorderColor { get; set; }
         public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
         public Image Image { get; set; }
@@ -90,14 +96,22 @@ namespace DevExpress.Utils {
         public AppearanceOptions Options { get; } = new AppearanceOptions();
         public virtual void Assign(AppearanceObject source) {
             if (source == null) return;
-            font = source.font; foreColor = source.foreColor; backColor = source.backColor; BackColor2 = source.BackColor2;
+            font = source.font; foreColor = source.foreColor; backColor = source.backColor; backColor2 = source.backColor2;
             BorderColor = source.BorderColor; Image = source.Image; GradientMode = source.GradientMode;
             TextOptions.HAlignment = source.TextOptions.HAlignment; TextOptions.VAlignment = source.TextOptions.VAlignment;
             TextOptions.WordWrap = source.TextOptions.WordWrap;
             Options.UseFont = source.Options.UseFont; Options.UseForeColor = source.Options.UseForeColor;
             Options.UseBackColor = source.Options.UseBackColor; Options.UseTextOptions = source.Options.UseTextOptions;
+            OnChanged();
         }
-        public virtual void Reset() { font = null; foreColor = backColor = Color.Empty; BackColor2 = BorderColor = Color.Empty; Image = null; }
+        public virtual void Reset() { font = null; foreColor = backColor = backColor2 = Color.Empty; BorderColor = Color.Empty; Image = null; OnChanged(); }
+        /// <summary>Hands the set colours and font to a WinForms control.</summary>
+        public void ApplyTo(Control c) {
+            if (c == null) return;
+            if (!backColor.IsEmpty) c.BackColor = backColor;
+            if (!foreColor.IsEmpty) c.ForeColor = foreColor;
+            if (font != null) c.Font = font;
+        }
         public void Dispose() { }
         /// <summary>Fills the rectangle with BackColor.</summary>
         public void FillRectangle(Drawing.GraphicsCache cache, Rectangle bounds) {
