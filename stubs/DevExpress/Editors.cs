@@ -476,7 +476,7 @@ namespace DevExpress.XtraEditors {
         public override string Text { get => EditValue == null || EditValue is DBNull ? "" : (EditValue is DateTime d ? d.ToString(PickerFormat()) : base.Text); set => EditValue = value; }
         public override void ShowPopup() { Picker?.Focus(); }
         public override void ClosePopup() { }
-        public event EventHandler<Calendar.SpecialCalendarDateEventArgs> SpecialCalendarDate { add => Properties.SpecialCalendarDate += value; remove => Properties.SpecialCalendarDate -= value; }
+        public event Calendar.SpecialCalendarDateEventHandler SpecialCalendarDate { add => Properties.SpecialCalendarDate += value; remove => Properties.SpecialCalendarDate -= value; }
         public int SelectionLength { get; set; }
         public int SelectionStart { get; set; }
     }
@@ -793,23 +793,6 @@ namespace DevExpress.XtraEditors {
         public event EventHandler PositionChanged { add => Properties.EditValueChanged += value; remove => Properties.EditValueChanged -= value; }
     }
     public partial class MarqueeProgressBarControl : ProgressBarControl { }
-}
-
-namespace DevExpress.XtraEditors.Calendar {
-    public partial class SpecialCalendarDateEventArgs : EventArgs {
-        public SpecialCalendarDateEventArgs(DateTime date) { Date = date; }
-        public DateTime Date { get; }
-        public bool IsSpecial { get; set; }
-        public DevExpress.XtraEditors.Controls.DateEditCalendarViewType View { get; set; }
-    }
-    public partial class CalendarHitInfo {
-        public CalendarHitInfo(Point point) { Point = point; }
-        public Point Point { get; }
-        public DateTime Date { get; set; }
-        public bool IsInCell { get; set; }
-        public CalendarHitInfoType HitTest { get; set; }
-    }
-    public enum CalendarHitInfoType { Unknown, Cell, Header, Caption }
 }
 
 namespace DevExpress.XtraEditors.Controls {

@@ -260,7 +260,7 @@ namespace DevExpress.XtraEditors.Repository {
         public DefaultBoolean CalendarTimeEditing { get; set; }
         public DateOnError DateOnError { get; set; }
         public TouchUIMode TouchUIMode { get; set; }
-        public event EventHandler<Calendar.SpecialCalendarDateEventArgs> SpecialCalendarDate;
+        public event Calendar.SpecialCalendarDateEventHandler SpecialCalendarDate;
         protected internal void RaiseSpecialCalendarDate(object sender, Calendar.SpecialCalendarDateEventArgs e) => SpecialCalendarDate?.Invoke(sender, e);
     }
     public enum DateOnError { Today, NullDate, Undo }
