@@ -447,6 +447,10 @@ Namespace System.Data.OleDb
                         bFirst = True
                     ElseIf nd.IsWord("as") Then
                         bAlias = True
+                    ElseIf bFirst AndAlso bCollect AndAlso lstTypes IsNot Nothing AndAlso Not nd.IsWord("distinct") Then
+                        ' an item that starts with a keyword (CASE ...): its type comes from its values
+                        lstTypes.Add(New ColType With {.Name = "", .Ty = Nothing})
+                        bFirst = False
                     End If
                 Else
                     seg.Add(nd)
