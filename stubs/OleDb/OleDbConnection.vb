@@ -122,6 +122,11 @@ Namespace System.Data.OleDb
             oTrans = Nothing
         End Sub
 
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Overrides Sub ChangeDatabase(ByVal databaseName As String)
             Throw New NotSupportedException
         End Sub
