@@ -368,6 +368,15 @@ Namespace System.Data.OleDb
                 If iFrom >= 0 AndAlso iWhere < 0 AndAlso lst(i).IsWord("where") Then iWhere = i
             Next
             If iSet < 0 OrElse iFrom < 0 OrElse iJoin < 0 OrElse iOn < 0 Then Return lst
+            If lst(iFrom + 2).IsWord("left") Then
+                ' UPDATE t SET ... FROM t LEFT JOIN x ON c updates every row of t: Jet's form of it does that
+                Dim lstJet As New List(Of Node) From {New Node("i"c, "update"), lst(iFrom + 1), New Node("i"c, "left"), New Node("i"c, "join")}
+                lstJet.AddRange(lst.GetRange(iJoin + 1, If(iWhere < 0, lst.Count, iWhere) - iJoin - 1))
+                lstJet.Add(New Node("i"c, "set"))
+                lstJet.AddRange(lst.GetRange(iSet + 1, iFrom - iSet - 1))
+                If iWhere >= 0 Then lstJet.AddRange(lst.GetRange(iWhere, lst.Count - iWhere))
+                Return fn_update_join(lstJet)
+            End If
             Dim lstSet As List(Of Node) = lst.GetRange(iSet + 1, iFrom - iSet - 1)
             For i As Integer = 0 To lstSet.Count - 1
                 If lstSet(i).K = "i"c AndAlso (i = 0 OrElse (lstSet(i - 1).K = "o"c AndAlso lstSet(i - 1).T = ",")) AndAlso lstSet(i).T.Contains(".") Then
