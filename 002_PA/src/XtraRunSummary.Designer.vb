@@ -36,7 +36,6 @@ Partial Class XtraRunSummary
         Me.param_start_date = New DevExpress.XtraReports.Parameters.Parameter()
         Me.param_end_date = New DevExpress.XtraReports.Parameters.Parameter()
         Me.param_species = New DevExpress.XtraReports.Parameters.Parameter()
-        CType(Me.XrPivotGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
         '
         'Detail
@@ -187,7 +186,6 @@ Partial Class XtraRunSummary
         Me.PageWidth = 1100
         Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {Me.param_start_date, Me.param_end_date, Me.param_species})
         Me.Version = "12.2"
-        CType(Me.XrPivotGrid1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
