@@ -82,3 +82,47 @@ namespace DevExpress.LookAndFeel {
         }
     }
 }
+
+namespace DevExpress.Skins {
+    using DevExpress.Skins.Info;
+    using DevExpress.LookAndFeel;
+
+    /// <summary>A registered skin as the skin list hands it out (its name).</summary>
+    public partial class SkinContainer {
+        public SkinContainer(SkinXmlCreator creator) { Creator = creator; }
+        public SkinXmlCreator Creator { get; }
+        public string SkinName => Creator.SkinName;
+        public static implicit operator SkinContainer(SkinXmlCreator creator) => creator == null ? null : new SkinContainer(creator);
+        public override string ToString() => SkinName;
+    }
+
+    /// <summary>A skin's image element; the placeholder skins carry no images.</summary>
+    public partial class SkinImage {
+        public System.Drawing.Image Image { get; set; }
+        public DevExpress.Utils.ImageCollection GetImages() {
+            var c = new DevExpress.Utils.ImageCollection();
+            if (Image != null) c.Images.Add(Image);
+            return c;
+        }
+    }
+    public partial class SkinElement {
+        public SkinElement(string name) { ElementName = name; }
+        public string ElementName { get; }
+        public SkinImage Image { get; } = new SkinImage();
+        public System.Drawing.Color Color { get; set; }
+    }
+    /// <summary>The elements of the current skin, by name.</summary>
+    public partial class Skin {
+        readonly System.Collections.Generic.Dictionary<string, SkinElement> elements = new System.Collections.Generic.Dictionary<string, SkinElement>();
+        public Skin(string name) { Name = name; }
+        public string Name { get; }
+        public SkinElement this[string elementName] { get { if (!elements.TryGetValue(elementName, out var e)) elements[elementName] = e = new SkinElement(elementName); return e; } }
+    }
+    public partial class GridSkins {
+        public const string SkinHeader = "Header", SkinGridRow = "GridRow", SkinFooterPanel = "FooterPanel";
+        public static Skin GetSkin(UserLookAndFeel lookAndFeel) => new Skin((lookAndFeel ?? UserLookAndFeel.Default).SkinName);
+    }
+    public partial class CommonSkins {
+        public static Skin GetSkin(UserLookAndFeel lookAndFeel) => new Skin((lookAndFeel ?? UserLookAndFeel.Default).SkinName);
+    }
+}

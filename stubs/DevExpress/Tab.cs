@@ -1,0 +1,110 @@
+// Stand-in for DevExpress.XtraTab (see README.md): a TabControl and its pages, with the suite's page events.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+
+namespace DevExpress.XtraTab {
+    public enum TabHeaderLocation { Top, Bottom, Left, Right }
+    public enum TabOrientation { Default, Horizontal, Vertical }
+    public enum TabButtonShowMode { Default, Always, Never, WhenNeeded }
+    public enum ClosePageButtonShowMode { Default, InActiveTabPageHeader, InAllTabPageHeaders, InTabControlHeader }
+    public enum TabPageImagePosition { Near, Center, Far }
+
+    public partial class TabPageChangedEventArgs : EventArgs {
+        public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
+        public XtraTabPage PrevPage { get; }
+        public XtraTabPage Page { get; }
+    }
+    public delegate void TabPageChangedEventHandler(object sender, TabPageChangedEventArgs e);
+
+    public partial class TabPageChangingEventArgs : TabPageChangedEventArgs {
+        public TabPageChangingEventArgs(XtraTabPage prevPage, XtraTabPage page) : base(prevPage, page) { }
+        public bool Cancel { get; set; }
+    }
+    public delegate void TabPageChangingEventHandler(object sender, TabPageChangingEventArgs e);
+
+    public partial class TabPageImageOptions {
+        public Image Image { get; set; }
+        public int ImageIndex { get; set; } = -1;
+        public object ImageList { get; set; }
+        public TabPageImagePosition Position { get; set; }
+    }
+
+    /// <summary>A tab page; PageVisible false takes it out of the tab strip until it is set again.</summary>
+    public partial class XtraTabPage : TabPage {
+        bool pageVisible = true, pageEnabled = true;
+        public XtraTabPage() { }
+        public XtraTabPage(string text) : base(text) { }
+        internal XtraTabControl Owner;
+        internal int Order = -1;
+        public bool PageVisible { get => pageVisible; set { if (pageVisible == value) return; pageVisible = value; Owner?.ShowPage(this, value); } }
+        public bool PageEnabled { get => pageEnabled; set { pageEnabled = value; foreach (Control c in Controls) c.Enabled = value; } }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public TabPageImageOptions ImageOptions { get; } = new TabPageImageOptions();
+        public Image Image { get => ImageOptions.Image; set => ImageOptions.Image = value; }
+        public string Tooltip { get => ToolTipText; set => ToolTipText = value; }
+        public DefaultBoolean ShowCloseButton { get; set; }
+        public int TabPageWidth { get; set; }
+        public XtraTabControl TabControl => Owner;
+    }
+
+    /// <summary>A TabControl of XtraTabPages raising SelectedPageChanging (which may cancel) and SelectedPageChanged.</summary>
+    public partial class XtraTabControl : TabControl, ISupportInitialize {
+        readonly List<XtraTabPage> allPages = new List<XtraTabPage>();
+        XtraTabPage current;
+        public XtraTabControl() { }
+        protected override void OnControlAdded(ControlEventArgs e) {
+            base.OnControlAdded(e);
+            if (e.Control is XtraTabPage p) { p.Owner = this; if (!allPages.Contains(p)) { p.Order = allPages.Count; allPages.Add(p); } if (current == null) current = p; }
+        }
+        internal void ShowPage(XtraTabPage page, bool visible) {
+            if (!visible) { if (TabPages.Contains(page)) TabPages.Remove(page); return; }
+            if (TabPages.Contains(page)) return;
+            int index = 0;
+            foreach (TabPage t in TabPages) if (t is XtraTabPage x && x.Order < page.Order) index++;
+            TabPages.Insert(index, page);
+        }
+        protected override void OnSelecting(TabControlCancelEventArgs e) {
+            base.OnSelecting(e);
+            var next = e.TabPage as XtraTabPage;
+            if (next != null && !next.PageEnabled) { e.Cancel = true; return; }
+            var args = new TabPageChangingEventArgs(current, next);
+            SelectedPageChanging?.Invoke(this, args);
+            if (args.Cancel) e.Cancel = true;
+        }
+        protected override void OnSelectedIndexChanged(EventArgs e) {
+            base.OnSelectedIndexChanged(e);
+            var prev = current; current = SelectedTab as XtraTabPage;
+            if (prev != current) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(prev, current));
+        }
+        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set { if (value != null && !TabPages.Contains(value)) ShowPage(value, true); SelectedTab = value; } }
+        public int SelectedTabPageIndex { get => SelectedIndex; set => SelectedIndex = value; }
+        public event TabPageChangedEventHandler SelectedPageChanged;
+        public event TabPageChangingEventHandler SelectedPageChanging;
+        public event EventHandler CloseButtonClick;
+        TabHeaderLocation headerLocation;
+        public TabHeaderLocation HeaderLocation {
+            get => headerLocation;
+            set { headerLocation = value; Alignment = value == TabHeaderLocation.Bottom ? TabAlignment.Bottom : value == TabHeaderLocation.Left ? TabAlignment.Left : value == TabHeaderLocation.Right ? TabAlignment.Right : TabAlignment.Top; }
+        }
+        public TabOrientation HeaderOrientation { get; set; }
+        DefaultBoolean multiLine;
+        public DefaultBoolean MultiLine { get => multiLine; set { multiLine = value; Multiline = value == DefaultBoolean.True; } }
+        DefaultBoolean showTabHeader = DefaultBoolean.Default;
+        public DefaultBoolean ShowTabHeader { get => showTabHeader; set { showTabHeader = value; if (value == DefaultBoolean.False) { Appearance = TabAppearance.FlatButtons; ItemSize = new Size(0, 1); SizeMode = TabSizeMode.Fixed; } } }
+        public bool HeaderAutoFill { get; set; }
+        public TabButtonShowMode HeaderButtonsShowMode { get; set; }
+        public ClosePageButtonShowMode ClosePageButtonShowMode { get; set; }
+        public int TabPageWidth { get; set; }
+        public object Images { get; set; }
+        public AppearanceObject AppearancePage { get; } = new AppearanceObject();
+        public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
+        public string PaintStyleName { get; set; }
+        public void BeginInit() { }
+        public void EndInit() { }
+        public void MakePageVisible(XtraTabPage page) => SelectedTabPage = page;
+    }
+}
