@@ -764,7 +764,14 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 var a = new CancelEventArgs();
                 ShowingEditor?.Invoke(this, a);
                 e.Cancel = a.Cancel;
-                if (!e.Cancel) CustomRowCellEditForEditing?.Invoke(this, new CustomRowCellEditEventArgs(e.RowIndex, col, col.ColumnEdit) { CellValue = GetRowCellValue(e.RowIndex, col) });
+                if (e.Cancel) return;
+                var edit = CellEditor(e.RowIndex, col);
+                if (CustomRowCellEditForEditing != null) {
+                    var a2 = new CustomRowCellEditEventArgs(e.RowIndex, col, edit) { CellValue = GetRowCellValue(e.RowIndex, col) };
+                    CustomRowCellEditForEditing(this, a2);
+                    edit = a2.RepositoryItem;
+                }
+                if (edit is RepositoryItemComboBox combo) { e.Cancel = true; ShowComboEditor(e.RowIndex, col, combo); }
             };
             dgv.EditingControlShowing += (s, e) => { if (active()) ShownEditor?.Invoke(this, EventArgs.Empty); };
             dgv.CellEndEdit += (s, e) => { if (active()) HiddenEditor?.Invoke(this, EventArgs.Empty); };
@@ -859,6 +866,41 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 TextRenderer.DrawText(g, text, app.Font ?? font, Rectangle.Inflate(bounds, -2, 0), app.ForeColor.IsEmpty ? SystemColors.ControlText : app.ForeColor,
                     TextFormatFlags.VerticalCenter | TextFormatFlags.Right | TextFormatFlags.EndEllipsis);
             }
+        }
+
+        /// <summary>Edits a cell whose editor is a combo box, image combo box or look-up in a drop-down list over the cell.</summary>
+        void ShowComboEditor(int row, GridColumn col, RepositoryItemComboBox edit) {
+            var dgv = Dgv;
+            var items = new List<KeyValuePair<object, string>>();
+            if (edit is RepositoryItemImageComboBox ic) foreach (var i in ic.Items) items.Add(new KeyValuePair<object, string>(i.Value, i.Description));
+            else if (edit is RepositoryItemLookUpEditBase lu)
+                foreach (var r in lu.GetRows()) items.Add(new KeyValuePair<object, string>(RepositoryItemLookUpEditBase.GetField(r, lu.ValueMember), Convert.ToString(RepositoryItemLookUpEditBase.GetField(r, lu.DisplayMember))));
+            else foreach (var i in edit.Items) items.Add(new KeyValuePair<object, string>(i, Convert.ToString(i)));
+            bool list = edit is RepositoryItemImageComboBox || edit is RepositoryItemLookUpEditBase;
+            var cb = new ComboBox { Bounds = dgv.GetCellDisplayRectangle(DgvIndexOf(col), row, false), DropDownStyle = list ? ComboBoxStyle.DropDownList : ComboBoxStyle.DropDown, Font = dgv.Font };
+            cb.Items.AddRange(items.Select(i => (object)i.Value).ToArray());
+            var old = GetRowCellValue(row, col);
+            int at = items.FindIndex(i => Equals(i.Key, old) || i.Key != null && old != null && i.Key.ToString() == old.ToString());
+            if (at >= 0) cb.SelectedIndex = at; else if (!list) cb.Text = Convert.ToString(old);
+            bool done = false;
+            Action<bool> close = commit => {
+                if (done) return;
+                done = true;
+                if (commit) {
+                    var v = cb.SelectedIndex >= 0 ? items[cb.SelectedIndex].Key : list ? old : cb.Text;
+                    if (!Equals(v, old)) { CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v)); SetCellValue(row, col.FieldName, col, v); }
+                }
+                dgv.Controls.Remove(cb);
+                cb.Dispose();
+                HiddenEditor?.Invoke(this, EventArgs.Empty);
+            };
+            cb.SelectionChangeCommitted += (s, e) => close(true);
+            cb.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) close(true); else if (e.KeyCode == Keys.Escape) close(false); };
+            cb.Leave += (s, e) => close(true);
+            dgv.Controls.Add(cb);
+            cb.Focus();
+            ShownEditor?.Invoke(this, EventArgs.Empty);
+            if (list) cb.DroppedDown = true;
         }
 
         void RaiseRowClicks(MouseEventArgs e) {
