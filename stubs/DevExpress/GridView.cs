@@ -190,6 +190,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public int PreviewLineCount { get; set; } = -1;
         public int GroupCount => Columns.Count(c => c.GroupIndex >= 0);
         public string GroupPanelText { get; set; } = "";
+        public XtraTab.TabHeaderLocation DetailTabHeaderLocation { get; set; }
 
         DataGridView Dgv => GridControl?.Grid;
         bool Shown => GridControl != null && GridControl.MainView == this && !Initializing && !GridControl.Initializing;
