@@ -229,7 +229,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
             try {
                 var keep = dgv.CurrentCell != null ? dgv.CurrentCell.RowIndex : -1;
                 dgv.Columns.Clear();
-                foreach (var c in ShownColumns()) {
+                var shown = ShownColumns();
+                float scale = Math.Min(1f, 60000f / Math.Max(1, shown.Sum(c => Math.Max(1, c.Width))));
+                foreach (var c in shown) {
                     var t = FieldType(c.FieldName);
                     DataGridViewColumn col = t == typeof(bool) || t == typeof(bool?) || c.ColumnEdit is RepositoryItemCheckEdit
                         ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
@@ -238,6 +240,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                     col.HeaderText = HeaderText(c);
                     if (t != null) col.DataPropertyName = c.FieldName;
                     col.Width = Math.Max(c.Width, 5);
+                    col.FillWeight = Math.Max(1, c.Width) * scale;
                     col.MinimumWidth = Math.Max(2, Math.Min(c.MinWidth, col.Width));
                     col.Frozen = c.Fixed == FixedStyle.Left;
                     col.ReadOnly = !CanEdit(c);
@@ -813,7 +816,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 var col = e.Column.Tag as GridColumn;
                 if (col == null) return;
                 Building = true; col.Width = e.Column.Width; Building = false;
-                ColumnWidthChanged?.Invoke(this, new ColumnEventArgs(col));
+                if (Control.MouseButtons == MouseButtons.Left) ColumnWidthChanged?.Invoke(this, new ColumnEventArgs(col));
             };
             dgv.ColumnDisplayIndexChanged += (s, e) => {
                 if (!active() || Building) return;
