@@ -386,10 +386,6 @@ namespace DevExpress.XtraEditors.ViewInfo {
     public partial class TextEditViewInfo : BaseEditViewInfo { public TextEditViewInfo(BaseEdit owner) : base(owner) { } }
 }
 
-namespace DevExpress.XtraEditors.Drawing {
-    public partial class BaseEditPainter { }
-}
-
 namespace DevExpress.XtraEditors.ButtonPanel {
     public partial class BaseButton {
         public string Caption { get; set; }
