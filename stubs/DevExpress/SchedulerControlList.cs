@@ -137,7 +137,7 @@ namespace DevExpress.XtraScheduler {
             foreach (var (day, res) in keys) {
                 var g = new ListViewGroup(Caption(day, res));
                 list.Groups.Add(g);
-                list.Items.Add(new ListViewItem(new[] { "", "", res == Resource.Empty ? "" : res.Caption }, g) { Tag = new Row { Day = day, Res = res }, ForeColor = SystemColors.GrayText });
+                list.Items.Add(new ListViewItem(new[] { day.ToString("d"), g.Header, res == Resource.Empty ? "" : res.Caption }, g) { Tag = new Row { Day = day, Res = res }, BackColor = SystemColors.Control, Font = new Font(list.Font, FontStyle.Bold) });
                 foreach (var a in apts.Where(a => OnDay(a, day) && (res == Resource.Empty || Equals(Convert.ToString(a.ResourceId), Convert.ToString(res.Id))))) {
                     var owner = storage.Resources.GetResourceById(a.ResourceId);
                     var info = new AppointmentViewInfo(a, owner);

@@ -15,7 +15,7 @@ namespace DevExpress.XtraScheduler {
     }
 
     public partial class DateNavigator : MonthCalendar {
-        SchedulerControl scheduler; bool adjusting;
+        SchedulerControl scheduler; bool adjusting; DateTime current = System.DateTime.Today;
         public DateNavigator() {
             MaxSelectionCount = 366;
             SelectedRanges.Cleared = () => SetDate(SelectionStart);
@@ -23,11 +23,24 @@ namespace DevExpress.XtraScheduler {
         /// <summary>The scheduler that shows the selected dates.</summary>
         public SchedulerControl SchedulerControl {
             get => scheduler;
-            set { scheduler = value; if (scheduler != null) SetSelectionRange(scheduler.Start, scheduler.Start); }
+            set {
+                if (scheduler != null) scheduler.VisibleIntervalChanged -= Scheduler_VisibleIntervalChanged;
+                scheduler = value;
+                if (scheduler != null) { scheduler.VisibleIntervalChanged += Scheduler_VisibleIntervalChanged; Scheduler_VisibleIntervalChanged(this, EventArgs.Empty); }
+            }
         }
+        /// <summary>Shows the scheduler's visible days as the selection.</summary>
+        void Scheduler_VisibleIntervalChanged(object sender, EventArgs e) {
+            if (adjusting) return;
+            var v = scheduler.VisibleInterval;
+            adjusting = true;
+            SetSelectionRange(v.Start, v.End > v.Start ? v.End.AddDays(-1) : v.Start);
+            adjusting = false;
+        }
+        /// <summary>The current date: the one set here or picked last.</summary>
         public DateTime DateTime {
-            get => base.SelectionStart;
-            set { SetDate(value); scheduler?.GoToDate(value); EditValueChanged?.Invoke(this, EventArgs.Empty); }
+            get => current;
+            set { current = value; adjusting = true; SetDate(value); adjusting = false; scheduler?.GoToDate(value); EditValueChanged?.Invoke(this, EventArgs.Empty); }
         }
         public object EditValue { get => DateTime; set { if (value is DateTime d) DateTime = d; } }
         public new DateTime SelectionStart { get => base.SelectionStart; set => base.SelectionStart = value; }
@@ -70,6 +83,7 @@ namespace DevExpress.XtraScheduler {
                 var s = AdjustSelectionStart(e.Start, e.End); var en = AdjustSelectionEnd(e.Start, e.End);
                 SetSelectionRange(s, en < s ? s : en);
                 adjusting = false;
+                current = s;
                 if (scheduler != null) {
                     int days = (int)(en.Date - s.Date).TotalDays + 1;
                     if (scheduler.ActiveViewType == SchedulerViewType.Day) scheduler.DayView.DayCount = Math.Max(1, days);
