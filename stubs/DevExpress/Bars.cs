@@ -66,6 +66,13 @@ namespace DevExpress.XtraBars {
         public BarManagerCategory this[string name] { get { foreach (var c in this) if (c.Name == name) return c; return null; } }
     }
 
+    public partial class BarItemAppearances {
+        public AppearanceObject Normal { get; } = new AppearanceObject();
+        public AppearanceObject Hovered { get; } = new AppearanceObject();
+        public AppearanceObject Pressed { get; } = new AppearanceObject();
+        public AppearanceObject Disabled { get; } = new AppearanceObject();
+    }
+
     public partial class BarItemImageOptions {
         internal event EventHandler Changed;
         Image image, largeImage; int imageIndex = -1;
@@ -157,7 +164,7 @@ namespace DevExpress.XtraBars {
     /// <summary>A command shown by links in bars and menus; a click raises ItemClick here and on the manager.</summary>
     public partial class BarItem : Component {
         internal readonly List<ToolStripItem> Views = new List<ToolStripItem>();
-        public BarItem() { ImageOptions.Changed += (s, e) => OnChanged(); Appearance.Changed += (s, e) => OnChanged(); }
+        public BarItem() { ImageOptions.Changed += (s, e) => OnChanged(); Appearance.Changed += (s, e) => OnChanged(); ItemAppearance.Normal.Changed += (s, e) => OnChanged(); }
         public BarItem(BarManager manager) : this() { manager?.Items.Add(this); }
         public BarItem(BarManager manager, string caption) : this(manager) { Caption = caption; }
         string caption = "", hint = ""; bool enabled = true; BarItemVisibility visibility;
@@ -172,7 +179,7 @@ namespace DevExpress.XtraBars {
         public string Description { get; set; } = "";
         public SuperToolTip SuperTip { get; set; }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject ItemAppearance => Appearance;
+        public BarItemAppearances ItemAppearance { get; } = new BarItemAppearances();
         public BarItemImageOptions ImageOptions { get; } = new BarItemImageOptions();
         public Image Glyph { get => ImageOptions.Image; set => ImageOptions.Image = value; }
         public Image LargeGlyph { get => ImageOptions.LargeImage; set => ImageOptions.LargeImage = value; }
@@ -222,8 +229,8 @@ namespace DevExpress.XtraBars {
             }
             v.Visible = Visibility != BarItemVisibility.Never && Visibility != BarItemVisibility.OnlyInCustomizing && ((v.Tag as BarItemLink)?.Visible ?? true);
             if (Alignment == BarItemLinkAlignment.Right && !(v.Owner is ToolStripDropDown)) v.Alignment = ToolStripItemAlignment.Right;
-            if (Appearance.IsFontSet) v.Font = Appearance.Font;
-            if (!Appearance.ForeColor.IsEmpty) v.ForeColor = Appearance.ForeColor;
+            if (Appearance.IsFontSet) v.Font = Appearance.Font; else if (ItemAppearance.Normal.IsFontSet) v.Font = ItemAppearance.Normal.Font;
+            if (!Appearance.ForeColor.IsEmpty) v.ForeColor = Appearance.ForeColor; else if (!ItemAppearance.Normal.ForeColor.IsEmpty) v.ForeColor = ItemAppearance.Normal.ForeColor;
         }
         /// <summary>Acts as a click on the item: ItemClick here, then on the manager.</summary>
         public void PerformClick() => PerformClick(null);
@@ -391,6 +398,8 @@ namespace DevExpress.XtraBars {
         public BarItemLink InsertItem(BarItemLink beforeLink, BarItem item) { int i = beforeLink == null ? ItemLinks.Count : ItemLinks.IndexOf(beforeLink); return ItemLinks.Insert(i < 0 ? ItemLinks.Count : i, item); }
         public void AddItems(BarItem[] items) { foreach (var i in items) AddItem(i); }
         public void ClearLinks() => ItemLinks.Clear();
+        public void BeginUpdate() { }
+        public void EndUpdate() => OnChanged();
         protected internal void RaisePopup() { GetItemData?.Invoke(this, EventArgs.Empty); Popup?.Invoke(this, EventArgs.Empty); }
         protected internal void RaiseCloseUp() => CloseUp?.Invoke(this, EventArgs.Empty);
     }
@@ -624,6 +633,8 @@ namespace DevExpress.XtraBars {
         public void BeginUpdate() => initCount++;
         public void EndUpdate() => EndInit();
         public void ForceInitialize() => Build();
+        /// <summary>Closes any open menu or popup of the bars.</summary>
+        public void CloseMenus() { foreach (var b in Bars) if (b.Strip != null) foreach (ToolStripItem i in b.Strip.Items) if (i is ToolStripDropDownItem d) d.HideDropDown(); }
         public void ForceLinkCreate() { }
         public void SetPopupContextMenu(Control control, PopupMenuBase menu) {
             control.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) menu?.ShowPopup(control.PointToScreen(e.Location)); };

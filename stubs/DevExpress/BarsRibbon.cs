@@ -148,6 +148,7 @@ namespace DevExpress.XtraBars.Alerter {
         public AlertControl() { }
         public AlertControl(IContainer container) : this() { container?.Add(this); }
         public int AutoFormDelay { get; set; } = 7000;
+        public bool AutoHeight { get; set; }
         public AlertFormLocation FormLocation { get; set; } = AlertFormLocation.BottomRight;
         public AlertFormLoadEffect FormShowingEffect { get; set; }
         public int FormMaxCount { get; set; }

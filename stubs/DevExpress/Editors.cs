@@ -217,6 +217,8 @@ namespace DevExpress.XtraEditors {
         public void Undo() => Box?.Undo();
         public bool CanUndo => Box?.CanUndo ?? false;
         public int MaskBoxLength => Box?.TextLength ?? 0;
+        /// <summary>The size that shows the whole text.</summary>
+        public Size CalcBestSize() { var s = TextRenderer.MeasureText(string.IsNullOrEmpty(Text) ? " " : Text, Font); return new Size(s.Width + 8 + (Width - (Inner?.Width ?? Width)), Math.Max(Height, s.Height + 6)); }
         public event EventHandler Spin;
         public event InvalidValueExceptionEventHandler InvalidValue { add => Properties.InvalidValue += value; remove => Properties.InvalidValue -= value; }
     }
@@ -560,6 +562,8 @@ namespace DevExpress.XtraEditors {
             get => base.EditValue;
             set { if (value != null && !(value is DBNull) && !(value is decimal)) { try { value = Convert.ToDecimal(value); } catch (FormatException) { value = 0m; } } base.EditValue = value; }
         }
+        public event EventHandler ValueChanged;
+        protected override void OnEditValueChanged(EventArgs e) { base.OnEditValueChanged(e); ValueChanged?.Invoke(this, e); }
         public decimal Value {
             get { var v = EditValue; if (v == null || v is DBNull) return 0m; try { return Convert.ToDecimal(v); } catch (Exception) { return 0m; } }
             set => EditValue = value;

@@ -291,6 +291,7 @@ namespace DevExpress.XtraEditors.Controls {
     public partial class RadioGroupItemCollection : DXCollection<RadioGroupItem> {
         public int GetItemIndexByValue(object value) { for (int i = 0; i < Count; i++) if (Equals(this[i].Value, value) || (this[i].Value != null && value != null && this[i].Value.ToString() == value.ToString())) return i; return -1; }
         public void Add(object value, string description) => Add(new RadioGroupItem(value, description));
+        public RadioGroupItem GetItemByValue(object value) { int i = GetItemIndexByValue(value); return i >= 0 ? this[i] : null; }
     }
 
     public partial class LookUpColumnInfo {

@@ -172,6 +172,8 @@ namespace DevExpress.XtraEditors {
         public string ToolTip { get => toolTips.GetToolTip(this); set => toolTips.SetToolTip(this, value); }
         static readonly ToolTip toolTips = new ToolTip();
         public SuperToolTip SuperTip { get; set; }
+        public ToolTipIconType ToolTipIconType { get; set; }
+        public string ToolTipTitle { get; set; }
         public bool AllowGlyphSkinning { get; set; }
         public object StyleController { get; set; }
         public PaintStyles PaintStyle { get; set; }
@@ -275,6 +277,7 @@ namespace DevExpress.XtraEditors {
             set { visibility = value; split.Panel1Collapsed = value == SplitPanelVisibility.Panel2; split.Panel2Collapsed = value == SplitPanelVisibility.Panel1; }
         }
         public SplitCollapsePanel CollapsePanel { get; set; }
+        public bool IsPanelCollapsed => split.Panel1Collapsed || split.Panel2Collapsed;
         public bool Collapsed {
             get => CollapsePanel == SplitCollapsePanel.Panel1 ? split.Panel1Collapsed : CollapsePanel == SplitCollapsePanel.Panel2 && split.Panel2Collapsed;
             set { if (CollapsePanel == SplitCollapsePanel.Panel1) split.Panel1Collapsed = value; else if (CollapsePanel == SplitCollapsePanel.Panel2) split.Panel2Collapsed = value; }
@@ -315,6 +318,8 @@ namespace DevExpress.XtraEditors {
         public object GetItemValue(int index) { var i = GetItem(index); if (i is ListBoxItem li) return li.Value; return string.IsNullOrEmpty(ValueMember) ? i : FilterItemOnProperty(i, ValueMember); }
         public bool HotTrackItems { get; set; }
         public bool HighlightedItemStyle { get; set; }
+        SortOrder sortOrder;
+        public SortOrder SortOrder { get => sortOrder; set { sortOrder = value; Sorted = value != SortOrder.None; } }
         public new BorderStyles BorderStyle { get; set; }
         public object StyleController { get; set; }
         public object MenuManager { get; set; }
@@ -322,20 +327,67 @@ namespace DevExpress.XtraEditors {
         public void EndInit() { }
     }
 
-    /// <summary>A CheckedListBox whose ItemCheck passes the suite's arguments (after the check has changed).</summary>
+    /// <summary>The items of a checked list: values (or CheckedListBoxItems) with check states.</summary>
+    public partial class CheckedListBoxItemCollection : System.Collections.IEnumerable {
+        readonly CheckedListBoxControl owner;
+        internal CheckedListBoxItemCollection(CheckedListBoxControl owner) { this.owner = owner; }
+        CheckedListBox.ObjectCollection Inner => owner.BaseItems;
+        public int Count => Inner.Count;
+        public object this[int index] { get => Inner[index]; set => Inner[index] = value; }
+        public int Add(object value) { if (value is CheckedListBoxItem ci) return Add(ci); return Inner.Add(value); }
+        public int Add(object value, bool isChecked) => Inner.Add(value, isChecked);
+        public int Add(object value, CheckState state) => Inner.Add(value, state);
+        public int Add(object value, CheckState state, bool enabled) => Add(new CheckedListBoxItem(value, null, state, enabled));
+        public int Add(object value, string description) => Add(new CheckedListBoxItem(value, description));
+        public int Add(object value, string description, CheckState state, bool enabled) => Add(new CheckedListBoxItem(value, description, state, enabled));
+        public int Add(CheckedListBoxItem item) => Inner.Add(item, item.CheckState);
+        public void AddRange(object[] items) { foreach (var i in items) Add(i); }
+        public void AddRange(CheckedListBoxItem[] items) { foreach (var i in items) Add(i); }
+        public void Insert(int index, object value) => Inner.Insert(index, value);
+        public void Remove(object value) => Inner.Remove(value);
+        public void RemoveAt(int index) => Inner.RemoveAt(index);
+        public void Clear() => Inner.Clear();
+        public int IndexOf(object value) => Inner.IndexOf(value);
+        public bool Contains(object value) => Inner.Contains(value);
+        public void BeginUpdate() => owner.BeginUpdate();
+        public void EndUpdate() => owner.EndUpdate();
+        public System.Collections.IEnumerator GetEnumerator() => Inner.GetEnumerator();
+    }
+
+    /// <summary>A CheckedListBox whose ItemCheck passes the suite's arguments after the check has changed; CheckedItems gives values.</summary>
     public partial class CheckedListBoxControl : CheckedListBox, ISupportInitialize {
+        bool fromCode;
         public CheckedListBoxControl() {
             CheckOnClick = true;
-            base.ItemCheck += (s, e) => { int i = e.Index; var st = e.NewValue; BeginInvoke((Action)(() => ItemCheck?.Invoke(this, new Controls.ItemCheckEventArgs(i, st)))); };
+            Items = new CheckedListBoxItemCollection(this);
+            base.ItemCheck += (s, e) => {
+                if (e.Index < base.Items.Count && base.Items[e.Index] is CheckedListBoxItem ci) ci.CheckState = e.NewValue;
+                if (fromCode || !IsHandleCreated) return;
+                int i = e.Index; var st = e.NewValue;
+                BeginInvoke((Action)(() => ItemCheck?.Invoke(this, new Controls.ItemCheckEventArgs(i, st))));
+            };
         }
+        internal ObjectCollection BaseItems => base.Items;
+        public new CheckedListBoxItemCollection Items { get; }
         public new event Controls.ItemCheckEventHandler ItemCheck;
+        /// <summary>Sets the state and then raises ItemCheck, as a click does.</summary>
+        public new void SetItemCheckState(int index, CheckState state) {
+            if (GetItemCheckState(index) == state) return;
+            fromCode = true;
+            try { base.SetItemCheckState(index, state); } finally { fromCode = false; }
+            ItemCheck?.Invoke(this, new Controls.ItemCheckEventArgs(index, state));
+        }
+        public new void SetItemChecked(int index, bool value) => SetItemCheckState(index, value ? CheckState.Checked : CheckState.Unchecked);
+        /// <summary>The values of the checked items.</summary>
+        public new List<object> CheckedItems { get { var r = new List<object>(); foreach (int i in CheckedIndices) r.Add(GetItemValue(i)); return r; } }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public int ItemCount => Items.Count;
-        public int CheckedItemsCount => CheckedItems.Count;
-        public void CheckAll() { for (int i = 0; i < Items.Count; i++) SetItemChecked(i, true); }
-        public void UnCheckAll() { for (int i = 0; i < Items.Count; i++) SetItemChecked(i, false); }
-        public object GetItemValue(int index) { var i = index >= 0 && index < Items.Count ? Items[index] : null; return i is ListBoxItem li ? li.Value : i; }
+        public int ItemCount => base.Items.Count;
+        public int CheckedItemsCount => CheckedIndices.Count;
+        public void CheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, true); }
+        public void UnCheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, false); }
+        public object GetItemValue(int index) { var i = index >= 0 && index < base.Items.Count ? base.Items[index] : null; return i is ListBoxItem li ? li.Value : i; }
+        public string GetItemText(int index) => Convert.ToString(index >= 0 && index < base.Items.Count ? base.Items[index] : null);
         public new BorderStyles BorderStyle { get; set; }
         public bool HotTrackItems { get; set; }
         public object StyleController { get; set; }

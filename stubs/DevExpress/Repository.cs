@@ -299,6 +299,7 @@ namespace DevExpress.XtraEditors.Repository {
         public object ValueUnchecked { get; set; } = false;
         public object ValueGrayed { get; set; }
         public bool AllowGrayed { get; set; }
+        public bool AutoWidth { get; set; }
         public CheckStyles CheckStyle { get; set; }
         public HorzAlignment GlyphAlignment { get; set; }
         public string DisplayValueChecked { get; set; }

@@ -51,21 +51,52 @@ namespace DevExpress.XtraTab {
         public XtraTabControl TabControl => Owner;
     }
 
+    /// <summary>All pages of a tab control, shown or hidden (PageVisible false), in their order.</summary>
+    public partial class XtraTabPageCollection : System.Collections.Generic.IEnumerable<XtraTabPage> {
+        readonly XtraTabControl owner;
+        internal XtraTabPageCollection(XtraTabControl owner) { this.owner = owner; }
+        internal readonly List<XtraTabPage> All = new List<XtraTabPage>();
+        public int Count => All.Count;
+        public XtraTabPage this[int index] => All[index];
+        public XtraTabPage Add(string text) { var p = new XtraTabPage(text); Add(p); return p; }
+        public void Add(XtraTabPage page) { owner.BaseTabPages.Add(page); }
+        public void AddRange(XtraTabPage[] pages) { foreach (var p in pages) Add(p); }
+        public void Insert(int index, XtraTabPage page) { owner.Register(page, index); if (page.PageVisible) owner.ShowPage(page, true); }
+        public void Remove(XtraTabPage page) { All.Remove(page); owner.BaseTabPages.Remove(page); }
+        public void RemoveAt(int index) => Remove(All[index]);
+        public void Clear() { All.Clear(); owner.BaseTabPages.Clear(); }
+        public int IndexOf(XtraTabPage page) => All.IndexOf(page);
+        public bool Contains(XtraTabPage page) => All.Contains(page);
+        public System.Collections.Generic.IEnumerator<XtraTabPage> GetEnumerator() => All.GetEnumerator();
+        System.Collections.IEnumerator System.Collections.IEnumerable.GetEnumerator() => All.GetEnumerator();
+    }
+
     /// <summary>A TabControl of XtraTabPages raising SelectedPageChanging (which may cancel) and SelectedPageChanged.</summary>
     public partial class XtraTabControl : TabControl, ISupportInitialize {
-        readonly List<XtraTabPage> allPages = new List<XtraTabPage>();
+        readonly XtraTabPageCollection pages;
         XtraTabPage current;
-        public XtraTabControl() { }
+        public XtraTabControl() { pages = new XtraTabPageCollection(this); }
+        /// <summary>All pages, hidden ones included.</summary>
+        public new XtraTabPageCollection TabPages => pages;
+        internal TabPageCollection BaseTabPages => base.TabPages;
+        internal void Register(XtraTabPage p, int index) {
+            p.Owner = this;
+            if (pages.All.Contains(p)) return;
+            if (index < 0 || index > pages.All.Count) index = pages.All.Count;
+            pages.All.Insert(index, p);
+            for (int i = 0; i < pages.All.Count; i++) pages.All[i].Order = i;
+        }
         protected override void OnControlAdded(ControlEventArgs e) {
             base.OnControlAdded(e);
-            if (e.Control is XtraTabPage p) { p.Owner = this; if (!allPages.Contains(p)) { p.Order = allPages.Count; allPages.Add(p); } if (current == null) current = p; }
+            if (e.Control is XtraTabPage p) { Register(p, -1); if (current == null) current = p; }
         }
         internal void ShowPage(XtraTabPage page, bool visible) {
-            if (!visible) { if (TabPages.Contains(page)) TabPages.Remove(page); return; }
-            if (TabPages.Contains(page)) return;
+            var shown = base.TabPages;
+            if (!visible) { if (shown.Contains(page)) shown.Remove(page); return; }
+            if (shown.Contains(page)) return;
             int index = 0;
-            foreach (TabPage t in TabPages) if (t is XtraTabPage x && x.Order < page.Order) index++;
-            TabPages.Insert(index, page);
+            foreach (TabPage t in shown) if (t is XtraTabPage x && x.Order < page.Order) index++;
+            shown.Insert(index, page);
         }
         protected override void OnSelecting(TabControlCancelEventArgs e) {
             base.OnSelecting(e);
@@ -80,8 +111,8 @@ namespace DevExpress.XtraTab {
             var prev = current; current = SelectedTab as XtraTabPage;
             if (prev != current) SelectedPageChanged?.Invoke(this, new TabPageChangedEventArgs(prev, current));
         }
-        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set { if (value != null && !TabPages.Contains(value)) ShowPage(value, true); SelectedTab = value; } }
-        public int SelectedTabPageIndex { get => SelectedIndex; set => SelectedIndex = value; }
+        public XtraTabPage SelectedTabPage { get => SelectedTab as XtraTabPage; set { if (value != null && !base.TabPages.Contains(value)) ShowPage(value, true); SelectedTab = value; } }
+        public int SelectedTabPageIndex { get => pages.IndexOf(SelectedTabPage); set => SelectedTabPage = value >= 0 && value < pages.Count ? pages[value] : null; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public event TabPageChangingEventHandler SelectedPageChanging;
         public event EventHandler CloseButtonClick;

@@ -83,12 +83,15 @@ namespace DevExpress.Utils {
         public event EventHandler Changed;
         protected void OnChanged() => Changed?.Invoke(this, EventArgs.Empty);
         Font font;
-        public Font Font { get => font ?? Control.DefaultFont; set { font = value; Options.UseFont = value != null; OnChanged(); } }
+        public Font Font { get { var f = font ?? Control.DefaultFont; return fontStyleDelta == FontStyle.Regular ? f : new Font(f, f.Style | fontStyleDelta); } set { font = value; Options.UseFont = value != null; OnChanged(); } }
         Color foreColor = Color.Empty, backColor = Color.Empty, backColor2 = Color.Empty;
         public Color ForeColor { get => foreColor; set { foreColor = value; Options.UseForeColor = !value.IsEmpty; OnChanged(); } }
         public Color BackColor { get => backColor; set { backColor = value; Options.UseBackColor = !value.IsEmpty; OnChanged(); } }
         public Color BackColor2 { get => backColor2; set { backColor2 = value; OnChanged(); } }
-        public bool IsFontSet => font != null;
+        public bool IsFontSet => font != null || fontStyleDelta != FontStyle.Regular;
+        FontStyle fontStyleDelta;
+        /// <summary>Styles added to the font (bold, italic…).</summary>
+        public FontStyle FontStyleDelta { get => fontStyleDelta; set { fontStyleDelta = value; OnChanged(); } }
         public Color BorderColor { get; set; }
         public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
         public Image Image { get; set; }
@@ -110,7 +113,7 @@ namespace DevExpress.Utils {
             if (c == null) return;
             if (!backColor.IsEmpty) c.BackColor = backColor;
             if (!foreColor.IsEmpty) c.ForeColor = foreColor;
-            if (font != null) c.Font = font;
+            if (IsFontSet) c.Font = Font;
         }
         public void Dispose() { }
         /// <summary>Fills the rectangle with BackColor.</summary>
