@@ -80,6 +80,8 @@ namespace DevExpress.XtraReports.UI {
         public object GetCurrentColumnValue(string columnName) => CurrentRun != null ? CurrentRun.Value(columnName) : ReportRun.ColumnOf(GetRows().FirstOrDefault(), columnName);
         public T GetCurrentColumnValue<T>(string columnName) { var v = GetCurrentColumnValue(columnName); return v == null || v is DBNull ? default(T) : (T)Convert.ChangeType(v, typeof(T)); }
         public object GetCurrentRow() => CurrentRun?.Row;
+        public object GetNextColumnValue(string columnName) => CurrentRun?.Neighbour(1, columnName);
+        public object GetPreviousColumnValue(string columnName) => CurrentRun?.Neighbour(-1, columnName);
         public int CurrentRowIndex => CurrentRun?.RowIndex ?? -1;
         public int RowCount => GetRows().Count;
         public override float HeightF { get => 0; set { } }
@@ -301,6 +303,8 @@ namespace DevExpress.XtraReports.UI {
             return p?.GetValue(row);
         }
         public object Value(string member) => ValueOf(member, Row);
+        /// <summary>A column of the row before (-1) or after (+1) the current one in print order.</summary>
+        public object Neighbour(int step, string member) { int i = allRows.IndexOf(Row) + step; return i >= 0 && i < allRows.Count ? ValueOf(member, allRows[i]) : null; }
         public object ValueOf(string member, object row) {
             if (string.IsNullOrEmpty(member)) return null;
             if (member.StartsWith("Parameters.", StringComparison.OrdinalIgnoreCase) && root != null) return root.Parameters[member.Substring(11)]?.Value;
