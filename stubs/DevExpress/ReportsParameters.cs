@@ -64,7 +64,7 @@ namespace DevExpress.XtraReports.Parameters {
         /// <summary>Shows the parameter's value in its editor.</summary>
         internal void ShowValue() {
             var v = Parameter.Value;
-            var ev = Editor?.GetType().GetProperty("EditValue");
+            var ev = Editor?.GetType().GetProperties().FirstOrDefault(q => q.Name == "EditValue" && q.CanWrite);
             try {
                 if (ev != null) ev.SetValue(Editor, v);
                 else if (Editor is CheckBox cb) cb.Checked = v is bool b && b;
@@ -75,7 +75,7 @@ namespace DevExpress.XtraReports.Parameters {
         /// <summary>Takes the editor's value into the parameter.</summary>
         internal void TakeValue() {
             object v;
-            var ev = Editor?.GetType().GetProperty("EditValue");
+            var ev = Editor?.GetType().GetProperties().FirstOrDefault(q => q.Name == "EditValue" && q.CanWrite);
             if (ev != null) v = ev.GetValue(Editor);
             else if (Editor is CheckBox cb) v = cb.Checked;
             else if (Editor is DateTimePicker dp) v = dp.Value.Date;
