@@ -177,7 +177,7 @@ namespace DevExpress.XtraReports.UI {
 
     /// <summary>Base of every report element: position, appearance, bindings, events.</summary>
     [DesignerCategory("Code")]
-    public partial class XRControl : Component {
+    public partial class XRControl : Component, ISupportInitialize {
         public XRControl() { Controls = new XRControlCollection(this); DataBindings = new XRBindingCollection(this); }
         string text = "";
         Font font; Color? foreColor, backColor, borderColor; BorderSide? borders; float? borderWidth; BorderDashStyle? dashStyle;
