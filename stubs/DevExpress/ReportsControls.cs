@@ -259,8 +259,9 @@ namespace DevExpress.XtraReports.UI {
             if (string.IsNullOrEmpty(method)) return;
             var rep = (object)RootReport ?? this;
             if (handler != null && handler.GetInvocationList().Any(d => d.Target == rep && string.Equals(d.Method.Name, method, StringComparison.OrdinalIgnoreCase))) return;
-            var m = rep.GetType().GetMethod(method, System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.IgnoreCase);
-            if (m != null && m.GetParameters().Length == 2) m.Invoke(rep, new object[] { this, e });
+            var m = rep.GetType().GetMethods(System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.Public | System.Reflection.BindingFlags.NonPublic)
+                .FirstOrDefault(x => string.Equals(x.Name, method, StringComparison.OrdinalIgnoreCase) && x.GetParameters().Length == 2 && x.GetParameters()[1].ParameterType.IsInstanceOfType(e));
+            if (m != null) m.Invoke(rep, new object[] { this, e });
         }
         protected internal virtual void OnBeforePrint(PrintEventArgs e) { RaiseScript(BeforePrint, Scripts.OnBeforePrint, e); }
         protected internal virtual void OnAfterPrint(EventArgs e) { RaiseScript(AfterPrint, Scripts.OnAfterPrint, e); }
