@@ -570,7 +570,7 @@ namespace DevExpress.XtraBars {
 
     public partial class BarDockControls : DXCollection<CustomBarDockControl> {
         internal BarManager Manager;
-        protected override void InsertItem(int index, CustomBarDockControl item) { item.Manager = Manager; base.InsertItem(index, item); }
+        protected override void InsertItem(int index, CustomBarDockControl item) { item.manager = Manager; base.InsertItem(index, item); }
         public CustomBarDockControl this[BarDockStyle dock] { get { foreach (var c in this) if (c.DockStyle == dock) return c; return null; } }
     }
 
@@ -690,7 +690,7 @@ namespace DevExpress.XtraBars {
     /// <summary>A place on a form where bars are shown; it takes the height (or width) of its strips.</summary>
     public partial class CustomBarDockControl : Control {
         public CustomBarDockControl() { SetStyle(ControlStyles.Selectable, false); }
-        BarManager manager;
+        internal BarManager manager;
         public BarManager Manager { get => manager; set { manager = value; if (value != null && !value.DockControls.Contains(this)) value.DockControls.Add(this); } }
         public virtual BarDockStyle DockStyle {
             get { switch (Dock) { case System.Windows.Forms.DockStyle.Top: return BarDockStyle.Top; case System.Windows.Forms.DockStyle.Bottom: return BarDockStyle.Bottom; case System.Windows.Forms.DockStyle.Left: return BarDockStyle.Left; case System.Windows.Forms.DockStyle.Right: return BarDockStyle.Right; default: return BarDockStyle.None; } }

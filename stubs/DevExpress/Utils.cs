@@ -21,8 +21,8 @@ namespace DevExpress.Utils {
     /// <summary>A list that tells its owner when it changes, with AddRange as the designer code calls it.</summary>
     public partial class DXCollection<T> : Collection<T> {
         public event EventHandler CollectionChanged;
-        public void AddRange(T[] items) { foreach (var i in items) Items.Add(i); OnChanged(); }
-        public void AddRange(IEnumerable<T> items) { foreach (var i in items) Items.Add(i); OnChanged(); }
+        public void AddRange(T[] items) { foreach (var i in items) Add(i); }
+        public void AddRange(IEnumerable<T> items) { foreach (var i in items) Add(i); }
         protected override void InsertItem(int index, T item) { base.InsertItem(index, item); OnChanged(); }
         protected override void RemoveItem(int index) { base.RemoveItem(index); OnChanged(); }
         protected override void SetItem(int index, T item) { base.SetItem(index, item); OnChanged(); }
