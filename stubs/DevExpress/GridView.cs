@@ -566,7 +566,11 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public void MoveBy(int delta) => SetFocusedRow(focusedRow + delta, false);
         public void MakeRowVisible(int rowHandle) { if (Dgv != null && rowHandle >= 0 && rowHandle < Dgv.Rows.Count && !Dgv.Rows[rowHandle].Displayed) TopRowIndex = rowHandle; }
         public void MakeRowVisible(int rowHandle, bool invalidate) => MakeRowVisible(rowHandle);
-        public bool IsRowVisible(int rowHandle) => Dgv != null && rowHandle >= 0 && rowHandle < Dgv.Rows.Count && Dgv.Rows[rowHandle].Displayed;
+        public RowVisibleState IsRowVisible(int rowHandle) {
+            if (Dgv == null || rowHandle < 0 || rowHandle >= Dgv.Rows.Count || !Dgv.Rows[rowHandle].Displayed) return RowVisibleState.Hidden;
+            var r = Dgv.GetRowDisplayRectangle(rowHandle, true);
+            return r.Height <= 0 ? RowVisibleState.Hidden : r.Height < Dgv.Rows[rowHandle].Height ? RowVisibleState.Partially : RowVisibleState.Visible;
+        }
 
         int topRow;
         public int TopRowIndex {
@@ -979,6 +983,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
             e.Handled = true;
         }
     }
+
+    public enum RowVisibleState { Hidden, Visible, Partially }
 
     public partial class InitNewRowEventArgs : EventArgs {
         public InitNewRowEventArgs(int rowHandle) { RowHandle = rowHandle; }
