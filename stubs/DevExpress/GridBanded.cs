@@ -40,7 +40,9 @@ namespace DevExpress.XtraGrid.Views.BandedGrid {
         public string Caption { get; set; } = "";
         public bool Visible { get; set; } = true;
         public int VisibleIndex { get; set; }
-        public int Width { get; set; } = 75;
+        int width = 75;
+        /// <summary>The width of its shown columns together (its own width while it shows none).</summary>
+        public int Width { get => Columns.Any(c => c.Visible) ? Columns.Where(c => c.Visible).Sum(c => c.Width) : width; set => width = value; }
         public int MinWidth { get; set; }
         public object Tag { get; set; }
         public FixedStyle Fixed { get; set; }

@@ -252,6 +252,11 @@ namespace DevExpress.XtraGrid.Views.Grid {
                     dgv.Columns.Add(col);
                 }
                 dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders;
+                if (dgv.Columns.Cast<DataGridViewColumn>().Any(c => c.HeaderText.Contains("\n"))) {
+                    dgv.ColumnHeadersDefaultCellStyle.WrapMode = DataGridViewTriState.True;
+                    dgv.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing;
+                    dgv.ColumnHeadersHeight = 2 * dgv.Font.Height + 8;
+                }
                 dgv.RowHeadersVisible = OptionsView.ShowIndicator;
                 dgv.AutoSizeColumnsMode = OptionsView.ColumnAutoWidth ? DataGridViewAutoSizeColumnsMode.Fill : DataGridViewAutoSizeColumnsMode.None;
                 dgv.AutoSizeRowsMode = OptionsView.RowAutoHeight ? DataGridViewAutoSizeRowsMode.AllCells : DataGridViewAutoSizeRowsMode.None;
