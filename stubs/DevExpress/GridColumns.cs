@@ -114,12 +114,12 @@ namespace DevExpress.XtraGrid.Columns {
             get => visibleIndex >= 0;
             set {
                 if (value == Visible) return;
-                if (View == null) visibleIndex = value ? 0 : -1;
+                if (View == null) visibleIndex = value ? int.MaxValue : -1;
                 else View.MoveColumn(this, value ? int.MaxValue : -1);
             }
         }
         public int VisibleIndex {
-            get => visibleIndex;
+            get => visibleIndex == int.MaxValue ? 0 : visibleIndex;
             set { if (View == null) visibleIndex = value; else View.MoveColumn(this, value); }
         }
         public ColumnSortOrder SortOrder { get => sortOrder; set { sortOrder = value; View?.ApplySort(); } }
