@@ -80,6 +80,7 @@ namespace DevExpress.XtraEditors {
         /// <summary>Takes a new value from the code (fromUser false: the inner editor is refreshed) or from the user.</summary>
         protected internal bool SetEditValueCore(object value, bool fromUser) {
             if (SameValue(value, editValue) && (value == null) == (editValue == null)) { if (!fromUser) RefreshInner(); return true; }
+            if (properties.IsLoading) { OldEditValue = editValue; editValue = value; RefreshInner(); return true; }
             var e = new ChangingEventArgs(editValue, value);
             OnEditValueChanging(e);
             if (e.Cancel) { RefreshInner(); return false; }

@@ -126,6 +126,8 @@ namespace DevExpress.XtraEditors.Repository {
             return ed;
         }
         public bool IsLockUpdate => initCount > 0;
+        /// <summary>True between BeginInit and EndInit: the editor takes values without raising its events.</summary>
+        public bool IsLoading => initCount > 0;
     }
 
     public partial class RepositoryItemTextEdit : RepositoryItem {
