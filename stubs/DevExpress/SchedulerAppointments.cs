@@ -42,6 +42,13 @@ namespace DevExpress.XtraScheduler {
         public CustomFieldCollection CustomFields { get; }
         public Reminder CreateNewReminder() => new Reminder(this) { TimeBeforeStart = TimeSpan.FromMinutes(15) };
         public void Delete() { if (Storage != null) Storage.Appointments.Remove(this); }
+        /// <summary>A new appointment, in no storage, with the same times, texts, resource, reminders and recurrence.</summary>
+        public Appointment Copy() {
+            var c = new Appointment(Type == AppointmentType.Pattern ? AppointmentType.Pattern : AppointmentType.Normal, start, end, subject) {
+                description = description, location = location, allDay = allDay, resourceId = resourceId, labelId = labelId, statusId = statusId, recurrence = recurrence };
+            foreach (var r in Reminders) c.Reminders.Add(new Reminder(c) { TimeBeforeStart = r.TimeBeforeStart });
+            return c;
+        }
         public override object GetValue(SchedulerStorage storage, string columnName) =>
             Pattern != null ? Pattern.GetValue(storage, columnName) : base.GetValue(storage, columnName);
         public void BeginUpdate() { Loading = true; }
