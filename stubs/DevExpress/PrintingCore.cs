@@ -393,7 +393,7 @@ namespace DevExpress.XtraPrinting {
         /// <summary>The text items of a page grouped into rows by their top position, left to right.</summary>
         public static List<List<PageItem>> Rows(Page p) {
             var rows = new List<List<PageItem>>();
-            foreach (var it in p.Items.Where(i => !i.IsLine && i.Image == null).OrderBy(i => Math.Round(i.Bounds.Top)).ThenBy(i => i.Bounds.Left)) {
+            foreach (var it in p.Items.Where(i => !i.IsLine && i.Image == null && i.Text != null).OrderBy(i => Math.Round(i.Bounds.Top)).ThenBy(i => i.Bounds.Left)) {
                 var row = rows.LastOrDefault();
                 if (row != null && Math.Abs(row[0].Bounds.Top - it.Bounds.Top) < 2) row.Add(it); else rows.Add(new List<PageItem> { it });
             }
