@@ -24,6 +24,7 @@ namespace DevExpress.XtraEditors {
             SetStyle(ControlStyles.Selectable, true);
             Inner = CreateInner();
             if (Inner != null) {
+                SetStyle(ControlStyles.Selectable, false);
                 Inner.Dock = DockStyle.Fill;
                 Controls.Add(Inner);
                 HookInner(Inner);
@@ -60,6 +61,10 @@ namespace DevExpress.XtraEditors {
         protected override void OnGotFocus(EventArgs e) {
             if (Inner != null && Inner.CanFocus) Inner.Focus(); else base.OnGotFocus(e);
         }
+        /// <summary>Focus goes to the inner editor.</summary>
+        public new bool Focus() => Inner != null ? Inner.Focus() : base.Focus();
+        public new bool Focused => Inner != null ? Inner.ContainsFocus || Inner.Focused : base.Focused;
+        protected override void Select(bool directed, bool forward) { if (Inner != null) Inner.Select(); else base.Select(directed, forward); }
         protected override void OnClick(EventArgs e) { base.OnClick(e); properties.RaiseClick(this, e); }
         protected override void OnDoubleClick(EventArgs e) { base.OnDoubleClick(e); properties.RaiseDoubleClick(this, e); }
         protected override void OnEnter(EventArgs e) { base.OnEnter(e); properties.RaiseEnter(this, e); }

@@ -109,9 +109,16 @@ namespace DevExpress.XtraEditors {
         void ApplyAutoSize() {
             switch (autoSizeMode) {
                 case LabelAutoSizeMode.None: base.AutoSize = false; MaximumSize = Size.Empty; break;
-                case LabelAutoSizeMode.Vertical: MaximumSize = new Size(Width, 0); base.AutoSize = true; break;
-                default: MaximumSize = Size.Empty; base.AutoSize = true; break;
+                case LabelAutoSizeMode.Vertical: MinimumSize = new Size(Width, 0); MaximumSize = new Size(Width, 0); base.AutoSize = true; break;
+                default: MinimumSize = Size.Empty; MaximumSize = Size.Empty; base.AutoSize = true; break;
             }
+        }
+        /// <summary>In Vertical mode a width given by the code is kept and the text wraps within it.</summary>
+        protected override void SetBoundsCore(int x, int y, int width, int height, BoundsSpecified specified) {
+            if (autoSizeMode == LabelAutoSizeMode.Vertical && (specified & BoundsSpecified.Width) != 0 && width > 0 && MaximumSize.Width != width) {
+                MaximumSize = Size.Empty; MinimumSize = new Size(width, 0); MaximumSize = new Size(width, 0);
+            }
+            base.SetBoundsCore(x, y, width, height, specified);
         }
         public new BorderStyles BorderStyle {
             get => borderStyle;
