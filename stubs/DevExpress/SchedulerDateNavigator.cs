@@ -14,7 +14,7 @@ namespace DevExpress.XtraScheduler {
         public new void Clear() { base.Clear(); Cleared?.Invoke(); }
     }
 
-    public partial class DateNavigator : MonthCalendar {
+    public partial class DateNavigator : MonthCalendar, ISupportInitialize {
         SchedulerControl scheduler; bool adjusting; DateTime current = System.DateTime.Today;
         public DateNavigator() {
             MaxSelectionCount = 366;
@@ -73,6 +73,8 @@ namespace DevExpress.XtraScheduler {
         public event SpecialCalendarDateEventHandler SpecialCalendarDate;
         public event EventHandler EditValueChanged;
 
+        public void BeginInit() { }
+        public void EndInit() { }
         protected virtual DateTime AdjustSelectionStart(DateTime start, DateTime end) => start;
         protected virtual DateTime AdjustSelectionEnd(DateTime start, DateTime end) => end;
 
