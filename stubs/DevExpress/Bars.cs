@@ -301,7 +301,7 @@ namespace DevExpress.XtraBars {
             if (inMenu) d = new ToolStripMenuItem();
             else if (ActAsDropDown) d = new ToolStripDropDownButton();
             else { var sb = new ToolStripSplitButton(); sb.ButtonClick += (s, e) => PerformClick(link); d = sb; }
-            if (inMenu && !ActAsDropDown) d.Click += (s, e) => { if (!d.DropDown.Visible) PerformClick(link); };
+            if (inMenu && !ActAsDropDown) d.Click += (s, e) => PerformClick(link);
             d.DropDown = new ToolStripDropDownMenu();
             d.DropDownOpening += (s, e) => { if (Manager != null) Manager.HighlightedLink = link; pm.FillDropDown(d.DropDown); };
             d.DropDownClosed += (s, e) => pm.RaiseCloseUp();

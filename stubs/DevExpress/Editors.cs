@@ -338,7 +338,7 @@ namespace DevExpress.XtraEditors {
         protected ComboBox Combo => Inner as ComboBox;
         protected override Control CreateInner() {
             var c = new ComboBox { DropDownStyle = ComboBoxStyle.DropDown, IntegralHeight = false };
-            c.SelectionChangeCommitted += (s, e) => { if (!UpdatingInner) SetEditValueCore(ItemValue(c.SelectedIndex), true); };
+            c.SelectionChangeCommitted += (s, e) => { if (UpdatingInner) return; if (Properties.ReadOnly) { RefreshInner(); return; } SetEditValueCore(ItemValue(c.SelectedIndex), true); };
             c.TextUpdate += (s, e) => { if (!UpdatingInner && c.DropDownStyle == ComboBoxStyle.DropDown) { int i = FindText(c.Text); SetEditValueCore(i >= 0 ? ItemValue(i) : (object)c.Text, true); } };
             c.DropDown += (s, e) => { if (!UpdatingInner) { if (!RaiseQueryPopUp()) BeginInvoke((Action)(() => c.DroppedDown = false)); else RaisePopupShown(); } };
             c.DropDownClosed += (s, e) => { if (IsPopupOpen) RaisePopupClosed(PopupCloseMode.Normal, EditValue); };
@@ -446,7 +446,7 @@ namespace DevExpress.XtraEditors {
         protected virtual DateTime TimePart(DateTime d) => d.Date;
         protected override void ApplyProperties() {
             var p = Picker; if (p == null) return;
-            p.Enabled = true;
+            p.Enabled = !Properties.ReadOnly;
             if (Properties.MinValue > DateTimePicker.MinimumDateTime) p.MinDate = Properties.MinValue;
             if (Properties.MaxValue > Properties.MinValue && Properties.MaxValue < DateTimePicker.MaximumDateTime) p.MaxDate = Properties.MaxValue;
         }
@@ -507,7 +507,7 @@ namespace DevExpress.XtraEditors {
             if (f == "T") return System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern;
             return f;
         }
-        protected override void ApplyProperties() { base.ApplyProperties(); if (Picker != null) Picker.Enabled = true; }
+        protected override void ApplyProperties() { base.ApplyProperties(); if (Picker != null) Picker.Enabled = !Properties.ReadOnly; }
         protected override void UpdateInner() {
             var p = Picker; if (p == null) return;
             var v = EditValue;

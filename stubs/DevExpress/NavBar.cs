@@ -30,10 +30,11 @@ namespace DevExpress.XtraNavBar {
     }
 
     public partial class NavElement : Component {
-        internal event EventHandler Changed;
-        protected void OnChanged() => Changed?.Invoke(this, EventArgs.Empty);
+        /// <summary>Raised on a change; true when the shape of the bar changes (not only a caption or state).</summary>
+        internal event EventHandler<bool> Changed;
+        protected void OnChanged(bool structural = true) => Changed?.Invoke(this, structural);
         string caption = ""; bool visible = true;
-        public string Caption { get => caption; set { caption = value ?? ""; OnChanged(); } }
+        public string Caption { get => caption; set { caption = value ?? ""; OnChanged(false); } }
         public string Name { get; set; } = "";
         public bool Visible { get => visible; set { visible = value; OnChanged(); } }
         public string Hint { get; set; } = "";
@@ -52,7 +53,7 @@ namespace DevExpress.XtraNavBar {
         public NavBarItem() { }
         public NavBarItem(string caption) { Caption = caption; }
         bool enabled = true;
-        public bool Enabled { get => enabled; set { enabled = value; OnChanged(); } }
+        public bool Enabled { get => enabled; set { enabled = value; OnChanged(false); } }
         public bool CanDrag { get; set; } = true;
         public NavBarControl NavBar { get; internal set; }
         public event NavBarLinkEventHandler LinkClicked;
@@ -103,13 +104,13 @@ namespace DevExpress.XtraNavBar {
 
     public partial class NavGroupCollection : DXCollection<NavBarGroup> {
         internal NavBarControl NavBar;
-        protected override void InsertItem(int index, NavBarGroup item) { item.NavBar = NavBar; item.Changed += (s, e) => NavBar.Rebuild(); base.InsertItem(index, item); }
+        protected override void InsertItem(int index, NavBarGroup item) { item.NavBar = NavBar; item.Changed += (s, structural) => NavBar.OnElementChanged(item, structural); base.InsertItem(index, item); }
         public NavBarGroup this[string name] { get { foreach (var g in this) if (g.Name == name) return g; return null; } }
         public NavBarGroup Add(string caption) { var g = new NavBarGroup(caption); Add(g); return g; }
     }
     public partial class NavItemCollection : DXCollection<NavBarItem> {
         internal NavBarControl NavBar;
-        protected override void InsertItem(int index, NavBarItem item) { item.NavBar = NavBar; item.Changed += (s, e) => NavBar.Rebuild(); base.InsertItem(index, item); }
+        protected override void InsertItem(int index, NavBarItem item) { item.NavBar = NavBar; item.Changed += (s, structural) => NavBar.OnElementChanged(item, structural); base.InsertItem(index, item); }
         public NavBarItem this[string name] { get { foreach (var i in this) if (i.Name == name) return i; return null; } }
         public NavBarItem Add(string caption) { var i = new NavBarItem(caption); Add(i); return i; }
     }
@@ -163,6 +164,14 @@ namespace DevExpress.XtraNavBar {
         public void EndUpdate() => EndInit();
         protected override void OnCreateControl() { base.OnCreateControl(); Rebuild(); }
 
+        /// <summary>A caption or state change updates the shown header or links; other changes rebuild the bar.</summary>
+        internal void OnElementChanged(NavElement element, bool structural) {
+            if (structural) { Rebuild(); return; }
+            foreach (Control c in panel.Controls) {
+                if (c.Tag == element) { c.Text = element.Caption; }
+                else if (c.Tag is NavBarItemLink l && l.Item == element) { c.Text = l.Item.Caption; c.Enabled = l.Item.Enabled; }
+            }
+        }
         internal void Rebuild() {
             if (initCount > 0 || !IsHandleCreated && !Created) return;
             panel.SuspendLayout();
