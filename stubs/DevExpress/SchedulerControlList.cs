@@ -104,15 +104,12 @@ namespace DevExpress.XtraScheduler {
         public event PreparePopupMenuEventHandler PreparePopupMenu;
         public event EventHandler VisibleIntervalChanged, ActiveViewChanged, SelectionChanged;
 
+        /// <summary>Whether the option lets the operation happen for this appointment; if so, the Allow* event has the last word.</summary>
         bool Allowed(UsedAppointmentType used, AppointmentOperationEventHandler handler, Appointment apt) {
-            switch (used) {
-                case UsedAppointmentType.None: return false;
-                case UsedAppointmentType.Recurring: return apt.IsRecurring;
-                case UsedAppointmentType.NonRecurring: return !apt.IsRecurring;
-                case UsedAppointmentType.Custom:
-                    var e = new AppointmentOperationEventArgs(apt); handler?.Invoke(this, e); return e.Allow;
-                default: return true;
-            }
+            bool ok = used == UsedAppointmentType.None ? false : used == UsedAppointmentType.Recurring ? apt.IsRecurring
+                : used == UsedAppointmentType.NonRecurring ? !apt.IsRecurring : true;
+            if (!ok) return false;
+            var e = new AppointmentOperationEventArgs(apt); handler?.Invoke(this, e); return e.Allow;
         }
 
         string Caption(DateTime day, Resource res) {
