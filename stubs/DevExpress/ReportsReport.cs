@@ -323,7 +323,36 @@ namespace DevExpress.XtraReports.UI {
         };
 
         /// <summary>Fills the control from its bindings and summary, raises BeforePrint; false when it is not to print.</summary>
+        /// <summary>Texts holding [field] references, as they were when first printed in this run; put back when the run ends.</summary>
+        readonly Dictionary<XRControl, string> templates = new Dictionary<XRControl, string>();
+        static readonly System.Text.RegularExpressions.Regex fieldRef = new System.Text.RegularExpressions.Regex(@"\[([^\[\]]+)\]");
+        public void RestoreTemplates() { foreach (var t in templates) t.Key.Text = t.Value; templates.Clear(); }
+        /// <summary>Replaces each [field] (or [Parameters.name]) in the control's text by its value for the current row.</summary>
+        void Merge(XRControl c) {
+            if (!templates.TryGetValue(c, out var tpl)) {
+                if (c.DataBindings["Text"] != null || c is XRPageInfo || c.Text.IndexOf('[') < 0 || !fieldRef.IsMatch(c.Text)) return;
+                templates[c] = tpl = c.Text;
+            }
+            var single = fieldRef.Match(tpl);
+            if (c.Summary != null && c.Summary.Running != SummaryRunning.None && single.Success) {
+                var v = c.Summary.Calculate(SummaryRows(c).Select(r => ValueOf(single.Groups[1].Value, r)).ToList());
+                c.Text = Format(v, !string.IsNullOrEmpty(c.Summary.FormatString) ? c.Summary.FormatString : (c as XRLabel)?.TextFormatString);
+                return;
+            }
+            string fmt = (c as XRLabel)?.TextFormatString;
+            if (single.Success && single.Value == tpl && !string.IsNullOrEmpty(fmt)) { c.Text = Format(Value(single.Groups[1].Value), fmt); return; }
+            c.Text = fieldRef.Replace(tpl, m => Format(Value(m.Groups[1].Value), ""));
+        }
+        /// <summary>Fills a band and all its controls from the current row, then raises the band's BeforePrint; false when it is not to print.</summary>
         public bool Prepare(XRControl c) {
+            if (c is Band) { Bind(c); foreach (var d in c.AllControls()) Bind(d); }
+            var e2 = new PrintEventArgs();
+            c.OnBeforePrint(e2);
+            return !e2.Cancel && c.Visible;
+        }
+        /// <summary>Sets the control's text and bound properties from its bindings, [field] references, summary and formatting rules.</summary>
+        void Bind(XRControl c) {
+            Merge(c);
             foreach (XRBinding b in c.DataBindings) {
                 object v = b.Parameter != null ? b.Parameter.Value : b.DataSource is Parameter bp ? bp.Value : Value(b.DataMember);
                 if (c.Summary != null && c.Summary.Running != SummaryRunning.None && b.PropertyName == "Text") {
@@ -342,9 +371,6 @@ namespace DevExpress.XtraReports.UI {
                     if (rule.Formatting.BackColor != Color.Empty) c.BackColor = rule.Formatting.BackColor;
                     if (rule.Formatting.Font != null) c.Font = rule.Formatting.Font;
                 }
-            var e2 = new PrintEventArgs();
-            c.OnBeforePrint(e2);
-            return !e2.Cancel && c.Visible;
         }
         public void After(XRControl c) { c.OnAfterPrint(EventArgs.Empty); }
         static void SetProperty(XRControl c, string prop, object v, string format) {
@@ -478,7 +504,8 @@ namespace DevExpress.XtraReports.UI {
         void Walk(List<GroupHeaderBand> headers, int k, List<object> rows) {
             if (k >= headers.Count) {
                 var detail = report.Bands[BandKind.Detail];
-                int n = rows.Count == 0 && report == root && allRows.Count == 0 ? Math.Max(1, report.ReportPrintOptions.DetailCountOnEmptyDataSource) : 0;
+                // without any data source the detail prints DetailCountOnEmptyDataSource times; an empty one prints none
+                int n = rows.Count == 0 && report == root && report.DataSource == null && report.DataAdapter == null ? Math.Max(1, report.ReportPrintOptions.DetailCountOnEmptyDataSource) : 0;
                 if (rows.Count == 0) { for (int i = 0; i < n; i++) { Row = null; RowIndex = i; Flow(detail); } return; }
                 foreach (var r in rows) {
                     Row = r; RowIndex = allRows.IndexOf(r);
@@ -496,7 +523,7 @@ namespace DevExpress.XtraReports.UI {
                 if (last != null && fields.All(f => Compare(ValueOf(f.FieldName, last[0]), ValueOf(f.FieldName, r)) == 0)) last.Add(r);
                 else parts.Add(new List<object> { r });
             }
-            if (parts.Count == 0) parts.Add(new List<object>());
+            if (parts.Count == 0) { Walk(headers, k + 1, rows); return; }
             foreach (var part in parts) {
                 groupRows[h.Level] = part; int saved = groupDepthLevel; groupDepthLevel = h.Level;
                 Row = part.FirstOrDefault(); RowIndex = allRows.IndexOf(Row);
@@ -520,6 +547,7 @@ namespace DevExpress.XtraReports.UI {
             sub.allRows = sub.SortRows(sub.allRows);
             dr.CurrentRun = sub;
             Flow2(sub, dr);
+            sub.RestoreTemplates();
             dr.CurrentRun = null;
             page = sub.page; y = sub.y;
         }
@@ -554,7 +582,7 @@ namespace DevExpress.XtraReports.UI {
                 foreach (var c in AllWithPrintOnPage(report)) for (int i = 0; i < pages.Count; i++) c.OnPrintOnPage(new PrintOnPageEventArgs(i, pages.Count));
                 rep.OnAfterPrint(EventArgs.Empty);
                 return pages;
-            } finally { report.CurrentRun = null; }
+            } finally { report.CurrentRun = null; RestoreTemplates(); }
         }
         static IEnumerable<XRControl> AllWithPrintOnPage(XtraReportBase r) => r.Bands.Cast<Band>().SelectMany(b => new XRControl[] { b }.Concat(b.AllControls())).Where(c => !string.IsNullOrEmpty(c.Scripts.OnPrintOnPage));
         /// <summary>Lays the report's header, rows and footer out one under the other at (x, y): the body of a subreport.</summary>
@@ -572,7 +600,7 @@ namespace DevExpress.XtraReports.UI {
                 put(report.Bands[BandKind.ReportFooter]);
                 report.OnAfterPrint(EventArgs.Empty);
                 return yy - y0;
-            } finally { report.CurrentRun = null; }
+            } finally { report.CurrentRun = null; RestoreTemplates(); }
         }
     }
 
