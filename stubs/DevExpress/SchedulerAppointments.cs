@@ -360,7 +360,7 @@ namespace DevExpress.XtraScheduler {
             return a.Start < i.End && (end > i.Start || a.Start >= i.Start);
         }
 
-        /// <summary>Raises ReminderAlert for reminders whose time has come; those not handled are shown and dismissed.</summary>
+        /// <summary>Raises ReminderAlert for reminders whose time has come; they are dismissed, and those not handled are listed in a window when a scheduler shows this storage.</summary>
         void CheckReminders() {
             var due = Appointments.Items.SelectMany(a => a.Reminders).Where(r => r.AlertTime <= DateTime.Now).ToList();
             if (due.Count == 0) return;
@@ -368,8 +368,13 @@ namespace DevExpress.XtraScheduler {
             ReminderAlert?.Invoke(this, e);
             var shown = e.AlertNotifications.Where(n => !n.Handled && !n.Ignore).Select(n => n.Reminder).ToList();
             foreach (var r in e.AlertNotifications.Where(n => !n.Ignore)) r.Reminder.Dismiss();
-            if (shown.Count > 0)
-                System.Windows.Forms.MessageBox.Show(string.Join(Environment.NewLine, shown.Select(r => r.AlertTime.ToString("g") + "  " + r.Subject)), "Reminders");
+            if (shown.Count == 0 || Changed == null) return;
+            var f = new System.Windows.Forms.Form { Text = "Reminders", Width = 380, Height = 220, ShowInTaskbar = false, TopMost = true };
+            var list = new System.Windows.Forms.ListBox { Dock = System.Windows.Forms.DockStyle.Fill };
+            foreach (var r in shown) list.Items.Add(r.AlertTime.ToString("g") + "  " + r.Subject);
+            var dismiss = new System.Windows.Forms.Button { Text = "Dismiss", Dock = System.Windows.Forms.DockStyle.Bottom };
+            dismiss.Click += (s, a) => f.Close();
+            f.Controls.Add(list); f.Controls.Add(dismiss); f.Show();
         }
     }
 }
