@@ -381,7 +381,7 @@ Public Class frmXCheckIn
                 Exit Sub
             ElseIf sCheckOutTime <> "" Then
                 If dtpCheckIn.DateTime = sCheckOutDate And
-                        DateDiff(DateInterval.Second, dteCheckIn.Text, sCheckOutTime) < 0 Then
+                        DateDiff(DateInterval.Second, CDate(dteCheckIn.Text), CDate(sCheckOutTime)) < 0 Then
                     MsgBox("The check-in time is later than the check-out time on the same day.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If

@@ -329,7 +329,7 @@ Public Class frmXCheckOut
                 'compare old and new schedule to look for out time threshold
                 '-----------------------------------
                 iTimeCompAdj = DateDiff(DateInterval.Second, CDate(sEstCheckOutTime), CDate(gTimeThreshold))
-                iTimeCheckOutAdj = DateDiff(DateInterval.Second, dteCheckOut.Text, gTimeThreshold)
+                iTimeCheckOutAdj = DateDiff(DateInterval.Second, CDate(dteCheckOut.Text), CDate(gTimeThreshold))
 
                 ' The day count is corrected against the time threshold. If the estimated out time
                 ' was after the threshold and the actual out time is before it, one day is
