@@ -41,7 +41,7 @@ Partial Module common
                 End If
             Next
             ' If no bar matches barname, an empty popup is still shown.
-            p.ShowPopup(Control.MousePosition)
+            p.ShowPopup(System.Windows.Forms.Control.MousePosition)
         End If
 
     End Sub

@@ -564,7 +564,7 @@ Public Class frmXCheckOut
         Else
             Me.txtNotes.Text = sAllNotes
             If bHasFlag = "Y" Then
-                Me.txtNotes.ForeColor = Drawing.Color.Red
+                Me.txtNotes.ForeColor = System.Drawing.Color.Red
             Else
                 Me.txtNotes.ForeColor = Me.txtCustName.ForeColor
             End If

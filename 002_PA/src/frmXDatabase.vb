@@ -34,9 +34,9 @@ Public Class frmXDatabase
 
         Dim pt As New Point(250, 90)
         Dim pt1 As New Point(250, 120)
-        objGraphic.DrawString(lblDemo.Text, New Drawing.Font(lblDemo.Font, FontStyle.Bold), objBrush, pt)
+        objGraphic.DrawString(lblDemo.Text, New System.Drawing.Font(lblDemo.Font, FontStyle.Bold), objBrush, pt)
 
-        objGraphic.DrawString(lblVersion.Text, New Drawing.Font(lblVersion.Font, FontStyle.Bold), objBrush, pt1)
+        objGraphic.DrawString(lblVersion.Text, New System.Drawing.Font(lblVersion.Font, FontStyle.Bold), objBrush, pt1)
 
         Try
             objBitmap.Save(common.fn_folder("temp") & "\paversion", System.Drawing.Imaging.ImageFormat.Jpeg)
