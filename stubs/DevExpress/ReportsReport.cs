@@ -444,6 +444,7 @@ namespace DevExpress.XtraReports.UI {
             if (head != null && head.Visible && !(pages.Count == 1 && (head.PrintOn == PrintOnPages.NotWithReportHeader || head.PrintOn == PrintOnPages.NotWithReportHeaderAndReportFooter) && report.Bands[BandKind.ReportHeader] != null))
                 y += PlaceAt(head, y, m.Left);
             if (pages.Count > 1) foreach (var h in openHeaders.Where(h => h.RepeatEveryPage)) y += PlaceAt(h, y, m.Left);
+            contentTop = y;
         }
         void EndPage(bool last) {
             var m = root.Margins;
