@@ -11,13 +11,13 @@ Partial Public Class frmXPreferences
         iDefaultTab = pTab
         Return MyBase.ShowDialog()
     End Function
-    Private Sub frmXPreferences_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmXPreferences_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Form and grid layout are saved first, while the controls and viewFunctions still exist.
         pr_save_form(Me)
         pr_save_grid(Me, viewFunctions, "")
         MyBase.Dispose()
     End Sub
-    Private Sub frmPreferences_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmPreferences_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         pr_load_form(Me)
         pr_load_grid(Me, viewFunctions, "")
         ' Changes to these editors are reported only after this many milliseconds without further
