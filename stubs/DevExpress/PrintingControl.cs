@@ -43,6 +43,8 @@ namespace DevExpress.XtraPrinting.Control {
             ShowPages();
         }
 
+        /// <summary>Raised when the pages shown change (a new document, zoom or page).</summary>
+        public event EventHandler DocumentShown;
         void ShowPages() {
             foreach (System.Windows.Forms.Control c in pages.Controls.Cast<System.Windows.Forms.Control>().ToList()) { c.Dispose(); }
             pages.Controls.Clear();
@@ -55,6 +57,7 @@ namespace DevExpress.XtraPrinting.Control {
                 pages.Controls.Add(pb);
                 y += pb.Height + 10;
             }
+            DocumentShown?.Invoke(this, EventArgs.Empty);
         }
         void PreviewMouse(Page p, MouseEventArgs e, bool dbl) {
             var pt = new PointF(e.X / (0.96f * zoom), e.Y / (0.96f * zoom));
@@ -84,6 +87,7 @@ namespace DevExpress.XtraPrinting.Control {
             if (pages.Controls.Count == 0) return;
             SelectedPageIndex = Math.Max(0, Math.Min(pages.Controls.Count - 1, i));
             pages.ScrollControlIntoView(pages.Controls[SelectedPageIndex]);
+            DocumentShown?.Invoke(this, EventArgs.Empty);
         }
     }
 }
