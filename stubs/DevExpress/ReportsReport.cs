@@ -472,8 +472,10 @@ namespace DevExpress.XtraReports.UI {
         }
         float columnX; int column;
         /// <summary>Prints a content band in the flow, starting a new page when it does not fit or a page break asks for one.</summary>
+        Action<Band> inlineSink;
         void Flow(Band band) {
             if (band == null || !band.Visible) return;
+            if (inlineSink != null) { inlineSink(band); return; }
             if ((band.PageBreak == PageBreak.BeforeBand || (band.PageBreak == PageBreak.BeforeBandExceptFirstEntry && y > contentTop + 0.5f)) && y > contentTop + 0.5f) NewPage();
             if (!Prepare(band)) return;
             var m = root.Margins;
@@ -595,9 +597,10 @@ namespace DevExpress.XtraReports.UI {
                 if (e.Cancel) return 0;
                 float yy = y0;
                 Action<Band> put = b => { if (b == null || !b.Visible || !Prepare(b)) return; yy += b.RenderBand(this, items, x, yy); After(b); };
+                inlineSink = put;
+                Row = allRows.FirstOrDefault(); RowIndex = Row == null ? -1 : 0;
                 put(report.Bands[BandKind.ReportHeader]);
-                var headers = Headers();
-                foreach (var r in allRows) { Row = r; RowIndex = allRows.IndexOf(r); put(report.Bands[BandKind.Detail]); }
+                Walk(Headers(), 0, allRows);
                 put(report.Bands[BandKind.ReportFooter]);
                 report.OnAfterPrint(EventArgs.Empty);
                 return yy - y0;
