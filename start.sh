@@ -7,13 +7,7 @@ bash scripts/setup.sh
 [ -f 002_PA/bin/PA.exe ] || dotnet build 002_PA/src/App.vbproj -clp:NoSummary -v q
 export MONO_IOMAP=all
 export MONO_REGISTRY_PATH="$PWD/002_PA/registry"
-key="$MONO_REGISTRY_PATH/LocalMachine/software/microsoft/cryptography"
-if [ ! -f "$key/values.xml" ]; then
-  mkdir -p "$key"
-  id=$(cat /etc/machine-id 2>/dev/null || tr -d - < /proc/sys/kernel/random/uuid)
-  guid="${id:0:8}-${id:8:4}-${id:12:4}-${id:16:4}-${id:20:12}"
-  echo "<values><value name=\"MachineGuid\" type=\"string\">$guid</value></values>" > "$key/values.xml"
-fi
+bash scripts/machine-guid.sh "$MONO_REGISTRY_PATH"
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :77 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:77

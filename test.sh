@@ -3,12 +3,15 @@
 set -uo pipefail
 cd "$(dirname "$0")"
 bash scripts/setup.sh || exit 1
-dotnet build Enterprise.slnx -clp:NoSummary -v q || exit 1
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-export MONO_IOMAP=all
+dotnet build Enterprise.slnx -clp:"NoSummary;ErrorsOnly" -v q || exit 1
+runner_dir=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
+export MONO_IOMAP=all MONO_REGISTRY_PATH="$PWD/002_PA/registry"
+bash scripts/machine-guid.sh "$MONO_REGISTRY_PATH"
 passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-  out=$(xvfb-run -a mono "$runner" "$dll" -noshadow 2>&1); rc=$?
+  # The runner sits beside the tests, so the program's folders (fn_folder) are made in the test output.
+  cp -n "$runner_dir"/* "$(dirname "$dll")"/
+  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noshadow 2>&1); rc=$?
   echo "$out"
   line=$(echo "$out" | grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" | tail -1)
   total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); errors=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')

@@ -39,10 +39,10 @@ Public Class frmXDatabase
         objGraphic.DrawString(lblVersion.Text, New System.Drawing.Font(lblVersion.Font, FontStyle.Bold), objBrush, pt1)
 
         Try
-            objBitmap.Save(common.fn_folder("temp") & "\paversion", System.Drawing.Imaging.ImageFormat.Jpeg)
+            objBitmap.Save((common.fn_folder("temp") & "\paversion").Replace("\", "/"), System.Drawing.Imaging.ImageFormat.Jpeg)
         Catch ex As Exception
         End Try
-        PictureEdit1.Image = System.Drawing.Image.FromFile(common.fn_folder("temp") & "\paversion")
+        PictureEdit1.Image = System.Drawing.Image.FromFile((common.fn_folder("temp") & "\paversion").Replace("\", "/"))
         objGraphic.Dispose()
         objBitmap.Dispose()
 

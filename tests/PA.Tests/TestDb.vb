@@ -1,0 +1,25 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' A fresh copy of the starter database (002_PA/data/lanrelixdb.mdb, made by the build from schema.sql),
+' connected as frmXDatabase's Connect does it.
+Module TestDb
+    Public ReadOnly StarterDb As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "002_PA", "data", "lanrelixdb.mdb"))
+
+    Function fn_fresh_copy() As String
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_test_" & Guid.NewGuid.ToString("N") & ".mdb")
+        IO.File.Copy(StarterDb, sFile)
+        Return sFile
+    End Function
+
+    ' Closes any open connection, then connects to a fresh copy; with bUpgrade, brings it to the latest version.
+    Sub pr_connect_fresh(Optional ByVal bUpgrade As Boolean = True)
+        If common.gConn.State = ConnectionState.Open Then common.gConn.Close()
+        common.gConn.ConnectionString = ""
+        common.gDBName = fn_fresh_copy()
+        common.gDBPassword = ""
+        common.gSQLServer = ""
+        common.gSQLUDL = ""
+        common.pr_connect(Nothing, False)
+        If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
+    End Sub
+End Module
