@@ -20,8 +20,6 @@ namespace DevExpress.XtraBars {
     [Flags] public enum BarLinkUserDefines { None = 0, Caption = 1, Glyph = 2, PaintStyle = 4, Width = 8, KeyTip = 16, DropDownKeyTip = 32, EditWidth = 64, AllowGlyphSkinning = 128 }
     public enum BarMdiMenuMergeStyle { Always, WhenChildActivated, OnlyWhenChildMaximized, Never }
     public enum BarItemBorderStyle { None, Single, Lowered, Raised }
-    public enum BarCheckStyles { Standard, Radio }
-    public enum BarItemCaptionAlignment { Default, Left, Right, Top, Bottom }
 
     public partial class ItemClickEventArgs : EventArgs {
         public ItemClickEventArgs(BarItem item, BarItemLink link) { Item = item; Link = link; }
@@ -37,12 +35,6 @@ namespace DevExpress.XtraBars {
     }
     public delegate void ListItemClickEventHandler(object sender, ListItemClickEventArgs e);
 
-    public partial class HighlightedLinkChangedEventArgs : EventArgs {
-        public HighlightedLinkChangedEventArgs(BarItemLink link, BarItemLink prevLink) { Link = link; PrevLink = prevLink; }
-        public BarItemLink Link { get; }
-        public BarItemLink PrevLink { get; }
-    }
-    public delegate void HighlightedLinkChangedEventHandler(object sender, HighlightedLinkChangedEventArgs e);
 
     public partial class BarShortcut {
         public BarShortcut() { }
@@ -209,7 +201,6 @@ namespace DevExpress.XtraBars {
             }
         }
         public event ItemClickEventHandler ItemClick;
-        public event ItemClickEventHandler ItemPress;
         public event ItemClickEventHandler ItemDoubleClick;
         public event EventHandler Changed;
         /// <summary>Shows a changed caption, image, state or visibility in every place the item is shown.</summary>
@@ -238,7 +229,6 @@ namespace DevExpress.XtraBars {
             if (!Enabled) return;
             OnClick(link);
             var e = new ItemClickEventArgs(this, link);
-            ItemPress?.Invoke(this, e);
             ItemClick?.Invoke(this, e);
             Manager?.RaiseItemClick(e);
         }
@@ -252,6 +242,8 @@ namespace DevExpress.XtraBars {
         protected internal ToolStripItem Register(ToolStripItem v, BarItemLink link) {
             v.Tag = link;
             v.MouseEnter += (s, e) => { if (Manager != null) Manager.HighlightedLink = link; };
+            v.DoubleClickEnabled = ItemDoubleClick != null;
+            v.DoubleClick += (s, e) => ItemDoubleClick?.Invoke(this, new ItemClickEventArgs(this, link));
             if (v is ToolStripMenuItem mi && ItemShortcut.IsExist) { try { mi.ShortcutKeys = ItemShortcut.Key; } catch (Exception) { } }
             Views.Add(v);
             UpdateView(v);
@@ -265,8 +257,7 @@ namespace DevExpress.XtraBars {
         bool down;
         public int GroupIndex { get; set; }
         public bool AllowAllUp { get; set; }
-        public bool Down { get => down; set { if (down == value) return; down = value; if (value) ReleaseGroup(); OnChanged(); DownChanged?.Invoke(this, new ItemClickEventArgs(this, null)); } }
-        public event ItemClickEventHandler DownChanged;
+        public bool Down { get => down; set { if (down == value) return; down = value; if (value) ReleaseGroup(); OnChanged(); } }
         void ReleaseGroup() {
             if (GroupIndex == 0 || Manager == null) return;
             foreach (var i in Manager.Items) if (i != this && i is BarBaseButtonItem b && b.GroupIndex == GroupIndex) b.Down = false;
@@ -310,7 +301,6 @@ namespace DevExpress.XtraBars {
         }
     }
 
-    public partial class BarLargeButtonItem : BarButtonItem { }
 
     /// <summary>A check button: a click toggles Checked.</summary>
     public partial class BarCheckItem : BarBaseButtonItem {
@@ -318,12 +308,9 @@ namespace DevExpress.XtraBars {
         public BarCheckItem(BarManager manager) : base(manager, "") { }
         public BarCheckItem(BarManager manager, bool check) : base(manager, "") { Checked = check; }
         public bool Checked { get => Down; set { if (Down == value) return; Down = value; CheckedChanged?.Invoke(this, new ItemClickEventArgs(this, null)); } }
-        public BarCheckStyles CheckStyle { get; set; }
-        public CheckBoxVisibility CheckBoxVisibility { get; set; }
         public event ItemClickEventHandler CheckedChanged;
         protected override void OnClick(BarItemLink link) { if (GroupIndex == 0 || !Checked || AllowAllUp) Checked = !Checked; }
     }
-    public enum CheckBoxVisibility { None, BeforeText, AfterText }
 
     /// <summary>Text shown in a bar (a label; Spring fills the rest of a status bar).</summary>
     public partial class BarStaticItem : BarItem {
@@ -390,7 +377,6 @@ namespace DevExpress.XtraBars {
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public LinksInfo LinksPersistInfo { get; }
         public bool ShowNavigationHeader { get; set; }
-        public MenuDrawMode MenuDrawMode { get; set; }
         public event EventHandler Popup;
         public event EventHandler CloseUp;
         public event EventHandler GetItemData;
@@ -403,7 +389,6 @@ namespace DevExpress.XtraBars {
         protected internal void RaisePopup() { GetItemData?.Invoke(this, EventArgs.Empty); Popup?.Invoke(this, EventArgs.Empty); }
         protected internal void RaiseCloseUp() => CloseUp?.Invoke(this, EventArgs.Empty);
     }
-    public enum MenuDrawMode { Default, SmallImagesText, LargeImagesText, LargeImagesTextDescription }
 
     /// <summary>A sub-menu: its links are rebuilt each time it opens, so changes show.</summary>
     public partial class BarSubItem : BarCustomContainerItem {
@@ -431,7 +416,6 @@ namespace DevExpress.XtraBars {
         }
     }
     public partial class BarButtonGroup : BarLinkContainerItem { }
-    public partial class BarLinkContainerExItem : BarLinkContainerItem { }
 
     /// <summary>A list of strings shown as items in place; a click raises ListItemClick with the index.</summary>
     public partial class BarListItem : BarLinkContainerItem {
@@ -489,7 +473,6 @@ namespace DevExpress.XtraBars {
         }
     }
 
-    public partial class BarHeaderItem : BarItem { public bool MultiColumn { get; set; } }
 
     public partial class BarOptions {
         public bool AllowQuickCustomization { get; set; } = true;
@@ -619,14 +602,11 @@ namespace DevExpress.XtraBars {
         /// <summary>The link the mouse is on, or the one whose drop-down opened last.</summary>
         public BarItemLink HighlightedLink {
             get => highlighted;
-            internal set { if (highlighted == value) return; var prev = highlighted; highlighted = value; HighlightedLinkChanged?.Invoke(this, new HighlightedLinkChangedEventArgs(value, prev)); }
+            internal set => highlighted = value;
         }
         public BarItemLink PressedLink { get; internal set; }
         public event ItemClickEventHandler ItemClick;
-        public event ItemClickEventHandler ItemPress;
-        public event HighlightedLinkChangedEventHandler HighlightedLinkChanged;
-        public event EventHandler ShowToolbarsContextMenu;
-        internal void RaiseItemClick(ItemClickEventArgs e) { PressedLink = e.Link; ItemPress?.Invoke(this, e); ItemClick?.Invoke(this, e); }
+        internal void RaiseItemClick(ItemClickEventArgs e) { PressedLink = e.Link; ItemClick?.Invoke(this, e); }
         public object InternalGetService(Type serviceType) => serviceType == typeof(ViewInfo.BarSelectionInfo) ? SelectionInfo : null;
         public void BeginInit() => initCount++;
         public void EndInit() { if (--initCount <= 0) { initCount = 0; if (form != null) Build(); } }
@@ -764,14 +744,6 @@ namespace DevExpress.XtraBars {
         public AppearanceObject HeaderItemAppearance { get; } = new AppearanceObject();
     }
 
-    /// <summary>A control holding a form's popup container content for a bar button's drop-down.</summary>
-    public partial class PopupControlContainer : DevExpress.XtraEditors.PanelControl {
-        public BarManager Manager { get; set; }
-        public bool ShowCloseButton { get; set; }
-        public bool ShowSizeGrip { get; set; }
-        public void ShowPopup(Point p) { var dd = new ToolStripDropDown(); dd.Items.Add(new ToolStripControlHost(this)); dd.Show(p); }
-        public void HidePopup() { (Parent as ToolStripDropDown)?.Close(); }
-    }
 }
 
 namespace DevExpress.XtraBars.ViewInfo {

@@ -20,7 +20,6 @@ namespace DevExpress.XtraBars.Ribbon {
         public string KeyTip { get; set; }
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public RibbonPage Page { get; internal set; }
-        public event EventHandler CaptionButtonClick;
     }
     public partial class RibbonPageGroupCollection : DXCollection<RibbonPageGroup> {
         internal RibbonPage Page;
@@ -52,9 +51,6 @@ namespace DevExpress.XtraBars.Ribbon {
         public RibbonPageCollection Pages { get; }
     }
     public partial class RibbonPageCategoryCollection : DXCollection<RibbonPageCategory> { }
-    public enum RibbonControlStyle { Default, Office2007, Office2010, Office2013, MacOffice, TabletOffice, OfficeUniversal, Office2019 }
-    public enum ShowPageHeadersMode { Default, Show, Hide, ShowOnMultiplePages }
-    public enum RibbonToolbarLocation { Default, Hidden, Above, Below }
 
     /// <summary>A ribbon: one tab per page, each showing its groups as tool strips of links.</summary>
     public partial class RibbonControl : Control, ISupportInitialize {
@@ -78,15 +74,11 @@ namespace DevExpress.XtraBars.Ribbon {
         public string ApplicationButtonText { get; set; }
         public Image ApplicationIcon { get; set; }
         public object ApplicationButtonDropDownControl { get; set; }
-        public RibbonControlStyle RibbonStyle { get; set; }
-        public ShowPageHeadersMode ShowPageHeadersMode { get; set; }
-        public RibbonToolbarLocation ToolbarLocation { get; set; }
         public bool ShowToolbarCustomizeItem { get; set; }
         public DefaultBoolean ShowExpandCollapseButton { get; set; }
         public bool Minimized { get; set; }
         public object Images { get => manager.Images; set => manager.Images = value; }
         public object LargeImages { get => manager.LargeImages; set => manager.LargeImages = value; }
-        public RibbonStatusBar StatusBar { get; set; }
         public RibbonPage SelectedPage { get => tabs.SelectedTab?.Tag as RibbonPage; set { foreach (TabPage t in tabs.TabPages) if (t.Tag == value) tabs.SelectedTab = t; } }
         public event ItemClickEventHandler ItemClick;
         public void BeginInit() => initCount++;
@@ -113,19 +105,10 @@ namespace DevExpress.XtraBars.Ribbon {
             }
         }
     }
-    public partial class RibbonStatusBar : Control {
-        public RibbonControl Ribbon { get; set; }
-        public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
-    }
-    public partial class RibbonForm : DevExpress.XtraEditors.XtraForm {
-        public RibbonControl Ribbon { get; set; }
-        public RibbonStatusBar StatusBar { get; set; }
-    }
 }
 
 namespace DevExpress.XtraBars.Alerter {
     public enum AlertFormLocation { TopLeft, TopRight, BottomLeft, BottomRight }
-    public enum AlertFormLoadEffect { None, FadeIn, SlideHorizontal, SlideVertical }
 
     public partial class AlertInfo {
         public AlertInfo(string caption, string text) { Caption = caption; Text = text; }
@@ -136,12 +119,6 @@ namespace DevExpress.XtraBars.Alerter {
         public object Tag { get; set; }
         public string HotTrackedText { get; set; }
     }
-    public partial class AlertClickEventArgs : EventArgs {
-        public AlertClickEventArgs(AlertInfo info, Form form) { Info = info; AlertForm = form; }
-        public AlertInfo Info { get; }
-        public Form AlertForm { get; }
-    }
-    public delegate void AlertClickEventHandler(object sender, AlertClickEventArgs e);
 
     /// <summary>Shows a small caption-and-text window near a corner of the screen; it closes itself after AutoFormDelay.</summary>
     public partial class AlertControl : Component {
@@ -150,7 +127,6 @@ namespace DevExpress.XtraBars.Alerter {
         public int AutoFormDelay { get; set; } = 7000;
         public bool AutoHeight { get; set; }
         public AlertFormLocation FormLocation { get; set; } = AlertFormLocation.BottomRight;
-        public AlertFormLoadEffect FormShowingEffect { get; set; }
         public int FormMaxCount { get; set; }
         public bool ShowPinButton { get; set; } = true;
         public bool ShowCloseButton { get; set; } = true;
@@ -162,7 +138,6 @@ namespace DevExpress.XtraBars.Alerter {
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
         /// <summary>The windows open now.</summary>
         public List<Form> AlertFormList { get; } = new List<Form>();
-        public event AlertClickEventHandler AlertClick;
         public event EventHandler FormLoad;
         public event EventHandler FormClosing;
         public void Show(Form owner, string caption, string text) => Show(owner, new AlertInfo(caption, text));
@@ -176,7 +151,6 @@ namespace DevExpress.XtraBars.Alerter {
             if (AppearanceText.IsFontSet) label.Font = AppearanceText.Font;
             if (info.Image != null) f.Controls.Add(new PictureBox { Image = info.Image, Dock = DockStyle.Left, Width = 40, SizeMode = PictureBoxSizeMode.CenterImage });
             f.Controls.Add(label); label.BringToFront();
-            label.Click += (s, e) => AlertClick?.Invoke(this, new AlertClickEventArgs(info, f));
             var area = owner != null && owner.IsHandleCreated ? Screen.FromControl(owner).WorkingArea : Screen.PrimaryScreen.WorkingArea;
             int offset = AlertFormList.Count * (f.Height + 4);
             int x = FormLocation == AlertFormLocation.TopLeft || FormLocation == AlertFormLocation.BottomLeft ? area.Left + 4 : area.Right - f.Width - 4;

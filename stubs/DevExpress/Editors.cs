@@ -115,8 +115,6 @@ namespace DevExpress.XtraEditors {
         public event EventHandler EditValueChanged { add => properties.EditValueChanged += value; remove => properties.EditValueChanged -= value; }
         public event ChangingEventHandler EditValueChanging { add => properties.EditValueChanging += value; remove => properties.EditValueChanging -= value; }
         public event CustomDisplayTextEventHandler CustomDisplayText { add => properties.CustomDisplayText += value; remove => properties.CustomDisplayText -= value; }
-        public event ConvertEditValueEventHandler FormatEditValue { add => properties.FormatEditValue += value; remove => properties.FormatEditValue -= value; }
-        public event ConvertEditValueEventHandler ParseEditValue { add => properties.ParseEditValue += value; remove => properties.ParseEditValue -= value; }
         public event EventHandler Modified;
         protected virtual void OnEditValueChanging(ChangingEventArgs e) => properties.RaiseEditValueChanging(this, e);
         protected virtual void OnEditValueChanged(EventArgs e) {
@@ -225,8 +223,6 @@ namespace DevExpress.XtraEditors {
         public int MaskBoxLength => Box?.TextLength ?? 0;
         /// <summary>The size that shows the whole text.</summary>
         public Size CalcBestSize() { var s = TextRenderer.MeasureText(string.IsNullOrEmpty(Text) ? " " : Text, Font); return new Size(s.Width + 8 + (Width - (Inner?.Width ?? Width)), Math.Max(Height, s.Height + 6)); }
-        public event EventHandler Spin;
-        public event InvalidValueExceptionEventHandler InvalidValue { add => Properties.InvalidValue += value; remove => Properties.InvalidValue -= value; }
     }
 
     /// <summary>A text editor with buttons beside it; a click raises ButtonClick with the button.</summary>
@@ -381,7 +377,6 @@ namespace DevExpress.XtraEditors {
         protected virtual void OnSelectedIndexChanged(EventArgs e) => Properties.RaiseSelectedIndexChanged(this, e);
         public event EventHandler SelectedIndexChanged { add => Properties.SelectedIndexChanged += value; remove => Properties.SelectedIndexChanged -= value; }
         public event EventHandler SelectedValueChanged { add => Properties.SelectedValueChanged += value; remove => Properties.SelectedValueChanged -= value; }
-        public event ProcessNewValueEventHandler ProcessNewValue { add => Properties.ProcessNewValue += value; remove => Properties.ProcessNewValue -= value; }
         public int SelectedIndex { get => IndexOfValue(EditValue); set => EditValue = ItemValue(value); }
         public virtual object SelectedItem { get { int i = SelectedIndex; return i >= 0 ? ItemValue(i) : null; } set => EditValue = value; }
         public override void ShowPopup() { if (Combo != null && !Properties.ReadOnly) Combo.DroppedDown = true; }
@@ -389,10 +384,6 @@ namespace DevExpress.XtraEditors {
         public override string Text { get => base.Text; set { int i = FindText(value); EditValue = i >= 0 ? ItemValue(i) : value; } }
     }
 
-    public partial class MRUEdit : ComboBoxEdit {
-        protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemMRUEdit();
-        public new RepositoryItemMRUEdit Properties => (RepositoryItemMRUEdit)base.Properties;
-    }
 
     public partial class FontEdit : ComboBoxEdit {
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemFontEdit();
@@ -673,7 +664,6 @@ namespace DevExpress.XtraEditors {
             using (var d = new SaveFileDialog { Filter = "PNG|*.png|JPEG|*.jpg|Bitmap|*.bmp" })
                 if (d.ShowDialog() == DialogResult.OK) i.Save(d.FileName);
         }
-        public event EventHandler ImageChanged { add => Properties.EditValueChanged += value; remove => Properties.EditValueChanged -= value; }
         public override string Text { get => ""; set { } }
     }
 
@@ -698,7 +688,6 @@ namespace DevExpress.XtraEditors {
             get { var v = EditValue; if (v is Color c) return c; if (v is int i) return Color.FromArgb(i); if (v is string s && s.Length > 0) { try { return (Color)new ColorConverter().ConvertFromString(s); } catch (Exception) { } } return Color.Empty; }
             set => EditValue = Properties.StoreColorAsInteger ? (object)value.ToArgb() : value;
         }
-        public event EventHandler ColorChanged { add => Properties.EditValueChanged += value; remove => Properties.EditValueChanged -= value; }
     }
 
     /// <summary>A text editor holding a link; a click (or double click) raises OpenLink, which opens it unless handled.</summary>
@@ -734,7 +723,6 @@ namespace DevExpress.XtraEditors {
         }
         protected override object GetPopupResult() { var e = new QueryResultValueEventArgs(EditValue); Properties.RaiseQueryResultValue(this, e); return e.Value; }
         public event QueryResultValueEventHandler QueryResultValue { add => Properties.QueryResultValue += value; remove => Properties.QueryResultValue -= value; }
-        public event QueryDisplayTextEventHandler QueryDisplayText { add => Properties.QueryDisplayText += value; remove => Properties.QueryDisplayText -= value; }
     }
 
     /// <summary>The panel a PopupContainerEdit shows as its popup; hidden on its form until then.</summary>
@@ -800,11 +788,6 @@ namespace DevExpress.XtraEditors {
         }
         public void PerformStep() => Position = Position + Properties.Step;
         public void Increment(int value) => Position = Position + value;
-        public event EventHandler PositionChanged { add => Properties.EditValueChanged += value; remove => Properties.EditValueChanged -= value; }
     }
-    public partial class MarqueeProgressBarControl : ProgressBarControl { }
 }
 
-namespace DevExpress.XtraEditors.Controls {
-    public enum DateEditCalendarViewType { MonthInfo, YearInfo, YearsInfo, YearsGroupInfo, QuarterInfo }
-}

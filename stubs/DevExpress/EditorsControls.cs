@@ -13,7 +13,6 @@ namespace DevExpress.XtraEditors {
     public enum SplitFixedPanel { None, Panel1, Panel2 }
     public enum SplitCollapsePanel { None, Panel1, Panel2 }
     public enum SplitPanelVisibility { Both, Panel1, Panel2 }
-    public enum EditorShowMode { Default, MouseDown, MouseUp, Click, MouseDownFocused }
     public enum GlyphAlignment { Default, Near, Center, Far }
 }
 
@@ -28,12 +27,6 @@ namespace DevExpress.XtraEditors.Controls {
     public enum SpinStyles { Vertical, Horizontal }
     public enum CalendarSelectionBehavior { Simple, OutlookStyle }
     public enum PopupCloseMode { Normal, Cancel, Immediate, ButtonClick, CloseUpKey }
-    public enum ScrollBarVisibility { Auto, Visible, Hidden }
-    public enum BestFitMode { None, BestFit, BestFitResizePopup }
-    public enum SearchMode { None, OnlyInPopup, AutoComplete, AutoFilter }
-    public enum TextEditAutoCompleteMode { Default, None, AutoComplete, SuggestAppend }
-    public enum ShowDropDown { Never, SingleClick, DoubleClick }
-    public enum PopupBorderStyles { Default, NoBorder, Simple, Flat, Style3D }
 
     /// <summary>A button of a button editor (its kind, caption, visibility, width).</summary>
     public partial class EditorButton {
@@ -141,12 +134,6 @@ namespace DevExpress.XtraEditors.Controls {
     }
     public delegate void QueryResultValueEventHandler(object sender, QueryResultValueEventArgs e);
 
-    public partial class QueryDisplayTextEventArgs : EventArgs {
-        public QueryDisplayTextEventArgs(object editValue, string displayText) { EditValue = editValue; DisplayText = displayText; }
-        public object EditValue { get; }
-        public string DisplayText { get; set; }
-    }
-    public delegate void QueryDisplayTextEventHandler(object sender, QueryDisplayTextEventArgs e);
 
     public partial class ClosedEventArgs : EventArgs {
         public ClosedEventArgs(PopupCloseMode closeMode) { CloseMode = closeMode; }
@@ -170,13 +157,6 @@ namespace DevExpress.XtraEditors.Controls {
     }
     public delegate void ItemCheckEventHandler(object sender, ItemCheckEventArgs e);
 
-    public partial class ItemCheckingEventArgs : CancelEventArgs {
-        public ItemCheckingEventArgs(int index, CheckState newValue, CheckState oldValue) { Index = index; NewValue = newValue; OldValue = oldValue; }
-        public int Index { get; }
-        public CheckState NewValue { get; set; }
-        public CheckState OldValue { get; }
-    }
-    public delegate void ItemCheckingEventHandler(object sender, ItemCheckingEventArgs e);
 
     public partial class BaseContainerValidateEditorEventArgs : EventArgs {
         public BaseContainerValidateEditorEventArgs(object value) { Value = value; }
@@ -193,25 +173,7 @@ namespace DevExpress.XtraEditors.Controls {
     }
     public delegate void ConvertEditValueEventHandler(object sender, ConvertEditValueEventArgs e);
 
-    public partial class ProcessNewValueEventArgs : EventArgs {
-        public ProcessNewValueEventArgs(object displayValue) { DisplayValue = displayValue; }
-        public object DisplayValue { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void ProcessNewValueEventHandler(object sender, ProcessNewValueEventArgs e);
 
-    public partial class ExceptionEventArgs : EventArgs {
-        public ExceptionEventArgs(string errorText, Exception exception) { ErrorText = errorText; Exception = exception; }
-        public string ErrorText { get; set; }
-        public Exception Exception { get; }
-        public ExceptionMode ExceptionMode { get; set; }
-    }
-    public partial class InvalidValueExceptionEventArgs : ExceptionEventArgs {
-        public InvalidValueExceptionEventArgs(string errorText, Exception exception, object value) : base(errorText, exception) { Value = value; }
-        public object Value { get; }
-    }
-    public delegate void InvalidValueExceptionEventHandler(object sender, InvalidValueExceptionEventArgs e);
-    public enum ExceptionMode { Default, DisplayError, ThrowException, NoAction, Ignore }
 
     /// <summary>An item with a value, a description and an image index (image combo box).</summary>
     public partial class ImageComboBoxItem {
@@ -260,12 +222,6 @@ namespace DevExpress.XtraEditors.Controls {
         public override string ToString() => Description ?? Convert.ToString(Value);
     }
 
-    public partial class ComboBoxItem {
-        public ComboBoxItem() { }
-        public ComboBoxItem(object value) { Value = value; }
-        public object Value { get; set; }
-        public override string ToString() => Convert.ToString(Value);
-    }
 
     public partial class ComboBoxItemCollection : DXCollection<object> {
         int updating;
@@ -275,7 +231,7 @@ namespace DevExpress.XtraEditors.Controls {
         public new void AddRange(object[] items) { BeginUpdate(); foreach (var i in items) Add(i); EndUpdate(); }
         internal bool IsUpdating => updating > 0;
         public new int IndexOf(object item) {
-            for (int i = 0; i < Count; i++) if (Equals(this[i], item) || (this[i] is ComboBoxItem c && Equals(c.Value, item))) return i;
+            for (int i = 0; i < Count; i++) if (Equals(this[i], item)) return i;
             return -1;
         }
     }
@@ -320,7 +276,6 @@ namespace DevExpress.XtraEditors.Controls {
 
 namespace DevExpress.XtraEditors.Mask {
     public enum MaskType { None, DateTime, DateTimeAdvancingCaret, Numeric, RegEx, Regular, Simple, Custom, TimeSpan, DateOnly, TimeOnly }
-    public enum AutoCompleteType { Default, None, Strong, Optimistic }
 
     /// <summary>The editor's mask: how typed text becomes the edit value.</summary>
     public partial class MaskProperties {
@@ -332,7 +287,6 @@ namespace DevExpress.XtraEditors.Mask {
         public bool ShowPlaceHolders { get; set; } = true;
         public char PlaceHolder { get; set; } = '_';
         public bool BeepOnError { get; set; }
-        public AutoCompleteType AutoComplete { get; set; }
         public System.Globalization.CultureInfo Culture { get; set; }
         public void Assign(MaskProperties m) { MaskType = m.MaskType; EditMask = m.EditMask; UseMaskAsDisplayFormat = m.UseMaskAsDisplayFormat; }
     }

@@ -21,10 +21,6 @@ namespace DevExpress.XtraEditors {
         public Image IconOptionsImage { get; set; }
     }
 
-    public partial class XtraUserControl : UserControl {
-        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-    }
 
     /// <summary>Message boxes shown through the WinForms MessageBox.</summary>
     public static partial class XtraMessageBox {
@@ -126,21 +122,13 @@ namespace DevExpress.XtraEditors {
         }
         public bool AllowHtmlString { get; set; }
         public bool LineVisible { get; set; }
-        public LabelLineOrientation LineOrientation { get; set; }
         public Color LineColor { get; set; }
-        public LabelLineStyle LineStyle { get; set; }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public ImageAlignToText ImageAlignToText { get; set; }
-        public LabelImageOptions ImageOptions { get; } = new LabelImageOptions();
         public SuperToolTip SuperTip { get; set; }
         public string ToolTip { get; set; }
         public bool ShowLineShadow { get; set; }
         public object StyleController { get; set; }
     }
-    public enum LabelLineOrientation { Default, Horizontal, Vertical }
-    public enum LabelLineStyle { Default, Solid, Dash, Dot }
-    public enum ImageAlignToText { None, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom, TopLeft, TopCenter, TopRight, BottomLeft, BottomCenter, BottomRight }
-    public partial class LabelImageOptions { public Image Image { get; set; } public object ImageList { get; set; } public int ImageIndex { get; set; } = -1; }
 
     public partial class SimpleButtonImageOptions {
         internal SimpleButton Owner;
@@ -149,7 +137,6 @@ namespace DevExpress.XtraEditors {
         public object ImageList { get => imageList; set { imageList = value; Owner?.ApplyImage(); } }
         public int ImageIndex { get => imageIndex; set { imageIndex = value; Owner?.ApplyImage(); } }
         public ImageLocation Location { get => location; set { location = value; Owner?.ApplyImage(); } }
-        public ImageAlignToText ImageToTextAlignment { get; set; }
         public int ImageToTextIndent { get; set; }
         public string ImageUri { get; set; }
         public bool AllowGlyphSkinning { get; set; }
@@ -183,7 +170,6 @@ namespace DevExpress.XtraEditors {
         public string ToolTipTitle { get; set; }
         public bool AllowGlyphSkinning { get; set; }
         public object StyleController { get; set; }
-        public PaintStyles PaintStyle { get; set; }
         /// <summary>Shows the image of ImageOptions (or of its image list) where Location puts it.</summary>
         internal void ApplyImage() {
             var img = ImageOptions.Image ?? ImageCollection.GetImageListImage(ImageOptions.ImageList, ImageOptions.ImageIndex);
@@ -198,7 +184,6 @@ namespace DevExpress.XtraEditors {
             }
         }
     }
-    public enum PaintStyles { Default, Light }
 
     /// <summary>A button that stays down when clicked (Checked); buttons of one GroupIndex release each other.</summary>
     public partial class CheckButton : SimpleButton {
@@ -225,14 +210,11 @@ namespace DevExpress.XtraEditors {
         public object DropDownControl { get; set; }
         public DropDownArrowStyle DropDownArrowStyle { get; set; }
         public bool ActAsDropDown { get; set; }
-        public event EventHandler ArrowButtonClick;
-        public event EventHandler ShowDropDownControl;
         protected override void OnClick(EventArgs e) {
-            if (ActAsDropDown || DropDownArrowStyle == DropDownArrowStyle.Show && DropDownControl != null) { ShowDropDown(); ArrowButtonClick?.Invoke(this, e); }
+            if (ActAsDropDown || DropDownArrowStyle == DropDownArrowStyle.Show && DropDownControl != null) ShowDropDown();
             else base.OnClick(e);
         }
         public void ShowDropDown() {
-            ShowDropDownControl?.Invoke(this, EventArgs.Empty);
             if (DropDownControl is DevExpress.XtraBars.PopupMenu pm) pm.ShowPopup(PointToScreen(new Point(0, Height)));
             else if (DropDownControl is Control c) { var dd = new ToolStripDropDown(); dd.Items.Add(new ToolStripControlHost(c)); dd.Show(this, new Point(0, Height)); }
         }
@@ -254,8 +236,6 @@ namespace DevExpress.XtraEditors {
             Panel1 = new SplitGroupPanel { Owner = this }; Panel2 = new SplitGroupPanel { Owner = this };
             split.Panel1.Controls.Add(Panel1); split.Panel2.Controls.Add(Panel2);
             Controls.Add(split);
-            split.SplitterMoved += (s, e) => SplitterPositionChanged?.Invoke(this, EventArgs.Empty);
-            split.SplitterMoved += (s, e) => SplitterMoved?.Invoke(this, EventArgs.Empty);
         }
         protected override Size DefaultSize => new Size(200, 100);
         public SplitGroupPanel Panel1 { get; }
@@ -294,8 +274,6 @@ namespace DevExpress.XtraEditors {
         public bool ShowCaption { get; set; }
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public event EventHandler SplitterPositionChanged;
-        public event EventHandler SplitterMoved;
         public void BeginInit() { }
         public void EndInit() { ApplyMinSizes(); ApplyPosition(); }
     }
@@ -307,13 +285,7 @@ namespace DevExpress.XtraEditors {
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public bool FireScrollEventOnMouseWheel { get; set; }
-        public event XtraScrollEventHandler XtraScroll;
-        protected override void OnScroll(ScrollEventArgs se) { base.OnScroll(se); XtraScroll?.Invoke(this, new XtraScrollEventArgs(se.Type, se.OldValue, se.NewValue, se.ScrollOrientation)); }
     }
-    public partial class XtraScrollEventArgs : ScrollEventArgs {
-        public XtraScrollEventArgs(ScrollEventType type, int oldValue, int newValue, ScrollOrientation scroll) : base(type, oldValue, newValue, scroll) { }
-    }
-    public delegate void XtraScrollEventHandler(object sender, XtraScrollEventArgs e);
 
     /// <summary>A ListBox with the suite's item members (ItemCount, GetItemValue, Appearance…).</summary>
     public partial class ListBoxControl : ListBox, ISupportInitialize {
@@ -442,14 +414,5 @@ namespace DevExpress.XtraEditors.ViewInfo {
             return size.Height + 4;
         }
     }
-    public partial class TextEditViewInfo : BaseEditViewInfo { public TextEditViewInfo(BaseEdit owner) : base(owner) { } }
 }
 
-namespace DevExpress.XtraEditors.ButtonPanel {
-    public partial class BaseButton {
-        public string Caption { get; set; }
-        public object Tag { get; set; }
-        public bool Visible { get; set; } = true;
-        public Image Image { get; set; }
-    }
-}

@@ -25,8 +25,6 @@ namespace DevExpress.XtraLayout.Utils {
 namespace DevExpress.XtraLayout {
     using DevExpress.XtraLayout.Utils;
     public enum SizeConstraintsType { Default, SupportHorzAlignment, Custom }
-    public enum TextLocation { Default, Top, Left, Bottom, Right }
-    public enum LayoutMode { Regular, Flow, Table }
 
     /// <summary>An area of a layout at Location with Size.</summary>
     public partial class BaseLayoutItem : Component, ISupportInitialize {
@@ -43,7 +41,6 @@ namespace DevExpress.XtraLayout {
         public bool TextVisible { get; set; } = true;
         public Size TextSize { get; set; }
         public int TextToControlDistance { get; set; } = 5;
-        public TextLocation TextLocation { get; set; }
         public bool ShowInCustomizationForm { get; set; } = true;
         public bool AllowHotTrack { get; set; }
         public Size MinSize { get; set; }
@@ -69,12 +66,8 @@ namespace DevExpress.XtraLayout {
         public Size ControlMinSize { get; set; }
         public bool FillControlToClientArea { get; set; } = true;
     }
-    public partial class LayoutItem : LayoutControlItem { }
-    public partial class EmptySpaceItem : BaseLayoutItem { }
     /// <summary>An item showing only its text.</summary>
     public partial class SimpleLabelItem : BaseLayoutItem { internal Label View; }
-    public partial class SimpleSeparator : BaseLayoutItem { }
-    public partial class SplitterItem : BaseLayoutItem { }
 
     public partial class LayoutGroupItemCollection : DXCollection<BaseLayoutItem> {
         internal LayoutGroup Group;
@@ -88,13 +81,11 @@ namespace DevExpress.XtraLayout {
         public DefaultBoolean EnableIndentsWithoutBorders { get; set; }
         public bool ExpandButtonVisible { get; set; }
         public bool Expanded { get; set; } = true;
-        public LayoutMode LayoutMode { get; set; }
         public LayoutControlItem AddItem(string text, Control control) { var i = new LayoutControlItem { Text = text, Control = control }; Items.Add(i); return i; }
         public LayoutControlItem AddItem() { var i = new LayoutControlItem(); Items.Add(i); return i; }
         public LayoutControlGroup AddGroup(string text) { var g = new LayoutControlGroup { Text = text }; Items.Add(g); return g; }
     }
     public partial class LayoutControlGroup : LayoutGroup { }
-    public partial class TabbedControlGroup : LayoutGroup { }
 
     public partial class OptionsCustomizationForm {
         public Rectangle DesignTimeCustomizationFormPositionAndSize { get; set; }
@@ -167,6 +158,3 @@ namespace DevExpress.XtraLayout {
     }
 }
 
-namespace DevExpress.XtraLayout.Customization {
-    public partial class CustomizationForm : Form { }
-}

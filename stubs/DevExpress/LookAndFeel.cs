@@ -4,7 +4,6 @@ using System.ComponentModel;
 
 namespace DevExpress.LookAndFeel {
     public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, WindowsXP, Skin }
-    public enum ActiveLookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, WindowsXP, Skin }
 
     public partial class UserLookAndFeel {
         public UserLookAndFeel() { }
@@ -13,7 +12,6 @@ namespace DevExpress.LookAndFeel {
         public LookAndFeelStyle Style { get; set; } = LookAndFeelStyle.Skin;
         public bool UseDefaultLookAndFeel { get; set; } = true;
         public bool UseWindowsXPTheme { get; set; }
-        public ActiveLookAndFeelStyle ActiveStyle => UseDefaultLookAndFeel && this != Default ? Default.ActiveStyle : (ActiveLookAndFeelStyle)Style;
         public void SetStyle(LookAndFeelStyle style, bool useWindowsXPTheme, bool useDefaultLookAndFeel) { Style = style; UseWindowsXPTheme = useWindowsXPTheme; UseDefaultLookAndFeel = useDefaultLookAndFeel; }
         public void SetFlatStyle() => Style = LookAndFeelStyle.Flat;
         public void SetUltraFlatStyle() => Style = LookAndFeelStyle.UltraFlat;
@@ -23,10 +21,4 @@ namespace DevExpress.LookAndFeel {
         public void Assign(UserLookAndFeel source) { Style = source.Style; UseDefaultLookAndFeel = source.UseDefaultLookAndFeel; UseWindowsXPTheme = source.UseWindowsXPTheme; }
     }
 
-    /// <summary>The component that holds the application's default look and feel.</summary>
-    public partial class DefaultLookAndFeel : Component {
-        public DefaultLookAndFeel() { }
-        public DefaultLookAndFeel(IContainer container) : this() { container?.Add(this); }
-        public UserLookAndFeel LookAndFeel => UserLookAndFeel.Default;
-    }
 }

@@ -7,8 +7,6 @@ using System.Windows.Forms;
 using DevExpress.Utils;
 
 namespace DevExpress.XtraNavBar {
-    public enum NavBarGroupStyle { Default, SmallIconsText, LargeIconsText, SmallIconsList, LargeIconsList, ControlContainer }
-    public enum NavPaneState { Expanded, Collapsed }
 
     public partial class NavBarLinkEventArgs : EventArgs {
         public NavBarLinkEventArgs(NavBarItemLink link) { Link = link; }
@@ -16,11 +14,6 @@ namespace DevExpress.XtraNavBar {
     }
     public delegate void NavBarLinkEventHandler(object sender, NavBarLinkEventArgs e);
 
-    public partial class NavBarGroupEventArgs : EventArgs {
-        public NavBarGroupEventArgs(NavBarGroup group) { Group = group; }
-        public NavBarGroup Group { get; }
-    }
-    public delegate void NavBarGroupEventHandler(object sender, NavBarGroupEventArgs e);
 
     public partial class NavBarImageOptions {
         public Image LargeImage { get; set; }
@@ -57,10 +50,8 @@ namespace DevExpress.XtraNavBar {
         public bool CanDrag { get; set; } = true;
         public NavBarControl NavBar { get; internal set; }
         public event NavBarLinkEventHandler LinkClicked;
-        public event NavBarLinkEventHandler LinkPressed;
         internal void RaiseLinkClicked(NavBarItemLink link) {
             var e = new NavBarLinkEventArgs(link);
-            LinkPressed?.Invoke(this, e);
             LinkClicked?.Invoke(this, e);
         }
     }
@@ -90,13 +81,10 @@ namespace DevExpress.XtraNavBar {
         public NavBarGroup() { ItemLinks = new NavLinkCollection { Group = this }; ItemLinks.CollectionChanged += (s, e) => OnChanged(); }
         public NavBarGroup(string caption) : this() { Caption = caption; }
         public NavLinkCollection ItemLinks { get; }
-        public bool Expanded { get => expanded; set { if (expanded == value) return; expanded = value; OnChanged(); (value ? GroupExpanded : GroupCollapsed)?.Invoke(this, new NavBarGroupEventArgs(this)); } }
-        public NavBarGroupStyle GroupStyle { get; set; }
+        public bool Expanded { get => expanded; set { if (expanded == value) return; expanded = value; OnChanged(); } }
         public bool GroupCaptionUseImage { get; set; }
         public NavBarControl NavBar { get; internal set; }
         public AppearanceObject AppearanceBackground { get; } = new AppearanceObject();
-        public event NavBarGroupEventHandler GroupExpanded;
-        public event NavBarGroupEventHandler GroupCollapsed;
         public event EventHandler ItemChanged;
         internal void RaiseItemChanged() => ItemChanged?.Invoke(this, EventArgs.Empty);
         public NavBarItemLink AddItem() { var i = new NavBarItem(); NavBar?.Items.Add(i); return ItemLinks.Add(i); }
@@ -117,7 +105,6 @@ namespace DevExpress.XtraNavBar {
 
     public partial class OptionsNavPane {
         public int ExpandedWidth { get; set; }
-        public NavPaneState NavPaneState { get; set; }
         public bool ShowOverflowPanel { get; set; } = true;
         public bool ShowExpandButton { get; set; } = true;
     }
@@ -137,7 +124,7 @@ namespace DevExpress.XtraNavBar {
         public NavGroupCollection Groups { get; }
         public NavItemCollection Items { get; }
         NavBarGroup activeGroup;
-        public NavBarGroup ActiveGroup { get => activeGroup; set { var prev = activeGroup; activeGroup = value; if (prev != value) ActiveGroupChanged?.Invoke(this, new NavBarGroupEventArgs(value)); } }
+        public NavBarGroup ActiveGroup { get => activeGroup; set { activeGroup = value; } }
         /// <summary>The group whose header was clicked last; null after a click on a link.</summary>
         public NavBarGroup PressedGroup { get; private set; }
         public NavBarItemLink PressedLink { get; private set; }
@@ -149,15 +136,10 @@ namespace DevExpress.XtraNavBar {
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
         public object SmallImages { get; set; }
         public object LargeImages { get; set; }
-        public NavBarGroupStyle LinkSelectionMode { get; set; }
         public bool AllowSelectedLink { get; set; }
         public object View { get; set; }
         public string PaintStyleName { get; set; }
         public event NavBarLinkEventHandler LinkClicked;
-        public event NavBarLinkEventHandler LinkPressed;
-        public event NavBarGroupEventHandler GroupExpanded;
-        public event NavBarGroupEventHandler GroupCollapsed;
-        public event NavBarGroupEventHandler ActiveGroupChanged;
         public void BeginInit() => initCount++;
         public void EndInit() { if (--initCount <= 0) { initCount = 0; Rebuild(); } }
         public void BeginUpdate() => BeginInit();
@@ -206,7 +188,6 @@ namespace DevExpress.XtraNavBar {
             PressedGroup = group; PressedLink = null;
             ActiveGroup = group;
             group.Expanded = !group.Expanded;
-            (group.Expanded ? GroupExpanded : GroupCollapsed)?.Invoke(this, new NavBarGroupEventArgs(group));
             OnClick(EventArgs.Empty);
         }
         /// <summary>A link click: LinkClicked on the item and on the control, then Click.</summary>
@@ -215,7 +196,6 @@ namespace DevExpress.XtraNavBar {
             PressedGroup = null; PressedLink = link; SelectedLink = link;
             var e = new NavBarLinkEventArgs(link);
             link.Item.RaiseLinkClicked(link);
-            LinkPressed?.Invoke(this, e);
             LinkClicked?.Invoke(this, e);
             link.Group?.RaiseItemChanged();
             OnClick(EventArgs.Empty);

@@ -10,8 +10,6 @@ using DevExpress.XtraEditors.Mask;
 
 namespace DevExpress.XtraEditors.Repository {
     public enum CalendarView { Default, Classic, Vista, TouchUI, Fluent }
-    public enum VistaCalendarViewStyle { Default, MonthView, YearView, YearsGroupView, CenturyView }
-    public enum TouchUIMode { Default, True, False }
 
     /// <summary>Settings of one editor kind; an editor or a grid column reads them, and hears when they change.</summary>
     public partial class RepositoryItem : Component, ISupportInitialize {
@@ -144,7 +142,6 @@ namespace DevExpress.XtraEditors.Repository {
         public bool AllowNullInput { get; set; } = true;
         public bool HideSelection { get; set; } = true;
         public bool ValidateOnEnterKey { get; set; }
-        public event InvalidValueExceptionEventHandler InvalidValue;
         protected override string FormatValue(FormatInfo format, object editValue) {
             if (format.IsEmpty && Mask.UseMaskAsDisplayFormat && !string.IsNullOrEmpty(Mask.EditMask) && editValue is IFormattable f
                 && (Mask.MaskType == MaskType.Numeric || Mask.MaskType == MaskType.DateTime || Mask.MaskType == MaskType.DateTimeAdvancingCaret)) {
@@ -165,7 +162,6 @@ namespace DevExpress.XtraEditors.Repository {
                 default: return text;
             }
         }
-        protected internal void RaiseInvalidValue(object sender, InvalidValueExceptionEventArgs e) => InvalidValue?.Invoke(sender, e);
     }
 
     public partial class RepositoryItemButtonEdit : RepositoryItemTextEdit {
@@ -188,9 +184,6 @@ namespace DevExpress.XtraEditors.Repository {
         public Size PopupFormMinSize { get; set; }
         public Size PopupFormSize { get; set; }
         public bool CloseOnOuterMouseClick { get; set; } = true;
-        public ShowDropDown ShowDropDown { get; set; } = ShowDropDown.SingleClick;
-        public PopupBorderStyles PopupBorderStyle { get; set; }
-        public BestFitMode BestFitMode { get; set; }
         public event CancelEventHandler QueryPopUp;
         public event CancelEventHandler QueryCloseUp;
         public event EventHandler Popup;
@@ -216,12 +209,9 @@ namespace DevExpress.XtraEditors.Repository {
         public bool UseCtrlScroll { get; set; }
         public event EventHandler SelectedIndexChanged;
         public event EventHandler SelectedValueChanged;
-        public event ProcessNewValueEventHandler ProcessNewValue;
         protected internal void RaiseSelectedIndexChanged(object sender, EventArgs e) { SelectedIndexChanged?.Invoke(sender, e); SelectedValueChanged?.Invoke(sender, e); }
-        protected internal void RaiseProcessNewValue(object sender, ProcessNewValueEventArgs e) => ProcessNewValue?.Invoke(sender, e);
     }
 
-    public partial class RepositoryItemMRUEdit : RepositoryItemComboBox { public override string EditorTypeName => "MRUEdit"; }
 
     public partial class RepositoryItemImageComboBox : RepositoryItemComboBox {
         public RepositoryItemImageComboBox() { Items.CollectionChanged += (s, e) => OnPropertiesChanged(); }
@@ -256,16 +246,12 @@ namespace DevExpress.XtraEditors.Repository {
         public bool ShowWeekNumbers { get; set; }
         public DayOfWeek FirstDayOfWeek { get; set; }
         public CalendarView CalendarView { get; set; }
-        public VistaCalendarViewStyle VistaCalendarViewStyle { get; set; }
         public DefaultBoolean VistaDisplayMode { get; set; }
         public DefaultBoolean VistaEditTime { get; set; }
         public DefaultBoolean CalendarTimeEditing { get; set; }
-        public DateOnError DateOnError { get; set; }
-        public TouchUIMode TouchUIMode { get; set; }
         public event Calendar.SpecialCalendarDateEventHandler SpecialCalendarDate;
         protected internal void RaiseSpecialCalendarDate(object sender, Calendar.SpecialCalendarDateEventArgs e) => SpecialCalendarDate?.Invoke(sender, e);
     }
-    public enum DateOnError { Today, NullDate, Undo }
 
     public partial class RepositoryItemBaseSpinEdit : RepositoryItemButtonEdit {
         public SpinStyles SpinStyle { get; set; }
@@ -276,13 +262,7 @@ namespace DevExpress.XtraEditors.Repository {
         public RepositoryItemTimeEdit() { DisplayFormat.FormatType = FormatType.DateTime; DisplayFormat.FormatString = "t"; }
         public override string EditorTypeName => "TimeEdit";
         public string EditMask { get => Mask.EditMask; set => Mask.EditMask = value; }
-        public DevExpress.XtraEditors.Repository.TimeFormat TimeFormat { get; set; }
-        public DevExpress.XtraEditors.Repository.HourFormat HourFormat { get; set; }
-        public TimeEditStyle TimeEditStyle { get; set; }
     }
-    public enum TimeFormat { HourMinSec, HourMin, Hour, MinSec, Min }
-    public enum HourFormat { Default, Hour12, Hour24 }
-    public enum TimeEditStyle { SpinButtons, TouchUI }
 
     public partial class RepositoryItemSpinEdit : RepositoryItemBaseSpinEdit {
         public override string EditorTypeName => "SpinEdit";
@@ -312,11 +292,9 @@ namespace DevExpress.XtraEditors.Repository {
         public DevExpress.XtraEditors.Repository.CheckEditImageOptions ImageOptions { get; } = new CheckEditImageOptions();
         public event EventHandler CheckedChanged;
         public event EventHandler CheckStateChanged;
-        public event QueryCheckStateByValueEventHandler QueryCheckStateByValue;
         protected internal void RaiseCheckedChanged(object sender, EventArgs e) { CheckedChanged?.Invoke(sender, e); CheckStateChanged?.Invoke(sender, e); }
         /// <summary>The check state a value stands for: ValueChecked, ValueUnchecked, ValueGrayed, or a boolean.</summary>
         public CheckState GetStateByValue(object value) {
-            if (QueryCheckStateByValue != null) { var e = new QueryCheckStateByValueEventArgs(value); QueryCheckStateByValue(this, e); if (e.Handled) return e.CheckState; }
             if (Same(value, ValueChecked)) return CheckState.Checked;
             if (Same(value, ValueUnchecked)) return CheckState.Unchecked;
             if (value == null || value is DBNull) return AllowGrayed ? CheckState.Indeterminate : CheckState.Unchecked;
@@ -338,13 +316,6 @@ namespace DevExpress.XtraEditors.Repository {
         public Image ImageUnchecked { get; set; }
         public Image ImageGrayed { get; set; }
     }
-    public partial class QueryCheckStateByValueEventArgs : EventArgs {
-        public QueryCheckStateByValueEventArgs(object value) { Value = value; }
-        public object Value { get; }
-        public CheckState CheckState { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void QueryCheckStateByValueEventHandler(object sender, QueryCheckStateByValueEventArgs e);
 
     public partial class RepositoryItemMemoEdit : RepositoryItemTextEdit {
         public override string EditorTypeName => "MemoEdit";
@@ -375,11 +346,9 @@ namespace DevExpress.XtraEditors.Repository {
         public bool ShowMenu { get; set; } = true;
         public DefaultBoolean ShowCameraMenuItem { get; set; }
         public bool ShowZoomSubMenu { get; set; }
-        public PictureStoreMode PictureStoreMode { get; set; }
         public int ZoomPercent { get; set; } = 100;
         public int PictureInterpolationMode { get; set; }
     }
-    public enum PictureStoreMode { Default, Image, ByteArray }
 
     public partial class RepositoryItemColorEdit : RepositoryItemPopupBase {
         public override string EditorTypeName => "ColorEdit";
@@ -411,14 +380,10 @@ namespace DevExpress.XtraEditors.Repository {
         public bool UsePopupControlMinSize { get; set; }
         public bool CloseOnLostFocus { get; set; } = true;
         public event QueryResultValueEventHandler QueryResultValue;
-        public event QueryDisplayTextEventHandler QueryDisplayText;
         public event EventHandler QueryPopUpValue;
         protected internal void RaiseQueryResultValue(object sender, QueryResultValueEventArgs e) => QueryResultValue?.Invoke(sender, e);
-        protected internal void RaiseQueryDisplayText(object sender, QueryDisplayTextEventArgs e) => QueryDisplayText?.Invoke(sender, e);
         protected override string FormatValue(FormatInfo format, object editValue) {
-            var text = base.FormatValue(format, editValue);
-            if (QueryDisplayText != null) { var e = new QueryDisplayTextEventArgs(editValue, text); QueryDisplayText(OwnerEdit ?? (object)this, e); text = e.DisplayText; }
-            return text;
+            return base.FormatValue(format, editValue);
         }
     }
 
@@ -466,7 +431,6 @@ namespace DevExpress.XtraEditors.Repository {
         public bool ShowHeader { get; set; } = true;
         public bool ShowFooter { get; set; } = true;
         public bool ShowLines { get; set; } = true;
-        public SearchMode SearchMode { get; set; }
         public int AutoSearchColumnIndex { get; set; }
         public int PopupWidth { get; set; }
         public object GetDataSourceValue(string fieldName, int rowIndex) {
@@ -517,7 +481,6 @@ namespace DevExpress.XtraEditors.Repository {
         }
     }
 
-    public partial class RepositoryItemMarqueeProgressBar : RepositoryItemProgressBar { }
 
     public partial class RepositoryItemCollection : DXCollection<RepositoryItem> {
         public RepositoryItem this[string name] { get { foreach (var r in this) if (r.Name == name) return r; return null; } }
@@ -527,9 +490,4 @@ namespace DevExpress.XtraEditors.Repository {
         }
     }
 
-    public partial class PersistentRepository : Component {
-        public PersistentRepository() { }
-        public PersistentRepository(IContainer container) : this() { container?.Add(this); }
-        public RepositoryItemCollection Items { get; } = new RepositoryItemCollection();
-    }
 }

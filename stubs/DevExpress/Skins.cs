@@ -122,7 +122,4 @@ namespace DevExpress.Skins {
         public const string SkinHeader = "Header", SkinGridRow = "GridRow", SkinFooterPanel = "FooterPanel";
         public static Skin GetSkin(UserLookAndFeel lookAndFeel) => new Skin((lookAndFeel ?? UserLookAndFeel.Default).SkinName);
     }
-    public partial class CommonSkins {
-        public static Skin GetSkin(UserLookAndFeel lookAndFeel) => new Skin((lookAndFeel ?? UserLookAndFeel.Default).SkinName);
-    }
 }

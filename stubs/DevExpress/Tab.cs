@@ -9,9 +9,6 @@ using DevExpress.Utils;
 namespace DevExpress.XtraTab {
     public enum TabHeaderLocation { Top, Bottom, Left, Right }
     public enum TabOrientation { Default, Horizontal, Vertical }
-    public enum TabButtonShowMode { Default, Always, Never, WhenNeeded }
-    public enum ClosePageButtonShowMode { Default, InActiveTabPageHeader, InAllTabPageHeaders, InTabControlHeader }
-    public enum TabPageImagePosition { Near, Center, Far }
 
     public partial class TabPageChangedEventArgs : EventArgs {
         public TabPageChangedEventArgs(XtraTabPage prevPage, XtraTabPage page) { PrevPage = prevPage; Page = page; }
@@ -30,7 +27,6 @@ namespace DevExpress.XtraTab {
         public Image Image { get; set; }
         public int ImageIndex { get; set; } = -1;
         public object ImageList { get; set; }
-        public TabPageImagePosition Position { get; set; }
     }
 
     /// <summary>A tab page; PageVisible false takes it out of the tab strip until it is set again.</summary>
@@ -115,7 +111,6 @@ namespace DevExpress.XtraTab {
         public int SelectedTabPageIndex { get => pages.IndexOf(SelectedTabPage); set => SelectedTabPage = value >= 0 && value < pages.Count ? pages[value] : null; }
         public event TabPageChangedEventHandler SelectedPageChanged;
         public event TabPageChangingEventHandler SelectedPageChanging;
-        public event EventHandler CloseButtonClick;
         TabHeaderLocation headerLocation;
         public TabHeaderLocation HeaderLocation {
             get => headerLocation;
@@ -127,8 +122,6 @@ namespace DevExpress.XtraTab {
         DefaultBoolean showTabHeader = DefaultBoolean.Default;
         public DefaultBoolean ShowTabHeader { get => showTabHeader; set { showTabHeader = value; if (value == DefaultBoolean.False) { Appearance = TabAppearance.FlatButtons; ItemSize = new Size(0, 1); SizeMode = TabSizeMode.Fixed; } } }
         public bool HeaderAutoFill { get; set; }
-        public TabButtonShowMode HeaderButtonsShowMode { get; set; }
-        public ClosePageButtonShowMode ClosePageButtonShowMode { get; set; }
         public int TabPageWidth { get; set; }
         public object Images { get; set; }
         public AppearanceObject AppearancePage { get; } = new AppearanceObject();

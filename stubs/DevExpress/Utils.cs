@@ -15,8 +15,6 @@ namespace DevExpress.Utils {
     public enum FormatType { None, Numeric, DateTime, Custom }
     public enum ToolTipAnchor { Default, Object, Cursor }
     public enum ToolTipIconType { None, Application, Asterisk, Error, Exclamation, Hand, Information, Question, Warning, WindLogo }
-    public enum ToolTipType { Default, Standard, SuperTip }
-    public enum ToolTipLocation { Default, BottomLeft, BottomCenter, BottomRight, TopLeft, TopCenter, TopRight, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom }
 
     /// <summary>A list that tells its owner when it changes, with AddRange as the designer code calls it.</summary>
     public partial class DXCollection<T> : Collection<T> {
@@ -129,7 +127,6 @@ namespace DevExpress.Utils {
     }
 
     public partial class SerializableAppearanceObject : AppearanceObject { }
-    public partial class AppearanceDefault { }
 
     public partial struct PointFloat {
         public PointFloat(float x, float y) { X = x; Y = y; }
@@ -159,11 +156,9 @@ namespace DevExpress.Utils {
         public int LeftIndent { get; set; }
     }
     public partial class ToolTipTitleItem : ToolTipItem { }
-    public partial class ToolTipSeparatorItem : BaseToolTipItem { }
     public partial class ToolTipItemCollection : DXCollection<BaseToolTipItem> {
         public ToolTipItem Add(string text) { var i = new ToolTipItem { Text = text }; Add(i); return i; }
         public ToolTipTitleItem AddTitle(string text) { var i = new ToolTipTitleItem { Text = text }; Add(i); return i; }
-        public void AddSeparator() => Add(new ToolTipSeparatorItem());
     }
     public partial class SuperToolTip {
         public ToolTipItemCollection Items { get; } = new ToolTipItemCollection();
@@ -177,17 +172,6 @@ namespace DevExpress.Utils {
         }
     }
 
-    public partial class ToolTipControlInfo {
-        public ToolTipControlInfo() { }
-        public ToolTipControlInfo(object obj, string text) { Object = obj; Text = text; }
-        public ToolTipControlInfo(object obj, string text, string title) : this(obj, text) { Title = title; }
-        public object Object { get; set; }
-        public string Text { get; set; }
-        public string Title { get; set; }
-        public SuperToolTip SuperTip { get; set; }
-        public ToolTipIconType IconType { get; set; }
-        public ToolTipType ToolTipType { get; set; }
-    }
 
     public partial class ToolTipControllerShowEventArgs : EventArgs {
         public ToolTipControllerShowEventArgs() { }
@@ -198,8 +182,6 @@ namespace DevExpress.Utils {
         public SuperToolTip SuperTip { get; set; }
         public bool Show { get; set; } = true;
         public ToolTipIconType IconType { get; set; }
-        public ToolTipType ToolTipType { get; set; }
-        public ToolTipLocation ToolTipLocation { get; set; }
         public object SelectedControl { get; set; }
         public bool AllowHtmlText { get; set; }
     }
@@ -218,15 +200,11 @@ namespace DevExpress.Utils {
         public bool Rounded { get; set; }
         public bool ShowBeak { get; set; }
         public bool AllowHtmlText { get; set; }
-        public ToolTipType ToolTipType { get; set; }
         public ToolTipIconType IconType { get; set; }
-        public ToolTipLocation ToolTipLocation { get; set; }
         public bool Active { get => tip.Active; set => tip.Active = value; }
         public event ToolTipControllerBeforeShowEventHandler BeforeShow;
-        public event EventHandler<ToolTipControllerGetActiveObjectInfoEventArgs> GetActiveObjectInfo;
         public void SetToolTip(Control control, string text) => tip.SetToolTip(control, text);
         public string GetToolTip(Control control) => tip.GetToolTip(control);
-        public void SetSuperTip(Control control, SuperToolTip superTip) => tip.SetToolTip(control, superTip?.ToString());
         public void ShowHint(string text) => ShowHint(text, Cursor.Position);
         public void ShowHint(string text, Point location) => ShowHint(new ToolTipControllerShowEventArgs(null, text), location);
         public void ShowHint(ToolTipControllerShowEventArgs args, Point location) {
@@ -237,20 +215,8 @@ namespace DevExpress.Utils {
             var text = args.SuperTip != null ? args.SuperTip.ToString() : args.ToolTip;
             if (f != null && !string.IsNullOrEmpty(text)) tip.Show(text, f, f.PointToClient(location), AutoPopDelay > 0 ? AutoPopDelay : 5000);
         }
-        /// <summary>Asks the handlers of GetActiveObjectInfo for the object at the point and shows its tip.</summary>
-        public void ShowHintFor(Control control, Point point) {
-            var e = new ToolTipControllerGetActiveObjectInfoEventArgs(control, point);
-            GetActiveObjectInfo?.Invoke(this, e);
-            if (e.Info != null) ShowHint(new ToolTipControllerShowEventArgs(e.Info.Object, e.Info.Text) { SuperTip = e.Info.SuperTip, Title = e.Info.Title }, control.PointToScreen(point));
-        }
         public void HideHint() { var f = Form.ActiveForm; if (f != null) tip.Hide(f); ActiveObject = null; }
         protected override void Dispose(bool disposing) { if (disposing) tip.Dispose(); base.Dispose(disposing); }
-    }
-    public partial class ToolTipControllerGetActiveObjectInfoEventArgs : EventArgs {
-        public ToolTipControllerGetActiveObjectInfoEventArgs(Control control, Point p) { SelectedControl = control; ControlMousePosition = p; }
-        public Control SelectedControl { get; }
-        public Point ControlMousePosition { get; }
-        public ToolTipControlInfo Info { get; set; }
     }
 
     [Serializable]
@@ -296,17 +262,7 @@ namespace DevExpress.Utils {
         }
     }
 
-    public partial class DXMouseEventArgs : MouseEventArgs {
-        public DXMouseEventArgs(MouseButtons buttons, int clicks, int x, int y, int delta) : base(buttons, clicks, x, y, delta) { }
-        public bool Handled { get; set; }
-        public static DXMouseEventArgs GetMouseArgs(MouseEventArgs e) => e as DXMouseEventArgs ?? new DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta);
-    }
 
-    public partial class ResourceImageHelper {
-        public static Image CreateImageFromResources(string name, System.Reflection.Assembly asm) {
-            using (var s = asm.GetManifestResourceStream(name)) return s == null ? null : Image.FromStream(s);
-        }
-    }
 }
 
 namespace DevExpress.Utils.Drawing {
@@ -341,7 +297,6 @@ namespace DevExpress.Utils.Drawing {
         public override Rectangle CalcBoundsByClientRectangle(ObjectInfoArgs e) { var r = e.Bounds; r.Inflate(1, 1); return new Rectangle(0, 0, r.Width, r.Height); }
         public override Rectangle GetObjectClientRectangle(ObjectInfoArgs e) { var r = e.Bounds; r.Inflate(-1, -1); return r; }
     }
-    public partial class StyleObjectInfoArgs : ObjectInfoArgs { public AppearanceObject Appearance { get; set; } = new AppearanceObject(); }
 }
 
 namespace DevExpress.Utils.Menu {
@@ -402,7 +357,6 @@ namespace DevExpress.Utils.Menu {
     public partial class DXPopupMenu : DXSubMenuItem {
         public DXPopupMenu() { }
         public DXPopupMenu(EventHandler beforePopup) { if (beforePopup != null) BeforePopup += beforePopup; }
-        public MenuViewType MenuViewType { get; set; }
         public void ShowPopup(Control control, Point pos) {
             var strip = new ContextMenuStrip();
             foreach (var i in Items) {
@@ -412,13 +366,4 @@ namespace DevExpress.Utils.Menu {
             strip.Show(control, pos);
         }
     }
-    public enum MenuViewType { Menu, Toolbar, RibbonMiniToolbar }
-    public interface IDXMenuManager { }
-    public static partial class MenuManagerHelper {
-        public static void ShowMenu(DXPopupMenu menu, object lookAndFeel, object manager, Control control, Point pos) => menu.ShowPopup(control, pos);
-    }
-}
-
-namespace DevExpress.Utils.Serialization {
-    public enum XtraSerializationVisibility { Hidden, Visible, Content, Collection, Reference, SimpleCollection, NameCollection }
 }
