@@ -102,31 +102,31 @@ namespace DevExpress.XtraPrinting {
             }
         }
         /// <summary>Breaks the text into lines that fit the width (word wrap) and places them by the alignment.</summary>
-        public static void LayoutText(PageItem it, string text, RectangleF inner, TextAlignment align, bool wrap) {
+        public static void LayoutText(PageItem it, string text, RectangleF inner, TextAlignment align, bool wrap, float k = 1f) {
             it.Text = text ?? ""; it.Lines.Clear();
             var lines = new List<string>();
             foreach (var raw in it.Text.Replace("\r\n", "\n").Split('\n')) {
-                if (!wrap || Measure(raw, it.Font).Width <= inner.Width) { lines.Add(raw); continue; }
+                if (!wrap || Measure(raw, it.Font).Width * k <= inner.Width) { lines.Add(raw); continue; }
                 string cur = "";
                 foreach (var w in raw.Split(' ')) {
                     string t = cur.Length == 0 ? w : cur + " " + w;
-                    if (cur.Length > 0 && Measure(t, it.Font).Width > inner.Width) { lines.Add(cur); cur = w; } else cur = t;
+                    if (cur.Length > 0 && Measure(t, it.Font).Width * k > inner.Width) { lines.Add(cur); cur = w; } else cur = t;
                 }
                 lines.Add(cur);
             }
-            float lh = Measure("Ag", it.Font).Height, total = lh * lines.Count;
+            float lh = Measure("Ag", it.Font).Height * k, total = lh * lines.Count;
             string a = align.ToString();
             float y = a.StartsWith("Top") ? inner.Top : a.StartsWith("Middle") ? inner.Top + (inner.Height - total) / 2 : inner.Bottom - total;
             foreach (var l in lines) {
-                float w = Measure(l, it.Font).Width;
+                float w = Measure(l, it.Font).Width * k;
                 float x = a.EndsWith("Center") ? inner.Left + (inner.Width - w) / 2 : a.EndsWith("Right") ? inner.Right - w : inner.Left;
                 it.Lines.Add(Tuple.Create(l, new PointF(x, y))); y += lh;
             }
         }
-        public static float TextHeight(string text, Font f, float width, bool wrap) {
+        public static float TextHeight(string text, Font f, float width, bool wrap, float k = 1f) {
             var it = new PageItem { Font = f };
-            LayoutText(it, text, new RectangleF(0, 0, width, 0), TextAlignment.TopLeft, wrap);
-            return it.Lines.Count * Measure("Ag", f).Height;
+            LayoutText(it, text, new RectangleF(0, 0, width, 0), TextAlignment.TopLeft, wrap, k);
+            return it.Lines.Count * Measure("Ag", f).Height * k;
         }
         /// <summary>Draws a page in hundredths of an inch onto g (its transform maps those units to the device).</summary>
         public static void Draw(Graphics g, Page p, Color back) {

@@ -287,14 +287,14 @@ namespace DevExpress.XtraReports.UI {
             float grow = 0;
             string t = PrintText(run);
             if (t != null) {
-                var pad = Padding; float s = 100f / (pad.Dpi == 0 ? 100f : pad.Dpi);
+                var pad = Padding; float s = run.K * 100f / (pad.Dpi == 0 ? 100f : pad.Dpi);
                 var inner = new RectangleF(b.Left + pad.Left * s, b.Top + pad.Top * s, b.Width - (pad.Left + pad.Right) * s, b.Height - (pad.Top + pad.Bottom) * s);
                 bool wrap = WordWrap || Multiline;
                 if (CanGrow || CanShrink) {
-                    float h = PageRenderer.TextHeight(t, Font, inner.Width, wrap) + (pad.Top + pad.Bottom) * s;
+                    float h = PageRenderer.TextHeight(t, Font, inner.Width, wrap, run.K) + (pad.Top + pad.Bottom) * s;
                     if ((CanGrow && h > b.Height + 0.5f) || (CanShrink && h < b.Height)) { grow = h - b.Height; b.Height = h; it.Bounds = b; inner.Height = b.Height - (pad.Top + pad.Bottom) * s; }
                 }
-                PageRenderer.LayoutText(it, t, inner, TextAlignment, wrap);
+                PageRenderer.LayoutText(it, t, inner, TextAlignment, wrap, run.K);
             }
             foreach (XRControl c in Controls) if (run.Prepare(c)) { float g = c.Render(run, items, b.Left, b.Top); if (g > 0 && c.BottomF + g > HeightF) { grow = Math.Max(grow, c.BottomF + g - HeightF); } run.After(c); }
             if (grow > 0 && it.Lines.Count == 0) { b.Height = HeightF + grow; it.Bounds = b; }
@@ -412,11 +412,11 @@ namespace DevExpress.XtraReports.UI {
         }
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) {
             var it = run.Item(this, new RectangleF(x + LeftF, y + TopF, WidthF, HeightF));
-            var pad = Padding; float s = 100f / (pad.Dpi == 0 ? 100f : pad.Dpi);
+            float k = run.K; var pad = Padding; float s = k * 100f / (pad.Dpi == 0 ? 100f : pad.Dpi);
             var inner = new RectangleF(it.Bounds.Left + pad.Left * s, it.Bounds.Top + pad.Top * s, it.Bounds.Width - (pad.Left + pad.Right) * s, it.Bounds.Height - (pad.Top + pad.Bottom) * s);
             var align = TextAlignment;
-            it.PageText = (p, n) => { string t = PageText(p, n); PageRenderer.LayoutText(it, t, inner, align, false); return t; };
-            PageRenderer.LayoutText(it, PageText(1, 1), inner, align, false);
+            it.PageText = (p, n) => { string t = PageText(p, n); PageRenderer.LayoutText(it, t, inner, align, false, k); return t; };
+            PageRenderer.LayoutText(it, PageText(1, 1), inner, align, false, k);
             items.Add(it);
             return 0;
         }

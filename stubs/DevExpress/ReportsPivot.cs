@@ -114,10 +114,10 @@ namespace DevExpress.XtraReports.UI {
                 return v == null ? "" : d.CellFormat.IsEmpty ? d.ValueFormat.GetDisplayText(v) : d.CellFormat.GetDisplayText(v);
             };
             float headW = Math.Max(60, rowF.Sum(f => (float)f.Width)), cellW = Math.Max(40, dataF.Select(f => (float)f.Width).DefaultIfEmpty(90).Max());
-            float rh = PageRenderer.Measure("Ag", Appearance.Cell.Font ?? Font).Height + 6, top = y + TopF, left = x + LeftF;
+            float k = run.K, rh = (PageRenderer.Measure("Ag", Appearance.Cell.Font ?? Font).Height + 6) * k, top = y + TopF, left = x + LeftF;
             Action<float, float, float, string, Font, TextAlignment> cell = (cx, cy, w, t, f, a) => {
                 var it = run.Item(this, new RectangleF(cx, cy, w, rh)); it.Font = f ?? Font; it.Borders = BorderSide.All; it.BorderColor = Color.Gray; it.BackColor = Color.Transparent;
-                PageRenderer.LayoutText(it, t, new RectangleF(cx + 2, cy + 2, w - 4, rh - 4), a, false); items.Add(it);
+                PageRenderer.LayoutText(it, t, new RectangleF(cx + 2 * k, cy + 2 * k, w - 4 * k, rh - 4 * k), a, false, k); items.Add(it);
             };
             var colHeads = colKeys.Select(k => Text(colF, k, true)).Concat(new[] { Total(colF, true) }).ToList();
             cell(left, top, headW, "", Appearance.FieldHeader.Font, TextAlignment.MiddleLeft);

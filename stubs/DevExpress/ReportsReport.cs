@@ -431,12 +431,14 @@ namespace DevExpress.XtraReports.UI {
 
         // ----- pages -----
         float Sc(float v) => v * scale;
+        /// <summary>Report units per hundredth of an inch (text is measured in hundredths).</summary>
+        public float K => 1f / scale;
         void StartPage() {
             page = new Page(new SizeF(Sc(pageW), Sc(pageH)));
             pages.Add(page); pageRows = new List<object>();
             var m = root.Margins;
             var top = report.Bands[BandKind.TopMargin];
-            if (top != null && top.Visible) PlaceAt(top, m.Top - top.HeightF < 0 ? 0 : 0, m.Left);
+            if (top != null && top.Visible) PlaceAt(top, 0, m.Left);
             contentTop = y = m.Top;
             var foot = report.Bands[BandKind.PageFooter] as PageBand;
             limit = pageH - m.Bottom - (foot != null && foot.Visible ? foot.HeightF : 0);
@@ -468,6 +470,10 @@ namespace DevExpress.XtraReports.UI {
             if (scale == 1f) return;
             it.Bounds = new RectangleF(it.Bounds.X * scale, it.Bounds.Y * scale, it.Bounds.Width * scale, it.Bounds.Height * scale);
             it.LineStart = new PointF(it.LineStart.X * scale, it.LineStart.Y * scale); it.LineEnd = new PointF(it.LineEnd.X * scale, it.LineEnd.Y * scale);
+            ScaleLines(it);
+        }
+        void ScaleLines(PageItem it) {
+            if (scale == 1f) return;
             for (int i = 0; i < it.Lines.Count; i++) it.Lines[i] = Tuple.Create(it.Lines[i].Item1, new PointF(it.Lines[i].Item2.X * scale, it.Lines[i].Item2.Y * scale));
         }
         float columnX; int column;
@@ -581,7 +587,7 @@ namespace DevExpress.XtraReports.UI {
                 Flow(report.Bands[BandKind.ReportFooter]);
                 EndPage(true);
                 for (int i = 0; i < pages.Count; i++)
-                    foreach (var it in pages[i].Items.Where(x => x.PageText != null)) { it.PageText(i + 1, pages.Count); Scale(it); }
+                    foreach (var it in pages[i].Items.Where(x => x.PageText != null)) { it.PageText(i + 1, pages.Count); ScaleLines(it); }
                 foreach (var c in AllWithPrintOnPage(report)) for (int i = 0; i < pages.Count; i++) c.OnPrintOnPage(new PrintOnPageEventArgs(i, pages.Count));
                 rep.OnAfterPrint(EventArgs.Empty);
                 return pages;
