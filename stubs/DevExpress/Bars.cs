@@ -669,7 +669,7 @@ namespace DevExpress.XtraBars {
 
     /// <summary>A place on a form where bars are shown; it takes the height (or width) of its strips.</summary>
     public partial class CustomBarDockControl : Control {
-        public CustomBarDockControl() { SetStyle(ControlStyles.Selectable, false); }
+        public CustomBarDockControl() { SetStyle(ControlStyles.Selectable, false); SetStyle(ControlStyles.SupportsTransparentBackColor, true); }
         internal BarManager manager;
         public BarManager Manager { get => manager; set { manager = value; if (value != null && !value.DockControls.Contains(this)) value.DockControls.Add(this); } }
         public virtual BarDockStyle DockStyle {

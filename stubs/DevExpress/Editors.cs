@@ -21,7 +21,7 @@ namespace DevExpress.XtraEditors {
             properties = CreateRepositoryItem();
             properties.OwnerEdit = this;
             properties.PropertiesChanged += (s, e) => OnPropertiesChanged();
-            SetStyle(ControlStyles.Selectable, true);
+            SetStyle(ControlStyles.Selectable | ControlStyles.SupportsTransparentBackColor, true);
             Inner = CreateInner();
             if (Inner != null) {
                 SetStyle(ControlStyles.Selectable, false);
@@ -160,7 +160,7 @@ namespace DevExpress.XtraEditors {
         /// <summary>Colours and font of Properties.Appearance handed to the inner editor.</summary>
         protected virtual void ApplyAppearance() {
             var a = properties.Appearance; var c = (Control)Inner ?? this;
-            if (a.Options.UseBackColor && !a.BackColor.IsEmpty) c.BackColor = a.BackColor;
+            if (a.Options.UseBackColor && !a.BackColor.IsEmpty) { try { c.BackColor = a.BackColor; } catch (ArgumentException) { } }
             if (a.Options.UseForeColor && !a.ForeColor.IsEmpty) c.ForeColor = a.ForeColor;
             if (a.Options.UseFont) c.Font = a.Font;
         }

@@ -233,6 +233,7 @@ namespace DevExpress.XtraEditors {
     public partial class SplitContainerControl : Control, ISupportInitialize {
         readonly SplitContainer split = new SplitContainer { Dock = DockStyle.Fill };
         public SplitContainerControl() {
+            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
             Panel1 = new SplitGroupPanel { Owner = this }; Panel2 = new SplitGroupPanel { Owner = this };
             split.Panel1.Controls.Add(Panel1); split.Panel2.Controls.Add(Panel2);
             Controls.Add(split);

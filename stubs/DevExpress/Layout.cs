@@ -101,7 +101,7 @@ namespace DevExpress.XtraLayout {
     public partial class LayoutControl : Control, ISupportInitialize {
         LayoutControlGroup root;
         int initCount;
-        public LayoutControl() { Root = new LayoutControlGroup { Name = "Root", GroupBordersVisible = false }; }
+        public LayoutControl() { SetStyle(ControlStyles.SupportsTransparentBackColor, true); Root = new LayoutControlGroup { Name = "Root", GroupBordersVisible = false }; }
         public LayoutControlGroup Root { get => root; set { root = value; SetOwner(value); PerformLayout(); } }
         void SetOwner(BaseLayoutItem item) {
             if (item == null) return;

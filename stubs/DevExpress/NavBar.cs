@@ -114,6 +114,7 @@ namespace DevExpress.XtraNavBar {
         readonly FlowLayoutPanel panel = new FlowLayoutPanel { Dock = DockStyle.Fill, FlowDirection = FlowDirection.TopDown, WrapContents = false, AutoScroll = true };
         int initCount;
         public NavBarControl() {
+            SetStyle(ControlStyles.SupportsTransparentBackColor, true);
             Groups = new NavGroupCollection { NavBar = this };
             Items = new NavItemCollection { NavBar = this };
             Groups.CollectionChanged += (s, e) => Rebuild();

@@ -109,7 +109,7 @@ namespace DevExpress.Utils {
         /// <summary>Hands the set colours and font to a WinForms control.</summary>
         public void ApplyTo(Control c) {
             if (c == null) return;
-            if (!backColor.IsEmpty) c.BackColor = backColor;
+            if (!backColor.IsEmpty) { try { c.BackColor = backColor; } catch (ArgumentException) { } }
             if (!foreColor.IsEmpty) c.ForeColor = foreColor;
             if (IsFontSet) c.Font = Font;
         }
