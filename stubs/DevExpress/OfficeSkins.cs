@@ -4,7 +4,7 @@ using DevExpress.Skins.Info;
 
 namespace DevExpress.UserSkins {
     public partial class OfficeSkins {
-        public const string Office2010Blue = "Office 2010 Blue", Office2010Black = "Office 2010 Black", Office2010Silver = "Office 2010 Silver", Office2013 = "Office 2013";
+        public const string Office2010Blue = "Office2010Blue", Office2010Black = "Office2010Black", Office2010Silver = "Office2010Silver", Office2013 = "Office2013";
         /// <summary>Registers each Office skin with its "SkinData." placeholder in this assembly.</summary>
         public static void Register() {
             foreach (var name in new[] { Office2010Blue, Office2010Black, Office2010Silver, Office2013 })
