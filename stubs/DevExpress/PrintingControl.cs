@@ -73,7 +73,7 @@ namespace DevExpress.XtraPrinting.Control {
                 var st = e.Graphics.Save();
                 e.Graphics.SetClip(r); e.Graphics.TranslateTransform(r.X, r.Y); e.Graphics.ScaleTransform(Px, Px);
                 e.Graphics.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias;
-                PageRenderer.Draw(e.Graphics, p, ps.Graph.PageBackColor);
+                PageRenderer.Draw(e.Graphics, p, ps.Graph.PageBackColor, ps.Watermark);
                 e.Graphics.Restore(st);
             }
         }

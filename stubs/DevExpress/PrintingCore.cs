@@ -129,8 +129,19 @@ namespace DevExpress.XtraPrinting {
             return it.Lines.Count * Measure("Ag", f).Height * k;
         }
         /// <summary>Draws a page in hundredths of an inch onto g (its transform maps those units to the device).</summary>
-        public static void Draw(Graphics g, Page p, Color back) {
+        public static void Draw(Graphics g, Page p, Color back, Watermark wm = null) {
             if (back != Color.Empty && back.A > 0) using (var b = new SolidBrush(back)) g.FillRectangle(b, 0, 0, p.Size.Width, p.Size.Height);
+            if (wm != null && wm.Image != null) {
+                var sz = new SizeF(wm.Image.Width * 100f / wm.Image.HorizontalResolution, wm.Image.Height * 100f / wm.Image.VerticalResolution);
+                g.DrawImage(wm.Image, (p.Size.Width - sz.Width) / 2, (p.Size.Height - sz.Height) / 2, sz.Width, sz.Height);
+            }
+            if (wm != null && !string.IsNullOrEmpty(wm.Text)) {
+                var f = WorldFont(wm.Font); var st = g.Save();
+                g.TranslateTransform(p.Size.Width / 2, p.Size.Height / 2); g.RotateTransform(-45);
+                var sz = g.MeasureString(wm.Text, f);
+                using (var b = new SolidBrush(Color.FromArgb(255 - Math.Max(0, Math.Min(255, wm.TextTransparency)), wm.ForeColor))) g.DrawString(wm.Text, f, b, -sz.Width / 2, -sz.Height / 2);
+                g.Restore(st);
+            }
             foreach (var it in p.Items) {
                 if (it.IsLine) { using (var pen = new Pen(it.ForeColor, Math.Max(it.LineWidth, 0.5f))) g.DrawLine(pen, it.LineStart, it.LineEnd); continue; }
                 if (it.BackColor.A > 0 && it.BackColor != Color.Transparent) using (var b = new SolidBrush(it.BackColor)) g.FillRectangle(b, it.Bounds);
@@ -157,12 +168,12 @@ namespace DevExpress.XtraPrinting {
                     }
             }
         }
-        public static Bitmap ToBitmap(Page p, float zoom, Color back) {
+        public static Bitmap ToBitmap(Page p, float zoom, Color back, Watermark wm = null) {
             var bmp = new Bitmap(Math.Max(1, (int)(p.Size.Width * 0.96f * zoom)), Math.Max(1, (int)(p.Size.Height * 0.96f * zoom)));
             using (var g = Graphics.FromImage(bmp)) {
                 g.Clear(Color.White); g.PageUnit = GraphicsUnit.Pixel; g.ScaleTransform(0.96f * zoom, 0.96f * zoom);
                 g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias;
-                Draw(g, p, back);
+                Draw(g, p, back, wm);
             }
             return bmp;
         }
@@ -356,7 +367,7 @@ namespace DevExpress.XtraPrinting {
                 e.Graphics.PageUnit = GraphicsUnit.Display;
                 var hm = e.PageSettings.HardMarginX; var vm = e.PageSettings.HardMarginY;
                 e.Graphics.TranslateTransform(-hm, -vm);
-                PageRenderer.Draw(e.Graphics, Pages[i], Graph.PageBackColor);
+                PageRenderer.Draw(e.Graphics, Pages[i], Graph.PageBackColor, Watermark);
                 i++;
                 int last = pd.PrinterSettings.PrintRange == PrintRange.SomePages ? Math.Min(Pages.Count, pd.PrinterSettings.ToPage) : Pages.Count;
                 e.HasMorePages = i < last;
@@ -516,7 +527,7 @@ namespace DevExpress.XtraPrinting {
         public void ExportToImage(string path) { using (var f = File.Create(path)) ExportToImage(f); }
         public void ExportToImage(Stream s) { ExportToImage(s, ExportOptions.Image.Format); }
         public void ExportToImage(Stream s, System.Drawing.Imaging.ImageFormat format) {
-            var bmps = Pages.Select(p => PageRenderer.ToBitmap(p, 1f, Graph.PageBackColor)).ToList();
+            var bmps = Pages.Select(p => PageRenderer.ToBitmap(p, 1f, Graph.PageBackColor, Watermark)).ToList();
             int w = Math.Max(1, bmps.Select(b => b.Width).DefaultIfEmpty(1).Max()), h = Math.Max(1, bmps.Sum(b => b.Height));
             using (var all = new Bitmap(w, h)) {
                 using (var g = Graphics.FromImage(all)) { g.Clear(Color.White); int y = 0; foreach (var b in bmps) { g.DrawImage(b, 0, y); y += b.Height; b.Dispose(); } }
