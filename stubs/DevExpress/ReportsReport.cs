@@ -496,12 +496,8 @@ namespace DevExpress.XtraReports.UI {
             }
             float h = band.RenderBand(this, items, m.Left + (cols > 1 ? column * colW : 0), 0);
             if (y + h > limit + 0.5f && y > contentTop + 0.5f) { NewPage(); column = 0; if (cols > 1) { items.Clear(); h = band.RenderBand(this, items, m.Left, 0); } }
-            foreach (var it in items) {
-                it.Bounds.Offset(0, y);
-                it.LineStart = new PointF(it.LineStart.X, it.LineStart.Y + y); it.LineEnd = new PointF(it.LineEnd.X, it.LineEnd.Y + y);
-                for (int i = 0; i < it.Lines.Count; i++) it.Lines[i] = Tuple.Create(it.Lines[i].Item1, new PointF(it.Lines[i].Item2.X, it.Lines[i].Item2.Y + y));
-                Scale(it);
-            }
+            if (y + h > limit + 0.5f && cols == 1) { SplitAcrossPages(items, h); After(band); return; }
+            foreach (var it in items) { Shift(it, y); Scale(it); }
             page.Items.AddRange(items);
             if (band is DetailBand && Row != null) pageRows.Add(Row);
             if (cols > 1 && ++column < cols) { } else { y += h; column = 0; }
@@ -509,6 +505,32 @@ namespace DevExpress.XtraReports.UI {
             if (band.PageBreak == PageBreak.AfterBand || BreakAfterBand) NewPage();
         }
         void NewPage() { EndPage(false); StartPage(); }
+        static void Shift(PageItem it, float dy) {
+            it.Bounds.Offset(0, dy);
+            it.LineStart = new PointF(it.LineStart.X, it.LineStart.Y + dy); it.LineEnd = new PointF(it.LineEnd.X, it.LineEnd.Y + dy);
+            for (int i = 0; i < it.Lines.Count; i++) it.Lines[i] = Tuple.Create(it.Lines[i].Item1, new PointF(it.Lines[i].Item2.X, it.Lines[i].Item2.Y + dy));
+        }
+        /// <summary>Places a band taller than the room left over as many pages as it needs, breaking texts between their lines.</summary>
+        void SplitAcrossPages(List<PageItem> items, float h) {
+            var parts = new List<PageItem>();
+            foreach (var it in items) {
+                if (it.Lines.Count < 2) { parts.Add(it); continue; }
+                float lh = (it.Lines[1].Item2.Y - it.Lines[0].Item2.Y);
+                foreach (var l in it.Lines) {
+                    var li = new PageItem { Font = it.Font, ForeColor = it.ForeColor, Source = it.Source, Text = l.Item1, Bounds = new RectangleF(it.Bounds.X, l.Item2.Y, it.Bounds.Width, lh) };
+                    li.Lines.Add(l); parts.Add(li);
+                }
+            }
+            float cut = 0;
+            while (true) {
+                float avail = limit - y;
+                var now = parts.Where(it => it.Bounds.Bottom - cut <= avail + 0.5f || (it.Bounds.Top - cut < 0.5f)).ToList();
+                foreach (var it in now) { Shift(it, y - cut); Scale(it); parts.Remove(it); }
+                page.Items.AddRange(now);
+                if (parts.Count == 0) { y += h - cut; return; }
+                NewPage(); cut = parts.Min(it => it.Bounds.Top);
+            }
+        }
 
         void Walk(List<GroupHeaderBand> headers, int k, List<object> rows) {
             if (k >= headers.Count) {
