@@ -197,6 +197,8 @@ namespace DevExpress.XtraPrinting {
         public bool Landscape { get => landscape; set { if (landscape != value) { landscape = value; ps.OnPageSettingsChanged(); } } }
         public PaperKind PaperKind { get => paperKind; set { if (paperKind != value) { paperKind = value; ps.OnPageSettingsChanged(); } } }
         public Margins Margins { get; set; } = new Margins(100, 100, 100, 100);
+        /// <summary>Margin units per hundredth of an inch (the report's Dpi / 100).</summary>
+        internal float MarginUnits = 1f;
         public string PrinterName { get; set; } = "";
         public Size PaperSize => PrintingSystemBase.PaperSizeOf(paperKind, landscape);
         /// <summary>Takes the report's page settings without raising PageSettingsChanged.</summary>
@@ -283,9 +285,7 @@ namespace DevExpress.XtraPrinting {
         public void OnDocumentChanged() { DocumentChanged?.Invoke(this, EventArgs.Empty); }
 
         public void AddCommandHandler(ICommandHandler handler) { handlers.Add(handler); }
-        public void RemoveCommandHandler(ICommandHandler handler) { handlers.Remove(handler); }
         public void SetCommandVisibility(PrintingSystemCommand command, CommandVisibility v) { visibility[command] = v; }
-        public void SetCommandVisibility(PrintingSystemCommand[] commands, CommandVisibility v) { foreach (var c in commands) visibility[c] = v; }
         public CommandVisibility GetCommandVisibility(PrintingSystemCommand command) => visibility.TryGetValue(command, out var v) ? v : CommandVisibility.All;
         public void ExecCommand(PrintingSystemCommand command) { ExecCommand(command, new object[0]); }
         /// <summary>Offers the command to the registered handlers first, then does the plain work itself.</summary>
@@ -299,12 +299,7 @@ namespace DevExpress.XtraPrinting {
                 case PrintingSystemCommand.Parameters: ShowParameters?.Invoke(args != null && args.Length > 0 ? Convert.ToBoolean(args[0]) : true); return;
                 case PrintingSystemCommand.Print: PrintDialog(); return;
                 case PrintingSystemCommand.PrintDirect: Print(PageSettings.PrinterName); return;
-                case PrintingSystemCommand.PageSetup:
-                    using (var d = new PageSetupDialog()) {
-                        var pd = MakePrintDocument(); d.Document = pd; d.EnableMetric = true;
-                        if (d.ShowDialog() == DialogResult.OK) { PageSettings.Landscape = pd.DefaultPageSettings.Landscape; PageSettings.PaperKind = pd.DefaultPageSettings.PaperSize.Kind; }
-                    }
-                    return;
+                case PrintingSystemCommand.PageSetup: PageSetup(); return;
                 case PrintingSystemCommand.ExportPdf: case PrintingSystemCommand.SendPdf: ext = "pdf"; break;
                 case PrintingSystemCommand.ExportHtm: ext = "html"; break;
                 case PrintingSystemCommand.ExportMht: case PrintingSystemCommand.SendMht: ext = "mht"; break;
@@ -336,6 +331,26 @@ namespace DevExpress.XtraPrinting {
                 case "csv": ExportToCsv(file); break;
                 case "txt": ExportToText(file); break;
                 default: ExportToImage(file); break;
+            }
+        }
+
+        /// <summary>The page setup dialog: paper, orientation and margins; changed margins raise AfterMarginsChange.</summary>
+        void PageSetup() {
+            var pd = MakePrintDocument(); var old = PageSettings.Margins; float u = PageSettings.MarginUnits;
+            pd.DefaultPageSettings.Margins = new Margins((int)(old.Left / u), (int)(old.Right / u), (int)(old.Top / u), (int)(old.Bottom / u));
+            using (var d = new PageSetupDialog { Document = pd, EnableMetric = true }) {
+                if (d.ShowDialog() != DialogResult.OK) return;
+                var m = pd.DefaultPageSettings.Margins;
+                var now = new Margins((int)(m.Left * u), (int)(m.Right * u), (int)(m.Top * u), (int)(m.Bottom * u));
+                bool changed = !now.Equals(old);
+                PageSettings.Margins = now;
+                if (now.Left != old.Left) OnMarginsChanged(MarginSide.Left, now.Left);
+                if (now.Right != old.Right) OnMarginsChanged(MarginSide.Right, now.Right);
+                if (now.Top != old.Top) OnMarginsChanged(MarginSide.Top, now.Top);
+                if (now.Bottom != old.Bottom) OnMarginsChanged(MarginSide.Bottom, now.Bottom);
+                if (PageSettings.Landscape == pd.DefaultPageSettings.Landscape && PageSettings.PaperKind == pd.DefaultPageSettings.PaperSize.Kind) { if (changed) OnPageSettingsChanged(); return; }
+                PageSettings.SetQuiet(pd.DefaultPageSettings.Landscape, pd.DefaultPageSettings.PaperSize.Kind);
+                OnPageSettingsChanged();
             }
         }
 

@@ -63,18 +63,3 @@ namespace DevExpress.XtraPrinting {
         }
     }
 }
-
-namespace DevExpress.XtraPrintingLinks {
-    using DevExpress.XtraPrinting;
-    /// <summary>Several links printed one after the other in one document.</summary>
-    public partial class CompositeLink : LinkBase {
-        public CompositeLink() { }
-        public CompositeLink(PrintingSystemBase ps) : base(ps) { }
-        public List<LinkBase> Links { get; } = new List<LinkBase>();
-        public override void CreateDocument() {
-            PrintingSystemBase.Pages.Clear();
-            foreach (var l in Links) { l.CreateDocument(); PrintingSystemBase.Pages.AddRange(l.PrintingSystemBase.Pages); }
-            PrintingSystemBase.OnDocumentChanged();
-        }
-    }
-}

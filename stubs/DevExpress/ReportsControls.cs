@@ -24,8 +24,7 @@ namespace DevExpress.XtraReports.UI {
     public enum MultiColumnMode { None, UseColumnCount, UseColumnWidth }
     public enum ReportUnit { HundredthsOfAnInch, TenthsOfAMillimeter, Pixels }
     public enum FieldType { None, String, DateTime, TimeSpan, Char, Boolean, Byte, Int16, Int32, Float, Double, Decimal, Guid }
-    public enum LineDirection { Horizontal, Vertical, Slant, BackSlant }
-    public enum BandKind { TopMargin, ReportHeader, PageHeader, GroupHeader, Detail, DetailReport, GroupFooter, ReportFooter, PageFooter, BottomMargin, SubBand }
+    public enum BandKind { TopMargin, ReportHeader, PageHeader, GroupHeader, Detail, GroupFooter, ReportFooter, PageFooter, BottomMargin }
 
     public delegate void PreviewMouseEventHandler(object sender, PreviewMouseEventArgs e);
     public partial class PreviewMouseEventArgs : EventArgs {
@@ -60,15 +59,11 @@ namespace DevExpress.XtraReports.UI {
         public string OnBeforePrint { get; set; } = "";
         public string OnAfterPrint { get; set; } = "";
         public string OnPreviewClick { get; set; } = "";
-        public string OnPreviewDoubleClick { get; set; } = "";
         public string OnParentChanged { get; set; } = "";
         public string OnPrintOnPage { get; set; } = "";
-        public string OnTextChanged { get; set; } = "";
-        public string OnSummaryCalculated { get; set; } = "";
         public string OnParametersRequestSubmit { get; set; } = "";
         public string OnParametersRequestBeforeShow { get; set; } = "";
         public string OnDataSourceDemanded { get; set; } = "";
-        public string OnDataSourceRowChanged { get; set; } = "";
     }
 
     public partial class XRControlCollection : CollectionBase {
@@ -164,15 +159,7 @@ namespace DevExpress.XtraReports.UI {
         public string Condition { get; set; } = "";
         public string DataMember { get; set; } = "";
         public object DataSource { get; set; }
-        public Formatting Formatting { get; } = new Formatting();
     }
-    public partial class Formatting {
-        public bool? Visible { get; set; }
-        public Color ForeColor { get; set; } = Color.Empty;
-        public Color BackColor { get; set; } = Color.Empty;
-        public Font Font { get; set; }
-    }
-    public partial class FormattingRuleCollection : List<FormattingRule> { }
     public partial class FormattingRuleSheet : List<FormattingRule> { }
 
     /// <summary>Base of every report element: position, appearance, bindings, events.</summary>
@@ -183,16 +170,16 @@ namespace DevExpress.XtraReports.UI {
         Font font; Color? foreColor, backColor, borderColor; BorderSide? borders; float? borderWidth; BorderDashStyle? dashStyle;
         PaddingInfo? padding; TextAlignment? textAlignment;
         public string Name { get; set; } = "";
-        public virtual string Text { get => text; set { if (text != value) { text = value ?? ""; TextChanged?.Invoke(this, EventArgs.Empty); } } }
+        public virtual string Text { get => text; set => text = value ?? ""; }
         public object Tag { get; set; }
         public bool Visible { get; set; } = true;
         public XRControlCollection Controls { get; }
         public bool HasChildren => Controls.Count > 0;
         public XRControl Parent { get; private set; }
-        internal virtual void SetParent(XRControl p) { Parent = p; ParentChanged?.Invoke(this, EventArgs.Empty); }
+        internal virtual void SetParent(XRControl p) { Parent = p; }
         public Band Band { get { var c = this; while (c != null && !(c is Band)) c = c.Parent; return (Band)c; } }
         public XtraReportBase Report { get { var c = Parent; while (c != null && !(c is XtraReportBase)) c = c.Parent; return (XtraReportBase)c; } }
-        public XtraReport RootReport { get { XRControl c = this; XtraReport last = this as XtraReport; while (c != null) { if (c is XtraReport r) last = r; c = c.Parent; } return last; } }
+        internal XtraReport RootReport { get { XRControl c = this; XtraReport last = this as XtraReport; while (c != null) { if (c is XtraReport r) last = r; c = c.Parent; } return last; } }
 
         public PointFloat LocationFloat { get; set; } = new PointFloat(0, 0);
         public PointF LocationF { get => new PointF(LocationFloat.X, LocationFloat.Y); set => LocationFloat = new PointFloat(value.X, value.Y); }
@@ -225,23 +212,17 @@ namespace DevExpress.XtraReports.UI {
         public PaddingInfo Padding { get => padding ?? Parent?.Padding ?? new PaddingInfo(0, 0, 0, 0, 100f); set => padding = value; }
         public TextAlignment TextAlignment { get => textAlignment ?? Parent?.TextAlignment ?? TextAlignment.TopLeft; set => textAlignment = value; }
         public StylePriority StylePriority { get; } = new StylePriority();
-        public string StyleName { get; set; } = "";
         public virtual bool Multiline { get; set; }
         public bool WordWrap { get; set; } = true;
         public virtual bool CanGrow { get; set; } = true;
         public bool CanShrink { get; set; }
         public bool KeepTogether { get; set; }
-        public bool AutoWidth { get; set; }
         public float Angle { get; set; }
         public VerticalAnchorStyles AnchorVertical { get; set; }
         public float Dpi { get; set; } = 100f;
-        public string NavigateUrl { get; set; } = "";
-        public string Target { get; set; } = "";
-        public string Bookmark { get; set; } = "";
         public virtual XRControlScripts Scripts { get; } = new XRControlScripts();
         public XRBindingCollection DataBindings { get; }
         public ExpressionBindingCollection ExpressionBindings { get; } = new ExpressionBindingCollection();
-        public FormattingRuleCollection FormattingRules { get; } = new FormattingRuleCollection();
         public XRSummary Summary { get; set; } = new XRSummary();
 
         public event PrintEventHandler BeforePrint;
@@ -249,9 +230,6 @@ namespace DevExpress.XtraReports.UI {
         public event PrintOnPageEventHandler PrintOnPage;
         public event PreviewMouseEventHandler PreviewClick;
         public event PreviewMouseEventHandler PreviewDoubleClick;
-        public event PreviewMouseEventHandler PreviewMouseMove;
-        public event EventHandler TextChanged;
-        public event EventHandler ParentChanged;
 
         /// <summary>Raises the event, then runs the report method that the script slot names (unless that method already handled it).</summary>
         protected void RaiseScript(Delegate handler, string method, object e) {
@@ -267,12 +245,11 @@ namespace DevExpress.XtraReports.UI {
         protected internal virtual void OnAfterPrint(EventArgs e) { RaiseScript(AfterPrint, Scripts.OnAfterPrint, e); }
         protected internal virtual void OnPrintOnPage(PrintOnPageEventArgs e) { RaiseScript(PrintOnPage, Scripts.OnPrintOnPage, e); }
         protected internal virtual void OnPreviewClick(PreviewMouseEventArgs e) { RaiseScript(PreviewClick, Scripts.OnPreviewClick, e); }
-        protected internal virtual void OnPreviewDoubleClick(PreviewMouseEventArgs e) { RaiseScript(PreviewDoubleClick, Scripts.OnPreviewDoubleClick, e); }
+        protected internal virtual void OnPreviewDoubleClick(PreviewMouseEventArgs e) { RaiseScript(PreviewDoubleClick, null, e); }
+        internal bool HasPrintOnPage => PrintOnPage != null || !string.IsNullOrEmpty(Scripts.OnPrintOnPage);
         internal bool HasPreviewHandlers => PreviewClick != null || PreviewDoubleClick != null || !string.IsNullOrEmpty(Scripts.OnPreviewClick);
 
         public IEnumerable<XRControl> AllControls() { foreach (XRControl c in Controls) { yield return c; foreach (var d in c.AllControls()) yield return d; } }
-        public T FindControl<T>(string name) where T : XRControl => AllControls().OfType<T>().FirstOrDefault(c => c.Name == name);
-        public XRControl FindControl(string name, bool ignoreCase) => AllControls().FirstOrDefault(c => string.Equals(c.Name, name, ignoreCase ? StringComparison.OrdinalIgnoreCase : StringComparison.Ordinal));
         public void BeginInit() { }
         public void EndInit() { }
 
@@ -304,16 +281,12 @@ namespace DevExpress.XtraReports.UI {
 
     public partial class XRLabel : XRControl {
         public XRLabel() { CanGrow = true; }
-        public bool KeepTogetherLabel { get; set; }
         public string TextFormatString { get; set; } = "";
-        public string NullValueText { get; set; } = "";
-        public int LinesCount => Text.Split('\n').Length;
         internal override string PrintText(ReportRun run) => Text;
     }
 
     public partial class XRTableCell : XRLabel {
         public double Weight { get; set; } = 1;
-        public int RowSpan { get; set; } = 1;
         public XRTableRow Row => Parent as XRTableRow;
     }
 
@@ -354,9 +327,6 @@ namespace DevExpress.XtraReports.UI {
         public XRTableRowCollection Rows { get; }
         public void BeginInit() { }
         public void EndInit() { }
-        public void AdjustSize() { }
-        public void BeginInitInternal() { }
-        public XRTableRow InsertRowBelow(XRTableRow row) { var r = new XRTableRow(); ((IList)Controls).Insert(Controls.IndexOf(row) + 1, r); return r; }
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) {
             var rows = Controls.Cast<XRControl>().OfType<XRTableRow>().ToList();
             double tw = rows.Sum(r => r.Weight); if (tw <= 0) tw = 1;
@@ -424,35 +394,25 @@ namespace DevExpress.XtraReports.UI {
 
     public partial class XRPictureBox : XRControl {
         public Image Image { get; set; }
-        public string ImageUrl { get; set; } = "";
         public ImageSizeMode Sizing { get; set; } = ImageSizeMode.Normal;
-        public ImageAlignment ImageAlignment { get; set; }
         internal override string PrintText(ReportRun run) => null;
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) {
             var img = Image;
-            if (img == null && !string.IsNullOrEmpty(ImageUrl) && System.IO.File.Exists(ImageUrl)) try { img = Image.FromFile(ImageUrl); } catch { }
             var b = new RectangleF(x + LeftF, y + TopF, WidthF, HeightF);
             if (img != null && Sizing == ImageSizeMode.AutoSize) b.Size = new SizeF(img.Width * 100f / img.HorizontalResolution, img.Height * 100f / img.VerticalResolution);
             var it = run.Item(this, b); it.Image = img; it.Sizing = Sizing; items.Add(it);
             return 0;
         }
     }
-    public enum ImageAlignment { Default, TopLeft, TopCenter, TopRight, MiddleLeft, MiddleCenter, MiddleRight, BottomLeft, BottomCenter, BottomRight }
 
     public partial class XRLine : XRControl {
         public System.Drawing.Drawing2D.DashStyle LineStyle { get; set; } = System.Drawing.Drawing2D.DashStyle.Solid;
         public int LineWidth { get; set; } = 1;
-        public LineDirection LineDirection { get; set; } = LineDirection.Horizontal;
         internal override string PrintText(ReportRun run) => null;
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) {
             var b = new RectangleF(x + LeftF, y + TopF, WidthF, HeightF);
             var it = new PageItem { IsLine = true, Source = this, ForeColor = ForeColor, LineWidth = LineWidth, Bounds = b };
-            switch (LineDirection) {
-                case LineDirection.Vertical: it.LineStart = new PointF(b.Left + b.Width / 2, b.Top); it.LineEnd = new PointF(b.Left + b.Width / 2, b.Bottom); break;
-                case LineDirection.Slant: it.LineStart = new PointF(b.Left, b.Bottom); it.LineEnd = new PointF(b.Right, b.Top); break;
-                case LineDirection.BackSlant: it.LineStart = new PointF(b.Left, b.Top); it.LineEnd = new PointF(b.Right, b.Bottom); break;
-                default: it.LineStart = new PointF(b.Left, b.Top + b.Height / 2); it.LineEnd = new PointF(b.Right, b.Top + b.Height / 2); break;
-            }
+            it.LineStart = new PointF(b.Left, b.Top + b.Height / 2); it.LineEnd = new PointF(b.Right, b.Top + b.Height / 2);
             items.Add(it);
             return 0;
         }
@@ -467,55 +427,31 @@ namespace DevExpress.XtraReports.UI {
     }
     public partial class XRCheckBox : XRControl {
         public bool Checked { get; set; }
-        public CheckState CheckState { get => Checked ? CheckState.Checked : CheckState.Unchecked; set => Checked = value == CheckState.Checked; }
         internal override string PrintText(ReportRun run) => (Checked ? "[X] " : "[  ] ") + Text;
     }
-    public enum CheckState { Unchecked, Checked, Indeterminate }
 
     /// <summary>Rich text: printed as its plain text.</summary>
     public partial class XRRichText : XRLabel {
         string rtf = "";
         public string Rtf { get => rtf; set { rtf = value ?? ""; base.Text = PlainText(rtf); } }
         public string SerializableRtfString { get => Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(rtf)); set { try { Rtf = System.Text.Encoding.UTF8.GetString(Convert.FromBase64String(value)); } catch (FormatException) { Rtf = value; } } }
-        public void LoadFile(string path) { Rtf = System.IO.File.ReadAllText(path); }
-        public void LoadFile(System.IO.Stream s, XRRichTextStreamType type) { using (var r = new System.IO.StreamReader(s)) { var t = r.ReadToEnd(); if (type == XRRichTextStreamType.RtfText) Rtf = t; else Text = t; } }
-        public void SaveFile(string path) { System.IO.File.WriteAllText(path, rtf); }
         static string PlainText(string rtf) {
             if (!rtf.TrimStart().StartsWith("{\\rtf")) return rtf;
             using (var box = new System.Windows.Forms.RichTextBox()) { try { box.Rtf = rtf; return box.Text; } catch { return rtf; } }
         }
     }
-    public enum XRRichTextStreamType { RtfText, PlainText, HtmlText, XmlText }
 
     /// <summary>Runs its own report for the current row of the parent report and places that report's bands here.</summary>
     public partial class XRSubreport : XRControl {
         public XtraReport ReportSource { get; set; }
-        public string ReportSourceUrl { get; set; } = "";
         public int Id { get; set; }
-        public bool GenerateOwnPages { get; set; }
-        public ParameterBindingCollection ParameterBindings { get; } = new ParameterBindingCollection();
-        public event PrintEventHandler BeforePrintSubreport;
         internal override string PrintText(ReportRun run) => null;
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) {
             if (ReportSource == null) return 0;
-            foreach (var pb in ParameterBindings) {
-                var p = ReportSource.Parameters[pb.ParameterName];
-                if (p != null) p.Value = pb.Parameter != null ? pb.Parameter.Value : run.Value(pb.DataMember);
-            }
             float h = ReportSource.RenderInto(items, x + LeftF, y + TopF);
             return Math.Max(0, h - HeightF);
         }
     }
-    public partial class ParameterBinding {
-        public ParameterBinding() { }
-        public ParameterBinding(string parameterName, object dataSource, string dataMember) { ParameterName = parameterName; DataSource = dataSource; DataMember = dataMember; }
-        public ParameterBinding(string parameterName, Parameters.Parameter parameter) { ParameterName = parameterName; Parameter = parameter; }
-        public string ParameterName { get; set; }
-        public object DataSource { get; set; }
-        public string DataMember { get; set; }
-        public Parameters.Parameter Parameter { get; set; }
-    }
-    public partial class ParameterBindingCollection : List<ParameterBinding> { }
 
     // ---------------- bands ----------------
     public partial class Band : XRControl {
@@ -523,8 +459,6 @@ namespace DevExpress.XtraReports.UI {
         public PageBreak PageBreak { get; set; } = PageBreak.None;
         public override float HeightF { get; set; } = 100f;
         public override SizeF SizeF { get => new SizeF(0, HeightF); set => HeightF = value.Height; }
-        public bool KeepTogetherWithDetailReports { get; set; }
-        public SubBandCollection SubBands { get; } = new SubBandCollection();
         public virtual int Level { get; set; }
         /// <summary>Lays the band's controls out with their top at y; returns the band's printed height.</summary>
         internal float RenderBand(ReportRun run, List<PageItem> items, float x, float y) {
@@ -544,12 +478,10 @@ namespace DevExpress.XtraReports.UI {
         }
         internal override float Render(ReportRun run, List<PageItem> items, float x, float y) => RenderBand(run, items, x, y) - HeightF;
     }
-    public partial class SubBand : Band { public override BandKind BandKind => BandKind.SubBand; }
-    public partial class SubBandCollection : List<SubBand> { }
     public partial class TopMarginBand : Band { public override BandKind BandKind => BandKind.TopMargin; }
     public partial class BottomMarginBand : Band { public override BandKind BandKind => BandKind.BottomMargin; }
     public partial class ReportHeaderBand : Band { public override BandKind BandKind => BandKind.ReportHeader; }
-    public partial class ReportFooterBand : Band { public override BandKind BandKind => BandKind.ReportFooter; public bool PrintAtBottom { get; set; } }
+    public partial class ReportFooterBand : Band { public override BandKind BandKind => BandKind.ReportFooter; }
     public partial class PageBand : Band { public PrintOnPages PrintOn { get; set; } = PrintOnPages.AllPages; }
     public partial class PageHeaderBand : PageBand { public override BandKind BandKind => BandKind.PageHeader; }
     public partial class PageFooterBand : PageBand { public override BandKind BandKind => BandKind.PageFooter; }
@@ -572,15 +504,10 @@ namespace DevExpress.XtraReports.UI {
         public override BandKind BandKind => BandKind.GroupHeader;
         public GroupFieldCollection GroupFields { get; } = new GroupFieldCollection();
         public GroupUnion GroupUnion { get; set; }
-        public SortingSummary SortingSummary { get; } = new SortingSummary();
     }
-    public partial class SortingSummary { public bool Enabled { get; set; } public string FieldName { get; set; } }
     public partial class GroupFooterBand : GroupBand {
         public override BandKind BandKind => BandKind.GroupFooter;
-        public GroupFooterUnion GroupUnion { get; set; }
-        public bool PrintAtBottom { get; set; }
     }
-    public enum GroupFooterUnion { None, WithLastDetail }
     public partial class MultiColumn {
         public MultiColumnMode Mode { get; set; } = MultiColumnMode.None;
         public int ColumnCount { get; set; } = 1;
@@ -592,7 +519,6 @@ namespace DevExpress.XtraReports.UI {
         public override BandKind BandKind => BandKind.Detail;
         public GroupFieldCollection SortFields { get; } = new GroupFieldCollection();
         public MultiColumn MultiColumn { get; } = new MultiColumn();
-        public bool KeepTogetherWithDetailReports2 { get; set; }
     }
 
     public partial class BandCollection : CollectionBase {

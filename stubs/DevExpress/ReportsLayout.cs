@@ -15,9 +15,9 @@ namespace DevExpress.XtraReports.UI {
         static readonly string[] props = {
             "Name", "Text", "Tag", "Visible", "LeftF", "TopF", "WidthF", "HeightF", "Font", "ForeColor", "BackColor", "BorderColor", "Borders", "BorderWidth",
             "TextAlignment", "Multiline", "WordWrap", "CanGrow", "CanShrink", "KeepTogether", "Weight", "PageInfo", "Format", "TextFormatString", "Sizing",
-            "ImageUrl", "LineWidth", "LineDirection", "LineStyle", "PageBreak", "Level", "RepeatEveryPage", "PrintOn", "Checked", "Rtf", "NavigateUrl", "AnchorVertical"
+            "LineWidth", "LineStyle", "PageBreak", "Level", "RepeatEveryPage", "PrintOn", "Checked", "Rtf", "AnchorVertical"
         };
-        static readonly string[] reportProps = { "Name", "DisplayName", "PaperKind", "Landscape", "PageWidth", "PageHeight", "ReportUnit", "DataMember", "FilterString", "RequestParameters", "ScriptsSource", "Version", "PrinterName" };
+        static readonly string[] reportProps = { "Name", "PaperKind", "Landscape", "PageWidth", "PageHeight", "ReportUnit", "DataMember", "RequestParameters", "ScriptsSource", "Version", "PrinterName" };
         static string Str(object v) => v is Font || v is Color ? TypeDescriptor.GetConverter(v).ConvertToInvariantString(v) : Convert.ToString(v, CultureInfo.InvariantCulture);
         static object Parse(string s, Type t) {
             if (t == typeof(string)) return s;
@@ -68,7 +68,6 @@ namespace DevExpress.XtraReports.UI {
             if (c is GroupHeaderBand gh) foreach (GroupField f in gh.GroupFields) x.Add(new XElement("GroupField", new XAttribute("FieldName", f.FieldName), new XAttribute("SortOrder", f.SortOrder)));
             if (c is DetailBand db) foreach (GroupField f in db.SortFields) x.Add(new XElement("SortField", new XAttribute("FieldName", f.FieldName), new XAttribute("SortOrder", f.SortOrder)));
             if (c is XRSubreport sr && sr.ReportSource != null) { var ms = new MemoryStream(); sr.ReportSource.SaveLayout(ms); x.Add(new XElement("ReportSource", XElement.Parse(System.Text.Encoding.UTF8.GetString(ms.ToArray()).TrimStart('\uFEFF')))); }
-            if (c is DetailReportBand dr) foreach (Band b in dr.Bands) x.Add(Control(b));
             foreach (XRControl ch in c.Controls) x.Add(Control(ch));
             return x;
         }
@@ -100,7 +99,6 @@ namespace DevExpress.XtraReports.UI {
             foreach (var g in x.Elements("SortField")) ((DetailBand)c).SortFields.Add(new GroupField((string)g.Attribute("FieldName"), (XRColumnSortOrder)Enum.Parse(typeof(XRColumnSortOrder), (string)g.Attribute("SortOrder"))));
             var rs = x.Element("ReportSource");
             if (rs != null && c is XRSubreport sr) { sr.ReportSource = new XtraReport(); Load(sr.ReportSource, rs.Elements().First()); }
-            if (c is DetailReportBand dr) foreach (var b in x.Elements("Band")) dr.Bands.Add((Band)Make(b));
             foreach (var ch in x.Elements("Control")) c.Controls.Add(Make(ch));
             return c;
         }

@@ -17,24 +17,14 @@ namespace DevExpress.XtraReports.UI {
         public CalculatedField() { }
         public CalculatedField(object dataSource, string dataMember) { DataSource = dataSource; DataMember = dataMember; }
         public string Name { get; set; } = "";
-        public string DisplayName { get; set; } = "";
         public string Expression { get; set; } = "";
         public string DataMember { get; set; } = "";
         public object DataSource { get; set; }
         public FieldType FieldType { get; set; } = FieldType.None;
-        public event GetValueEventHandler GetValue;
         internal object Evaluate(ReportRun run, object row) {
             object v = string.IsNullOrEmpty(Expression) ? null : new ExpressionEvaluator(run, row).Evaluate(Expression);
-            if (GetValue != null) { var e = new GetValueEventArgs(row, v); GetValue(this, e); v = e.Value; }
             return v;
         }
-    }
-    public delegate void GetValueEventHandler(object sender, GetValueEventArgs e);
-    public partial class GetValueEventArgs : EventArgs {
-        public GetValueEventArgs(object row, object value) { Row = row; Value = value; }
-        public object Row { get; }
-        public object Value { get; set; }
-        public object GetColumnValue(string name) => ReportRun.ColumnOf(Row, name);
     }
     public partial class CalculatedFieldCollection : CollectionBase {
         public CalculatedField this[int i] => (CalculatedField)List[i];
@@ -45,28 +35,10 @@ namespace DevExpress.XtraReports.UI {
     }
     public partial class ReportPrintOptions {
         public int DetailCountOnEmptyDataSource { get; set; } = 1;
-        public int DetailCount { get; set; }
-        public bool PrintOnEmptyDataSource { get; set; } = true;
     }
     public partial class DefaultPrinterSettingsUsing {
         public bool UsePaperKind { get; set; }
-        public bool UseLandscape { get; set; }
-        public bool UseMargins { get; set; }
     }
-    public partial class XRControlStyle : Component {
-        public string Name { get; set; } = "";
-        public Font Font { get; set; }
-        public Color ForeColor { get; set; } = Color.Empty;
-        public Color BackColor { get; set; } = Color.Empty;
-        public BorderSide Borders { get; set; }
-        public PaddingInfo Padding { get; set; }
-        public TextAlignment TextAlignment { get; set; }
-    }
-    public partial class XRControlStyleSheet : List<XRControlStyle> {
-        public XRControlStyle this[string name] => this.FirstOrDefault(s => s.Name == name);
-        public void AddRange(XRControlStyle[] s) { base.AddRange(s); }
-    }
-
     /// <summary>Base of a report and of a detail report band: data source and bands.</summary>
     public partial class XtraReportBase : Band {
         public XtraReportBase() { Bands = new BandCollection(this); }
@@ -74,14 +46,11 @@ namespace DevExpress.XtraReports.UI {
         public object DataSource { get; set; }
         public string DataMember { get; set; } = "";
         public object DataAdapter { get; set; }
-        public string FilterString { get; set; } = "";
         public ReportPrintOptions ReportPrintOptions { get; } = new ReportPrintOptions();
         internal ReportRun CurrentRun;
         public object GetCurrentColumnValue(string columnName) => CurrentRun != null ? CurrentRun.Value(columnName) : ReportRun.ColumnOf(GetRows().FirstOrDefault(), columnName);
-        public T GetCurrentColumnValue<T>(string columnName) { var v = GetCurrentColumnValue(columnName); return v == null || v is DBNull ? default(T) : (T)Convert.ChangeType(v, typeof(T)); }
         public object GetCurrentRow() => CurrentRun?.Row;
         public object GetNextColumnValue(string columnName) => CurrentRun?.Neighbour(1, columnName);
-        public object GetPreviousColumnValue(string columnName) => CurrentRun?.Neighbour(-1, columnName);
         public int CurrentRowIndex => CurrentRun?.RowIndex ?? -1;
         public int RowCount => GetRows().Count;
         public override float HeightF { get => 0; set { } }
@@ -112,19 +81,15 @@ namespace DevExpress.XtraReports.UI {
             }
             if (src is IListSource ls && !(src is DataTable)) src = ls.GetList();
             if (src is DataTable dt) src = new DataView(dt);
-            if (src is DataView dv && !string.IsNullOrEmpty(FilterString)) { try { dv = new DataView(dv.Table, FilterString.Replace("==", "=").Replace("[", "").Replace("]", ""), dv.Sort, DataViewRowState.CurrentRows); src = dv; } catch { } }
             if (src == null || src is string) return new List<object>();
             if (src is IEnumerable en) return en.Cast<object>().ToList();
             return new List<object> { src };
         }
     }
 
-    public partial class DetailReportBand : XtraReportBase {
-        public override BandKind BandKind => BandKind.DetailReport;
-    }
 
     /// <summary>A report: bands of XR controls bound to a data source, laid out on pages.</summary>
-    public partial class XtraReport : XtraReportBase, ISupportInitialize, IComponent {
+    public partial class XtraReport : XtraReportBase, ISupportInitialize {
         public XtraReport() {
             PrintingSystem = new PrintingSystem();
             // page settings changed in the preview lay the report out again, unless other reports' pages were appended to it
@@ -136,31 +101,23 @@ namespace DevExpress.XtraReports.UI {
         public ParameterCollection Parameters { get; } = new ParameterCollection();
         public CalculatedFieldCollection CalculatedFields { get; } = new CalculatedFieldCollection();
         public FormattingRuleSheet FormattingRuleSheet { get; } = new FormattingRuleSheet();
-        public XRControlStyleSheet StyleSheet { get; } = new XRControlStyleSheet();
-        public XRControlStyleSheet Styles => StyleSheet;
         public bool RequestParameters { get; set; } = true;
-        public string DisplayName { get; set; } = "";
         public string Version { get; set; } = "";
         public string ScriptsSource { get; set; } = "";
-        public string ScriptReferencesString { get; set; } = "";
         public ScriptLanguage ScriptLanguage { get; set; } = ScriptLanguage.CSharp;
         public float SnapGridSize { get; set; } = 12.5f;
-        public bool SnapToGrid { get; set; }
-        public bool DrawGrid { get; set; }
         public bool ShowPrintMarginsWarning { get; set; } = true;
         public bool ShowPrintStatusDialog { get; set; } = true;
-        public bool ShowPreviewMarginLines { get; set; } = true;
         public string PrinterName { get => PrintingSystem.PageSettings.PrinterName; set => PrintingSystem.PageSettings.PrinterName = value ?? ""; }
         public DefaultPrinterSettingsUsing DefaultPrinterSettingsUsing { get; } = new DefaultPrinterSettingsUsing();
         public Watermark Watermark { get; } = new Watermark();
         public List<Page> Pages => PrintingSystem.Pages;
         ReportUnit unit = ReportUnit.HundredthsOfAnInch;
         public ReportUnit ReportUnit { get => unit; set { unit = value; Dpi = value == ReportUnit.TenthsOfAMillimeter ? 254f : value == ReportUnit.Pixels ? 96f : 100f; } }
-        public Margins Margins { get; set; } = new Margins(100, 100, 100, 100);
+        public Margins Margins { get => PrintingSystem.PageSettings.Margins; set => PrintingSystem.PageSettings.Margins = value; }
         bool landscape; PaperKind paperKind = PaperKind.Letter; int pageWidth = 850, pageHeight = 1100;
         public bool Landscape { get => landscape; set { landscape = value; PrintingSystem.PageSettings.SetQuiet(value, paperKind); } }
         public PaperKind PaperKind { get => paperKind; set { paperKind = value; PrintingSystem.PageSettings.SetQuiet(landscape, value); } }
-        public string PaperName { get; set; } = "";
         public int PageWidth { get => paperKind == PaperKind.Custom ? pageWidth : (int)(PrintingSystemBase.PaperSizeOf(paperKind, landscape).Width * Dpi / 100f); set => pageWidth = value; }
         public int PageHeight { get => paperKind == PaperKind.Custom ? pageHeight : (int)(PrintingSystemBase.PaperSizeOf(paperKind, landscape).Height * Dpi / 100f); set => pageHeight = value; }
         public Size PageSize { get => new Size(PageWidth, PageHeight); set { PageWidth = value.Width; PageHeight = value.Height; } }
@@ -168,7 +125,6 @@ namespace DevExpress.XtraReports.UI {
 
         public event ParametersRequestEventHandler ParametersRequestBeforeShow;
         public event ParametersRequestEventHandler ParametersRequestSubmit;
-        public event ParametersRequestEventHandler ParametersRequestValueChanged;
         public event EventHandler DataSourceDemanded;
 
         internal void OnDataSourceDemanded() { RaiseScript(DataSourceDemanded, Scripts.OnDataSourceDemanded, EventArgs.Empty); }
@@ -221,10 +177,10 @@ namespace DevExpress.XtraReports.UI {
                 do {
                     rebuildAfter = false;
                     var ps = PrintingSystem;
-                    ps.Document.Name = string.IsNullOrEmpty(DisplayName) ? Name : DisplayName;
+                    ps.Document.Name = Name;
                     if (ps.Watermark.Text == "" && ps.Watermark.Image == null) ps.Watermark.CopyFrom(Watermark);
                     ps.Pages.Clear();
-                    landscape = ps.PageSettings.Landscape; paperKind = ps.PageSettings.PaperKind;
+                    landscape = ps.PageSettings.Landscape; paperKind = ps.PageSettings.PaperKind; ps.PageSettings.MarginUnits = Dpi / 100f;
                     var run = new ReportRun(this);
                     ps.Pages.AddRange(run.Build());
                     built = true; ownPages = ps.Pages.Count;
@@ -266,9 +222,6 @@ namespace DevExpress.XtraReports.UI {
         public void SaveLayout(System.IO.Stream stream) { ReportLayout.Save(this, stream); }
         public void LoadLayout(string fileName) { using (var f = System.IO.File.OpenRead(fileName)) LoadLayout(f); }
         public void LoadLayout(System.IO.Stream stream) { ReportLayout.Load(this, stream); built = false; }
-        public static XtraReport FromFile(string path, bool loadState) { var r = new XtraReport(); r.LoadLayout(path); return r; }
-        public void ShowDesigner() { var f = new UserDesigner.XRDesignForm(); f.OpenReport(this); f.Show(); }
-        public void ShowDesignerDialog() { var f = new UserDesigner.XRDesignForm(); f.OpenReport(this); f.ShowDialog(); }
     }
 
     /// <summary>One run of a report over its data: events, bindings, summaries, groups and pages.</summary>
@@ -364,13 +317,6 @@ namespace DevExpress.XtraReports.UI {
             }
             foreach (var eb in c.ExpressionBindings.Where(e => e.EventName == "BeforePrint"))
                 SetProperty(c, eb.PropertyName, new ExpressionEvaluator(this, Row).Evaluate(eb.Expression), "");
-            foreach (var rule in c.FormattingRules)
-                if (!string.IsNullOrEmpty(rule.Condition) && ExpressionEvaluator.Truth(new ExpressionEvaluator(this, Row).Evaluate(rule.Condition))) {
-                    if (rule.Formatting.Visible.HasValue) c.Visible = rule.Formatting.Visible.Value;
-                    if (rule.Formatting.ForeColor != Color.Empty) c.ForeColor = rule.Formatting.ForeColor;
-                    if (rule.Formatting.BackColor != Color.Empty) c.BackColor = rule.Formatting.BackColor;
-                    if (rule.Formatting.Font != null) c.Font = rule.Formatting.Font;
-                }
         }
         public void After(XRControl c) { c.OnAfterPrint(EventArgs.Empty); }
         static void SetProperty(XRControl c, string prop, object v, string format) {
@@ -541,7 +487,6 @@ namespace DevExpress.XtraReports.UI {
                 foreach (var r in rows) {
                     Row = r; RowIndex = allRows.IndexOf(r);
                     Flow(detail);
-                    foreach (var dr in report.Bands.Cast<Band>().OfType<DetailReportBand>()) RunDetailReport(dr);
                 }
                 return;
             }
@@ -566,26 +511,6 @@ namespace DevExpress.XtraReports.UI {
                 Flow(footer);
                 groupDepthLevel = saved;
             }
-        }
-        void RunDetailReport(DetailReportBand dr) {
-            var sub = new ReportRun(dr) { page = page, pages = pages, y = y, limit = limit, contentTop = contentTop, pageW = pageW, pageH = pageH, scale = scale };
-            var parentRow = Row;
-            // a detail report over a relation of the current row, else over its own data source
-            if (parentRow is DataRowView drv && !string.IsNullOrEmpty(dr.DataMember) && dr.DataMember.Contains(".")) {
-                var rel = dr.DataMember.Substring(dr.DataMember.LastIndexOf('.') + 1);
-                if (drv.Row.Table.ChildRelations.Contains(rel)) sub.allRows = drv.CreateChildView(rel).Cast<object>().ToList();
-            } else sub.allRows = dr.GetRows();
-            sub.allRows = sub.SortRows(sub.allRows);
-            dr.CurrentRun = sub;
-            Flow2(sub, dr);
-            sub.RestoreTemplates();
-            dr.CurrentRun = null;
-            page = sub.page; y = sub.y;
-        }
-        void Flow2(ReportRun sub, DetailReportBand dr) {
-            sub.Flow(dr.Bands[BandKind.ReportHeader]);
-            sub.Walk(sub.Headers(), 0, sub.allRows);
-            sub.Flow(dr.Bands[BandKind.ReportFooter]);
         }
 
         /// <summary>Runs the report over its rows and returns the laid-out pages.</summary>
@@ -615,7 +540,7 @@ namespace DevExpress.XtraReports.UI {
                 return pages;
             } finally { report.CurrentRun = null; RestoreTemplates(); }
         }
-        static IEnumerable<XRControl> AllWithPrintOnPage(XtraReportBase r) => r.Bands.Cast<Band>().SelectMany(b => new XRControl[] { b }.Concat(b.AllControls())).Where(c => !string.IsNullOrEmpty(c.Scripts.OnPrintOnPage));
+        static IEnumerable<XRControl> AllWithPrintOnPage(XtraReportBase r) => r.Bands.Cast<Band>().SelectMany(b => new XRControl[] { b }.Concat(b.AllControls())).Where(c => c.HasPrintOnPage);
         /// <summary>Lays the report's header, rows and footer out one under the other at (x, y): the body of a subreport.</summary>
         public float BuildInline(List<PageItem> items, float x, float y0) {
             report.CurrentRun = this;
