@@ -373,7 +373,7 @@ Partial Module common
             rs.Close()
             ' A row whose value has been set to this text is a request to close; the row is
             ' removed and the program exits.
-            If sCode = "Closing LanreLix ..." Then
+            If sCode = "Closing PetAdmin ..." Then
                 fn_sql_write_connection("delete from tblsystem where sys_description = '" & Replace(gPAName, "'", "''") & "'")
                 Application.Exit()
             Else

@@ -280,7 +280,7 @@ Partial Public Class frmXPreferences
     ''' Object, so every item read back needs a cast or conversion to its real type.
     ''' </summary>
     Private arReports As ArrayList
-    Private arFuncKeys As ArrayList
+    Private arFuncKeys As New ArrayList
 
     ''' <summary>
     ''' Unassigned strings start as Nothing. VB's = operator treats Nothing and "" as equal, but
