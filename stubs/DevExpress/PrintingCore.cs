@@ -300,6 +300,13 @@ namespace DevExpress.XtraPrinting {
                 case PrintingSystemCommand.Print: PrintDialog(); return;
                 case PrintingSystemCommand.PrintDirect: Print(PageSettings.PrinterName); return;
                 case PrintingSystemCommand.PageSetup: PageSetup(); return;
+                case PrintingSystemCommand.Watermark: {
+                        var text = Microsoft.VisualBasic.Interaction.InputBox("Watermark text (empty for none):", "Watermark", Watermark.Text);
+                        Watermark.Text = text; OnDocumentChanged(); return;
+                    }
+                case PrintingSystemCommand.PageBackground: case PrintingSystemCommand.FillBackground:
+                    using (var d = new ColorDialog { Color = Graph.PageBackColor }) if (d.ShowDialog() == DialogResult.OK) { Graph.PageBackColor = d.Color; OnDocumentChanged(); }
+                    return;
                 case PrintingSystemCommand.ExportPdf: case PrintingSystemCommand.SendPdf: ext = "pdf"; break;
                 case PrintingSystemCommand.ExportHtm: ext = "html"; break;
                 case PrintingSystemCommand.ExportMht: case PrintingSystemCommand.SendMht: ext = "mht"; break;
