@@ -685,7 +685,7 @@ Partial Public Class frmXMainFiling
         radRunView.EditValue = "Counts"
     End Sub
 
-    Private Sub cmbDailySpan_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbDailySpan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDailySpan.SelectedIndexChanged
         ' Passes the current top row so the view keeps its scroll position.
         pr_populate_daily_view(viewDaily.TopRowIndex)
     End Sub

@@ -7,7 +7,7 @@ Partial Public Class frmXMainFiling
     ''' Every value is written under a section named after this form, so renaming the form leaves
     ''' older saved settings in a section that is no longer written.
     ''' </summary>
-    Private Sub frmXMainFiling_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmXMainFiling_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Checkbox states are stored as "Y" when checked and as an empty string otherwise.
         inifile.pr_ini_write(Name, "chkCheckedOut", IIf(mnuDailyOptionsShowCheckedOut.Checked, "Y", ""))
         inifile.pr_ini_write(Name, "chkTimes", IIf(mnuDailyOptionsInOutTimes.Checked, "Y", ""))
@@ -92,6 +92,44 @@ Partial Public Class frmXMainFiling
         inifile.pr_save_grid(Me, viewPayments, "")
         inifile.pr_save_grid(Me, viewPets, "")
         inifile.pr_save_grid(Me, viewVets, "")
+    End Sub
+
+    'reads back what FormClosing wrote, creates the lists and fills the combos, then loads the selected tab
+    Private Sub frmXMainFiling_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim dr As OleDb.OleDbDataReader
+        arRecords = New ArrayList : arSearch = New ArrayList : arDailyViewRecs = New ArrayList : arDailyClosed = New ArrayList : arEmpty = New ArrayList : addr_labels = New ArrayList
+        arBookingsFields = New ArrayList : arCustomersFields = New ArrayList : arPetsFields = New ArrayList : arInvoicesFields = New ArrayList : arAdhocsFields = New ArrayList
+        arPmtsFields = New ArrayList : arVetsFields = New ArrayList : arAddrFields = New ArrayList : arInsurerFields = New ArrayList
+        mnuDailyOptionsShowCheckedOut.Checked = inifile.fn_ini_read(Name, "chkCheckedOut") = "Y"
+        mnuDailyOptionsInOutTimes.Checked = inifile.fn_ini_read(Name, "chkTimes") = "Y"
+        mnuDailyOptionsCustomerNameFirst.Checked = inifile.fn_ini_read(Name, "chkCustomerName") = "Y"
+        mnuDailyOptionsMergeCells.Checked = inifile.fn_ini_read(Name, "chkMergeCells") = "Y"
+        btnBookings.Checked = inifile.fn_ini_read(Name, "btnBookings") <> "" : btnConfirmed.Checked = inifile.fn_ini_read(Name, "btnConfirmed") <> "" : btnCancelled.Checked = inifile.fn_ini_read(Name, "btnCancelled") <> ""
+        btnNoShow.Checked = inifile.fn_ini_read(Name, "btnNoShow") <> "" : btnProvisional.Checked = inifile.fn_ini_read(Name, "btnProvisional") <> "" : btnStandBy.Checked = inifile.fn_ini_read(Name, "btnStandBy") <> "" : btnOnline.Checked = inifile.fn_ini_read(Name, "btnOnline") <> ""
+        sBookingsSearch = inifile.fn_ini_read(Name, "bookingsSearch") : sBookingsFieldName = inifile.fn_ini_read(Name, "bookingsFieldName") : sBookingsSearchOption = inifile.fn_ini_read(Name, "bookingsSearchOption")
+        sCustomersSearch = inifile.fn_ini_read(Name, "customersSearch") : sCustomersFieldName = inifile.fn_ini_read(Name, "customersFieldName") : sCustomersSearchOption = inifile.fn_ini_read(Name, "customersSearchOption")
+        sPetsSearch = inifile.fn_ini_read(Name, "petsSearch") : sPetsFieldName = inifile.fn_ini_read(Name, "petsFieldName") : sPetsSearchOption = inifile.fn_ini_read(Name, "petsSearchOption")
+        sInvoicesSearch = inifile.fn_ini_read(Name, "invoicesSearch") : sInvoicesFieldName = inifile.fn_ini_read(Name, "invoicesFieldName") : sInvoicesSearchOption = inifile.fn_ini_read(Name, "invoicesSearchOption")
+        sAdhocsSearch = inifile.fn_ini_read(Name, "adhocsSearch") : sAdhocsFieldName = inifile.fn_ini_read(Name, "adhocsFieldName") : sAdhocsSearchOption = inifile.fn_ini_read(Name, "adhocsSearchOption")
+        sPmtsSearch = inifile.fn_ini_read(Name, "pmtsSearch") : sPmtsFieldName = inifile.fn_ini_read(Name, "pmtsFieldName") : sPmtsSearchOption = inifile.fn_ini_read(Name, "pmtsSearchOption")
+        sVetsSearch = inifile.fn_ini_read(Name, "vetsSearch") : sVetsFieldName = inifile.fn_ini_read(Name, "vetsFieldName") : sVetsSearchOption = inifile.fn_ini_read(Name, "vetsSearchOption")
+        sAddrSearch = inifile.fn_ini_read(Name, "addrSearch") : sAddrFieldName = inifile.fn_ini_read(Name, "addrFieldName") : sAddrSearchOption = inifile.fn_ini_read(Name, "addrSearchOption")
+        sInsurerSearch = inifile.fn_ini_read(Name, "insurerSearch") : sInsurerFieldName = inifile.fn_ini_read(Name, "insurerFieldName") : sInsurerSearchOption = inifile.fn_ini_read(Name, "insurerSearchOption")
+        pr_Xcombo_bk_type(cmbBookingsType) : pr_Xcombo_bk_type(cmbInvoicesType)
+        cmbBookingsShow.SelectedIndex = 0 : cmbInvoicesShow.SelectedIndex = 0
+        cmbDailyViewAnimal.Properties.Items.Clear()
+        dr = fn_select("select spec_no, spec_desc from tblspecies order by spec_desc")
+        Do While dr.Read
+            cmbDailyViewAnimal.Properties.Items.Add(New comboPair(dr("spec_no"), CStr(dr("spec_desc"))))
+        Loop
+        dr.Close()
+        pr_set_combo_description(cmbDailyViewAnimal, inifile.fn_ini_read(Name, "cmbDailyViewAnimal"), 0)
+        cmbDailySpan.SelectedItem = IIf(inifile.fn_ini_read(Name, "runViewSpan") = "", "1 week", inifile.fn_ini_read(Name, "runViewSpan"))
+        radRunView.EditValue = IIf(inifile.fn_ini_read(Name, "viewAllocs") = "Counts", "Counts", "Allocations")
+        dtpDailyView.DateTime = Date.Today
+        inifile.pr_load_grid(Me, viewBookings, "") : inifile.pr_load_grid(Me, viewCustomers, "") : inifile.pr_load_grid(Me, viewPets, "") : inifile.pr_load_grid(Me, viewInvoices, "") : inifile.pr_load_grid(Me, viewAdhocs, "")
+        inifile.pr_load_grid(Me, viewPayments, "") : inifile.pr_load_grid(Me, viewVets, "") : inifile.pr_load_grid(Me, viewAddress, "") : inifile.pr_load_grid(Me, viewInsurers, "")
+        pr_refresh_all()
     End Sub
 
 
