@@ -14,18 +14,6 @@ Public Class XtraClubs
         AddHandler Me.PrintingSystem.AfterMarginsChange, AddressOf reports.pr_margin_change
     End Sub
 
-    Private Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        Dim dt As New DataTable
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Dim da As New OleDb.OleDbDataAdapter(oCmd)
-        da.Fill(dt)
-        Return dt
-    End Function
-
     Private Sub XtraClubs_AfterPrint(sender As Object, e As EventArgs) Handles MyBase.AfterPrint
         reports.pr_get_report_defaults("PetAdmin", Name, Me)
         Me.PrintingSystem.SetCommandVisibility(DevExpress.XtraPrinting.PrintingSystemCommand.Parameters, DevExpress.XtraPrinting.CommandVisibility.All)
@@ -39,7 +27,7 @@ Public Class XtraClubs
     Private Sub XtraClubs_ParametersRequestSubmit(sender As Object, e As DevExpress.XtraReports.Parameters.ParametersRequestEventArgs) Handles MyBase.ParametersRequestSubmit
         If bLoaded = True Then reports.pr_set_report_defaults("PetAdmin", Name, Me)
         DataSource = Nothing
-        DataSource = fn_select_param("select pet_name, cust_surname, cust_telno_mobile as cust_contact, club_no, club_name " &
+        DataSource = fn_select_da_param("select pet_name, cust_surname, cust_telno_mobile as cust_contact, club_no, club_name " &
                                      "from tblclub, tblbooking, tblclubday, tblbookingitem, tblpet, tblcustomer " &
                                      "where club_no=bk_club_no and cd_bk_no=bk_no and bi_bk_no=bk_no and bi_pet_no=pet_no and bk_cust_no=cust_no " &
                                      "and bk_status in ('','V','O') and cd_date=? order by club_name, cust_surname, pet_name",

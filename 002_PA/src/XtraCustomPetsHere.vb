@@ -13,24 +13,12 @@ Public Class XtraCustomPetsHere
         start_date.Value = Today
     End Sub
 
-    Private Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        Dim dt As New DataTable
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Dim da As New OleDb.OleDbDataAdapter(oCmd)
-        da.Fill(dt)
-        Return dt
-    End Function
-
     Private Sub XtraCustomPetsHere_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles MyBase.BeforePrint
         lblTitle.Text = String.Format("Pets Here for ({0:ddd} {0:d})", start_date.Value)
     End Sub
 
     Private Sub XtraCustomPetsHere_ParametersRequestSubmit(sender As Object, e As DevExpress.XtraReports.Parameters.ParametersRequestEventArgs) Handles MyBase.ParametersRequestSubmit
-        DataSource = fn_select_param("select spec_desc, run_code, cust_surname, pet_name, breed_desc, bi_checkout_date " &
+        DataSource = fn_select_da_param("select spec_desc, run_code, cust_surname, pet_name, breed_desc, bi_checkout_date " &
                                      "from tblbooking, tblpet, tblbookingitem, tblrunoccupancy, tblspecies, tblcustomer, tblbreed, tblrun " &
                                      "where bk_cust_no=cust_no and pet_no=bi_pet_no and bi_bk_no=bk_no and bk_status in ('','V','O') " &
                                      "and bk_type='B' and pet_spec_no=spec_no and pet_breed_no=breed_no " &

@@ -14,18 +14,6 @@ Public Class XtraSales
         AddHandler Me.PrintingSystem.AfterMarginsChange, AddressOf reports.pr_margin_change
     End Sub
 
-    Private Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        Dim dt As New DataTable
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Dim da As New OleDb.OleDbDataAdapter(oCmd)
-        da.Fill(dt)
-        Return dt
-    End Function
-
     Private Sub XtraSales_AfterPrint(sender As Object, e As EventArgs) Handles MyBase.AfterPrint
         reports.pr_get_report_defaults("PetAdmin", Name, Me)
         Me.PrintingSystem.SetCommandVisibility(DevExpress.XtraPrinting.PrintingSystemCommand.Parameters, DevExpress.XtraPrinting.CommandVisibility.All)
@@ -39,7 +27,7 @@ Public Class XtraSales
     Private Sub XtraSales_ParametersRequestSubmit(sender As Object, e As DevExpress.XtraReports.Parameters.ParametersRequestEventArgs) Handles MyBase.ParametersRequestSubmit
         If bLoaded = True Then reports.pr_set_report_defaults("PetAdmin", Name, Me)
         DataSource = Nothing
-        DataSource = fn_select_param("select cust_surname, tblbooking.* from tblbooking, tblcustomer " &
+        DataSource = fn_select_da_param("select cust_surname, tblbooking.* from tblbooking, tblcustomer " &
                                      "where bk_cust_no=cust_no and bk_status in ('','V','O') and bk_start_date between ? and ? " &
                                      "order by bk_start_date, cust_surname",
                                      CDate(param_start_date.Value), CDate(param_end_date.Value))

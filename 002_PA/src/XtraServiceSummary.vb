@@ -15,18 +15,6 @@ Public Class XtraServiceSummary
         AddHandler Me.PrintingSystem.AfterMarginsChange, AddressOf reports.pr_margin_change
     End Sub
 
-    Private Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        Dim dt As New DataTable
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Dim da As New OleDb.OleDbDataAdapter(oCmd)
-        da.Fill(dt)
-        Return dt
-    End Function
-
     Private Sub XtraServiceSummary_AfterPrint(sender As Object, e As EventArgs) Handles MyBase.AfterPrint
         reports.pr_get_report_defaults("PetAdmin", Name, Me)
         Me.PrintingSystem.SetCommandVisibility(DevExpress.XtraPrinting.PrintingSystemCommand.Parameters, DevExpress.XtraPrinting.CommandVisibility.All)
@@ -40,7 +28,7 @@ Public Class XtraServiceSummary
     Private Sub XtraServiceSummary_ParametersRequestSubmit(sender As Object, e As DevExpress.XtraReports.Parameters.ParametersRequestEventArgs) Handles MyBase.ParametersRequestSubmit
         If bLoaded = True Then reports.pr_set_report_defaults("PetAdmin", Name, Me)
         DataSource = Nothing
-        DataSource = fn_select_param("select spec_desc, srv_desc, sum(ii_quantity) as sum_units, sum(ii_net_amt) as sum_amount " &
+        DataSource = fn_select_da_param("select spec_desc, srv_desc, sum(ii_quantity) as sum_units, sum(ii_net_amt) as sum_amount " &
                                      "from tblinvitem, tblservice, tblpet, tblspecies, tblbooking " &
                                      "where ii_srv_no=srv_no and ii_pet_no=pet_no and pet_spec_no=spec_no and ii_bk_no=bk_no " &
                                      "and bk_status in ('','V','O') and bk_start_date between ? and ? " &

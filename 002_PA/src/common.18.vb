@@ -138,8 +138,8 @@ Partial Public Module common
 
 #Region "parameterised select"
 
-    'like fn_select, with the values of the ? place holders of sSQL passed in order
-    Public Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbDataReader
+    'a command on gConn with the values of the ? place holders of sSQL passed in order
+    Public Function fn_command(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbCommand
         Dim oCmd As New OleDb.OleDbCommand
         Dim i As Integer
 
@@ -152,26 +152,18 @@ Partial Public Module common
             oCmd.Parameters.AddWithValue("p" & i, aValues(i))
         Next
         If gInsideTrans Then oCmd.Transaction = oleDBTrans
-        Return oCmd.ExecuteReader
+        Return oCmd
+    End Function
+
+    'like fn_select, with the values of the ? place holders of sSQL passed in order
+    Public Function fn_select_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbDataReader
+        Return fn_command(sSQL, aValues).ExecuteReader
     End Function
 
     'like fn_select_da, with the values of the ? place holders of sSQL passed in order
     Public Function fn_select_da_param(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As DataTable
-        Dim oCmd As New OleDb.OleDbCommand
-        Dim da As OleDb.OleDbDataAdapter
         Dim dt As New DataTable
-        Dim i As Integer
-
-        pr_dump_sql(sSQL)
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        oCmd.Connection = gConn
-        oCmd.CommandType = CommandType.Text
-        oCmd.CommandText = sSQL
-        For i = 0 To UBound(aValues)
-            oCmd.Parameters.AddWithValue("p" & i, aValues(i))
-        Next
-        If gInsideTrans Then oCmd.Transaction = oleDBTrans
-        da = New OleDb.OleDbDataAdapter(oCmd)
+        Dim da As New OleDb.OleDbDataAdapter(fn_command(sSQL, aValues))
         da.Fill(dt)
         Return dt
     End Function

@@ -23,15 +23,6 @@ Public Class frmXBkProp
         Return MyBase.ShowDialog()
     End Function
 
-    Private Function fn_command(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbCommand
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Return oCmd
-    End Function
-
     Private Sub frmXBkProp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim rdr As OleDb.OleDbDataReader
         Dim sText As String = ""

@@ -19,15 +19,6 @@ Public Class frmXHistory
         Return MyBase.ShowDialog()
     End Function
 
-    Private Function fn_command(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbCommand
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Return oCmd
-    End Function
-
     Private Sub frmXHistory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt As New DataTable
         Dim oCmd As OleDb.OleDbCommand

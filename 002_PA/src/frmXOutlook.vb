@@ -6,15 +6,6 @@ Namespace PA
 ''' </summary>
 Public Class frmXOutlook
 
-    Private Function fn_command(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbCommand
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Return oCmd
-    End Function
-
     Private Sub frmXOutlook_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pr_load_form(Me)
         rgExport.EditValue = "B"

@@ -13,15 +13,6 @@ Public Class frmXPayments
         Return MyBase.ShowDialog()
     End Function
 
-    Private Function fn_command(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As OleDb.OleDbCommand
-        Dim oCmd As New OleDb.OleDbCommand(sSQL, gConn)
-        If gConn.State <> ConnectionState.Open Then gConn.Open()
-        For Each oValue As Object In aValues
-            oCmd.Parameters.AddWithValue("?", oValue)
-        Next
-        Return oCmd
-    End Function
-
     Private Sub frmXPayments_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         pr_load_form(Me)
         pr_load_grid(Me, viewPayments, "")
