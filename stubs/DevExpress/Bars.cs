@@ -639,7 +639,7 @@ namespace DevExpress.XtraBars {
             if (bar == MainMenu) strip = new MenuStrip();
             else if (bar == StatusBar) strip = new StatusStrip();
             else strip = new ToolStrip { GripStyle = ToolStripGripStyle.Hidden };
-            strip.Text = bar.Text; strip.Visible = bar.Visible; strip.Tag = bar;
+            strip.Text = bar.Text; strip.Visible = bar.Visible; strip.Tag = bar; strip.Font = form.Font;
             strip.Dock = DockStyle.Top;
             if (bar.OptionsBar.MultiLine) strip.LayoutStyle = ToolStripLayoutStyle.Flow;
             FillItems(strip.Items, bar.ItemLinks, bar == MainMenu);
