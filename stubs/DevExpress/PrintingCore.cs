@@ -558,9 +558,11 @@ namespace DevExpress.XtraPrinting {
         }
     }
 
-    public partial class PrintingSystem : PrintingSystemBase {
+    public partial class PrintingSystem : PrintingSystemBase, ISupportInitialize {
         public PrintingSystem() { }
         public PrintingSystem(IContainer container) { container?.Add(this); }
+        public void BeginInit() { }
+        public void EndInit() { }
     }
 
     /// <summary>Writes a zip archive whose entries are stored uncompressed.</summary>
