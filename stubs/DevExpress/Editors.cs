@@ -108,7 +108,13 @@ namespace DevExpress.XtraEditors {
         protected bool UpdatingInner => updatingInner;
         /// <summary>Shows the edit value in the inner editor.</summary>
         protected virtual void UpdateInner() { }
-        protected virtual void OnPropertiesChanged() { ApplyProperties(); RefreshInner(); }
+        protected virtual void OnPropertiesChanged() { ApplyPropertiesQuietly(); RefreshInner(); }
+        /// <summary>Applies the settings without taking the inner editor's reactions as user input.</summary>
+        protected void ApplyPropertiesQuietly() {
+            if (updatingInner) { ApplyProperties(); return; }
+            updatingInner = true;
+            try { ApplyProperties(); } finally { updatingInner = false; }
+        }
         /// <summary>Hands the settings (read-only, lengths, items…) to the inner editor.</summary>
         protected virtual void ApplyProperties() { }
 
@@ -156,7 +162,7 @@ namespace DevExpress.XtraEditors {
         public void BeginUpdate() => properties.BeginUpdate();
         public void EndUpdate() => properties.EndUpdate();
         public void CancelUpdate() => properties.EndUpdate();
-        protected override void OnCreateControl() { base.OnCreateControl(); ApplyProperties(); ApplyAppearance(); RefreshInner(); }
+        protected override void OnCreateControl() { base.OnCreateControl(); ApplyPropertiesQuietly(); ApplyAppearance(); RefreshInner(); }
         /// <summary>Colours and font of Properties.Appearance handed to the inner editor.</summary>
         protected virtual void ApplyAppearance() {
             var a = properties.Appearance; var c = (Control)Inner ?? this;
