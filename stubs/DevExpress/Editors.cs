@@ -746,7 +746,7 @@ namespace DevExpress.XtraEditors {
         public new RepositoryItemRadioGroup Properties => (RepositoryItemRadioGroup)base.Properties;
         protected override Size DefaultSize => new Size(100, 96);
         protected TableLayoutPanel Table => Inner as TableLayoutPanel;
-        protected override Control CreateInner() => new TableLayoutPanel { Margin = Padding.Empty, Padding = new Padding(2) };
+        protected override Control CreateInner() => new TableLayoutPanel { Margin = Padding.Empty, Padding = Padding.Empty };
         protected override void ApplyProperties() {
             var t = Table; if (t == null) return;
             t.SuspendLayout();
@@ -757,7 +757,7 @@ namespace DevExpress.XtraEditors {
             for (int r = 0; r < rows; r++) t.RowStyles.Add(new RowStyle(SizeType.Percent, 100f / rows));
             for (int i = 0; i < n; i++) {
                 var item = Properties.Items[i]; int index = i;
-                var rb = new RadioButton { Text = item.Description, Enabled = item.Enabled && !Properties.ReadOnly, AutoSize = true, Tag = item, AutoCheck = false, Anchor = AnchorStyles.Left };
+                var rb = new RadioButton { Text = item.Description, Enabled = item.Enabled && !Properties.ReadOnly, AutoSize = true, Tag = item, AutoCheck = false, Anchor = AnchorStyles.Left, Margin = Padding.Empty };
                 rb.Click += (s, e) => { if (!Properties.ReadOnly) SetEditValueCore(Properties.Items[index].Value, true); };
                 HookInner(rb);
                 t.Controls.Add(rb, i % cols, i / cols);
