@@ -33,7 +33,7 @@ Partial Public Class frmXPetDetails
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
     End Sub
 
-    Private Sub frmXPetDetails_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmXPetDetails_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The photo's image is disposed before closing so the bitmap is released along with the
         ' form.
         If pbPhoto.Image IsNot Nothing Then pbPhoto.Image.Dispose()
@@ -47,7 +47,7 @@ Partial Public Class frmXPetDetails
         Me.Dispose()
     End Sub
 
-    Private Sub frmPetDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPetDetails_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' These are the same form and grid views that FormClosing saves, so both lists must stay
         ' in step.
         inifile.pr_load_form(Me)

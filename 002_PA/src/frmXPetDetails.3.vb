@@ -369,7 +369,7 @@ Partial Public Class frmXPetDetails
         Dim rotateFlipOrientation As RotateFlipType = RotateFlipType.RotateNoneFlipNone
 
         'orient correctly - for phones that rotate in camera
-        Dim photo As Bitmap = Image.FromFile(sImageFilePath)
+        Dim photo As Bitmap = Image.FromFile(sImageFilePath.Replace("\", "/"))
 
         For Each item In photo.PropertyItems
             ' Tag 274 is the EXIF orientation. Its first two bytes are read as a little-endian

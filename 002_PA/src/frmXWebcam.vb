@@ -77,7 +77,7 @@ Public Class frmXWebcam
                 camera.SignalToStop()
 
                 ' The temp file holds PNG data despite its .bmp name and is copied unchanged.
-                pView.Image.Save(sTempBMP, Imaging.ImageFormat.Png)
+                pView.Image.Save(sTempBMP.Replace("\", "/"), Imaging.ImageFormat.Png)
                 Dim sIDx As Integer = 0
                 Dim sFile As String
                 Do
@@ -89,7 +89,7 @@ Public Class frmXWebcam
 
                 FileCopy(sTempBMP, sFile)
                 frmXMainMDI.AlertMsg.Show(frmXMainMDI, "PetAdmin", "Photo saved to " & sFile)
-                pView.Image = Image.FromFile(sFile)
+                pView.Image = Image.FromFile(sFile.Replace("\", "/"))
                 ' Load clears this, so it stays empty unless a photo was saved.
                 common.gWebcamImagePath = sFile
                 Me.Cursor = Cursors.Default
