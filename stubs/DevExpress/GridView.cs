@@ -512,16 +512,21 @@ namespace DevExpress.XtraGrid.Views.Grid {
 
         public void AddNewRow() {
             if (bs == null) return;
-            var item = bs.AddNew();
-            (item as IEditableObject)?.EndEdit();
-            bs.EndEdit();
+            bool b = Building; Building = true;
+            try {
+                var item = bs.AddNew();
+                (item as IEditableObject)?.EndEdit();
+                bs.EndEdit();
+            } finally { Building = b; }
             SetFocusedRow(RowCount - 1, false);
             InitNewRow?.Invoke(this, new InitNewRowEventArgs(focusedRow));
         }
         public void DeleteRow(int rowHandle) {
             var item = GetRow(rowHandle);
             if (item == null) return;
-            if (item is DataRowView drv) drv.Row.Delete(); else bs.RemoveAt(rowHandle);
+            bool b = Building; Building = true;
+            try { if (item is DataRowView drv) drv.Row.Delete(); else bs.RemoveAt(rowHandle); } finally { Building = b; }
+            SetFocusedRow(focusedRow, rowHandle == focusedRow);
         }
         public void DeleteSelectedRows() { foreach (var h in GetSelectedRows().OrderByDescending(h => h)) DeleteRow(h); }
         /// <summary>Writes the edit in progress to the bound row.</summary>
@@ -551,7 +556,11 @@ namespace DevExpress.XtraGrid.Views.Grid {
             else if (value != GridControl.InvalidRowHandle) value = Math.Max(0, Math.Min(value, RowCount - 1));
             int prev = focusedRow;
             focusedRow = value;
-            if (IsDataRow(value)) { bs.Position = value; SetCurrentCell(value); }
+            if (IsDataRow(value)) {
+                bool b = Building; Building = true;
+                try { bs.Position = value; } finally { Building = b; }
+                SetCurrentCell(value);
+            }
             if (prev != value || force) FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, value));
         }
 
@@ -761,15 +770,19 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 RaiseRowClicks(e);
                 RaiseDoubleClick(e);
             };
-            dgv.CurrentCellChanged += (s, e) => {
-                if (!active() || Building) return;
+            Action syncFocus = () => {
                 var cell = dgv.CurrentCell;
                 if (cell == null) return;
                 var col = ColumnOf(cell.ColumnIndex);
                 if (col != null && col != focusedColumn) { var prev = FocusedColumn; focusedColumn = col; FocusedColumnChanged?.Invoke(this, new FocusedColumnChangedEventArgs(prev, col)); }
                 if (cell.RowIndex != focusedRow) { int prev = focusedRow; focusedRow = cell.RowIndex; FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, focusedRow)); }
             };
-            dgv.SelectionChanged += (s, e) => { if (active() && !Building) SelectionChanged?.Invoke(this, new SelectionChangedEventArgs(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle)); };
+            dgv.CurrentCellChanged += (s, e) => { if (active() && !Building) syncFocus(); };
+            dgv.SelectionChanged += (s, e) => {
+                if (!active() || Building) return;
+                syncFocus();
+                SelectionChanged?.Invoke(this, new SelectionChangedEventArgs(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle));
+            };
             dgv.CellBeginEdit += (s, e) => {
                 if (!active()) return;
                 var col = ColumnOf(e.ColumnIndex);
