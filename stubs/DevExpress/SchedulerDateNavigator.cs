@@ -18,6 +18,7 @@ namespace DevExpress.XtraScheduler {
         SchedulerControl scheduler; bool adjusting; DateTime current = System.DateTime.Today;
         public DateNavigator() {
             MaxSelectionCount = 366;
+            Font = new Font(Font.FontFamily, 8f);   // Mono's month calendar lays its day grid out only at this size
             SelectedRanges.Cleared = () => SetDate(SelectionStart);
         }
         /// <summary>The scheduler that shows the selected dates.</summary>
