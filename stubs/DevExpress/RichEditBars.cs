@@ -97,11 +97,26 @@ namespace DevExpress.XtraRichEdit.UI {
             n = n.EndsWith("Items") ? n.Substring(0, n.Length - 5) : n.EndsWith("Item") ? n.Substring(0, n.Length - 4) : n;
             return Enum.TryParse(n, out RichEditCommandId id) ? id : RichEditCommandId.None;
         }
+        /// <summary>A caption from the command's name: "ToggleFontBold" gives "Font Bold".</summary>
+        internal static string CaptionOf(object item) {
+            var words = System.Text.RegularExpressions.Regex.Split(Of(item).ToString(), "(?<=[a-z])(?=[A-Z])").ToList();
+            if (words.Count > 1 && (words[0] == "Toggle" || words[0] == "Change" || words[0] == "Show" || words[0] == "Set")) words.RemoveAt(0);
+            if (words.Count > 1 && words[words.Count - 1] == "Form") words.RemoveAt(words.Count - 1);
+            return string.Join(" ", words);
+        }
     }
-    public partial class RichEditCommandBarButtonItem : BarButtonItem, IRichEditCommandItem { public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
-    public partial class RichEditCommandBarCheckItem : BarCheckItem, IRichEditCommandItem { public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
-    public partial class RichEditCommandBarSubItem : BarSubItem, IRichEditCommandItem { public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
-    public partial class RichEditCommandBarEditItem : BarEditItem, IRichEditCommandItem { public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
+    public partial class RichEditCommandBarButtonItem : BarButtonItem, IRichEditCommandItem {
+        public RichEditCommandBarButtonItem() { Caption = RichEditCommandName.CaptionOf(this); }
+        public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
+    public partial class RichEditCommandBarCheckItem : BarCheckItem, IRichEditCommandItem {
+        public RichEditCommandBarCheckItem() { Caption = RichEditCommandName.CaptionOf(this); }
+        public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
+    public partial class RichEditCommandBarSubItem : BarSubItem, IRichEditCommandItem {
+        public RichEditCommandBarSubItem() { Caption = RichEditCommandName.CaptionOf(this); }
+        public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
+    public partial class RichEditCommandBarEditItem : BarEditItem, IRichEditCommandItem {
+        public RichEditCommandBarEditItem() { Caption = RichEditCommandName.CaptionOf(this); }
+        public virtual RichEditCommandId CommandId => RichEditCommandName.Of(this); }
 
     /// <summary>Binds the rich-edit items to a RichEditControl: a click runs the item's command on it; commands a RichTextBox cannot do leave their item disabled.</summary>
     public partial class RichEditBarController : DevExpress.XtraBars.Commands.ControlCommandBarControllerBase<RichEditControl, RichEditCommandId> {
