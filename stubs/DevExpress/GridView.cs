@@ -349,13 +349,13 @@ namespace DevExpress.XtraGrid.Views.Grid {
             else if (src is DataSet ds && member.Length > 0) bs = new BindingSource(new DataView(ds.Tables[member]), "");
             else bs = new BindingSource(src, member);
             props = bs?.GetItemProperties(null);
-            sourceIndex = null;
+            sourceIndex = null; handleOfSource = null;
             unbound.Clear();
             if (bs != null) bs.ListChanged += OnListChanged;
         }
 
         void OnListChanged(object sender, ListChangedEventArgs e) {
-            sourceIndex = null;
+            sourceIndex = null; handleOfSource = null;
             if (e.ListChangedType == ListChangedType.PropertyDescriptorChanged) props = bs.GetItemProperties(null);
             if (focusedRow >= RowCount) SetFocusedRow(RowCount - 1, true);
             else if (focusedRow == GridControl.InvalidRowHandle && RowCount > 0 && e.ListChangedType != ListChangedType.ItemDeleted) SetFocusedRow(0, true);
@@ -412,9 +412,13 @@ namespace DevExpress.XtraGrid.Views.Grid {
             return sourceIndex.TryGetValue(Key(item), out var idx) ? idx : rowHandle;
         }
         public int GetRowHandle(int dataSourceIndex) {
-            for (int h = 0; h < RowCount; h++) if (GetDataSourceRowIndex(h) == dataSourceIndex) return h;
-            return GridControl.InvalidRowHandle;
+            if (handleOfSource == null) {
+                handleOfSource = new Dictionary<int, int>();
+                for (int h = 0; h < RowCount; h++) { int i = GetDataSourceRowIndex(h); if (!handleOfSource.ContainsKey(i)) handleOfSource[i] = h; }
+            }
+            return handleOfSource.TryGetValue(dataSourceIndex, out var handle) ? handle : GridControl.InvalidRowHandle;
         }
+        Dictionary<int, int> handleOfSource;
         public int GetVisibleIndex(int rowHandle) => rowHandle;
         public int GetVisibleRowHandle(int rowVisibleIndex) => IsDataRow(rowVisibleIndex) ? rowVisibleIndex : GridControl.InvalidRowHandle;
 
@@ -654,6 +658,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
             var dv = bs.List as DataView;
             if (((dv != null ? dv.RowFilter : bs.Filter) ?? "") != f) {
                 if (dv != null) dv.RowFilter = f; else bs.Filter = f.Length == 0 ? null : f;
+                handleOfSource = null;
                 SetFocusedRow(focusedRow, false);
             }
         }
@@ -671,6 +676,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
             if (((dv != null ? dv.Sort : bs.Sort) ?? "") != s) {
                 BeginSort();
                 if (dv != null) dv.Sort = s; else bs.Sort = s.Length == 0 ? null : s;
+                handleOfSource = null;
                 EndSort();
             }
             ShowSortGlyphs();
