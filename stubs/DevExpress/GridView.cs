@@ -272,7 +272,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!Appearance.SelectedRow.ForeColor.IsEmpty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.SelectedRow.ForeColor;
                 if (!Appearance.HorzLine.BackColor.IsEmpty) dgv.GridColor = Appearance.HorzLine.BackColor;
                 if (OptionsView.ShowHorizontalLines == DefaultBoolean.False) dgv.CellBorderStyle = DataGridViewCellBorderStyle.SingleVertical;
-                if (rowHeight > 0) dgv.RowTemplate.Height = rowHeight;
+                previewHeight = OptionsView.ShowPreview ? Math.Max(1, PreviewLineCount) * dgv.Font.Height + 4 : 0;
+                dgv.RowTemplate.DividerHeight = previewHeight;
+                dgv.RowTemplate.Height = (rowHeight > 0 ? rowHeight : dgv.Font.Height + 9) + previewHeight;
                 if (columnPanelRowHeight > 0) { dgv.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing; dgv.ColumnHeadersHeight = columnPanelRowHeight; }
                 GridControl.Footer.Visible = OptionsView.ShowFooter;
                 GridControl.Footer.Invalidate();
@@ -869,10 +871,11 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active()) return;
                 if (CalcRowHeight != null)
                     foreach (DataGridViewRow r in dgv.Rows) { var a = new RowHeightEventArgs(r.Index, r.Height); CalcRowHeight(this, a); if (a.RowHeight > 0) r.Height = a.RowHeight; }
-                else if (rowHeight > 0) foreach (DataGridViewRow r in dgv.Rows) r.Height = rowHeight;
+                else if (rowHeight > 0 || previewHeight > 0) foreach (DataGridViewRow r in dgv.Rows) { r.DividerHeight = previewHeight; r.Height = dgv.RowTemplate.Height; }
                 if (topRow > 0 && topRow < dgv.Rows.Count) dgv.FirstDisplayedScrollingRowIndex = topRow;
                 if (IsDataRow(focusedRow)) SetCurrentCell(focusedRow);
             };
+            dgv.RowPostPaint += (s, e) => { if (active() && previewHeight > 0) PaintPreview(e); };
             dgv.CellFormatting += (s, e) => { if (active()) FormatCell(e); };
             dgv.CellPainting += (s, e) => { if (active()) PaintCell(e); };
         }
@@ -933,6 +936,22 @@ namespace DevExpress.XtraGrid.Views.Grid {
             cb.Focus();
             ShownEditor?.Invoke(this, EventArgs.Empty);
             if (list) cb.DroppedDown = true;
+        }
+
+        int previewHeight;
+
+        /// <summary>The preview line under a row: CustomDrawRowPreview, else the PreviewFieldName value.</summary>
+        void PaintPreview(DataGridViewRowPostPaintEventArgs e) {
+            if (e.RowIndex >= RowCount) return;
+            int x = Dgv.RowHeadersVisible ? Dgv.RowHeadersWidth : 0;
+            var bounds = new Rectangle(e.RowBounds.X + x, e.RowBounds.Bottom - previewHeight, e.RowBounds.Width - x, previewHeight);
+            var app = new AppearanceObject();
+            app.Assign(Appearance.Preview);
+            if (app.ForeColor.IsEmpty) app.ForeColor = Color.SteelBlue;
+            using (var b = new SolidBrush(Dgv.DefaultCellStyle.BackColor)) e.Graphics.FillRectangle(b, bounds);
+            var a = new RowObjectCustomDrawEventArgs(new GraphicsCache(e.Graphics), bounds, app, e.RowIndex);
+            CustomDrawRowPreview?.Invoke(this, a);
+            if (!a.Handled && PreviewFieldName.Length > 0) app.DrawString(a.Cache, Convert.ToString(GetRowCellValue(e.RowIndex, PreviewFieldName)), Rectangle.Inflate(bounds, -4, -1));
         }
 
         void RaiseRowClicks(MouseEventArgs e) {
