@@ -183,7 +183,7 @@ Partial Public Class frmXMainAvailability
         End If
     End Sub
 
-    Private Sub cmbFor_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub cmbFor_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbFor.SelectedIndexChanged
         pr_load_data()
         pr_ini_write(Me.Name, "cmbFor", cmbFor.SelectedItem)
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class frmXMainAvailability
     Private Sub chkGraph_CheckStateChanged(sender As Object, e As System.EventArgs) Handles chkGraph.CheckedChanged
         pr_load_data()
     End Sub
-    Private Sub chkPets_CheckStateChanged(sender As Object, e As System.EventArgs)
+    Private Sub chkPets_CheckStateChanged(sender As Object, e As System.EventArgs) Handles chkPets.CheckedChanged
 
         pr_load_data()
     End Sub

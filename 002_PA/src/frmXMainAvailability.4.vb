@@ -422,7 +422,7 @@ Partial Public Class frmXMainAvailability
         pr_groom_add_booking_now("S")
     End Sub
 
-    Private Sub popupAddBooking_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub popupAddBooking_ItemClick(sender As Object, e As ItemClickEventArgs) Handles popupAddBooking.ItemClick
 
         ' The choice rests on the tab caption text. Renaming the tab sends every add to the
         ' grooming path.
@@ -434,7 +434,7 @@ Partial Public Class frmXMainAvailability
 
     End Sub
 
-    Private Sub popupAddProvisional_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub popupAddProvisional_ItemClick(sender As Object, e As ItemClickEventArgs) Handles popupAddProvisional.ItemClick
 
         If tabAvail.SelectedTabPage.Text = "Boarding" Then
             pr_board_add_provisional()
@@ -444,7 +444,7 @@ Partial Public Class frmXMainAvailability
 
     End Sub
 
-    Private Sub popupAddStandBy_ItemClick(sender As Object, e As ItemClickEventArgs)
+    Private Sub popupAddStandBy_ItemClick(sender As Object, e As ItemClickEventArgs) Handles popupAddStandBy.ItemClick
 
         If tabAvail.SelectedTabPage.Text = "Boarding" Then
             pr_board_add_standby()

@@ -401,7 +401,7 @@ Partial Public Class frmXMainAvailability
     End Sub
 
 
-    Private Sub cmbGroup_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbGroup_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbGroup.SelectedIndexChanged
 
         ' Index 1 groups by date and index 2 by resource. Any other index, including 0 and -1,
         ' removes grouping.
@@ -431,7 +431,7 @@ Partial Public Class frmXMainAvailability
 
     End Sub
 
-    Private Sub lblShowHide_Click(sender As Object, e As EventArgs)
+    Private Sub lblShowHide_Click(sender As Object, e As EventArgs) Handles lblShowHide.Click
 
         ' Swaps the label between ">>>" and "<<<", then applies the layout to match the new text.
         If lblShowHide.Text = ">>>" Then
@@ -443,7 +443,7 @@ Partial Public Class frmXMainAvailability
         pr_show_hide_date_nav()
 
     End Sub
-    Private Sub btnAllocations_Click(sender As Object, e As EventArgs)
+    Private Sub btnAllocations_Click(sender As Object, e As EventArgs) Handles btnAllocations.Click
 
         Dim dt1, dt2 As Date
         dt1 = boardNav.SelectionStart
@@ -463,7 +463,7 @@ Partial Public Class frmXMainAvailability
     End Sub
 
 
-    Private Sub clbAnimal_ItemCheck(sender As Object, e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs)
+    Private Sub clbAnimal_ItemCheck(sender As Object, e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs) Handles clbAnimal.ItemCheck
 
 
         ' Both lists are cleared first, so when no animal is checked they stay empty, which
@@ -497,7 +497,7 @@ Partial Public Class frmXMainAvailability
 
     End Sub
 
-    Private Sub popupAvailabilityEdit_Closed(sender As Object, e As DevExpress.XtraEditors.Controls.ClosedEventArgs)
+    Private Sub popupAvailabilityEdit_Closed(sender As Object, e As DevExpress.XtraEditors.Controls.ClosedEventArgs) Handles popupAvailabilityEdit.Closed
 
         ' At least one animal is forced on, because CheckedIndices(0) is read below for the ini
         ' entry.

@@ -29,6 +29,31 @@ Partial Public Class frmXMainAvailability
         pr_refresh_data()
     End Sub
 
+    'the date navigator, the animal list and the period are set up from the ini before the first load
+    Private Sub frmXMainAvailability_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim dr As OleDb.OleDbDataReader
+        arOthers = New ArrayList
+        For i As Integer = 0 To 50
+            arOthers.Add(New AvailOthers(DateAdd(DateInterval.Day, i, Date.Today)))
+        Next
+        boardNav = New MyDateNavigator
+        boardNav.Bounds = dateNavBoard.Bounds : boardNav.Anchor = dateNavBoard.Anchor : boardNav.FirstDayOfWeek = dateNavBoard.FirstDayOfWeek : dateNavBoard.Visible = False
+        sfNavBoard.Controls.Add(boardNav)
+        AddHandler boardNav.EditValueChanged, AddressOf boardNav_EditDateModified
+        dr = fn_select("select spec_no, spec_desc from tblspecies order by spec_desc")
+        Do While dr.Read
+            clbAnimal.Items.Add(dr("spec_no"), CStr(dr("spec_desc")), IIf(CStr(dr("spec_desc")) = fn_ini_read(Name, "clbAnimal"), CheckState.Checked, CheckState.Unchecked), True)
+        Loop
+        dr.Close()
+        If clbAnimal.CheckedItemsCount = 0 And clbAnimal.ItemCount > 0 Then clbAnimal.Items(0).CheckState = CheckState.Checked
+        pr_set_search_fields()
+        btnAllocations.Visible = clbAnimal.CheckedItemsCount = 1
+        cmbFor.SelectedItem = IIf(fn_ini_read(Name, "cmbFor") = "", "1 month", fn_ini_read(Name, "cmbFor"))
+        dtpDate.DateTime = Date.Today
+        dtpDateOthers.DateTime = Date.Today : SchedulerControl1.Start = Date.Today
+        pr_refresh_all()
+    End Sub
+
     Public Sub pr_refresh_gridstyle()
         gScheme.LoadScheme(gGridStyle, viewAvail)
         gScheme.LoadScheme(gGridStyle, viewOthers)

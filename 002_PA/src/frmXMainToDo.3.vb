@@ -25,7 +25,7 @@ Partial Public Class frmXMainToDo
         e.Item.Manager.CloseMenus()
         Call reports.pr_runreport_transport(dtpPickup.DateTime, dtpPickup2.DateTime, rgPickup.EditValue, sMenuAction)
     End Sub
-    Private Sub chkShow_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkShow_CheckedChanged(sender As Object, e As EventArgs) Handles chkShow.CheckedChanged
         ' Passes Nothing for both arguments, so the handler must not depend on them.
         Call tabToDo_SelectedPageChanged(Nothing, Nothing)
     End Sub

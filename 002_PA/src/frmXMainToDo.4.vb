@@ -22,6 +22,14 @@ Partial Public Class frmXMainToDo
         pr_refresh()
     End Sub
 
+    'every date range starts at today; then the services list and the selected tab are loaded
+    Private Sub frmXMainToDo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        dtpPickup.DateTime = Date.Today : dtpPickup2.DateTime = Date.Today
+        dtpServices.DateTime = Date.Today : dtpServices2.DateTime = Date.Today
+        dtpMovements.DateTime = Date.Today : dtpMovements2.DateTime = Date.Today : schTasks.Start = Date.Today
+        pr_refresh_all()
+    End Sub
+
     Public Sub pr_refresh_gridstyle()
         gScheme.LoadScheme(gGridStyle, viewServices)
         gScheme.LoadScheme(gGridStyle, viewMovements)
