@@ -51,6 +51,11 @@ namespace DevExpress.XtraScheduler {
         }
         public override object GetValue(SchedulerStorage storage, string columnName) =>
             Pattern != null ? Pattern.GetValue(storage, columnName) : base.GetValue(storage, columnName);
+        public override void SetValue(SchedulerStorage storage, string columnName, object val) {
+            if (Pattern != null) { Pattern.SetValue(storage, columnName, val); return; }
+            base.SetValue(storage, columnName, val);
+            if (!Loading) Storage?.OnChanged();
+        }
         public void BeginUpdate() { Loading = true; }
         public void EndUpdate() { Loading = false; Change(() => { }); }
 
@@ -66,6 +71,7 @@ namespace DevExpress.XtraScheduler {
             apply();
             Save();
             Storage.RaiseObjects(Storage.appointmentsChanged, this);
+            Storage.OnChanged();
         }
 
         internal void Save() {

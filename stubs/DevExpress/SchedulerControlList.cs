@@ -47,7 +47,14 @@ namespace DevExpress.XtraScheduler {
             }
         }
         public SchedulerStorage DataStorage { get => Storage; set => Storage = value; }
-        void Storage_Changed(object sender, EventArgs e) => RefreshView();
+        bool refreshPending;
+        /// <summary>Changes of the storage are shown once the current batch of them is done.</summary>
+        void Storage_Changed(object sender, EventArgs e) {
+            if (!IsHandleCreated) { RefreshView(); return; }
+            if (refreshPending) return;
+            refreshPending = true;
+            BeginInvoke((Action)(() => { refreshPending = false; RefreshView(); }));
+        }
 
         public DateTime Start {
             get => start;
@@ -123,6 +130,7 @@ namespace DevExpress.XtraScheduler {
         void RefreshView() {
             if (updating > 0) return;
             var vis = VisibleInterval;
+            var keep = Current;
             list.BeginUpdate();
             list.Items.Clear(); list.Groups.Clear();
             var apts = storage == null ? new AppointmentBaseCollection() : storage.GetAppointments(vis);
@@ -148,6 +156,12 @@ namespace DevExpress.XtraScheduler {
                     if (!info.Appearance.ForeColor.IsEmpty) item.ForeColor = info.Appearance.ForeColor;
                     list.Items.Add(item);
                 }
+            }
+            // the row selected before stays selected: the same appointment (or occurrence), or the same day and resource
+            foreach (ListViewItem i in list.Items) {
+                var r = (Row)i.Tag;
+                if (keep != null && (keep.Apt == null ? r.Apt == null && r.Day == keep.Day && r.Res == keep.Res
+                    : r.Apt == keep.Apt || r.Apt != null && r.Apt.Pattern != null && r.Apt.Pattern == keep.Apt?.Pattern && r.Apt.Start == keep.Apt.Start)) { i.Selected = true; break; }
             }
             list.EndUpdate();
         }
