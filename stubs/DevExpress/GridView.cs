@@ -1002,28 +1002,49 @@ namespace DevExpress.XtraGrid.Views.Grid {
 
         /// <summary>Raises CustomDrawCell for a shown cell; what the program draws or changes is what is shown.</summary>
         void PaintCell(DataGridViewCellPaintingEventArgs e) {
-            if (e.RowIndex < 0 || CustomDrawCell == null) return;
+            if (e.RowIndex < 0) return;
             var col = ColumnOf(e.ColumnIndex);
             if (col == null || e.RowIndex >= RowCount) return;
+            bool merging = OptionsView.AllowCellMerge && col.OptionsColumn.AllowMerge != DefaultBoolean.False;
+            if (CustomDrawCell == null && !merging) return;
+            bool up = merging && Merges(e.RowIndex - 1, e.RowIndex, col), down = merging && Merges(e.RowIndex, e.RowIndex + 1, col);
             var v = GetRowCellValue(e.RowIndex, col);
             var app = new AppearanceObject { BackColor = e.CellStyle.BackColor, ForeColor = e.CellStyle.ForeColor, Font = e.CellStyle.Font };
             bool selected = (e.State & DataGridViewElementStates.Selected) != 0;
             if (selected) { app.BackColor = e.CellStyle.SelectionBackColor; app.ForeColor = e.CellStyle.SelectionForeColor; }
-            string text = Convert.ToString(e.FormattedValue);
-            var a = new RowCellCustomDrawEventArgs(new GraphicsCache(e.Graphics), e.CellBounds, app, e.RowIndex, col, v, text);
-            CustomDrawCell(this, a);
-            if (a.Handled) { e.Handled = true; return; }
-            if (a.DisplayText == text && app.BackColor == (selected ? e.CellStyle.SelectionBackColor : e.CellStyle.BackColor)
+            string text = Convert.ToString(e.FormattedValue), shown = text;
+            if (CustomDrawCell != null) {
+                var a = new RowCellCustomDrawEventArgs(new GraphicsCache(e.Graphics), e.CellBounds, app, e.RowIndex, col, v, text);
+                CustomDrawCell(this, a);
+                if (a.Handled) { e.Handled = true; return; }
+                shown = a.DisplayText;
+            }
+            if (!up && !down && shown == text && app.BackColor == (selected ? e.CellStyle.SelectionBackColor : e.CellStyle.BackColor)
                 && app.ForeColor == (selected ? e.CellStyle.SelectionForeColor : e.CellStyle.ForeColor) && app.Font == e.CellStyle.Font) return;
             using (var b = new SolidBrush(app.BackColor)) e.Graphics.FillRectangle(b, e.CellBounds);
-            e.Paint(e.CellBounds, DataGridViewPaintParts.Border);
-            if (!(e.FormattedValue is bool)) {
+            // a cell merged with the one below has no bottom line; one merged with the one above shows no text
+            if (down) using (var pen = new Pen(Dgv.GridColor)) e.Graphics.DrawLine(pen, e.CellBounds.Right - 1, e.CellBounds.Top, e.CellBounds.Right - 1, e.CellBounds.Bottom);
+            else e.Paint(e.CellBounds, DataGridViewPaintParts.Border);
+            if (up) { }
+            else if (!(e.FormattedValue is bool)) {
                 var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | TextFormatFlags.NoPrefix
                     | (e.CellStyle.Alignment == DataGridViewContentAlignment.MiddleRight ? TextFormatFlags.Right : e.CellStyle.Alignment == DataGridViewContentAlignment.MiddleCenter ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Left);
                 var r = Rectangle.Inflate(e.CellBounds, -2, 0);
-                TextRenderer.DrawText(e.Graphics, a.DisplayText, app.Font ?? e.CellStyle.Font, r, app.ForeColor, flags);
+                TextRenderer.DrawText(e.Graphics, shown, app.Font ?? e.CellStyle.Font, r, app.ForeColor, flags);
             } else e.Paint(e.CellBounds, DataGridViewPaintParts.ContentForeground);
             e.Handled = true;
+        }
+
+        /// <summary>Whether two neighbouring rows' cells of the column show as one: CellMerge decides, else equal values.</summary>
+        bool Merges(int rowHandle1, int rowHandle2, GridColumn col) {
+            if (rowHandle1 < 0 || rowHandle2 >= RowCount) return false;
+            var v1 = GetRowCellValue(rowHandle1, col); var v2 = GetRowCellValue(rowHandle2, col);
+            if (CellMerge != null) {
+                var a = new CellMergeEventArgs(rowHandle1, rowHandle2, col, v1, v2);
+                CellMerge(this, a);
+                if (a.Handled) return a.Merge;
+            }
+            return Equals(v1, v2) || Convert.ToString(v1) == Convert.ToString(v2);
         }
     }
 
