@@ -303,7 +303,7 @@ Partial Public Class frmXMainMDI
         dStartDate = Today
 
         'check for timeout
-        Static iSecs As Integer
+        Static iSecs As Integer = gTimeout
         If Me.Enabled And Me.Visible And gTimeout <> 0 Then
             Dim iForm As Integer
             For iForm = Application.OpenForms.Count - 1 To 0 Step -1
