@@ -778,6 +778,12 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 RaiseRowClicks(e);
                 RaiseDoubleClick(e);
             };
+            // a click on an editable cell opens its editor, as the grid does
+            dgv.CellClick += (s, e) => {
+                if (!active() || e.RowIndex < 0 || e.ColumnIndex < 0 || dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) return;
+                var cell = dgv[e.ColumnIndex, e.RowIndex];
+                if (!cell.ReadOnly && dgv.CurrentCell == cell && !dgv.IsCurrentCellInEditMode) dgv.BeginEdit(true);
+            };
             Action syncFocus = () => {
                 var cell = dgv.CurrentCell;
                 if (cell == null) return;
