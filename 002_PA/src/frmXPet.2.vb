@@ -23,7 +23,7 @@ Partial Public Class frmXPet
     ''' <summary>
     ''' Order matters here: panel state first, then form and grid layout, then disposal.
     ''' </summary>
-    Private Sub frmXPet_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmXPet_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' The stored value is blank when the custom-field panel is collapsed and "Y" when it is
         ' shown, so any non-blank value means the panel was open.
         Call inifile.pr_ini_write(Me.Name, "ShowCustomFields", IIf(Me.splitPanel.IsPanelCollapsed, "", "Y"))

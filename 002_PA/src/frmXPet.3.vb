@@ -3,7 +3,7 @@ Namespace PA
 Partial Public Class frmXPet
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub frmPet_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmPet_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         inifile.pr_load_form(Me)
         ' The time editor waits 2000 ms after typing stops before raising its change, so a partly
         ' typed time does not trigger the copy prompt.

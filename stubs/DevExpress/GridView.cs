@@ -819,6 +819,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || !dgv.IsCurrentCellDirty || dgv.CurrentCell == null) return;
                 var cell = dgv.CurrentCell;
                 object v = cell is DataGridViewCheckBoxCell ? cell.EditedFormattedValue : dgv.EditingControl?.Text;
+                if (v is bool on && ColumnOf(cell.ColumnIndex)?.ColumnEdit is RepositoryItemCheckEdit check) v = check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked);
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, ColumnOf(cell.ColumnIndex), v));
                 if (cell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
             };
