@@ -457,7 +457,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
             var item = GetRow(rowHandle);
             if (item == null) return;
             var pd = props?.Find(field ?? "", true);
-            if (item is DataRowView drv && drv.Row.Table.Columns.Contains(field)) drv.Row[field] = value ?? DBNull.Value;
+            if (item is DataRowView drv && drv.Row.Table.Columns.Contains(field))
+                drv.Row[field] = value == null || value is string str && str.Length == 0 && drv.Row.Table.Columns[field].DataType != typeof(string) ? DBNull.Value : value;
             else if (pd != null) pd.SetValue(item, ConvertTo(value, pd.PropertyType));
             else {
                 var k = Key(item);
@@ -819,7 +820,6 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || !dgv.IsCurrentCellDirty || dgv.CurrentCell == null) return;
                 var cell = dgv.CurrentCell;
                 object v = cell is DataGridViewCheckBoxCell ? cell.EditedFormattedValue : dgv.EditingControl?.Text;
-                if (v is bool on && ColumnOf(cell.ColumnIndex)?.ColumnEdit is RepositoryItemCheckEdit check) v = check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked);
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, ColumnOf(cell.ColumnIndex), v));
                 if (cell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
             };
