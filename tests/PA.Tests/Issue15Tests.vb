@@ -1,0 +1,191 @@
+' Issue 15: the start-up as the program runs it: the licence prompt, Logon, the workstation's row in
+' tblsystem (connect, heartbeat, exit) and the remote close asked for from the Connections screen.
+Public Class Issue15Tests
+
+    ' A stored unlock code that is not this machine's is refused; with no code entered at the prompt,
+    ' which names the machine's serial, the program runs as the restricted version.
+    <Fact>
+    Public Sub LicenceRefusesAWrongCodeAndRunsRestricted()
+        Dim sUnlock As String = common.fn_folder("system") & "\unlock6.txt"
+        IO.File.WriteAllText(sUnlock, "123-456-789-012")
+        Try
+            Dim oDialogs As New Dialogs
+            oDialogs.Run(Sub() common.main_pre_new())
+            Assert.True(common.gRestricted)
+            Assert.Equal(16, Len(common.gRegSerial))
+            Assert.Contains("The unlock code is incorrect.", oDialogs.Texts)
+            Assert.Contains(oDialogs.Texts, Function(s) s.Contains("Your serial number is " & common.gRegSerial & "."))
+        Finally
+            IO.File.Delete(sUnlock)
+            common.gRestricted = False
+        End Try
+    End Sub
+
+    ' Restricted, a database with 55 pets or more is refused at connect (main_post's pet count).
+    <Fact>
+    Public Sub RestrictedVersionRefusesADatabaseWithTooManyPets()
+        TestDb.pr_connect_fresh()
+        For i As Integer = 1 To 55
+            common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name) values (1, 'Pet" & i & "')")
+        Next
+        common.gRestricted = True
+        Dim oDialogs As New Dialogs
+        Try
+            oDialogs.Run(Sub() common.main_post())
+        Finally
+            common.gRestricted = False
+        End Try
+        Assert.Contains("You are running a restricted version using an unrestricted database. Exiting.", oDialogs.Texts)
+    End Sub
+
+    ' Logon refuses a wrong password and, with the right one, opens the main window as that user.
+    <Fact>
+    Public Sub LogonAcceptsTheRightPasswordAndRefusesAWrongOne()
+        TestDb.pr_connect_fresh()
+        common.fn_sql_write("insert into tbluser (u_init, u_name, u_password, u_state, u_timeout) values ('JB', 'Jo Bloggs', '" & preferences.fn_encode_password("secret") & "', '', 0)")
+        common.gUser = ""
+        Dim bMainShown As Boolean
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXLogon
+                         f.Show()
+                         Application.DoEvents()
+                         Dim cmb As Object = f.Controls.Find("cmbInitials", True)(0)
+                         cmb.SelectedIndex = 0
+                         f.Controls.Find("txtPassword", True)(0).Text = "wrong"
+                         CType(f.Controls.Find("btnLogon", True)(0), Button).PerformClick()
+                         Assert.Equal("", common.gUser)
+                         f.Controls.Find("txtPassword", True)(0).Text = "secret"
+                         CType(f.Controls.Find("btnLogon", True)(0), Button).PerformClick()
+                         Dim fMain As Form = Application.OpenForms("frmXMainMDI")
+                         bMainShown = fMain IsNot Nothing AndAlso fMain.Visible
+                         If fMain IsNot Nothing Then fMain.Hide()
+                     End Sub)
+        Assert.Contains("Invalid password, access denied.", oDialogs.Texts)
+        Assert.Equal("JB", common.gUser)
+        Assert.Equal("Jo Bloggs", common.gUserName)
+        Assert.True(bMainShown)
+    End Sub
+
+    ' Connect writes this workstation's row, the heartbeat refreshes its time and Exit removes it.
+    <Fact>
+    Public Sub ConnectHeartbeatAndExitKeepThisWorkstationsRow()
+        TestDb.pr_connect_fresh()
+        common.fn_sql_write("update tblsystem set sys_value='01/01/2020 00:00:00' where sys_description='" & common.gPAName & "'")
+        common.pr_update_connection()
+        Assert.NotEqual("01/01/2020 00:00:00", fn_value(common.gPAName))
+        common.pr_remove_connection()
+        Assert.Null(fn_value(common.gPAName))
+    End Sub
+
+    ' Shutdown on the Connections screen writes the text the other workstation's heartbeat waits for:
+    ' that heartbeat removes its row.
+    <Fact>
+    Public Sub ConnectionsShutdownClosesTheOtherWorkstation()
+        TestDb.pr_connect_fresh()
+        Dim sOther As String = "PC_OTHER_____4242"
+        common.fn_sql_write("insert into tblsystem (sys_id, sys_type, sys_description, sys_value) values ('PC_OTHER_____4242', 'S', '" & sOther & "', '" & Now.ToString & "')")
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXConnections
+                         f.Show()
+                         f.GetType().GetMethod("editShutdown_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
+                         f.Close()
+                     End Sub)
+        Assert.Contains(oDialogs.Texts, Function(s) s.StartsWith("Please click 'OK' to confirm shutdown"))
+        Assert.Equal("Closing PetAdmin ...", fn_value(sOther))
+        ' the other workstation's heartbeat
+        Dim sMe As String = common.gPAName
+        common.gPAName = sOther
+        Try
+            common.pr_update_connection()
+        Finally
+            common.gPAName = sMe
+        End Try
+        Assert.Null(fn_value(sOther))
+        Assert.NotNull(fn_value(sMe))
+    End Sub
+
+    Private Shared Function fn_value(ByVal sDescription As String) As String
+        Dim rs = common.fn_select("select sys_value from tblsystem where sys_description='" & sDescription & "'")
+        Dim s As String = Nothing
+        If rs.Read() Then s = CStr(rs(0))
+        rs.Close()
+        Return s
+    End Function
+End Class
+
+''' <summary>
+''' Runs a test body on its own single-threaded apartment (as WinForms needs, with its own default
+''' form instances) while a timer answers the program's modal dialogs: a message box with Yes or OK,
+''' an InputBox with Cancel, any other modal form by closing it. The texts shown are kept.
+''' </summary>
+Friend Class Dialogs
+    Public ReadOnly Texts As New List(Of String)
+    Public ReadOnly Forms As New List(Of String)
+    Private WithEvents oTimer As Timer
+
+    Public Sub Run(ByVal oBody As Action)
+        Dim oError As Exception = Nothing
+        Dim t As New Threading.Thread(Sub()
+                                          oTimer = New Timer With {.Interval = 150}
+                                          oTimer.Start()
+                                          Try
+                                              oBody()
+                                          Catch ex As Exception
+                                              oError = ex
+                                          Finally
+                                              oTimer.Stop()
+                                          End Try
+                                      End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(2)) Then
+            t.Abort()
+            Throw New TimeoutException("a dialog stayed open")
+        End If
+        If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
+    End Sub
+
+    Private Sub oTimer_Tick(sender As Object, e As EventArgs) Handles oTimer.Tick
+        Dim fTop As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Visible AndAlso f.Modal Then fTop = f
+        Next
+        If fTop Is Nothing Then Exit Sub
+        Dim fi As Reflection.FieldInfo = fTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If fi IsNot Nothing Then
+            Texts.Add(CStr(fi.GetValue(fTop)))
+            pr_click(fTop, "Yes", "OK")
+        ElseIf fn_controls(fTop).Exists(Function(c) TypeOf c Is TextBox) Then
+            For Each c As Control In fn_controls(fTop)
+                If TypeOf c Is Label Then Texts.Add(c.Text)
+            Next
+            pr_click(fTop, "Cancel")
+        Else
+            Forms.Add(fTop.Name)
+            fTop.Close()
+        End If
+    End Sub
+
+    Private Function pr_click(ByVal f As Form, ByVal ParamArray aCaptions() As String) As Boolean
+        For Each s As String In aCaptions
+            For Each c As Control In fn_controls(f)
+                If TypeOf c Is Button AndAlso Replace(c.Text, "&", "") = s Then
+                    CType(c, Button).PerformClick()
+                    Return True
+                End If
+            Next
+        Next
+        Return False
+    End Function
+
+    Private Function fn_controls(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each cc As Control In c.Controls
+            l.Add(cc)
+            l.AddRange(fn_controls(cc))
+        Next
+        Return l
+    End Function
+End Class
