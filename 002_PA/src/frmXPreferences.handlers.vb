@@ -619,6 +619,8 @@ Partial Public Class frmXPreferences
         txtSMTPPassword.Enabled = bDirect
         txtSMTPPort.Enabled = bDirect
         txtMessageTimeout.Enabled = bDirect
+        txtSenderName.Enabled = bDirect
+        txtSenderEmail.Enabled = bDirect
         chkSSL.Enabled = bDirect
         chkTLS11.Enabled = bDirect
         chkTLS12.Enabled = bDirect

@@ -307,6 +307,7 @@ namespace DevExpress.XtraPrinting {
                 case PrintingSystemCommand.PageBackground: case PrintingSystemCommand.FillBackground:
                     using (var d = new ColorDialog { Color = Graph.PageBackColor }) if (d.ShowDialog() == DialogResult.OK) { Graph.PageBackColor = d.Color; OnDocumentChanged(); }
                     return;
+                case PrintingSystemCommand.ExportFile: case PrintingSystemCommand.SendFile: FormatMenu(command == PrintingSystemCommand.SendFile).Show(Cursor.Position); return;
                 case PrintingSystemCommand.ExportPdf: case PrintingSystemCommand.SendPdf: ext = "pdf"; break;
                 case PrintingSystemCommand.ExportHtm: ext = "html"; break;
                 case PrintingSystemCommand.ExportMht: case PrintingSystemCommand.SendMht: ext = "mht"; break;
@@ -326,6 +327,24 @@ namespace DevExpress.XtraPrinting {
                     file = d.FileName;
                 }
             Export(ext, file);
+            if (command.ToString().StartsWith("Send")) SendMail(file);
+        }
+        /// <summary>The export (or send) formats as a menu, each running its command.</summary>
+        ContextMenuStrip FormatMenu(bool send) {
+            var m = new ContextMenuStrip();
+            foreach (var f in new[] { "Pdf:PDF File", "Htm:HTML File", "Mht:MHT File", "Rtf:RTF File", "Xls:XLS File", "Xlsx:XLSX File", "Csv:CSV File", "Txt:Text File", "Graphic:Image File" }) {
+                var c = f.Split(':'); if (send && c[0] == "Htm") continue;
+                var cmd = (PrintingSystemCommand)Enum.Parse(typeof(PrintingSystemCommand), (send ? "Send" : "Export") + c[0]);
+                if (GetCommandVisibility(cmd) != CommandVisibility.None) m.Items.Add(c[1], null, (s, e) => ExecCommand(cmd));
+            }
+            return m;
+        }
+        /// <summary>Opens a new mail in the desktop's mail program (xdg-email) to the e-mail options' recipients, with the file attached.</summary>
+        void SendMail(string file) {
+            var e = ExportOptions.Email; Func<string, string> q = v => "\"" + (v ?? "").Replace("\"", "\\\"") + "\"";
+            var to = new[] { e.RecipientAddress }.Concat(e.AdditionalRecipients.Select(r => r.Address)).Where(a => !string.IsNullOrEmpty(a));
+            try { System.Diagnostics.Process.Start("xdg-email", "--subject " + q(e.Subject) + " --body " + q(e.Body) + " --attach " + q(Path.GetFullPath(file)) + " " + string.Join(" ", to.Select(q))); }
+            catch (Exception ex) { MessageBox.Show(ex.Message, "Send via E-Mail"); }
         }
         internal void Export(string ext, string file) {
             switch (ext) {
@@ -414,11 +433,15 @@ namespace DevExpress.XtraPrinting {
                 return r;
             }
         }
-        /// <summary>Shows the pages in a WinForms print preview window.</summary>
+        /// <summary>Shows the pages in a preview window whose bar runs the print, page setup, export and send commands.</summary>
         public void ShowPreviewDialog(IWin32Window owner, bool modal) {
-            var pd = MakePrintDocument();
-            var dlg = new PrintPreviewDialog { Document = pd, Text = Document.Name, Width = 900, Height = 700 };
-            pd.BeginPrint += (s, e) => StartPrint?.Invoke(this, new PrintDocumentEventArgs(pd));
+            var dlg = new Form { Text = Document.Name, Width = 900, Height = 700, StartPosition = FormStartPosition.CenterScreen };
+            var bar = new ToolStrip { Dock = DockStyle.Top };
+            foreach (var c in new[] { Tuple.Create(PrintingSystemCommand.Print, "Print..."), Tuple.Create(PrintingSystemCommand.PrintDirect, "Print"), Tuple.Create(PrintingSystemCommand.PageSetup, "Page Setup..."),
+                                      Tuple.Create(PrintingSystemCommand.ExportFile, "Export Document..."), Tuple.Create(PrintingSystemCommand.SendFile, "Send via E-Mail...") })
+                if (GetCommandVisibility(c.Item1) != CommandVisibility.None) bar.Items.Add(c.Item2, null, (s, e) => ExecCommand(c.Item1));
+            dlg.Controls.Add(new Control.PrintControl { Dock = DockStyle.Fill, PrintingSystem = this });
+            dlg.Controls.Add(bar);
             if (modal) { dlg.ShowDialog(owner); dlg.Dispose(); } else dlg.Show(owner);
         }
 
