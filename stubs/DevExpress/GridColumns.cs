@@ -130,7 +130,8 @@ namespace DevExpress.XtraGrid.Columns {
         public ColumnFilterMode FilterMode { get; set; }
         public UnboundColumnType UnboundType { get; set; }
         public string UnboundExpression { get; set; } = "";
-        public RepositoryItem ColumnEdit { get; set; }
+        RepositoryItem columnEdit;
+        public RepositoryItem ColumnEdit { get => columnEdit; set { columnEdit = value; View?.LayoutColumns(); } }
         public RepositoryItem RealColumnEdit => ColumnEdit;
         public FormatInfo DisplayFormat { get; } = new FormatInfo();
         public AppearanceObject AppearanceCell { get; } = new AppearanceObject();

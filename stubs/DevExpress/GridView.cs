@@ -247,6 +247,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                     col.SortMode = c.OptionsColumn.AllowSort != DefaultBoolean.False && OptionsCustomization.AllowSort && t != null
                         ? DataGridViewColumnSortMode.Programmatic : DataGridViewColumnSortMode.NotSortable;
                     col.ToolTipText = c.ToolTip;
+                    if (!(col is DataGridViewCheckBoxColumn)) { col.DefaultCellStyle.NullValue = ""; col.DefaultCellStyle.DataSourceNullValue = DBNull.Value; }
                     if (!c.AppearanceCell.BackColor.IsEmpty) col.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor;
                     if (!c.AppearanceCell.ForeColor.IsEmpty) col.DefaultCellStyle.ForeColor = c.AppearanceCell.ForeColor;
                     dgv.Columns.Add(col);
@@ -779,6 +780,14 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 RaiseRowClicks(e);
                 RaiseDoubleClick(e);
             };
+            // editability follows the options as they are when a cell is entered
+            Action syncReadOnly = () => {
+                bool ro = !OptionsBehavior.Editable || OptionsBehavior.ReadOnly;
+                if (dgv.ReadOnly != ro) dgv.ReadOnly = ro;
+                if (!ro) foreach (DataGridViewColumn c in dgv.Columns) if (c.Tag is GridColumn g && c.ReadOnly == CanEdit(g)) c.ReadOnly = !CanEdit(g);
+            };
+            dgv.CellMouseDown += (s, e) => { if (active()) syncReadOnly(); };
+            dgv.CellEnter += (s, e) => { if (active()) syncReadOnly(); };
             // a click on an editable cell opens its editor, as the grid does
             dgv.CellClick += (s, e) => {
                 if (!active() || e.RowIndex < 0 || e.ColumnIndex < 0 || dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) return;
@@ -814,40 +823,68 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 }
                 if (edit is RepositoryItemComboBox combo) { e.Cancel = true; ShowComboEditor(e.RowIndex, col, combo); }
             };
-            dgv.EditingControlShowing += (s, e) => { if (active()) ShownEditor?.Invoke(this, EventArgs.Empty); };
+            EventHandler textChanged = (s, e) => {
+                var cell = dgv.CurrentCell;
+                if (active() && cell != null && dgv.IsCurrentCellInEditMode)
+                    CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, ColumnOf(cell.ColumnIndex), ((Control)s).Text));
+            };
+            dgv.EditingControlShowing += (s, e) => {
+                if (!active()) return;
+                e.Control.TextChanged -= textChanged;
+                e.Control.TextChanged += textChanged;
+                ShownEditor?.Invoke(this, EventArgs.Empty);
+            };
             dgv.CellEndEdit += (s, e) => { if (active()) HiddenEditor?.Invoke(this, EventArgs.Empty); };
             dgv.CurrentCellDirtyStateChanged += (s, e) => {
-                if (!active() || !dgv.IsCurrentCellDirty || dgv.CurrentCell == null) return;
-                var cell = dgv.CurrentCell;
-                object v = cell is DataGridViewCheckBoxCell ? cell.EditedFormattedValue : dgv.EditingControl?.Text;
-                CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, ColumnOf(cell.ColumnIndex), v));
-                if (cell is DataGridViewCheckBoxCell) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
+                if (!active() || !dgv.IsCurrentCellDirty || !(dgv.CurrentCell is DataGridViewCheckBoxCell cell)) return;
+                var col = ColumnOf(cell.ColumnIndex);
+                bool on = Equals(cell.EditedFormattedValue, true);
+                object v = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked) : on;
+                CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, col, v));
+                var t = col == null ? null : FieldType(col.FieldName);
+                if (t == typeof(bool) || t == typeof(bool?)) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
+                else if (col != null) { dgv.CancelEdit(); SetCellValue(cell.RowIndex, col.FieldName, col, v); }
             };
+            // the edited value is parsed to the field's type and stored here (the DataGridView's own push stores
+            // only text fields); a value that does not parse is refused as the editor would refuse it
             dgv.CellValidating += (s, e) => {
-                if (!active() || !dgv.IsCurrentCellInEditMode || ValidatingEditor == null) return;
+                if (!active() || !dgv.IsCurrentCellInEditMode) return;
                 var a = new BaseContainerValidateEditorEventArgs(e.FormattedValue);
-                ValidatingEditor(this, a);
-                if (!a.Valid) { e.Cancel = true; dgv.Rows[e.RowIndex].ErrorText = a.ErrorText; }
-                else {
-                    dgv.Rows[e.RowIndex].ErrorText = "";
-                    if (!Equals(a.Value, e.FormattedValue) && dgv.EditingControl != null) dgv.EditingControl.Text = Convert.ToString(a.Value);
-                }
-            };
-            dgv.CellParsing += (s, e) => {
-                if (!active()) return;
+                ValidatingEditor?.Invoke(this, a);
                 var col = ColumnOf(e.ColumnIndex);
-                if (col == null) return;
-                var t = FieldType(col.FieldName);
-                if (e.Value is bool on && col.ColumnEdit is RepositoryItemCheckEdit check) { e.Value = check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked); e.ParsingApplied = true; }
-                if (t == null) { SetCellValue(e.RowIndex, col.FieldName, col, e.Value); e.ParsingApplied = true; }
-                else if (e.Value is string str && str.Length == 0) { e.Value = DBNull.Value; e.ParsingApplied = true; }
+                var t = col == null ? null : FieldType(col.FieldName);
+                object v = a.Value;
+                if (a.Valid && t != null && t != typeof(string) && !(dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn)) {
+                    try { v = v is string str && str.Trim().Length == 0 ? null : ConvertTo(v, t); }
+                    catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is OverflowException) { a.Valid = false; a.ErrorText = ex.Message; }
+                }
+                if (!a.Valid) { e.Cancel = true; dgv.Rows[e.RowIndex].ErrorText = a.ErrorText; return; }
+                dgv.Rows[e.RowIndex].ErrorText = "";
+                if (col == null || dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) return;
+                if (t == null || t != typeof(string) || !Equals(a.Value, e.FormattedValue)) edit = new PendingEdit { Row = e.RowIndex, Column = e.ColumnIndex, Value = v };
+            };
+            dgv.CellEndEdit += (s, e) => {
+                var p = edit; edit = null;
+                var col = ColumnOf(e.ColumnIndex);
+                if (!active() || p == null || p.Row != e.RowIndex || p.Column != e.ColumnIndex || col == null) return;
+                if (!Equals(GetRowCellValue(e.RowIndex, col), p.Value ?? DBNull.Value)) SetCellValue(e.RowIndex, col.FieldName, col, p.Value);
             };
             dgv.CellValueChanged += (s, e) => {
                 if (!active() || Building || e.RowIndex < 0) return;
                 var col = ColumnOf(e.ColumnIndex);
                 if (col != null && FieldType(col.FieldName) != null) CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, col, GetRowCellValue(e.RowIndex, col)));
             };
-            dgv.DataError += (s, e) => { e.ThrowException = false; };
+            dgv.DataError += (s, e) => {
+                e.ThrowException = false;
+                // blank text in a number or date cell empties it
+                var col = ColumnOf(e.ColumnIndex);
+                if (edit == null && col != null && dgv.IsCurrentCellInEditMode && dgv.CurrentCell != null && dgv.CurrentCell.RowIndex == e.RowIndex
+                    && dgv.CurrentCell.ColumnIndex == e.ColumnIndex && string.IsNullOrWhiteSpace(dgv.EditingControl?.Text) && dgv.IsHandleCreated) {
+                    int row = e.RowIndex;
+                    dgv.BeginInvoke((Action)(() => { dgv.CancelEdit(); dgv.EndEdit(); SetCellValue(row, col.FieldName, col, null); }));
+                }
+                if (edit != null && edit.Row == e.RowIndex && edit.Column == e.ColumnIndex) e.Cancel = false;
+            };
             dgv.ColumnWidthChanged += (s, e) => {
                 if (!active() || Building) return;
                 var col = e.Column.Tag as GridColumn;
@@ -946,6 +983,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
         }
 
         int previewHeight;
+        PendingEdit edit;
+        class PendingEdit { public int Row, Column; public object Value; }
 
         /// <summary>The preview line under a row: CustomDrawRowPreview, else the PreviewFieldName value.</summary>
         void PaintPreview(DataGridViewRowPostPaintEventArgs e) {
