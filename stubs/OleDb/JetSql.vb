@@ -581,7 +581,8 @@ Namespace System.Data.OleDb
                     Case "*"
                         sLeft = "(" & sLeft & " * " & sRight & ")" : ty = fn_mix(ty, ty2)
                     Case "/"
-                        If bTSql Then
+                        If bTSql AndAlso ty Is GetType(Integer) AndAlso ty2 Is GetType(Integer) Then
+                            ' T-SQL divides whole numbers as whole numbers; money and decimals as they are
                             sLeft = "(" & sLeft & " / " & sRight & ")" : ty = fn_mix(ty, ty2)
                         Else
                             sLeft = "(CAST(" & sLeft & " AS REAL) / " & sRight & ")" : ty = GetType(Double)

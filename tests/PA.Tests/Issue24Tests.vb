@@ -1,0 +1,186 @@
+' Issue 24: the SQL Server path (a SQLOLEDB or .udl connection), run through the program's own code.
+Public Class Issue24Tests
+
+    Private Shared ReadOnly lstMessages As New List(Of String)
+
+    ' runs a body on an STA thread whose timer answers the program's message boxes with OK/Yes and keeps their texts
+    Private Shared Sub pr_run_answering(ByVal oBody As Action)
+        Dim oError As Exception = Nothing
+        lstMessages.Clear()
+        Dim t As New Threading.Thread(Sub()
+                                          Dim oTimer As New Timer With {.Interval = 200}
+                                          AddHandler oTimer.Tick, Sub()
+                                                                      For Each f As Form In Application.OpenForms
+                                                                          If f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
+                                                                              Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                                                              lstMessages.Add(If(fi Is Nothing, f.Text, CStr(fi.GetValue(f))))
+                                                                              f.DialogResult = DialogResult.OK
+                                                                              Exit For
+                                                                          End If
+                                                                      Next
+                                                                  End Sub
+                                          oTimer.Start()
+                                          Try
+                                              oBody()
+                                          Catch ex As Exception
+                                              oError = ex
+                                          Finally
+                                              oTimer.Dispose()
+                                          End Try
+                                      End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
+    End Sub
+
+    ' New on frmXDatabase's SQL Server tab: pr_create_database restores system\blank.bak under the new name
+    Private Shared Sub pr_new_database(ByVal sDb As String)
+        IO.Directory.CreateDirectory(common.fn_folder("system").Replace("\", "/"))
+        IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(TestDb.StarterDb), "..", "system", "blank.bak"), common.fn_folder("system").Replace("\", "/") & "/blank.bak", True)
+        common.gServer = False
+        common.gSQLServer = ".\SQLEXPRESS"
+        common.gDBName = sDb
+        common.gSQLUser = "sa"
+        common.gSQLPassword = ""
+        common.gSQLUDL = ""
+        pr_run_answering(Sub() common.pr_create_database())
+    End Sub
+
+    ' Connect on the SQL Server tab, then the upgrade as at the program's first connect
+    Private Shared Sub pr_connect_server(ByVal sDb As String, Optional ByVal bUpgrade As Boolean = True)
+        pr_new_database(sDb)
+        common.gConn.ConnectionString = ""
+        common.pr_connect(Nothing, False)
+        common.fn_sql_write("ALTER DATABASE SCOPED CONFIGURATION SET IDENTITY_CACHE = OFF")
+        If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
+    End Sub
+
+    Private Shared Function fn_db_name() As String
+        Return "pa_" & Guid.NewGuid.ToString("N").Substring(0, 8)
+    End Function
+
+    Private Shared Function fn_scalar(ByVal sSql As String) As Object
+        Dim rs = common.fn_select(sSql)
+        rs.Read()
+        Dim v As Object = rs(0)
+        rs.Close()
+        Return v
+    End Function
+
+    <Fact>
+    Public Sub NewDatabaseIsRestoredFromBlankBak()
+        Dim sDb As String = fn_db_name()
+        pr_new_database(sDb)
+        Assert.Contains("Database " & sDb & " successfully created.", lstMessages)
+        pr_new_database(sDb)
+        Assert.Contains("Error creating database: Database '" & sDb & "' already exists. Choose a different database name.", lstMessages)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectUpgradesTheNewDatabase()
+        Dim sDb As String = fn_db_name()
+        pr_connect_server(sDb, False)
+        Assert.Equal("100", fn_scalar("select sys_value from tblsystem where sys_id='DB_VERSION'"))
+        Assert.True(dbupgrade.fn_dbupgrade(True))
+        Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
+        Assert.True(dbupgrade.fn_dbupgrade(True))
+    End Sub
+
+    <Fact>
+    Public Sub ConnectThroughAUdlFileAsWindowsWritesIt()
+        Dim sDb As String = fn_db_name()
+        pr_new_database(sDb)
+        Dim sUdl As String = IO.Path.Combine(IO.Path.GetTempPath(), sDb & ".udl")
+        IO.File.WriteAllText(sUdl, "[oledb]" & vbCrLf & "; Everything after this line is an OLE DB initstring" & vbCrLf & "Provider=SQLOLEDB.1;Integrated Security=SSPI;Persist Security Info=False;Initial Catalog=" & sDb & ";Data Source=.\SQLEXPRESS" & vbCrLf, Text.Encoding.Unicode)
+        common.gSQLUDL = sUdl
+        common.gSQLServer = sUdl
+        common.gConn.ConnectionString = ""
+        common.pr_connect(Nothing, False)
+        ' frmXDatabase's UDL branch asks the server who it is
+        Dim rs = common.fn_select("select @@servername, db_name(), system_user")
+        Assert.True(rs.Read())
+        Assert.Equal(".\SQLEXPRESS", CStr(rs(0)))
+        Assert.Equal(sDb, CStr(rs(1)))
+        rs.Close()
+        Assert.True(dbupgrade.fn_dbupgrade(True))
+        Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
+    End Sub
+
+    ' UPDATE ... SET ... FROM t LEFT JOIN, isnull(a, b) and T-SQL's division of money (common.4.vb pr_update_booking_totals)
+    <Fact>
+    Public Sub UpdateFromLeftJoinWithIsnull()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_disc_value, bk_disc_type) values (1, 0, 'P')")
+        Dim iBkNo As Integer = common.fn_GetIdentity()
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_srv_no, ii_pet_no, ii_peak, ii_quantity, ii_rate, ii_vat_percentage, ii_vat2_percentage) values (" & iBkNo & ", 1, 1, 'N', 3, 10, 0, 0)")
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_srv_no, ii_pet_no, ii_peak, ii_quantity, ii_rate, ii_vat_percentage, ii_vat2_percentage) values (" & iBkNo & ", 2, 1, 'N', 2, 5, 0, 0)")
+        common.fn_sql_write("insert into tbldiscount (disc_bk_no, disc_srv_no, disc_peak, disc_pet_no, disc_value) values (" & iBkNo & ", 1, 'N', 1, 15)")
+        common.pr_update_booking_totals(iBkNo)
+        Assert.Equal(25.5, CDbl(fn_scalar("select ii_net_amt from tblinvitem where ii_srv_no=1 and ii_bk_no=" & iBkNo)))
+        Assert.Equal(10.0, CDbl(fn_scalar("select ii_net_amt from tblinvitem where ii_srv_no=2 and ii_bk_no=" & iBkNo)))
+        Assert.Equal(35.5, CDbl(fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+    End Sub
+
+    ' convert(datetime, '...') dates (fn_SQLdate) in UPDATE ... FROM t INNER JOIN (subquery) (common.6.vb pr_thresholdchange)
+    <Fact>
+    Public Sub ConvertDatetimeInUpdateFromInnerJoin()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkout_time) values (7, 3, " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today.AddDays(2)) & ", '10:00')")
+        common.fn_sql_write("insert into tblrunoccupancy (ro_bk_no, ro_pet_no, ro_run_no, ro_date, ro_ignore) values (7, 3, 1, " & common.fn_SQLdate(Today.AddDays(2)) & ", '')")
+        common.fn_sql_write("update tblrunoccupancy " + _
+                             " set tblrunoccupancy.ro_ignore = 'Y' " + _
+                             "from tblrunoccupancy " + _
+                             "inner join (select * from tblbookingitem where bi_checkin_date <> bi_checkout_date and bi_checkout_date >= " + common.fn_SQLdate(Today.Date) + ") x " + _
+                             " on x.bi_bk_no=tblrunoccupancy.ro_bk_no " + _
+                             " and x.bi_pet_no=tblrunoccupancy.ro_pet_no " + _
+                             " and tblrunoccupancy.ro_date= x.bi_checkout_date " + _
+                             " where tblrunoccupancy.ro_ignore = '' " + _
+                             " and x.bi_est_checkout_time <= '11:00' ")
+        Assert.Equal("Y", fn_scalar("select ro_ignore from tblrunoccupancy where ro_bk_no=7"))
+        Assert.Equal(Today.AddDays(2), CDate(fn_scalar("select ro_date from tblrunoccupancy where ro_date > getdate()")))
+    End Sub
+
+    ' + joins text, cast(... as nvarchar) and convert(varchar, ...) (common.7.vb pr_synch_rates, common.12.vb)
+    <Fact>
+    Public Sub PlusJoinsTextAfterCastAndConvert()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblservice (srv_desc, srv_bill_type) values ('Boarding', 'D')")
+        Dim iSrv As Integer = common.fn_GetIdentity()
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (1, " & iSrv & ", 12, 'N', 'D')")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (1, " & iSrv & ", 12, 'N', 'S')")
+        common.fn_sql_write("delete from tblrate where cast(r_srv_no as nvarchar) + r_billtype not in (select cast(srv_no as nvarchar) + srv_bill_type from tblservice)")
+        Assert.Equal("D", fn_scalar("select r_billtype from tblrate"))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblrate")))
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_net_amt, ii_vat_percentage, ii_vat2_percentage) values (5, 42, 20, 0, 0)")
+        common.fn_sql_write("insert into tblinvextra (ie_bk_no, ie_desc, ie_unit_price, ie_quantity, ie_total, ie_vat_percentage, ie_vat2_percentage, ie_status) select ii_bk_no, '<<<Generated>>> (Pet ID:' + convert(varchar,ii_pet_no) + ')', -ii_net_amt, 1, -ii_net_amt, ii_vat_percentage, ii_vat2_percentage, 'C' from tblinvitem where ii_bk_no=5")
+        Assert.Equal("<<<Generated>>> (Pet ID:42)", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=5"))
+    End Sub
+
+    ' dateadd / datepart / datename with bare intervals (frmXRecurring.3.vb, XtraVaccine.vb, reports.9.vb)
+    <Fact>
+    Public Sub DateFunctionsTakeBareIntervals()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_duration_months) values ('Kennel cough', 12)")
+        common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (1, " & common.fn_GetIdentity() & ", " & common.fn_SQLdate(New Date(2026, 1, 31)) & ")")
+        Assert.Equal(New Date(2027, 1, 31), CDate(fn_scalar("select dateadd(m, inn_duration_months, pi_innoculation_date) as expire, * from tblpetinnoculation, tblinnoculation where pi_inn_no=inn_no and pi_pet_no=1 order by 1 desc")))
+        Assert.Equal(New Date(2026, 2, 3), CDate(fn_scalar("select dateadd(" & common.fn_datepart_d & ",3, pi_innoculation_date) from tblpetinnoculation")))
+        Assert.Equal("Jan", fn_scalar("select left(datename(m, pi_innoculation_date),3) from tblpetinnoculation"))
+        Assert.Equal(2025, CInt(fn_scalar("select datepart(yyyy, pi_innoculation_date) - (((datepart(m, pi_innoculation_date) + 12) % (12+ 4)) / 12) from tblpetinnoculation")))
+    End Sub
+
+    ' T-SQL DDL: int identity(1,1), nvarchar(max), defaults; top n (dbupgrade.2.vb tblbatchextra, msword.vb, frmXRecurring.3.vb)
+    <Fact>
+    Public Sub IdentityColumnsAndTop()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblbatchextra (be_desc) values ('Bath')")
+        common.fn_sql_write("insert into tblbatchextra (be_desc) values ('Nails')")
+        Assert.Equal(2, common.fn_GetIdentity())
+        Assert.Equal("Bath", fn_scalar("select top 1 be_desc from tblbatchextra order by be_no"))
+        common.fn_sql_write("create table temp24 (t_pet_no int default 0,t_inocs_status nvarchar(15) default '',t_inocs_expire datetime, t_inocs_n nvarchar(max) default '',t_inocs_ns nvarchar(max) default '',t_inocs_nse nvarchar(max) default '')")
+        common.fn_sql_write("insert into temp24 (t_pet_no) values (4)")
+        common.fn_sql_write("update temp24 set t_inocs_n=t_inocs_n + '(Rabies)' where t_pet_no=4")
+        Assert.Equal("(Rabies)", fn_scalar("select cast(t_inocs_n as nvarchar(max)) from temp24"))
+    End Sub
+
+End Class
