@@ -1071,13 +1071,12 @@ namespace DevExpress.XtraGrid.Views.Grid {
             // a cell merged with the one below has no bottom line; one merged with the one above shows no text
             if (down) using (var pen = new Pen(Dgv.GridColor)) e.Graphics.DrawLine(pen, e.CellBounds.Right - 1, e.CellBounds.Top, e.CellBounds.Right - 1, e.CellBounds.Bottom);
             else e.Paint(e.CellBounds, DataGridViewPaintParts.Border);
-            if (up) { }
-            else if (!(e.FormattedValue is bool)) {
+            if (!up && !(e.FormattedValue is bool)) {
                 var flags = TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis | TextFormatFlags.NoPrefix
                     | (e.CellStyle.Alignment == DataGridViewContentAlignment.MiddleRight ? TextFormatFlags.Right : e.CellStyle.Alignment == DataGridViewContentAlignment.MiddleCenter ? TextFormatFlags.HorizontalCenter : TextFormatFlags.Left);
                 var r = Rectangle.Inflate(e.CellBounds, -2, 0);
                 TextRenderer.DrawText(e.Graphics, shown, app.Font ?? e.CellStyle.Font, r, app.ForeColor, flags);
-            } else e.Paint(e.CellBounds, DataGridViewPaintParts.ContentForeground);
+            } else if (!up) e.Paint(e.CellBounds, DataGridViewPaintParts.ContentForeground);
             e.Handled = true;
         }
 
