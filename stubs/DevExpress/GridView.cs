@@ -673,7 +673,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
             var keys = Columns.Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex)
                 .Concat(Columns.Where(c => c.GroupIndex < 0 && c.SortOrder != ColumnSortOrder.None).OrderBy(c => c.SortIndex < 0 ? int.MaxValue : c.SortIndex))
                 .Where(c => props?.Find(c.FieldName, true) != null)
-                .Select(c => "[" + c.FieldName + "]" + (c.SortOrder == ColumnSortOrder.Descending ? " DESC" : " ASC"));
+                .Select(c => "[" + CustomSortField(c) + "]" + (c.SortOrder == ColumnSortOrder.Descending ? " DESC" : " ASC"));
             var s = string.Join(", ", keys);
             var dv = bs.List as DataView;
             if (dv == null) s = s.Replace("[", "").Replace("]", "");
@@ -684,6 +684,33 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 EndSort();
             }
             ShowSortGlyphs();
+        }
+
+        /// <summary>
+        /// The field a column sorts by. A column with SortMode Custom in a table's view sorts by a hidden rank field
+        /// that orders its rows as CustomColumnSort compares them (values compared plainly where it leaves them).
+        /// </summary>
+        string CustomSortField(GridColumn c) {
+            var table = (bs.List as DataView)?.Table;
+            if (c.SortMode != ColumnSortMode.Custom || CustomColumnSort == null || table == null || !table.Columns.Contains(c.FieldName)) return c.FieldName;
+            var name = "\u0001rank_" + c.FieldName;
+            if (!table.Columns.Contains(name)) table.Columns.Add(new DataColumn(name, typeof(int)) { ColumnMapping = MappingType.Hidden });
+            var rows = table.Rows.Cast<DataRow>().Where(r => r.RowState != DataRowState.Deleted).ToList();
+            var index = rows.Select((r, i) => new { r, i }).ToDictionary(x => x.r, x => x.i);
+            rows.Sort((a, b) => {
+                object v1 = a[c.FieldName], v2 = b[c.FieldName];
+                var e = new CustomColumnSortEventArgs(c, v1, v2, index[a], index[b], c.SortOrder);
+                CustomColumnSort(this, e);
+                if (e.Handled) return e.Result;
+                if (v1 is DBNull || v2 is DBNull) return (v1 is DBNull ? 0 : 1) - (v2 is DBNull ? 0 : 1);
+                return Comparer<object>.Default.Compare(v1, v2);
+            });
+            for (int i = 0; i < rows.Count; i++) {
+                bool unchanged = rows[i].RowState == DataRowState.Unchanged;
+                rows[i][name] = i;
+                if (unchanged) rows[i].AcceptChanges();
+            }
+            return name;
         }
 
         void ShowSortGlyphs() {
