@@ -401,6 +401,12 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public DataRow GetFocusedDataRow() => GetDataRow(focusedRow);
         static object Key(object item) => item is DataRowView drv ? drv.Row : item;
 
+        /// <summary>Keeps the focus on the same record after the rows were sorted or filtered.</summary>
+        void FocusItem(object key) {
+            for (int h = 0; key != null && h < RowCount; h++) if (Equals(Key(bs[h]), key)) { SetFocusedRow(h, false); return; }
+            SetFocusedRow(focusedRow, false);
+        }
+
         /// <summary>The row's index in the data source's own order.</summary>
         public int GetDataSourceRowIndex(int rowHandle) {
             var item = GetRow(rowHandle);
@@ -661,9 +667,10 @@ namespace DevExpress.XtraGrid.Views.Grid {
             var f = string.Join(" AND ", parts);
             var dv = bs.List as DataView;
             if (((dv != null ? dv.RowFilter : bs.Filter) ?? "") != f) {
+                var focused = Key(GetRow(focusedRow));
                 if (dv != null) dv.RowFilter = f; else bs.Filter = f.Length == 0 ? null : f;
                 handleOfSource = null;
-                SetFocusedRow(focusedRow, false);
+                FocusItem(focused);
             }
         }
 
@@ -679,8 +686,10 @@ namespace DevExpress.XtraGrid.Views.Grid {
             if (dv == null) s = s.Replace("[", "").Replace("]", "");
             if (((dv != null ? dv.Sort : bs.Sort) ?? "") != s) {
                 BeginSort();
+                var focused = Key(GetRow(focusedRow));
                 if (dv != null) dv.Sort = s; else bs.Sort = s.Length == 0 ? null : s;
                 handleOfSource = null;
+                FocusItem(focused);
                 EndSort();
             }
             ShowSortGlyphs();
