@@ -825,6 +825,18 @@ namespace DevExpress.XtraGrid.Views.Grid {
             dgv.CellMouseDown += (s, e) => { if (active()) syncReadOnly(); };
             dgv.CellEnter += (s, e) => { if (active()) syncReadOnly(); };
             // a click on an editable cell opens its editor, as the grid does
+            // Mono's check box cell toggles without marking the cell dirty: raise the change and store it here
+            dgv.CellContentClick += (s, e) => {
+                if (!active() || e.RowIndex < 0 || !(dgv[e.ColumnIndex, e.RowIndex] is DataGridViewCheckBoxCell cell) || dgv.IsCurrentCellDirty) return;
+                var col = ColumnOf(e.ColumnIndex);
+                var v = GetRowCellValue(e.RowIndex, col);
+                bool on = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
+                if (!Equals(cell.EditedFormattedValue, !on)) return;
+                object nv = col?.ColumnEdit is RepositoryItemCheckEdit edit ? edit.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
+                CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, col, nv));
+                SetCellValue(e.RowIndex, col.FieldName, col, nv);
+                dgv.CancelEdit();
+            };
             dgv.CellClick += (s, e) => {
                 if (!active() || e.RowIndex < 0 || e.ColumnIndex < 0 || dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) return;
                 var cell = dgv[e.ColumnIndex, e.RowIndex];
