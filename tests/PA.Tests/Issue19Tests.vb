@@ -1,0 +1,215 @@
+' Issue 19 (customers, pets, vets and contacts), through the program's forms as the Filing screen opens them.
+' J2Ui is shared with Issue16Tests: a fresh database with the preferences read, and a driver for modal dialogs.
+Module J2Ui
+    Sub pr_fresh()
+        TestDb.pr_connect_fresh()
+        If common.gScheme Is Nothing Then
+            common.gScheme = New DevExpress.XtraGrid.Design.XAppearances(common.fn_folder("system") & "\DevExpress.XtraGrid.Appearances.xml")
+            common.gGridStyle = "Pastel#1"
+        End If
+        preferences.pr_default_prefs()
+        preferences.pr_read_prefs()
+    End Sub
+
+    Function fn_scalar(ByVal sSQL As String) As Object
+        Dim rs = common.fn_select(sSQL)
+        Dim o As Object = Nothing
+        If rs.Read() Then o = rs(0)
+        rs.Close()
+        Return o
+    End Function
+
+    Function fn_ctl(ByVal f As Form, ByVal sName As String) As Object
+        Dim a() As Control = f.Controls.Find(sName, True)
+        If a.Length > 0 Then Return a(0)
+        ' grid views and bar items are members, not controls
+        Return f.GetType().GetProperty(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(f, Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Runs oBody on an STA thread. A timer hands each form named in aSteps (name, Action(Of Form) pairs, in
+    ''' order) to its action once it is on top, and answers message boxes with Yes or OK; their texts are kept.
+    ''' </summary>
+    Function fn_run(ByVal oBody As Action, ByVal ParamArray aSteps() As Object) As List(Of String)
+        Dim aMsgs As New List(Of String)
+        Dim oErr As Exception = Nothing
+        Dim t As New Threading.Thread(
+            Sub()
+                Dim iStep As Integer = 0
+                Dim tm As New Timer With {.Interval = 150}
+                AddHandler tm.Tick,
+                    Sub()
+                        Dim fTop As Form = Nothing
+                        For Each f As Form In Application.OpenForms
+                            If f.Visible Then fTop = f
+                        Next
+                        If fTop Is Nothing Then Exit Sub
+                        If fTop.GetType().Name.Contains("MessageBox") Then
+                            Dim oBtn As Button = Nothing
+                            Dim fi = fTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                            If fi IsNot Nothing Then aMsgs.Add(CStr(fi.GetValue(fTop)))
+                            For Each c As Control In fTop.Controls
+                                If TypeOf c Is Button AndAlso (oBtn Is Nothing OrElse Replace(c.Text, "&", "") = "Yes") Then oBtn = c
+                            Next
+                            If oBtn IsNot Nothing Then oBtn.PerformClick() Else fTop.DialogResult = DialogResult.Yes
+                        ElseIf iStep < aSteps.Length AndAlso fTop.GetType().Name = CStr(aSteps(iStep)) AndAlso fTop.IsHandleCreated Then
+                            Dim a As [Delegate] = aSteps(iStep + 1)
+                            Dim fAct As Form = fTop
+                            iStep += 2
+                            fAct.BeginInvoke(New MethodInvoker(Sub()
+                                                                   Try
+                                                                       a.DynamicInvoke(fAct)
+                                                                   Catch ex As Exception
+                                                                       oErr = If(ex.InnerException, ex)
+                                                                       fAct.DialogResult = DialogResult.Cancel
+                                                                   End Try
+                                                               End Sub))
+                        End If
+                    End Sub
+                tm.Start()
+                Try
+                    oBody()
+                Catch ex As Exception
+                    If oErr Is Nothing Then oErr = ex
+                End Try
+                tm.Stop()
+            End Sub)
+        t.SetApartmentState(Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromSeconds(90)) Then
+            t.Abort()
+            Throw New TimeoutException("forms left open; messages: " & String.Join(" | ", aMsgs))
+        End If
+        If oErr IsNot Nothing Then Throw New Exception(oErr.ToString())
+        Return aMsgs
+    End Function
+
+    ' the set-up every pet needs: an animal, a breed of it and a vet
+    Sub pr_dog_and_vet()
+        common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+        common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Labrador', 1, 0)")
+        common.fn_sql_write("insert into tblvet (vet_practice_name) values ('Leeds Vets')")
+    End Sub
+End Module
+
+Public Class Issue19Tests
+
+    ' job 43: a customer added with its fields and documents, then modified
+    <Fact>
+    Public Sub CustomerAddedWithEveryFieldThenModified()
+        J2Ui.pr_fresh()
+        J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
+                    Sub(f)
+                        fn_ctl(f, "txtSurname").Text = "Smith" : fn_ctl(f, "txtForename").Text = "John" : fn_ctl(f, "txtCompany").Text = "Acme"
+                        fn_ctl(f, "txtAddr1").Text = "1 High Street" : fn_ctl(f, "txtPostcode").Text = "LS1 1AA" : fn_ctl(f, "txtMobile").Text = "07700"
+                        fn_ctl(f, "txtEmail1").Text = "j@example.com" : fn_ctl(f, "txtContactName").Text = "Jane" : fn_ctl(f, "txtWarning").Text = "Bites"
+                        fn_ctl(f, "txtNotes").Text = "Likes dogs"
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        Assert.Equal("Smith|John|Acme|1 High Street|LS1 1AA|07700|j@example.com|Jane|Bites|Likes dogs",
+                     J2Ui.fn_scalar("select cust_surname || '|' || cust_forename || '|' || cust_company_name || '|' || cust_addr1 || '|' || cust_postcode || '|' || cust_telno_mobile || '|' || cust_email || '|' || cust_contact_name || '|' || cust_warning || '|' || cust_notes from tblcustomer"))
+        Dim iCust As Integer = J2Ui.fn_scalar("select cust_no from tblcustomer")
+        J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Modify", iCust), "frmXCustomer",
+                    Sub(f)
+                        Assert.Equal("Smith", fn_ctl(f, "txtSurname").Text)
+                        fn_ctl(f, "txtSurname").Text = "Smithe"
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        Assert.Equal("Smithe", J2Ui.fn_scalar("select cust_surname from tblcustomer where cust_no=" & iCust))
+        Assert.Equal(1, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+    End Sub
+
+    ' job 43: Save refuses a customer without a surname
+    <Fact>
+    Public Sub CustomerWithoutSurnameIsNotSaved()
+        J2Ui.pr_fresh()
+        Dim aMsgs = J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
+                                Sub(f)
+                                    fn_ctl(f, "txtForename").Text = "John"
+                                    fn_ctl(f, "btnSave").PerformClick()
+                                    f.DialogResult = DialogResult.Cancel
+                                End Sub)
+        Assert.Contains("Please enter a surname.", aMsgs)
+        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+    End Sub
+
+    ' job 44: the Australian path lists the table's localities for the postcode and fills the address
+    <Fact>
+    Public Sub PostcodeLookupFromTheAustralianTable()
+        J2Ui.pr_fresh()
+        common.fn_sql_write("insert into tblauspostcode (aus_postcode, aus_locality, aus_state) values ('2000', 'SYDNEY', 'NSW')")
+        common.fn_sql_write("insert into tblauspostcode (aus_postcode, aus_locality, aus_state) values ('3000', 'MELBOURNE', 'VIC')")
+        J2Ui.fn_run(Sub()
+                        Dim f As New Form, lb As New DevExpress.XtraEditors.ListBoxControl, bError As Boolean
+                        Dim txtAddr2b As New TextBox With {.Name = "txtAddr2b"}, txtCounty As New TextBox With {.Name = "txtCounty"}, txtPostcode As New TextBox With {.Name = "txtPostcode"}
+                        f.Controls.AddRange(New Control() {txtAddr2b, txtCounty, txtPostcode, lb})
+                        postcode.pr_Xsearch_AUS(f, lb, "2000", bError)
+                        Assert.False(bError)
+                        Assert.Equal(2, lb.Items.Count)
+                        Assert.Equal("2000 NSW SYDNEY", lb.Items(1))
+                        lb.SelectedIndex = 1
+                        postcode.pr_XAUS_bits(lb, f)
+                        Assert.Equal("2000", txtPostcode.Text)
+                    End Sub)
+    End Sub
+
+    ' job 48: a pet added with its weight, medication and document, then moved to another owner
+    <Fact>
+    Public Sub PetAddedWithWeightsMedicationAndDocumentsThenChangesOwner()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
+        Dim iSmith As Integer = J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
+        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
+                    Sub(f)
+                        fn_ctl(f, "txtName").Text = "Rex"
+                        fn_ctl(f, "cmbAnimal").SelectedIndex = 0
+                        fn_ctl(f, "cmbBreed").SelectedIndex = 0
+                        fn_ctl(f, "cmbVet").SelectedIndex = 1
+                        fn_ctl(f, "txtMicrochip").Text = "985000111"
+                        Dim v = fn_ctl(f, "viewWeight"), m = fn_ctl(f, "viewMedic"), d = fn_ctl(f, "viewDocs")
+                        fn_ctl(f, "mnuWeightAdd").PerformClick() : v.SetFocusedRowCellValue("pw_weight", 31.5) : v.UpdateCurrentRow()
+                        fn_ctl(f, "mnuMedicAdd").PerformClick() : m.CloseEditor() : m.SetFocusedRowCellValue("pm_medic_notes", "Metacam") : m.UpdateCurrentRow()
+                        fn_ctl(f, "mnuDocsAdd").PerformClick() : d.SetFocusedRowCellValue("pd_desc", "Insurance") : d.SetFocusedRowCellValue("pd_path", "/tmp/x.txt") : d.UpdateCurrentRow()
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        Assert.Equal(iSmith & "|Rex|1|1|1|985000111", J2Ui.fn_scalar("select pet_cust_no || '|' || pet_name || '|' || pet_spec_no || '|' || pet_breed_no || '|' || pet_vet_no || '|' || pet_microchip from tblpet"))
+        Assert.Equal("31.5|Metacam|Insurance", J2Ui.fn_scalar("select ifnull((select group_concat(pw_weight) from tblpetweight), '') || '|' || ifnull((select group_concat(pm_medic_notes) from tblpetmedic), '') || '|' || ifnull((select group_concat(pd_desc) from tblpetdocument), '')"))
+        ' Change Owner: the pet is copied to the customer picked and the old record hidden
+        Dim iRex As Integer = J2Ui.fn_scalar("select pet_no from tblpet")
+        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Modify", iSmith, iRex), "frmXPetDetails",
+                    Sub(f) fn_ctl(f, "btnChangeOwner").PerformClick(),
+                    "frmXCustList", Sub(f)
+                                        Dim v = fn_ctl(f, "viewCustomers")
+                                        For i As Integer = 0 To v.RowCount - 1
+                                            If v.GetRowCellValue(i, "cust_surname") = "Brown" Then v.FocusedRowHandle = i
+                                        Next
+                                        fn_ctl(f, "btnOK").PerformClick()
+                                    End Sub,
+                    "frmXPetDetails", Sub(f) fn_ctl(f, "btnSave").PerformClick())
+        Assert.Equal(iSmith & ":Y," & iBrown & ":N", J2Ui.fn_scalar("select group_concat(pet_cust_no || ':' || pet_deceased) from (select * from tblpet order by pet_no)"))
+        Assert.Equal(2, CInt(J2Ui.fn_scalar("select count(*) from tblpetweight")))
+    End Sub
+
+    ' job 49: the stand-in camera's frame is saved as a PNG in the photos folder
+    <Fact>
+    Public Sub PetPhotoTakenWithTheStandInCamera()
+        J2Ui.pr_fresh()
+        Dim sFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_photos_" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(sFolder)
+        J2Ui.fn_run(Sub() Call New frmXWebcam().ShowDialog(7, "Rex"),
+                    "VideoCaptureDeviceForm", Sub(f) f.DialogResult = DialogResult.OK,
+                    "frmXWebcam", Sub(f)
+                                      fn_ctl(f, "txtFolder").Text = sFolder
+                                      Dim dtEnd As Date = Now.AddSeconds(5)
+                                      Do While CType(fn_ctl(f, "pView"), Object).Image Is Nothing And Now < dtEnd
+                                          Application.DoEvents()
+                                      Loop
+                                      fn_ctl(f, "btnPhoto").PerformClick()
+                                      CType(fn_ctl(f, "btnClose"), Object).PerformClick()
+                                  End Sub)
+        Assert.True(IO.File.Exists(IO.Path.Combine(sFolder, "Rex_7.png")))
+        Assert.Equal(IO.Path.Combine(sFolder, "Rex_7.png"), common.gWebcamImagePath.Replace("\", "/"))
+    End Sub
+End Class
