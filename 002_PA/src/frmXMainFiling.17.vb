@@ -8,6 +8,11 @@ Partial Public Class frmXMainFiling
         bLoaded = False
         pr_load_custom_reports()
         pr_load_email_templates()
+        pr_load_RTF_reports()
+        ' Runs after the loaders, so that the items added from the database get the output menu too.
+        For Each mnuBar As DevExpress.XtraBars.BarSubItem In New DevExpress.XtraBars.BarSubItem() {mnuBookingsReport, mnuCustomersReport, mnuPetsReport, mnuInvoicesReport, mnuAdhocsReport, mnuPmtsReport, mnuDailyReport, mnuVetsReport, mnuAddrReport}
+            pr_load_print_popup(mnuBar)
+        Next
         bLoaded = True
         pr_refresh_gridstyle()
         pr_refresh_data()
@@ -45,6 +50,56 @@ Partial Public Class frmXMainFiling
 #End Region
 
 #Region "Menus"
+
+    ''' <summary>
+    ''' Every report item except the e-mail templates gets the output menu (Preview / Email / Print /
+    ''' Print x 2) as its drop-down, as on the Check In screen.
+    ''' </summary>
+    Private Sub pr_load_print_popup(ByVal mnuBar As DevExpress.XtraBars.BarSubItem)
+        For Each lnkBar As DevExpress.XtraBars.BarItemLink In mnuBar.ItemLinks
+            If TypeOf lnkBar.Item Is DevExpress.XtraBars.BarSubItem Then
+                pr_load_print_popup(lnkBar.Item)
+            ElseIf TypeOf lnkBar.Item Is DevExpress.XtraBars.BarButtonItem AndAlso Mid(lnkBar.Item.Tag & "", 1, 8) <> "Template" Then
+                Dim mnu As DevExpress.XtraBars.BarButtonItem = lnkBar.Item
+                mnu.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
+                mnu.ActAsDropDown = True
+                mnu.DropDownControl = PopupPrint
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds each RTF letter to the report menus, placed by the letters in rtf_locations as the
+    ''' e-mail templates are: C/U split the bookings menu and F/W the invoices menu into
+    ''' "RTF_bookings" and "RTF_provisional" items.
+    ''' </summary>
+    Private Sub pr_load_RTF_reports()
+        Dim arMenus() As DevExpress.XtraBars.BarSubItem = {mnuBookingsReport, mnuCustomersReport, mnuPetsReport, mnuInvoicesReport, mnuAdhocsReport, mnuPmtsReport, mnuVetsReport, mnuDailyReport, mnuAddrReport}
+        Dim sLetters As String = "CDEFGHIJK"
+        Dim sProvisional As String = "U  W     "
+        Dim i As Integer
+        Dim bAll, bProvisional As Boolean
+
+        For Each mnuBar As DevExpress.XtraBars.BarSubItem In arMenus
+            pr_clear_menu_items("RTF", mnuBar) : pr_clear_menu_items("RTF_bookings", mnuBar) : pr_clear_menu_items("RTF_provisional", mnuBar)
+        Next
+
+        Dim rdrRTF As OleDb.OleDbDataReader = common.fn_select("select rtf_name, rtf_locations from tblrtf order by 1")
+        While rdrRTF.Read
+            For i = 0 To arMenus.Length - 1
+                bAll = InStr(rdrRTF("rtf_locations"), Mid(sLetters, i + 1, 1)) > 0
+                bProvisional = Mid(sProvisional, i + 1, 1) <> " " AndAlso InStr(rdrRTF("rtf_locations"), Mid(sProvisional, i + 1, 1)) > 0
+                If bAll And (bProvisional Or Mid(sProvisional, i + 1, 1) = " ") Then
+                    pr_add_menu_item(rdrRTF("rtf_name"), "RTF", arMenus(i))
+                ElseIf bAll Then
+                    pr_add_menu_item(rdrRTF("rtf_name"), "RTF_bookings", arMenus(i))
+                ElseIf bProvisional Then
+                    pr_add_menu_item(rdrRTF("rtf_name"), "RTF_provisional", arMenus(i))
+                End If
+            Next
+        End While
+        rdrRTF.Close()
+    End Sub
 
     Private Sub pr_clear_menu_items(ByVal sTag As String, ByVal mnuBar As DevExpress.XtraBars.BarSubItem)
         ' Items are hidden rather than removed so that pr_add_menu_item can bring them back.

@@ -440,6 +440,7 @@ namespace DevExpress.XtraPrinting {
             foreach (var c in new[] { Tuple.Create(PrintingSystemCommand.Print, "Print..."), Tuple.Create(PrintingSystemCommand.PrintDirect, "Print"), Tuple.Create(PrintingSystemCommand.PageSetup, "Page Setup..."),
                                       Tuple.Create(PrintingSystemCommand.ExportFile, "Export Document..."), Tuple.Create(PrintingSystemCommand.SendFile, "Send via E-Mail...") })
                 if (GetCommandVisibility(c.Item1) != CommandVisibility.None) bar.Items.Add(c.Item2, null, (s, e) => ExecCommand(c.Item1));
+            bar.Items.Add("Close", null, (s, e) => dlg.Close());
             dlg.Controls.Add(new Control.PrintControl { Dock = DockStyle.Fill, PrintingSystem = this });
             dlg.Controls.Add(bar);
             if (modal) { dlg.ShowDialog(owner); dlg.Dispose(); } else dlg.Show(owner);
