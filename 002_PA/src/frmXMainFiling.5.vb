@@ -25,7 +25,7 @@ Partial Public Class frmXMainFiling
         End If
     End Sub
 
-    Private Sub cmbBookingsSearch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbBookingsSearch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBookingsSearch.SelectedIndexChanged
         sBookingsSearch = cmbBookingsSearch.SelectedItem
         ' arBookingsFields must line up index for index with the combo items.
         sBookingsFieldName = arBookingsFields(cmbBookingsSearch.SelectedIndex)

@@ -245,7 +245,7 @@ Partial Public Class frmXMainFiling
         If mnuCustomersSearch.ForeColor = Color.Black Then pr_display_dgvcustomers()
 
     End Sub
-    Private Sub cmbCustomersSearch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbCustomersSearch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbCustomersSearch.SelectedIndexChanged
 
         sCustomersSearch = cmbCustomersSearch.SelectedItem
         ' arCustomersFields is indexed in step with the combo items, so both lists must keep the

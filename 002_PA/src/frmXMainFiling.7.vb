@@ -28,7 +28,7 @@ Partial Public Class frmXMainFiling
         If mnuPetsSearch.ForeColor = Color.Black Then pr_display_dgvpets()
     End Sub
 
-    Private Sub cmbPetsSearch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbPetsSearch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbPetsSearch.SelectedIndexChanged
         sPetsSearch = CStr(cmbPetsSearch.SelectedItem)
         ' arPetsFields must list field names in the same order as the combo items, as it is
         ' indexed by the selected position.
@@ -358,7 +358,7 @@ skip_record:
         pr_populate_invoices()
     End Sub
 
-    Private Sub cmbInvoicesSearch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbInvoicesSearch_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbInvoicesSearch.SelectedIndexChanged
         sInvoicesSearch = CStr(cmbInvoicesSearch.SelectedItem)
         ' arInvoicesFields must list field names in the same order as the combo items, as it is
         ' indexed by the selected position.

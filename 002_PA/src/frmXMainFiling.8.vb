@@ -140,7 +140,7 @@ Partial Public Class frmXMainFiling
 
     End Sub
 
-    Private Sub cmbAdhocsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub cmbAdhocsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbAdhocsSearch.SelectedIndexChanged
 
         sAdhocsSearch = cmbAdhocsSearch.SelectedItem
         ' arAdhocsFields must list field names in the same order as the combo items, because the
@@ -379,7 +379,7 @@ Partial Public Class frmXMainFiling
 
     End Sub
 
-    Private Sub cmbPmtsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub cmbPmtsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbPmtsSearch.SelectedIndexChanged
 
         sPmtsSearch = cmbPmtsSearch.SelectedItem
         ' arPmtsFields must be in the same order as the combo items.
@@ -568,7 +568,7 @@ Partial Public Class frmXMainFiling
 
     End Sub
 
-    Private Sub cmbVetsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs)
+    Private Sub cmbVetsSearch_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbVetsSearch.SelectedIndexChanged
 
         sVetsSearch = cmbVetsSearch.SelectedItem
         ' arVetsFields must be in the same order as the combo items.

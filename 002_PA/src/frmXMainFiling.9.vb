@@ -161,7 +161,7 @@ Partial Public Class frmXMainFiling
         If mnuAddrSearch.ForeColor = Color.Black Then pr_display_dgvaddr()
     End Sub
 
-    Private Sub cmbAddrSearch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbAddrSearch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbAddrSearch.SelectedIndexChanged
         sAddrSearch = cmbAddrSearch.SelectedItem
         ' arAddrFields must stay in the same order as the combo items, because the field name is
         ' looked up by SelectedIndex.
@@ -309,7 +309,7 @@ Partial Public Class frmXMainFiling
         If mnuInsurerSearch.ForeColor = Color.Black Then pr_display_dgvinsurer()
     End Sub
 
-    Private Sub cmbInsurerSearch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbInsurerSearch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbInsurerSearch.SelectedIndexChanged
         sInsurerSearch = cmbInsurerSearch.SelectedItem
         ' arInsurerFields must stay in the same order as the combo items.
         sInsurerFieldName = arInsurerFields(cmbInsurerSearch.SelectedIndex)

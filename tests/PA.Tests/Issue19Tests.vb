@@ -90,6 +90,17 @@ Module J2Ui
         common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Labrador', 1, 0)")
         common.fn_sql_write("insert into tblvet (vet_practice_name) values ('Leeds Vets')")
     End Sub
+
+    ' a pet added through the pet screen, as Filing Pets "Add" does
+    Sub pr_add_pet(ByVal iCustNo As Integer, ByVal sName As String)
+        fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iCustNo), "frmXPetDetails",
+               Sub(f)
+                   fn_ctl(f, "txtName").Text = sName
+                   fn_ctl(f, "cmbAnimal").SelectedIndex = 0
+                   fn_ctl(f, "cmbBreed").SelectedIndex = 0
+                   fn_ctl(f, "btnSave").PerformClick()
+               End Sub)
+    End Sub
 End Module
 
 Public Class Issue19Tests
