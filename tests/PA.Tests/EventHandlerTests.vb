@@ -68,6 +68,7 @@ Public Class EventHandlerTests
         common.gSQLUDL = ""
         common.gDBPassword = ""
         common.gDBName = sFile
+        common.gInsideTrans = False
         common.pr_connect()
     End Sub
 
@@ -208,15 +209,22 @@ Public Class EventHandlerTests
         End Function
     End Class
 
-    'a customer with one dog, written as the online import writes them
+    'a customer with one dog, a boarding service charged by the kind of animal with its rate, and a
+    'run for dogs, as System Setup and the online import write them
     Private Shared Function fn_add_customer_with_pet(ByVal sSurname As String, ByVal sPet As String) As Integer
         common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
         Dim iSpec As Integer = fn_scalar("select max(spec_no) from tblspecies")
         common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no) values ('Labrador', " & iSpec & ")")
         Dim iBreed As Integer = fn_scalar("select max(breed_no) from tblbreed")
+        common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
+        Dim iSrv As Integer = fn_scalar("select max(srv_no) from tblservice")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (" & iSpec & ", " & iSrv & ", 15, '', 'A')")
+        common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no) values ('K1', " & iSpec & ", 1)")
         common.fn_sql_write("insert into tblcustomer (cust_title, cust_forename, cust_surname, cust_create_date) values ('Mrs', 'Ann', '" & sSurname & "', " & common.fn_SQLdate(Today) & ")")
         Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex) values (" & iCust & ", '" & sPet & "', " & iSpec & ", " & iBreed & ", 'F')")
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob) values (" & iCust & ", '" & sPet & "', " & iSpec & ", " & iBreed & ", 'F', " & common.fn_SQLdate(Today.AddYears(-3)) & ")")
+        ' what the main window's first tick does at start-up
+        common.pr_set_rate_globals()
         Return iCust
     End Function
 
