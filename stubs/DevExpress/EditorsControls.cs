@@ -217,7 +217,14 @@ namespace DevExpress.XtraEditors.Controls {
         public CheckedListBoxItem(object value, string description, CheckState checkState) : this(value, description) { CheckState = checkState; }
         public CheckedListBoxItem(object value, string description, CheckState checkState, bool enabled) : this(value, description, checkState) { Enabled = enabled; }
         public string Description { get; set; }
-        public CheckState CheckState { get; set; }
+        CheckState checkState;
+        internal CheckedListBoxControl Owner;
+        internal void SetState(CheckState value) => checkState = value;
+        /// <summary>Setting it ticks the item in its list too.</summary>
+        public CheckState CheckState {
+            get => checkState;
+            set { checkState = value; int i = Owner?.BaseItems.IndexOf(this) ?? -1; if (i >= 0 && Owner.GetItemCheckState(i) != value) Owner.SetItemCheckState(i, value); }
+        }
         public bool Enabled { get; set; } = true;
         public override string ToString() => Description ?? Convert.ToString(Value);
     }

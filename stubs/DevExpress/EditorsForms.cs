@@ -314,13 +314,14 @@ namespace DevExpress.XtraEditors {
         CheckedListBox.ObjectCollection Inner => owner.BaseItems;
         public int Count => Inner.Count;
         public object this[int index] { get => Inner[index]; set => Inner[index] = value; }
-        public int Add(object value) { if (value is CheckedListBoxItem ci) return Add(ci); return Inner.Add(value); }
-        public int Add(object value, bool isChecked) => Inner.Add(value, isChecked);
-        public int Add(object value, CheckState state) => Inner.Add(value, state);
+        // a value is held as a CheckedListBoxItem, as the suite does, so Items(i) answers Value and CheckState
+        public int Add(object value) => Add(value as CheckedListBoxItem ?? new CheckedListBoxItem(value));
+        public int Add(object value, bool isChecked) => Add(new CheckedListBoxItem(value, isChecked));
+        public int Add(object value, CheckState state) => Add(new CheckedListBoxItem(value, state));
         public int Add(object value, CheckState state, bool enabled) => Add(new CheckedListBoxItem(value, null, state, enabled));
         public int Add(object value, string description) => Add(new CheckedListBoxItem(value, description));
         public int Add(object value, string description, CheckState state, bool enabled) => Add(new CheckedListBoxItem(value, description, state, enabled));
-        public int Add(CheckedListBoxItem item) => Inner.Add(item, item.CheckState);
+        public int Add(CheckedListBoxItem item) { item.Owner = owner; return Inner.Add(item, item.CheckState); }
         public void AddRange(object[] items) { foreach (var i in items) Add(i); }
         public void AddRange(CheckedListBoxItem[] items) { foreach (var i in items) Add(i); }
         public void Insert(int index, object value) => Inner.Insert(index, value);
@@ -341,7 +342,7 @@ namespace DevExpress.XtraEditors {
             CheckOnClick = true;
             Items = new CheckedListBoxItemCollection(this);
             base.ItemCheck += (s, e) => {
-                if (e.Index < base.Items.Count && base.Items[e.Index] is CheckedListBoxItem ci) ci.CheckState = e.NewValue;
+                if (e.Index < base.Items.Count && base.Items[e.Index] is CheckedListBoxItem ci) ci.SetState(e.NewValue);
                 if (fromCode || !IsHandleCreated) return;
                 int i = e.Index; var st = e.NewValue;
                 BeginInvoke((Action)(() => ItemCheck?.Invoke(this, new Controls.ItemCheckEventArgs(i, st))));
