@@ -9,6 +9,7 @@ Module J2Ui
         End If
         preferences.pr_default_prefs()
         preferences.pr_read_prefs()
+        common.gTimeThreshold = common.fn_GetSystemValue("TIME_THRESHOLD")
     End Sub
 
     Function fn_scalar(ByVal sSQL As String) As Object
@@ -89,6 +90,18 @@ Module J2Ui
         common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
         common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Labrador', 1, 0)")
         common.fn_sql_write("insert into tblvet (vet_practice_name) values ('Leeds Vets')")
+    End Sub
+
+    ' a boarding booking of one pet from today for three nights in run R1, as the booking wizard leaves it
+    Sub pr_booking(ByVal iCustNo As Integer, ByVal iPetNo As Integer)
+        Dim sToday As String = common.fn_SQLdate(Date.Today), sEnd As String = common.fn_SQLdate(Date.Today.AddDays(3))
+        common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_inactive) values ('R1', 1, 1, '')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCustNo & ", 'B', '', " & sToday & ", " & sEnd & ", '', 0, " & sToday & ")")
+        Dim iBk As Integer = fn_scalar("select max(bk_no) from tblbooking"), iRun As Integer = fn_scalar("select max(run_no) from tblrun")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_checkin_time, bi_checkout_time, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPetNo & ", " & sToday & ", " & sEnd & ", '', '', '08:00', '18:00')")
+        For i As Integer = 0 To 3
+            common.fn_sql_write("insert into tblrunoccupancy (ro_bk_no, ro_pet_no, ro_run_no, ro_date, ro_ignore, ro_gap) values (" & iBk & ", " & iPetNo & ", " & iRun & ", " & common.fn_SQLdate(Date.Today.AddDays(i)) & ", '', '')")
+        Next
     End Sub
 
     ' a pet added through the pet screen, as Filing Pets "Add" does
@@ -222,5 +235,48 @@ Public Class Issue19Tests
                                   End Sub)
         Assert.True(IO.File.Exists(IO.Path.Combine(sFolder, "Rex_7.png")))
         Assert.Equal(IO.Path.Combine(sFolder, "Rex_7.png"), common.gWebcamImagePath.Replace("\", "/"))
+    End Sub
+
+    ' job 54: a note typed against a pet in a run today is kept for its booking and date
+    <Fact>
+    Public Sub DailyNoteKeptPerBookingPetAndDay()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        Dim iCust As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        J2Ui.pr_add_pet(iCust, "Rex")
+        J2Ui.pr_booking(iCust, J2Ui.fn_scalar("select max(pet_no) from tblpet"))
+        J2Ui.fn_run(Sub() Call New frmXDailyNotes().ShowDialog(), "frmXDailyNotes",
+                    Sub(f)
+                        fn_ctl(f, "dtpDate").DateTime = Date.Today
+                        Dim v = fn_ctl(f, "viewNotes")
+                        Assert.Equal(1, v.RowCount)
+                        Assert.Equal("R1", v.GetRowCellValue(0, "run_code"))
+                        v.SetRowCellValue(0, "bkcomm_text", "Ate well")
+                        fn_ctl(f, "btnOK").PerformClick()
+                    End Sub)
+        Assert.Equal("Ate well", J2Ui.fn_scalar("select bkcomm_text from tblbookingcomments where bkcomm_date=" & common.fn_SQLdate(Date.Today)))
+    End Sub
+
+    ' jobs 51-53: a vet, an address book entry and an insurer added through their screens
+    <Fact>
+    Public Sub VetAddressBookAndInsurerAdded()
+        J2Ui.pr_fresh()
+        J2Ui.fn_run(Sub() Call New frmXVetDetail().ShowDialog("Add"), "frmXVetDetail",
+                    Sub(f)
+                        fn_ctl(f, "txtPractice").Text = "Leeds Vets" : fn_ctl(f, "txtEmail").Text = "vet@example.com"
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        J2Ui.fn_run(Sub() Call New frmXAddressBook().ShowDialog("Add"), "frmXAddressBook",
+                    Sub(f)
+                        fn_ctl(f, "txtSurname").Text = "Groomer"
+                        fn_ctl(f, "btnOK").PerformClick()
+                    End Sub)
+        J2Ui.fn_run(Sub() Call New frmXInsurerDetail().ShowDialog("Add"), "frmXInsurerDetail",
+                    Sub(f)
+                        fn_ctl(f, "txtName").Text = "PetCover"
+                        fn_ctl(f, "btnOK").PerformClick()
+                    End Sub)
+        Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", J2Ui.fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
     End Sub
 End Class
