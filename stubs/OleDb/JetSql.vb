@@ -7,7 +7,7 @@ Namespace System.Data.OleDb
         Public Const C_DATE_FORMAT As String = "yyyy-MM-dd HH:mm:ss"
 
         Friend Class Node
-            Public K As Char                ' i ident, n number, s string, d #date#, p parameter, o operator, g group, r ready text
+            Public K As Char                ' i ident, n number, s string, d #date#, p parameter, o operator, g group, r ready text, c CASE ... END
             Public T As String
             Public Kids As List(Of Node)
             Sub New(ByVal k As Char, ByVal t As String)
@@ -422,6 +422,23 @@ Namespace System.Data.OleDb
                     End If
                 End If
             Next
+            ' T-SQL: a CASE ... END inside an expression (x + case ... end + y) is one operand
+            For i As Integer = lst.Count - 1 To 0 Step -1
+                If lst(i).IsWord("case") Then
+                    Dim j As Integer = i, iDepth As Integer = 0
+                    Do While j < lst.Count
+                        If lst(j).IsWord("case") Then iDepth += 1
+                        If lst(j).IsWord("end") Then iDepth -= 1
+                        If iDepth = 0 Then Exit Do
+                        j += 1
+                    Loop
+                    If j < lst.Count AndAlso ((i > 0 AndAlso fn_is_arith(lst(i - 1))) OrElse (j + 1 < lst.Count AndAlso fn_is_arith(lst(j + 1)))) Then
+                        Dim c As New Node("c"c, "") With {.Kids = lst.GetRange(i + 1, j - i - 1)}
+                        lst.RemoveRange(i, j - i + 1)
+                        lst.Insert(i, c)
+                    End If
+                End If
+            Next
             Dim flush As Action =
                 Sub()
                     If seg.Count = 0 Then Return
@@ -473,6 +490,10 @@ Namespace System.Data.OleDb
             Return lstOut
         End Function
 
+        Private Function fn_is_arith(ByVal nd As Node) As Boolean
+            Return nd.K = "o"c AndAlso (nd.T = "+" OrElse nd.T = "-" OrElse nd.T = "*" OrElse nd.T = "/" OrElse nd.T = "&")
+        End Function
+
         Private Function fn_level(ByVal it As Item) As Integer
             If Not it.IsOp Then Return -1
             Select Case it.T.ToLowerInvariant
@@ -495,6 +516,8 @@ Namespace System.Data.OleDb
                 If nd.K = "i"c AndAlso i + 1 < seg.Count AndAlso seg(i + 1).K = "g"c AndAlso Not nd.T.Contains(".") AndAlso Not nd.IsWord("mod") Then
                     it.T = fn_call(nd.T, seg(i + 1).Kids, it.Ty, fLookup, iIdentity)
                     i += 1
+                ElseIf nd.K = "c"c Then
+                    it.T = "(case " & fn_text(fn_rewrite(nd.Kids, Nothing, fLookup, iIdentity)) & " end)"
                 ElseIf nd.K = "g"c Then
                     Dim lstSub As New List(Of ColType)
                     it.T = "(" & fn_text(fn_rewrite(nd.Kids, lstSub, fLookup, iIdentity)) & ")"

@@ -183,4 +183,14 @@ Public Class Issue24Tests
         Assert.Equal("(Rabies)", fn_scalar("select cast(t_inocs_n as nvarchar(max)) from temp24"))
     End Sub
 
+    ' CASE ... END as an operand of + (fn_iif), as common.4.vb pr_PopulateXCombo lists the vets
+    <Fact>
+    Public Sub CaseExpressionJoinsTextWithPlus()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblvet (vet_practice_name, vet_addr1, vet_addr2, vet_addr2a, vet_addr2b, vet_addr3, vet_postcode, vet_telno_1) values ('Pawcare', '', 'Mill Lane', '', '', 'Leeds', 'LS1 1AA', '0113 000')")
+        Dim cmb As New DevExpress.XtraEditors.ComboBoxEdit
+        common.pr_PopulateXCombo(cmb, "tblvet")
+        Assert.Equal("Pawcare, Mill Lane, Leeds, LS1 1AA (0113 000)", cmb.Properties.Items(0).ToString)
+    End Sub
+
 End Class
