@@ -65,11 +65,11 @@ Partial Public Class frmXRun
             If dtr.Read Then sLastRun = dtr("run_code")
             dtr.Close()
             lstPet.Items.Add(gBk.aPets(i).sPetName)
-            lstBreed.Items.Add(gBk.aPets(i).sBreedDesc)
+            lstBreed.Items.Add("" & gBk.aPets(i).sBreedDesc)
             lstLastRun.Items.Add(sLastRun)
             lstArriving.Items.Add(Format(gBk.aPets(i).dStartDate, "d") & " " & Format(gBk.aPets(i).dStartTime, "t"))
             lstLeaving.Items.Add(Format(gBk.aPets(i).dEndDate, "d") & " " & Format(gBk.aPets(i).dEndTime, "t"))
-            lstWarning.Items.Add(gBk.aPets(i).sPetWarning)
+            lstWarning.Items.Add("" & gBk.aPets(i).sPetWarning)
         Next
 
         AddHandler viewRun.CustomUnboundColumnData, AddressOf viewRun_CustomUnboundColumnData

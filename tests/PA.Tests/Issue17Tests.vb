@@ -1,0 +1,165 @@
+' Jobs of issue 17 (bookings), run through the wizard's forms as the program shows them: the pet
+' step lists the customer's pets and books one in with the booking's dates; the run step lists the
+' booked pets and allocates a run over the stay.
+Public Class Issue17Tests
+
+    'runs a test body on a single-threaded apartment, as WinForms needs, and passes its failure on
+    Friend Shared Sub pr_run_sta(ByVal oBody As Action)
+        Dim oError As Exception = Nothing
+        Dim t As New System.Threading.Thread(Sub()
+                                                 Try
+                                                     oBody()
+                                                 Catch ex As Exception
+                                                     oError = ex
+                                                 End Try
+                                             End Sub)
+        t.SetApartmentState(System.Threading.ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
+    End Sub
+
+    Friend Shared Function fn_scalar(ByVal sSQL As String) As Object
+        Dim rs = common.fn_select(sSQL)
+        Dim o As Object = Nothing
+        If rs.Read() Then o = rs(0)
+        rs.Close()
+        Return o
+    End Function
+
+    'a member of a form by its name (controls, grid views and bar items alike)
+    Friend Shared Function fn_member(ByVal f As Form, ByVal sName As String) As Object
+        Dim p As Reflection.PropertyInfo = f.GetType().GetProperty(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.IgnoreCase).GetValue(f)
+    End Function
+
+    'a fresh database with a dog of one customer and a run for dogs, as System Setup and the
+    'customer screen write them; the connect's grid style as the Connect screen sets it
+    Friend Shared Function fn_customer_with_dog() As Integer
+        TestDb.pr_connect_fresh()
+        If common.gScheme Is Nothing Then
+            common.gScheme = New DevExpress.XtraGrid.Design.XAppearances(common.fn_folder("system") & "\DevExpress.XtraGrid.Appearances.xml")
+            common.gGridStyle = "Pastel#1"
+        End If
+        common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+        Dim iSpec As Integer = fn_scalar("select max(spec_no) from tblspecies")
+        common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no) values ('Labrador', " & iSpec & ")")
+        Dim iBreed As Integer = fn_scalar("select max(breed_no) from tblbreed")
+        common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K1', " & iSpec & ", 2, -1, -1, '')")
+        common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & fn_scalar("select max(run_no) from tblrun") & ", " & iSpec & ")")
+        common.fn_sql_write("insert into tblcustomer (cust_title, cust_forename, cust_surname, cust_create_date) values ('Mrs', 'Ann', 'Rowntree', " & common.fn_SQLdate(Today) & ")")
+        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob) values (" & iCust & ", 'Bess', " & iSpec & ", " & iBreed & ", 'F', " & common.fn_SQLdate(Today.AddYears(-3)) & ")")
+        Return iCust
+    End Function
+
+    'gBk as the wizard's first page leaves it: a boarding stay from today for three nights
+    Private Shared Sub pr_stay(ByVal iCust As Integer)
+        common.gBk = New common.tBooking
+        common.gBk.iBkNo = -1
+        common.gBk.iCustNo = iCust
+        common.gBk.sBookingType = "Boarding"
+        common.gBk.dStartDate = Today
+        common.gBk.dEndDate = Today.AddDays(3)
+        common.gBk.dStartTime = CDate("08:00")
+        common.gBk.dEndTime = CDate("18:00")
+        ReDim common.gBk.aPets(0)
+    End Sub
+
+    <Fact>
+    Public Sub Pet_step_lists_the_customers_pets_and_books_one_in_for_the_stay()
+        pr_run_sta(Sub()
+                       Dim iCust As Integer = fn_customer_with_dog()
+                       pr_stay(iCust)
+                       Dim f As New frmXPet
+                       f.Show()
+                       Dim oView As Object = fn_member(f, "viewPets")
+                       Assert.Equal(1, CInt(oView.RowCount))
+                       Assert.Equal("Bess", CStr(oView.GetRowCellValue(0, "pet_name")))
+                       oView.FocusedRowHandle = 0
+                       oView.SetRowCellValue(0, "book_in", "Y")
+                       oView.SetRowCellValue(0, "bi_checkin_date", Today)
+                       oView.SetRowCellValue(0, "bi_checkout_date", Today.AddDays(3))
+                       CType(fn_member(f, "btnNext"), Button).PerformClick()
+                       Assert.Equal(DialogResult.Yes, f.DialogResult)
+                       Assert.Equal("Bess", common.gBk.aPets(0).sPetName)
+                       Assert.Equal(4, common.gBk.aPets(0).idays)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Run_step_lists_the_booked_pet_and_allocates_its_run_for_every_day()
+        pr_run_sta(Sub()
+                       Dim iCust As Integer = fn_customer_with_dog()
+                       pr_stay(iCust)
+                       ReDim common.gBk.aPets(1)
+                       common.gBk.aPets(0).iPetno = fn_scalar("select max(pet_no) from tblpet")
+                       common.gBk.aPets(0).sPetName = "Bess"
+                       common.gBk.aPets(0).sBreedDesc = "Labrador"
+                       common.gBk.aPets(0).iSpecNo = fn_scalar("select max(spec_no) from tblspecies")
+                       common.gBk.aPets(0).dStartDate = Today
+                       common.gBk.aPets(0).dEndDate = Today.AddDays(3)
+                       common.gBk.aPets(0).idays = 4
+                       common.fn_load_runs()
+                       common.pr_initialise_run_dates("")
+
+                       Dim f As New frmXRun
+                       f.Show()
+                       Assert.Equal("Bess", CStr(fn_member(f, "lstPet").Items(0)))
+                       Assert.Equal("Labrador", CStr(fn_member(f, "lstBreed").Items(0)))
+                       Dim oView As Object = fn_member(f, "viewRun")
+                       ' the runs for dogs, one row each, K1 among them
+                       Dim iRow As Integer = -1
+                       For r As Integer = 0 To oView.RowCount - 1
+                           If CStr(oView.GetRowCellValue(r, "run_code")) = "K1" Then iRow = r
+                       Next
+                       Assert.True(iRow >= 0)
+
+                       ' Set All, then Next: every day of the stay has the run and the booking is allocated
+                       oView.FocusedRowHandle = iRow
+                       f.GetType().GetMethod("mnuSetAll_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                       CType(fn_member(f, "btnNext"), Button).PerformClick()
+                       Assert.Equal(DialogResult.Yes, f.DialogResult)
+                       Assert.Equal("Y", common.gBk.sAlloc)
+                       Dim iRun As Integer = fn_scalar("select run_no from tblrun where run_code='K1'")
+                       For i As Integer = 0 To 3
+                           Assert.Equal(iRun, common.gBk.aPets(0).aRuns(i).iRun)
+                       Next
+                       f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Run_step_without_runs_for_the_animal_leaves_the_booking_unallocated()
+        pr_run_sta(Sub()
+                       Dim iCust As Integer = fn_customer_with_dog()
+                       common.fn_sql_write("delete from tblrunspec where rsp_run_no>0")
+                       pr_stay(iCust)
+                       ReDim common.gBk.aPets(1)
+                       common.gBk.aPets(0).sPetName = "Bess"
+                       common.gBk.aPets(0).iSpecNo = fn_scalar("select max(spec_no) from tblspecies")
+                       common.gBk.aPets(0).dStartDate = Today
+                       common.gBk.aPets(0).idays = 4
+                       common.fn_load_runs()
+                       common.pr_initialise_run_dates("")
+                       ' the "no runs set up" message is answered by the timer below
+                       Dim oTimer As New Timer With {.Interval = 300}
+                       AddHandler oTimer.Tick, Sub()
+                                                   For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                       If fm.GetType().Name.Contains("MessageBox") Then fm.DialogResult = DialogResult.OK
+                                                   Next
+                                               End Sub
+                       oTimer.Start()
+                       Dim f As New frmXRun
+                       f.Show()
+                       oTimer.Stop()
+                       Assert.Equal(0, CInt(fn_member(f, "viewRun").RowCount))
+                       CType(fn_member(f, "btnNext"), Button).PerformClick()
+                       Assert.Equal("N", common.gBk.sAlloc)
+                       f.Close()
+                   End Sub)
+    End Sub
+
+End Class
