@@ -68,6 +68,37 @@ Public Class Issue16Tests
                     End Sub)
     End Sub
 
+    ' job 18: an appointment moved in the grooming diary moves its diary row and the pet's booked times
+    <Fact>
+    Public Sub DiaryAppointmentMovedUpdatesDiaryAndBooking()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        Dim iCust As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        J2Ui.pr_add_pet(iCust, "Rex")
+        Dim iPet As Integer = J2Ui.fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
+        common.fn_sql_write("insert into tblresource (res_desc, res_bk_type, res_start_time, res_end_time, res_max, res_day, res_inactive) values ('Table 1', 'G', '09:00', '17:00', 0, '', '')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCust & ", 'G', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ")")
+        Dim iBk As Integer = J2Ui.fn_scalar("select max(bk_no) from tblbooking"), iRes As Integer = J2Ui.fn_scalar("select max(res_no) from tblresource")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPet & ", " & sToday & ", " & sToday & ", '10:00', '11:00')")
+        common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date, d_start_time, d_end_time, d_resource_no, d_desc) values (" & iBk & ", " & iPet & ", " & sToday & ", '10:00', '11:00', " & iRes & ", 'wash')")
+        preferences.gPrefs(809) = "Y"
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXMainAvailability
+                        f.Show()
+                        Application.DoEvents()
+                        f.pr_set_tab_page("Grooming")
+                        Application.DoEvents()
+                        Dim oStorage = J2Ui.fn_ctl(f, "SchedulerStorage1")
+                        Assert.Equal(1, oStorage.Appointments.Count)
+                        Dim apt = oStorage.Appointments(0)
+                        apt.Start = apt.Start.AddHours(2)
+                        Application.DoEvents()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("12:00-13:00|12:00-13:00", J2Ui.fn_scalar("select (select d_start_time || '-' || d_end_time from tbldiary) || '|' || (select bi_est_checkin_time || '-' || bi_est_checkout_time from tblbookingitem)"))
+    End Sub
+
     ' jobs 21-22: the check-in list of the day shows the pet arriving; the check-out list of its leaving day shows it once checked in
     <Fact>
     Public Sub CheckInAndCheckOutListsOfTheDay()
