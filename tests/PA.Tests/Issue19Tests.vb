@@ -237,6 +237,49 @@ Public Class Issue19Tests
         Assert.Equal(IO.Path.Combine(sFolder, "Rex_7.png"), common.gWebcamImagePath.Replace("\", "/"))
     End Sub
 
+    ' jobs 46, 50, 45: from the filing cabinet, Smith is merged into Brown (pets and documents move), Brown's pet is
+    ' deleted, then Brown is deleted
+    <Fact>
+    Public Sub CustomersMergedPetDeletedCustomerDeleted()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
+        Dim iSmith As Integer = J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
+        J2Ui.pr_add_pet(iSmith, "Rex")
+        common.fn_sql_write("insert into tblcustdocument (cd_cust_no, cd_desc, cd_path) values (" & iSmith & ", 'card', '/tmp/x.txt')")
+        Dim fnFocus = Sub(v As Object, sCol As String, o As Object)
+                          For i As Integer = 0 To v.RowCount - 1
+                              If CStr(v.GetRowCellValue(i, sCol)) Like CStr(o) & "*" Then v.FocusedRowHandle = i
+                          Next
+                      End Sub
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXMainFiling
+                        f.Show()
+                        f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabcustomers")
+                        Application.DoEvents()
+                        fnFocus(fn_ctl(f, "viewCustomers"), "cust_no", iBrown)
+                        Assert.Equal("Brown", fn_ctl(f, "viewCustomers").GetFocusedRowCellValue("cust_surname"))
+                        fn_ctl(f, "mnuCustomersMerge").PerformClick()
+                        Assert.Equal("1|" & iBrown & "|" & iBrown, J2Ui.fn_scalar("select (select count(*) from tblcustomer) || '|' || (select pet_cust_no from tblpet) || '|' || (select cd_cust_no from tblcustdocument)"))
+                        f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabpets")
+                        Application.DoEvents()
+                        fn_ctl(f, "viewPets").FocusedRowHandle = 0
+                        fn_ctl(f, "mnuPetsRemove").PerformClick()
+                        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblpet")))
+                        f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabcustomers")
+                        Application.DoEvents()
+                        fn_ctl(f, "viewCustomers").FocusedRowHandle = 0
+                        fn_ctl(f, "mnuCustomersRemove").PerformClick()
+                        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+                        f.Close()
+                    End Sub,
+                    "frmXCustList", Sub(f)
+                                        fnFocus(fn_ctl(f, "viewCustomers"), "cust_surname", "Smith")
+                                        fn_ctl(f, "btnOK").PerformClick()
+                                    End Sub)
+    End Sub
+
     ' job 54: a note typed against a pet in a run today is kept for its booking and date
     <Fact>
     Public Sub DailyNoteKeptPerBookingPetAndDay()
