@@ -126,4 +126,26 @@ Public Class Issue16Tests
                         g.Close()
                     End Sub)
     End Sub
+
+    ' job 24: a task added in the To Do scheduler is written to tblscheduletask, and a change to it too
+    <Fact>
+    Public Sub ToDoTaskAddedAndChangedIsSaved()
+        J2Ui.pr_fresh()
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXMainToDo
+                        f.Show()
+                        Application.DoEvents()
+                        Dim oStorage = J2Ui.fn_ctl(f, "SchedulerStorage1")
+                        Dim apt = oStorage.Appointments.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
+                        apt.Subject = "Call the vet"
+                        apt.Start = Date.Today.AddHours(10)
+                        apt.End = Date.Today.AddHours(11)
+                        oStorage.Appointments.Add(apt)
+                        Application.DoEvents()
+                        apt.Subject = "Call the vet again"
+                        Application.DoEvents()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Call the vet again", J2Ui.fn_scalar("select Subject from tblscheduletask"))
+    End Sub
 End Class
