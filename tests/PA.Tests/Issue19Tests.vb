@@ -177,7 +177,7 @@ Public Class Issue19Tests
                     End Sub)
     End Sub
 
-    ' job 48: a pet added with its weight, medication and document, then moved to another owner
+    ' job 48: a pet added with its vaccination, weight, medication and document, then moved to another owner
     <Fact>
     Public Sub PetAddedWithWeightsMedicationAndDocumentsThenChangesOwner()
         J2Ui.pr_fresh()
@@ -185,6 +185,7 @@ Public Class Issue19Tests
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
         Dim iSmith As Integer = J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
+        common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_spec_no, inn_duration_months, inn_mandatory) values ('Rabies', -1, 12, 'Y')")
         J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
                     Sub(f)
                         fn_ctl(f, "txtName").Text = "Rex"
@@ -192,6 +193,7 @@ Public Class Issue19Tests
                         fn_ctl(f, "cmbBreed").SelectedIndex = 0
                         fn_ctl(f, "cmbVet").SelectedIndex = 1
                         fn_ctl(f, "txtMicrochip").Text = "985000111"
+                        fn_ctl(f, "lstInoc").SetItemChecked(0, True)
                         Dim v = fn_ctl(f, "viewWeight"), m = fn_ctl(f, "viewMedic"), d = fn_ctl(f, "viewDocs")
                         fn_ctl(f, "mnuWeightAdd").PerformClick() : v.SetFocusedRowCellValue("pw_weight", 31.5) : v.UpdateCurrentRow()
                         fn_ctl(f, "mnuMedicAdd").PerformClick() : m.CloseEditor() : m.SetFocusedRowCellValue("pm_medic_notes", "Metacam") : m.UpdateCurrentRow()
@@ -199,6 +201,7 @@ Public Class Issue19Tests
                         fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
         Assert.Equal(iSmith & "|Rex|1|1|1|985000111", J2Ui.fn_scalar("select pet_cust_no || '|' || pet_name || '|' || pet_spec_no || '|' || pet_breed_no || '|' || pet_vet_no || '|' || pet_microchip from tblpet"))
+        Assert.Equal(1, CInt(J2Ui.fn_scalar("select count(*) from tblpetinnoculation where pi_innoculation_date=" & common.fn_SQLdate(Date.Today))))
         Assert.Equal("31.5|Metacam|Insurance", J2Ui.fn_scalar("select ifnull((select group_concat(pw_weight) from tblpetweight), '') || '|' || ifnull((select group_concat(pm_medic_notes) from tblpetmedic), '') || '|' || ifnull((select group_concat(pd_desc) from tblpetdocument), '')"))
         ' Change Owner: the pet is copied to the customer picked and the old record hidden
         Dim iRex As Integer = J2Ui.fn_scalar("select pet_no from tblpet")
