@@ -50,7 +50,7 @@ Public Class Issue17Tests
         common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & fn_scalar("select max(run_no) from tblrun") & ", " & iSpec & ")")
         common.fn_sql_write("insert into tblcustomer (cust_title, cust_forename, cust_surname, cust_create_date) values ('Mrs', 'Ann', 'Rowntree', " & common.fn_SQLdate(Today) & ")")
         Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob) values (" & iCust & ", 'Bess', " & iSpec & ", " & iBreed & ", 'F', " & common.fn_SQLdate(Today.AddYears(-3)) & ")")
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob, pet_inventory, pet_microchip, pet_warning, pet_medic_notes, pet_vet_no, pet_pins_no, pet_weight) values (" & iCust & ", 'Bess', " & iSpec & ", " & iBreed & ", 'F', " & common.fn_SQLdate(Today.AddYears(-3)) & ", '', '', '', '', 0, 0, 0)")
         Return iCust
     End Function
 
