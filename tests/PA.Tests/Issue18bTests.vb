@@ -1,0 +1,78 @@
+' Jobs of issue 18 on invoices and payments, run through frmXInvoice as the Check Out screen and
+' the filing cabinet open it: a booking's invoice with a discount and an extra, an adhoc invoice,
+' payments with surcharges, paid in full, and the next invoice number.
+Public Class Issue18bTests
+
+    'a customer's dog booked for three nights of boarding at 20.00 a night, as the wizard saves it
+    Private Shared Function fn_booked() As Integer
+        Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+        common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today) & ")")
+        Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_peak) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & Issue17Tests.fn_scalar("select max(srv_no) from tblservice") & ", 3, 20, 60, '')")
+        common.pr_update_booking_totals(iBkNo)
+        Return iBkNo
+    End Function
+
+    'answers the message boxes the body raises with Yes or OK and keeps their texts
+    Private Shared Function fn_answering(ByVal oBody As Action) As List(Of String)
+        Dim lTexts As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
+                                       Dim fi As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       If fi IsNot Nothing Then lTexts.Add(CStr(fi.GetValue(f)))
+                                       f.DialogResult = If(lTexts.Count > 0 AndAlso lTexts(lTexts.Count - 1).Contains("?"), DialogResult.Yes, DialogResult.OK)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            oBody()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return lTexts
+    End Function
+
+    Private Shared Sub pr_call(ByVal f As Form, ByVal sMethod As String, ParamArray aArgs() As Object)
+        f.GetType().GetMethod(sMethod, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).Invoke(f, aArgs)
+    End Sub
+
+    'the invoice of the booking as Check Out's "Invoice" opens it, shown without waiting
+    Private Shared Function fn_invoice(ByVal sAction As String, ByVal iBkNo As Integer, ByVal iCust As Integer) As frmXInvoice
+        Dim f As New frmXInvoice
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        f.GetType().GetField("pAction", flags).SetValue(f, sAction)
+        f.GetType().GetField("iBkNo", flags).SetValue(f, iBkNo)
+        f.GetType().GetField("iCustNo", flags).SetValue(f, iCust)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Invoice_with_a_discount_and_an_extra_saves_its_totals_on_Finish()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
+                                    Assert.Equal(60D, CDec(Issue17Tests.fn_member(f, "txtSubTotal").EditValue))
+                                    common.gExtra.sDesc = "Shampoo"
+                                    common.gExtra.dPrice = 4.5
+                                    common.gExtra.iQuantity = 2
+                                    Dim arInv As ArrayList = Issue17Tests.fn_member(f, "arInv")
+                                    arInv.Add(New frmXInvoice.InvRecord(0, "", "", "Shampoo", 0, "", 4.5, 2, 9, 0, "E", 0, 0, 0, 0))
+                                    Issue17Tests.fn_member(f, "RadioGroup1").EditValue = "Percent"
+                                    Issue17Tests.fn_member(f, "txtDiscPercent").EditValue = 10.0
+                                    fn_answering(Sub() pr_call(f, "btnNext_Click", f, EventArgs.Empty))
+                                    Assert.Equal("Shampoo", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
+                                    Assert.Equal(10D, CDec(Issue17Tests.fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(62.1D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                End Sub)
+    End Sub
+
+End Class
