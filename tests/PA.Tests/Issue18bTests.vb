@@ -14,13 +14,19 @@ Public Class Issue18bTests
         Return iBkNo
     End Function
 
-    'answers the message boxes the body raises with Yes or OK and keeps their texts
-    Private Shared Function fn_answering(ByVal oBody As Action) As List(Of String)
+    'answers the message boxes the body raises with Yes or OK and keeps their texts; a dialog
+    'named by sForm is worked once by oStep
+    Private Shared Function fn_answering(ByVal oBody As Action, Optional ByVal sForm As String = "", Optional ByVal oStep As Action(Of Form) = Nothing) As List(Of String)
         Dim lTexts As New List(Of String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
+                                   If f.Visible AndAlso f.IsHandleCreated AndAlso f.GetType().Name = sForm AndAlso oStep IsNot Nothing Then
+                                       Dim oAct As Action(Of Form) = oStep
+                                       oStep = Nothing
+                                       f.BeginInvoke(New MethodInvoker(Sub() oAct(f)))
+                                       Exit For
+                                   ElseIf f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
                                        Dim fi As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        If fi IsNot Nothing Then lTexts.Add(CStr(fi.GetValue(f)))
                                        f.DialogResult = If(lTexts.Count > 0 AndAlso lTexts(lTexts.Count - 1).Contains("?"), DialogResult.Yes, DialogResult.OK)
@@ -72,6 +78,52 @@ Public Class Issue18bTests
                                     Assert.Equal("Shampoo", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
                                     Assert.Equal(10D, CDec(Issue17Tests.fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
                                     Assert.Equal(62.1D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                End Sub)
+    End Sub
+
+    'the booking's invoice paid in full by a card with a 2.5% surcharge, as "Paid in Full" lists it
+    <Fact>
+    Public Sub Paid_in_full_by_card_records_the_balance_with_its_surcharge()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() pr_call(f, "pr_paid_in_full", "Card 2.5%"))
+                                    Assert.Contains("surcharge", lTexts(0))
+                                    Dim rs = common.fn_select("select pay_amount, pay_surcharge, pay_total, pay_type, pay_ref from tblpayment where pay_bk_no=" & iBkNo)
+                                    Assert.True(rs.Read())
+                                    Assert.Equal(60D, CDec(rs(0)))
+                                    Assert.Equal(1.5D, CDec(rs(1)))
+                                    Assert.Equal(61.5D, CDec(rs(2)))
+                                    Assert.Equal("Card 2.5%", rs(3))
+                                    Assert.Equal("Paid in full", rs(4))
+                                    rs.Close()
+                                    Assert.Equal(0D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(60D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(1, CInt(Issue17Tests.fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P'")))
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
+    'Payments "Add" on the invoice: 25.00 in cash entered on the payment screen
+    <Fact>
+    Public Sub Payment_added_from_the_invoice_lands_and_leaves_the_balance_owing()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cash')")
+                                    Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
+                                    fn_answering(Sub() pr_call(f, "mnuPaymentsAdd_ItemClick", f, Nothing), "frmXSystemEdit",
+                                                 Sub(fPay)
+                                                     Issue17Tests.fn_member(fPay, "txtPmtAmt").Text = "25"
+                                                     Issue17Tests.fn_member(fPay, "cmbPayType").Text = "Cash"
+                                                     CType(Issue17Tests.fn_member(fPay, "btnOK"), Button).PerformClick()
+                                                 End Sub)
+                                    Assert.Equal(25D, CDec(Issue17Tests.fn_scalar("select pay_amount from tblpayment where pay_bk_no=" & iBkNo)))
+                                    Assert.Equal("Cash", Issue17Tests.fn_scalar("select pay_type from tblpayment where pay_bk_no=" & iBkNo))
+                                    Assert.Equal(25D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(25D, CDec(Issue17Tests.fn_member(f, "txtPaid").EditValue))
+                                    f.Dispose()
                                 End Sub)
     End Sub
 
