@@ -127,4 +127,92 @@ Public Class Issue18bTests
                                 End Sub)
     End Sub
 
+    'Filing Payments "Modify": the payment changed to 40.00 by cheque; then "Delete" takes it away
+    <Fact>
+    Public Sub Payment_modified_then_deleted_follows_on_the_booking_and_the_audit()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cheque')")
+                                    common.fn_sql_write("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_surcharge, pay_total, pay_type, pay_ref) values (" & iBkNo & ", " & iCust & ", " & common.fn_SQLdate(Today) & ", 25, 0, 25, 'Cash', '')")
+                                    common.pr_update_booking_paid_amt(iBkNo)
+                                    Dim iPayNo As Integer = Issue17Tests.fn_scalar("select max(pay_no) from tblpayment")
+                                    Dim fPay As New frmXSystemEdit
+                                    Dim oResult As DialogResult
+                                    fn_answering(Sub() oResult = fPay.ShowDialog("Modify", "tblpayment", iPayNo, iCust), "frmXSystemEdit",
+                                                 Sub(f)
+                                                     Issue17Tests.fn_member(f, "txtPmtAmt").Text = "40"
+                                                     Issue17Tests.fn_member(f, "cmbPayType").Text = "Cheque"
+                                                     CType(Issue17Tests.fn_member(f, "btnOK"), Button).PerformClick()
+                                                 End Sub)
+                                    Assert.Equal(DialogResult.OK, oResult)
+                                    Assert.Equal("Cheque", Issue17Tests.fn_scalar("select pay_type from tblpayment where pay_no=" & iPayNo))
+                                    Assert.Equal(40D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(20D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(1, CInt(Issue17Tests.fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P' and aud_action='M'")))
+                                    Dim oDeleted As DialogResult
+                                    fn_answering(Sub() oDeleted = common.fn_delete("tblpayment", "pay_no", iPayNo))
+                                    Assert.Equal(DialogResult.OK, oDeleted)
+                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblpayment where pay_bk_no=" & iBkNo)))
+                                    Assert.Equal(60D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                End Sub)
+    End Sub
+
+    'Bookings "Adhoc Invoice": a bag of food at 12.00 for the chosen customer, Finish; then deleted
+    <Fact>
+    Public Sub Adhoc_invoice_is_saved_as_its_own_booking_and_deleted_with_its_extras()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim fInv As New frmXInvoice
+                                    Dim oResult As DialogResult
+                                    fn_answering(Sub() oResult = fInv.ShowDialog("Adhoc", 0, iCust), "frmXInvoice",
+                                                 Sub(f)
+                                                     CType(Issue17Tests.fn_member(f, "arInv"), ArrayList).Add(New frmXInvoice.InvRecord(0, "", "", "Food bag", 0, "", 12, 1, 12, 0, "E", 0, 0, 0, 0))
+                                                     CType(Issue17Tests.fn_member(f, "btnNext"), Control).Select()
+                                                     f.GetType().GetMethod("btnNext_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
+                                                 End Sub)
+                                    Assert.Equal(DialogResult.OK, oResult)
+                                    Dim iBkNo As Integer = common.gParamKey
+                                    Assert.Equal("A", Issue17Tests.fn_scalar("select bk_status from tblbooking where bk_no=" & iBkNo))
+                                    Assert.Equal(iCust, CInt(Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(12D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal("Food bag", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
+                                    Dim oDeleted As DialogResult
+                                    fn_answering(Sub() oDeleted = common.fn_delete("tblbooking", "bk_no", iBkNo))
+                                    Assert.Equal(DialogResult.OK, oDeleted)
+                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblinvextra where ie_bk_no=" & iBkNo)))
+                                End Sub)
+    End Sub
+
+    'the invoice's "Next Inv. No." fills an empty number, and asks before it replaces one
+    <Fact>
+    Public Sub Next_invoice_number_fills_an_empty_number_and_asks_before_replacing_one()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_inv_no, bk_status) values (" & iCust & ", 207, 'A')")
+                                    Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
+                                    Dim oInvNo As Control = Issue17Tests.fn_member(f, "txtInvNo")
+                                    oInvNo.Text = ""
+                                    pr_call(f, "btnNextInvNo_Click", f, EventArgs.Empty)
+                                    Assert.Equal("208", oInvNo.Text)
+                                    oInvNo.Text = "5"
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() pr_call(f, "btnNextInvNo_Click", f, EventArgs.Empty))
+                                    Assert.Contains("overwrite", lTexts(0))
+                                    Assert.Equal("208", oInvNo.Text)
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
+    'the cash drawer is left alone while data\pa_cashdrawer.txt is missing
+    <Fact>
+    Public Sub Cash_drawer_is_not_driven_without_its_marker_file()
+        Issue17Tests.pr_run_sta(Sub()
+                                    IO.File.Delete(common.fn_folder("data") & "\pa_cashdrawer.txt")
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() common.pr_opencashdrawer())
+                                    Assert.Empty(lTexts)
+                                End Sub)
+    End Sub
+
 End Class
