@@ -546,6 +546,8 @@ Namespace System.Data.OleDb
                     it.T = "?"
                 ElseIf nd.K = "o"c AndAlso (nd.T = "+" OrElse nd.T = "-" OrElse nd.T = "*" OrElse nd.T = "/" OrElse nd.T = "\" OrElse nd.T = "&") Then
                     it.T = nd.T : it.IsOp = True
+                ElseIf nd.K = "o"c AndAlso nd.T = "%" AndAlso bTSql Then
+                    it.T = "mod" : it.IsOp = True                   ' T-SQL's modulo
                 Else
                     it.T = nd.T
                 End If
@@ -699,6 +701,9 @@ Namespace System.Data.OleDb
                     ElseIf sType.Contains("int") Then
                         ty = GetType(Integer)
                         Return "clng(" & sValue & ")"
+                    ElseIf sType.Contains("money") OrElse sType.Contains("dec") OrElse sType.Contains("numeric") Then
+                        ty = GetType(Decimal)
+                        Return "ccur(" & sValue & ")"
                     End If
                     ty = GetType(Double)
                     Return "cdbl(" & sValue & ")"

@@ -157,7 +157,7 @@ Public Class Issue24Tests
         Assert.Equal("<<<Generated>>> (Pet ID:42)", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=5"))
     End Sub
 
-    ' dateadd / datepart / datename with bare intervals (frmXRecurring.3.vb, XtraVaccine.vb, reports.9.vb)
+    ' dateadd / datepart / datename with bare intervals, % and cast as money (XtraVaccine.vb, common.7.vb fn_datepart_d, reports.9.vb)
     <Fact>
     Public Sub DateFunctionsTakeBareIntervals()
         pr_connect_server(fn_db_name())
@@ -165,8 +165,13 @@ Public Class Issue24Tests
         common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (1, " & common.fn_GetIdentity() & ", " & common.fn_SQLdate(New Date(2026, 1, 31)) & ")")
         Assert.Equal(New Date(2027, 1, 31), CDate(fn_scalar("select dateadd(m, inn_duration_months, pi_innoculation_date) as expire, * from tblpetinnoculation, tblinnoculation where pi_inn_no=inn_no and pi_pet_no=1 order by 1 desc")))
         Assert.Equal(New Date(2026, 2, 3), CDate(fn_scalar("select dateadd(" & common.fn_datepart_d & ",3, pi_innoculation_date) from tblpetinnoculation")))
-        Assert.Equal("Jan", fn_scalar("select left(datename(m, pi_innoculation_date),3) from tblpetinnoculation"))
-        Assert.Equal(2025, CInt(fn_scalar("select datepart(yyyy, pi_innoculation_date) - (((datepart(m, pi_innoculation_date) + 12) % (12+ 4)) / 12) from tblpetinnoculation")))
+        ' reports.9.vb fn_report_sales_totals: cast(... as money), datename, datepart and % (financial year from April)
+        common.fn_sql_write("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_type, pay_total) values (1, 1, " & common.fn_SQLdate(New Date(2026, 1, 31)) & ", 12.5, 'Cash', 12.5)")
+        Dim dt As DataTable = common.fn_select_da(reports.fn_report_sales_totals("pay_date", 4, True))
+        Assert.Equal(12.5D, dt.Rows(0)("the_total"))
+        Assert.Equal("Jan", dt.Rows(0)("the_month"))
+        Assert.Equal(9, dt.Rows(0)("the_sort"))
+        Assert.Equal(2025, dt.Rows(0)("the_year"))
     End Sub
 
     ' T-SQL DDL: int identity(1,1), nvarchar(max), defaults; top n (dbupgrade.2.vb tblbatchextra, msword.vb, frmXRecurring.3.vb)
