@@ -198,4 +198,22 @@ Public Class Issue24Tests
         Assert.Equal("Pawcare, Mill Lane, Leeds, LS1 1AA (0113 000)", cmb.Properties.Items(0).ToString)
     End Sub
 
+    ' backup database (common.13.vb pr_auto_backup) writes a copy; restore database (common.vb pr_create_database) brings it back under a new name
+    <Fact>
+    Public Sub BackupAndRestoreDatabaseCopyTheFile()
+        pr_connect_server(fn_db_name())
+        common.fn_sql_write("insert into tblsource (src_desc) values ('Radio')")
+        IO.Directory.CreateDirectory(common.fn_folder("temp").Replace("\", "/"))
+        Dim sBak As String = common.fn_folder("temp") & "\pa_sql_auto_backup.bak"
+        common.fn_sql_write("backup database " & common.gDBName & " to disk='" & sBak & "'")
+        Dim sCopy As String = fn_db_name()
+        common.fn_sql_write("restore database [" & sCopy & "] from disk='" & Replace(sBak, "'", "''") & "' with replace,move 'blank' to 'x.mdf',move 'blank_log' to 'x.ldf'")
+        common.gDBName = sCopy
+        common.gConn.ConnectionString = ""
+        common.gConn.Close()
+        common.pr_connect(Nothing, False)
+        Assert.Equal("Radio", fn_scalar("select src_desc from tblsource where src_desc='Radio'"))
+        Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
+    End Sub
+
 End Class
