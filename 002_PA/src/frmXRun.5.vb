@@ -61,7 +61,7 @@ Partial Public Class frmXRun
         For i As Integer = 0 To UBound(gBk.aPets) - 1
             If pAction = "View" Then Exit For
             sLastRun = ""
-            dtr = common.fn_select_param("select run_code from tblrunoccupancy, tblrun where ro_run_no=run_no and ro_pet_no=? and ro_bk_no<>? order by ro_date desc", gBk.aPets(i).iPetno, gBk.iBkNo)
+            dtr = common.fn_select_param("select run_code from tblrunoccupancy, tblrun where ro_run_no=run_no and run_no>0 and ro_pet_no=? and ro_bk_no<>? order by ro_date desc", gBk.aPets(i).iPetno, gBk.iBkNo)
             If dtr.Read Then sLastRun = dtr("run_code")
             dtr.Close()
             lstPet.Items.Add(gBk.aPets(i).sPetName)
