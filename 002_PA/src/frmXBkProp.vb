@@ -8,15 +8,15 @@ Public Class frmXBkProp
     Dim iBkNo As Integer
     Dim iPetNo As Integer
 
-    Public Overloads Function ShowDialog(ByVal ipBkNo As Integer) As DialogResult
+    Public Shadows Function ShowDialog(ByVal ipBkNo As Integer) As DialogResult
         Return ShowDialog("", ipBkNo, 0)
     End Function
 
-    Public Overloads Function ShowDialog(ByVal ipAction As String, ByVal ipBkNo As Integer) As DialogResult
+    Public Shadows Function ShowDialog(ByVal ipAction As String, ByVal ipBkNo As Integer) As DialogResult
         Return ShowDialog(ipAction, ipBkNo, 0)
     End Function
 
-    Public Overloads Function ShowDialog(ByVal ipAction As String, ByVal ipBkNo As Integer, ByVal ipPetNo As Integer) As DialogResult
+    Public Shadows Function ShowDialog(ByVal ipAction As String, ByVal ipBkNo As Integer, ByVal ipPetNo As Integer) As DialogResult
         pAction = ipAction
         iBkNo = ipBkNo
         iPetNo = ipPetNo

@@ -7,7 +7,7 @@ Public Class frmXHistory
     Dim iCustNo As Integer
     Dim sKind As String
 
-    Public Overloads Function ShowDialog(ByVal ipCustNo As Integer) As DialogResult
+    Public Overloads Function ShowDialog(ByVal ipCustNo As Object) As DialogResult
         iCustNo = ipCustNo
         sKind = ""
         Return MyBase.ShowDialog()
