@@ -294,6 +294,8 @@ namespace DevExpress.XtraPrinting {
             foreach (var h in handlers.ToArray())
                 if (h.CanHandleCommand(command, Control)) { h.HandleCommand(command, args, Control, ref handled); if (handled) return; }
             string ext = null;
+            // a command given the single argument false is switched off, not run (ShowMarginsWarning, Margins, PageSetup ... {false})
+            if (args != null && args.Length == 1 && args[0] is bool on && !on && command != PrintingSystemCommand.Parameters && command != PrintingSystemCommand.Print) return;
             if (Pages.Count == 0 && command != PrintingSystemCommand.Parameters) EnsureDocument?.Invoke();
             switch (command) {
                 case PrintingSystemCommand.Parameters: ShowParameters?.Invoke(args != null && args.Length > 0 ? Convert.ToBoolean(args[0]) : true); return;
