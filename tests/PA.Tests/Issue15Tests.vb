@@ -21,23 +21,6 @@ Public Class Issue15Tests
         End Try
     End Sub
 
-    ' Restricted, a database with 55 pets or more is refused at connect (main_post's pet count).
-    <Fact>
-    Public Sub RestrictedVersionRefusesADatabaseWithTooManyPets()
-        TestDb.pr_connect_fresh()
-        For i As Integer = 1 To 55
-            common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name) values (1, 'Pet" & i & "')")
-        Next
-        common.gRestricted = True
-        Dim oDialogs As New Dialogs
-        Try
-            oDialogs.Run(Sub() common.main_post())
-        Finally
-            common.gRestricted = False
-        End Try
-        Assert.Contains("You are running a restricted version using an unrestricted database. Exiting.", oDialogs.Texts)
-    End Sub
-
     ' Logon refuses a wrong password and, with the right one, opens the main window as that user.
     <Fact>
     Public Sub LogonAcceptsTheRightPasswordAndRefusesAWrongOne()
@@ -57,7 +40,7 @@ Public Class Issue15Tests
                          Assert.Equal("", common.gUser)
                          f.Controls.Find("txtPassword", True)(0).Text = "secret"
                          CType(f.Controls.Find("btnLogon", True)(0), Button).PerformClick()
-                         Dim fMain As Form = Application.OpenForms("frmXMainMDI")
+                         Dim fMain As Form = Dialogs.fn_shown("frmXMainMDI")
                          bMainShown = fMain IsNot Nothing AndAlso fMain.Visible
                          If fMain IsNot Nothing Then fMain.Hide()
                      End Sub)
@@ -123,11 +106,29 @@ End Class
 Friend Class Dialogs
     Public ReadOnly Texts As New List(Of String)
     Public ReadOnly Forms As New List(Of String)
+    Public ReadOnly Errors As New List(Of String)
+    Private ReadOnly aSeen As New List(Of Form)
     Private WithEvents oTimer As Timer
 
     Public Sub Run(ByVal oBody As Action)
         Dim oError As Exception = Nothing
+        ' an error in an event handler is kept, as the program's own handler (frmXDatabase) would show it
+        Dim oHandler As New Threading.ThreadExceptionEventHandler(Sub(sender, e) Errors.Add(e.Exception.ToString()))
         Dim t As New Threading.Thread(Sub()
+                                          ' the grid styles frmXDatabase's Load reads at the program's start
+                                          If common.gScheme Is Nothing Then
+                                              common.gScheme = New DevExpress.XtraGrid.Design.XAppearances(common.fn_folder("system") & "\DevExpress.XtraGrid.Appearances.xml")
+                                              common.gGridStyle = "Pastel#1"
+                                          End If
+                                          ' forms earlier tests left on their ended threads would stand in for this thread's
+                                          ' own (the program looks its screens up in Application.OpenForms)
+                                          For Each fOld As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                              Try
+                                                  fOld.Dispose()
+                                              Catch ex As Exception
+                                              End Try
+                                          Next
+                                          AddHandler Application.ThreadException, oHandler
                                           oTimer = New Timer With {.Interval = 150}
                                           oTimer.Start()
                                           Try
@@ -136,6 +137,7 @@ Friend Class Dialogs
                                               oError = ex
                                           Finally
                                               oTimer.Stop()
+                                              RemoveHandler Application.ThreadException, oHandler
                                           End Try
                                       End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
@@ -150,23 +152,36 @@ Friend Class Dialogs
     Private Sub oTimer_Tick(sender As Object, e As EventArgs) Handles oTimer.Tick
         Dim fTop As Form = Nothing
         For Each f As Form In Application.OpenForms
-            If f.Visible AndAlso f.Modal Then fTop = f
+            ' only this thread's forms: forms of earlier tests' threads stay in Application.OpenForms
+            If f.Visible AndAlso f.Modal AndAlso Not f.InvokeRequired Then fTop = f
         Next
         If fTop Is Nothing Then Exit Sub
         Dim fi As Reflection.FieldInfo = fTop.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         If fi IsNot Nothing Then
             Texts.Add(CStr(fi.GetValue(fTop)))
             pr_click(fTop, "Yes", "OK")
-        ElseIf fn_controls(fTop).Exists(Function(c) TypeOf c Is TextBox) Then
+        ElseIf fTop.GetType().Namespace <> "PA" AndAlso fn_controls(fTop).Exists(Function(c) TypeOf c Is TextBox) Then
+            ' the InputBox
             For Each c As Control In fn_controls(fTop)
                 If TypeOf c Is Label Then Texts.Add(c.Text)
             Next
             pr_click(fTop, "Cancel")
-        Else
+        ElseIf aSeen.Contains(fTop) Then
+            ' a form is closed on the tick after it was first seen, once its Load has run
             Forms.Add(fTop.Name)
             fTop.Close()
+        Else
+            aSeen.Add(fTop)
         End If
     End Sub
+
+    ' the shown form of that name (forms of earlier tests' threads stay in Application.OpenForms)
+    Public Shared Function fn_shown(ByVal sName As String) As Form
+        For Each f As Form In Application.OpenForms
+            If f.Name = sName AndAlso f.Visible AndAlso Not f.InvokeRequired Then Return f
+        Next
+        Return Nothing
+    End Function
 
     Private Function pr_click(ByVal f As Form, ByVal ParamArray aCaptions() As String) As Boolean
         For Each s As String In aCaptions

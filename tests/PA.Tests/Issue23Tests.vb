@@ -1,0 +1,300 @@
+' Issue 23: what runs by itself, through the main window's timer and the routines it calls: the first
+' tick's checks, the daily backup, the overdue flash, the auto-SMS queue, the online sync against the
+' services stand-in, the day rollover, idle log-off and the automatic e-mails.
+Public Class Issue23Tests
+
+    Private Const C_FLAGS As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
+
+    ' sets a preference as Preferences' Save stores it, and in memory
+    Private Shared Sub pr_pref(ByVal iPref As Integer, ByVal sValue As String)
+        common.fn_sql_write("delete from tblsystem where sys_id='gPref" & iPref & "'")
+        common.fn_sql_write("insert into tblsystem (sys_id, sys_type, sys_description, sys_value) values ('gPref" & iPref & "', 'S', 'gPref" & iPref & "', '" & sValue & "')")
+        preferences.gPrefs(iPref) = sValue
+    End Sub
+
+    Private Shared Function fn_scalar(ByVal sSQL As String) As Object
+        Dim rs = common.fn_select(sSQL)
+        Dim o As Object = Nothing
+        If rs.Read() Then o = rs(0)
+        rs.Close()
+        Return o
+    End Function
+
+    Private Shared Sub pr_tick(ByVal f As Form)
+        f.GetType().GetMethod("Timer1_Tick", C_FLAGS).Invoke(f, {f, EventArgs.Empty})
+    End Sub
+
+    Private Shared Function fn_member(ByVal f As Form, ByVal sName As String) As Object
+        Dim p As Reflection.PropertyInfo = f.GetType().GetProperty(sName, C_FLAGS)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Return f.GetType().GetField(sName, C_FLAGS).GetValue(f)
+    End Function
+
+    ' a customer with a mobile number and an e-mail address, one pet and a boarding booking
+    Private Shared Function fn_booking(ByVal dStart As Date, ByVal dEnd As Date, Optional ByVal sStatus As String = "") As Integer
+        common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+        common.fn_sql_write("insert into tblcustomer (cust_forename, cust_surname, cust_email, cust_telno_mobile, cust_create_date) values ('Ann', 'Walker', 'ann@example.org', '07700900456', " & common.fn_SQLdate(Today) & ")")
+        Dim iCust As Integer = CInt(fn_scalar("select max(cust_no) from tblcustomer"))
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_deceased) values (" & iCust & ", 'Rex', " & CInt(fn_scalar("select max(spec_no) from tblspecies")) & ", 'N')")
+        Dim iPet As Integer = CInt(fn_scalar("select max(pet_no) from tblpet"))
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_end_date, bk_status, bk_type, bk_day, bk_create_date) values (" & iCust & ", " & common.fn_SQLdate(dStart) & ", " & common.fn_SQLdate(dEnd) & ", '" & sStatus & "', 'B', '', " & common.fn_SQLdate(Today) & ")")
+        Dim iBk As Integer = CInt(fn_scalar("select max(bk_no) from tblbooking"))
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_checkin_time) values (" & iBk & ", " & iPet & ", " & common.fn_SQLdate(dStart) & ", " & common.fn_SQLdate(dEnd) & ", '')")
+        Return iBk
+    End Function
+
+    ' FIRST_TIME=Y: the first tick opens the first-run wizard (Preferences on its booking types, then
+    ' System Setup) and stores FIRST_TIME=N and the backup folder.
+    <Fact>
+    Public Sub FirstTickOnAFirstRunOpensTheWizard()
+        TestDb.pr_connect_fresh()
+        common.fn_SetSystemValue("FIRST_TIME", "Y")
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXMainMDI
+                         f.Show()
+                         pr_tick(f)
+                         f.Hide()
+                     End Sub)
+        Assert.Contains(oDialogs.Texts, Function(s) s.StartsWith("Welcome to PetAdmin!"))
+        Assert.Equal({"frmXPreferences", "frmXSystemSetup"}, oDialogs.Forms.Where(Function(s) s.StartsWith("frmX")).Distinct().ToArray())
+        Assert.Equal("N", common.fn_GetSystemValue("FIRST_TIME"))
+        Assert.NotEqual("", CStr(fn_scalar("select sys_value from tblsystem where sys_id='gPref106'")))
+    End Sub
+
+    ' Otherwise the first tick promotes future rates whose date has come, counts the pets overdue for
+    ' checking in, notes open stand-by requests and reopens the last screen.
+    <Fact>
+    Public Sub FirstTickRunsTheStartUpChecks()
+        TestDb.pr_connect_fresh()
+        common.fn_SetSystemValue("FIRST_TIME", "N")
+        pr_pref(800, "Y")
+        pr_pref(816, "Y")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (1, 1, 10, 'S', 'D')")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype, r_date) values (1, 1, 12, 'S', 'D', " & common.fn_SQLdate(Today) & ")")
+        fn_booking(Today.AddDays(-1), Today.AddDays(3))
+        common.fn_sql_write("insert into tblstandby (sb_cust_no, sb_spec_no, sb_startdate, sb_enddate, sb_number, sb_requestdate) values (1, 1, " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today.AddDays(5)) & ", 1, " & common.fn_SQLdate(Today) & ")")
+        inifile.pr_ini_write("Global", "Screen", "Filing Cabinet")
+        inifile.pr_ini_write("Global", "ScreenSection", "Customers")
+        Dim bStandBy As Boolean, bFiling As Boolean
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXMainMDI
+                         f.Show()
+                         pr_tick(f)
+                         bStandBy = fn_member(f, "bOldStandBy")
+                         Dim fFiling As Form = Dialogs.fn_shown("frmXMainFiling")
+                         bFiling = fFiling IsNot Nothing AndAlso fFiling.Visible
+                         f.Hide()
+                     End Sub)
+        Assert.Equal(12D, CDec(fn_scalar("select r_srv_rate from tblrate")))
+        Assert.Equal(0, CInt(fn_scalar("select count(*) from tblrate where r_date is not null")))
+        Assert.Equal(1, common.gInNoShowsB)
+        Assert.True(bStandBy)
+        Assert.True(bFiling)
+    End Sub
+
+    ' The daily backup runs only on the PC preference 139 names, once a day: a compacted copy in the
+    ' backup folder and LAST_BACKUP.
+    <Fact>
+    Public Sub AutoBackupRunsOnceADayOnTheNamedPC()
+        TestDb.pr_connect_fresh()
+        Dim sFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_backup_" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(sFolder)
+        preferences.gPrefs(106) = sFolder
+        Try
+            Dim oDialogs As New Dialogs
+            oDialogs.Run(Sub()
+                             preferences.gPrefs(139) = "ANOTHER-PC"
+                             common.gLastBackup = ""
+                             common.pr_auto_backup()
+                             Assert.Empty(IO.Directory.GetFiles(sFolder))
+                             preferences.gPrefs(139) = My.Computer.Name
+                             common.pr_auto_backup()
+                             common.pr_auto_backup()
+                         End Sub)
+            Dim aFiles() As String = IO.Directory.GetFiles(sFolder)
+            Assert.Single(aFiles)
+            Assert.StartsWith("bup_", IO.Path.GetFileName(aFiles(0)))
+            Assert.True(IsDate(common.fn_GetSystemValue("LAST_BACKUP")))
+        Finally
+            preferences.gPrefs(106) = ""
+            preferences.gPrefs(139) = ""
+            IO.Directory.Delete(sFolder, True)
+        End Try
+    End Sub
+
+    ' The Backup item flashes while the last backup is older than BACKUP_HOURS, and is hidden after a
+    ' recent one.
+    <Fact>
+    Public Sub BackupFlashesWhenOverdue()
+        TestDb.pr_connect_fresh()
+        common.fn_SetSystemValue("FIRST_TIME", "N")
+        Dim bOverdue As Boolean, bRecent As Boolean
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXMainMDI
+                         f.Show()
+                         pr_tick(f)
+                         common.gBackupHours = 1
+                         common.gLastBackup = Now.AddHours(-2).ToString
+                         pr_tick(f)
+                         bOverdue = fn_member(f, "mnuBackupFlash").Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                         common.gLastBackup = Now.ToString
+                         pr_tick(f)
+                         bRecent = fn_member(f, "mnuBackupFlash").Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                         f.Hide()
+                     End Sub)
+        common.gBackupHours = 0
+        Assert.True(bOverdue)
+        Assert.False(bRecent)
+    End Sub
+
+    ' The hourly queue takes each automatic SMS once per booking: a "before start" text for a booking
+    ' starting within its days is queued, and not again once tblhistory holds it.
+    <Fact>
+    Public Sub AutoSmsQueueTakesDueTextsOnce()
+        TestDb.pr_connect_fresh()
+        common.fn_sql_write("insert into tblsms (sms_code, sms_text, sms_auto_days, sms_auto_trigger, sms_bk_type) values ('REM', 'See you soon', 2, 'bs', '')")
+        Dim iBk As Integer = fn_booking(Today.AddDays(1), Today.AddDays(4))
+        fn_booking(Today.AddDays(10), Today.AddDays(12))
+        Dim iQueued As Integer, iAfter As Integer
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXMainMDI
+                         Dim m As Reflection.MethodInfo = f.GetType().GetMethod("pr_autosms", C_FLAGS)
+                         m.Invoke(f, Nothing)
+                         iQueued = fn_member(f, "arSendBkNo").Count
+                         common.fn_sql_write("insert into tblhistory (hist_bk_no, hist_type, hist_report) values (" & iBk & ", 'SMS', 'REM')")
+                         m.Invoke(f, Nothing)
+                         iAfter = fn_member(f, "arSendBkNo").Count
+                     End Sub)
+        Assert.Equal(1, iQueued)
+        Assert.Equal(0, iAfter)
+    End Sub
+
+    ' The online sync against the services stand-in: a customer, pet and booking made on the site come
+    ' in (with the payment), and the upload leaves the customers and the confirmations on the site.
+    <Fact>
+    Public Sub OnlineSyncBringsBookingsInAndPutsTheSiteFilesUp()
+        TestDb.pr_connect_fresh()
+        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
+        Dim iHttp As Integer = fn_free_port(), iFtp As Integer = fn_free_port(), iSmtp As Integer = fn_free_port()
+        Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
+        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, iHttp, iFtp, iSmtp)) With {.UseShellExecute = False})
+        Dim sUrl As String = "http://127.0.0.1:" & iHttp
+        Try
+            Dim wc As New Net.WebClient
+            For i As Integer = 1 To 50
+                Try
+                    wc.DownloadString(sUrl & "/online/export.php")
+                    Exit For
+                Catch ex As Exception
+                    Threading.Thread.Sleep(200)
+                End Try
+            Next
+            wc.UploadString(sUrl & "/online/export_newinfo.php", "2000001|1|1|cust_surname|Online||cust_forename|Olive||cust_email|olive@example.org" & vbLf & "2000002|2|1|spec_no|1||pet_name|Rex||gender|Male")
+            wc.UploadString(sUrl & "/online/export.php", "5001|2000001|" & Today.AddDays(3).ToString("yyyy-MM-dd") & "|" & Today.AddDays(5).ToString("yyyy-MM-dd") & "|25.00|1 High St|2000002|share|Likes walks||")
+            inifile.pr_ini_write("Global", "OnlineURL", sUrl)
+            pr_pref(30, "127.0.0.1:" & iFtp)
+            pr_pref(31, "lanrelix")
+            pr_pref(32, "lanrelix")
+            online.gOnlineError = ""
+            online.gNewCustomers.Clear()
+            online.pr_online("")
+            Assert.Equal("", online.gOnlineError)
+            Assert.Contains("Online Olive", online.gNewCustomers.Cast(Of String))
+            Dim iCust As Integer = CInt(fn_scalar("select cust_no from tblcustomer where cust_surname='Online'"))
+            Assert.Equal("Rex", CStr(fn_scalar("select pet_name from tblpet where pet_cust_no=" & iCust)))
+            Assert.Equal(iCust, CInt(fn_scalar("select bk_cust_no from tblbooking where bk_payref=5001 and bk_status='O'")))
+            Assert.Equal(25D, CDec(fn_scalar("select pay_amount from tblpayment where pay_cust_no=" & iCust)))
+            Assert.Equal(3, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=(select bk_no from tblbooking where bk_payref=5001)")))
+            Assert.Contains("olive@example.org", IO.File.ReadAllText(IO.Path.Combine(sRoot, "site", "customers.txt")))
+            Assert.Contains("5001", IO.File.ReadAllText(IO.Path.Combine(sRoot, "site", "confirms.txt")))
+            Assert.Equal("", wc.DownloadString(sUrl & "/online/export.php"))
+        Finally
+            inifile.pr_ini_write("Global", "OnlineURL", "")
+            p.Kill()
+            p.WaitForExit()
+        End Try
+    End Sub
+
+    Private Shared Function fn_free_port() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim iPort As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Return iPort
+    End Function
+
+    ' The rollover puts the open screens back on today's date.
+    <Fact>
+    Public Sub RolloverResetsTheOpenScreensToToday()
+        TestDb.pr_connect_fresh()
+        Dim dShown As Date
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         Dim f As New frmXMainMDI
+                         f.Show()
+                         f.GetType().GetMethod("checkinpets_LinkClicked", C_FLAGS).Invoke(f, {Nothing, Nothing})
+                         Dim fCheckIn As Form = Dialogs.fn_shown("frmXMainCheckIn")
+                         Dim dtp As Object = fn_member(fCheckIn, "dtpCheckIn")
+                         dtp.DateTime = Today.AddDays(-1)
+                         common.pr_rollover()
+                         dShown = dtp.DateTime
+                         f.Hide()
+                     End Sub)
+        Assert.Equal(Today, dShown.Date)
+    End Sub
+
+    ' With a user time-out, the idle main window counts down and logs off back to Logon.
+    <Fact>
+    Public Sub IdleLogOffReturnsToLogon()
+        TestDb.pr_connect_fresh()
+        common.fn_sql_write("insert into tbluser (u_init, u_name, u_password, u_state, u_timeout) values ('JB', 'Jo Bloggs', '', '', 3)")
+        common.fn_SetSystemValue("FIRST_TIME", "N")
+        pr_pref(130, "N")
+        Dim iTicks As Integer, bLogon As Boolean
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         common.gUser = "JB"
+                         common.gTimeout = 3
+                         Dim f As New frmXMainMDI
+                         f.Show()
+                         While f.Visible AndAlso iTicks < 10
+                             pr_tick(f)
+                             iTicks += 1
+                         End While
+                         Dim fLogon As Form = Dialogs.fn_shown("frmXLogon")
+                         bLogon = fLogon IsNot Nothing AndAlso fLogon.Visible
+                         If fLogon IsNot Nothing Then fLogon.Hide()
+                     End Sub)
+        common.gTimeout = 0
+        Assert.InRange(iTicks, 3, 5)
+        Assert.True(bLogon)
+    End Sub
+
+    ' A "Booking Added" e-mail template goes to the booking's customer by the Outlook route
+    ' (preference 661 empty): an .eml in the e-mail folder with the template's subject.
+    <Fact>
+    Public Sub BookingAddedSendsItsEmailTemplate()
+        TestDb.pr_connect_fresh()
+        Dim iBk As Integer = fn_booking(Today.AddDays(7), Today.AddDays(9))
+        common.fn_sql_write("insert into tblemail (email_subject, email_body, email_html) values ('Thank you for booking', 'See you soon', 'N')")
+        common.fn_sql_write("insert into tblemailtemplate (et_name, et_desc, et_email_no, et_locations, et_triggers, et_bktype) values ('Thanks', 'Thanks', " & CInt(fn_scalar("select max(email_no) from tblemail")) & ", '', 'a', 'B')")
+        pr_pref(661, "")
+        Dim sFolder As String = common.fn_folder("email")
+        Dim aBefore As String() = IO.Directory.GetFiles(sFolder, "*.eml")
+        Dim oDialogs As New Dialogs
+        oDialogs.Run(Sub()
+                         reports.pr_auto_email("Booking Modified", iBk, 0)
+                         Assert.Equal(aBefore.Length, IO.Directory.GetFiles(sFolder, "*.eml").Length)
+                         reports.pr_auto_email("Booking Added", iBk, 0)
+                     End Sub)
+        Dim aNew = IO.Directory.GetFiles(sFolder, "*.eml").Except(aBefore).ToArray()
+        Assert.Single(aNew)
+        Dim sMail As String = IO.File.ReadAllText(aNew(0))
+        Assert.Contains("ann@example.org", sMail)
+        Assert.Contains("Thank you for booking", sMail)
+    End Sub
+End Class
