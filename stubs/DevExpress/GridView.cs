@@ -841,6 +841,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || e.RowIndex < 0 || e.ColumnIndex < 0 || dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) return;
                 var cell = dgv[e.ColumnIndex, e.RowIndex];
                 if (!cell.ReadOnly && dgv.CurrentCell == cell && !dgv.IsCurrentCellInEditMode) dgv.BeginEdit(true);
+                // the cell's editor gets the click, as its in-place editor does (a button column's Click)
+                var edit = ColumnOf(e.ColumnIndex) is GridColumn col ? CellEditor(e.RowIndex, col) : null;
+                edit?.RaiseClick(edit, EventArgs.Empty);
             };
             Action syncFocus = () => {
                 var cell = dgv.CurrentCell;
