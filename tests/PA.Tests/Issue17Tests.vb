@@ -54,6 +54,37 @@ Public Class Issue17Tests
         Return iCust
     End Function
 
+    'answers every message box the program shows with the named button, keeping their texts
+    Friend Shared Function fn_answering(ByVal sButton As String, ByVal lMessages As List(Of String)) As Timer
+        Dim oTimer As New Timer With {.Interval = 200}
+        AddHandler oTimer.Tick, Sub()
+                                    For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                        If Not fm.GetType().Name.Contains("MessageBox") Then Continue For
+                                        ' Mono's message box keeps its text in a field rather than a label
+                                        Dim fi As Reflection.FieldInfo = fm.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                        If fi IsNot Nothing Then lMessages.Add(CStr(fi.GetValue(fm)))
+                                        For Each c As Control In fm.Controls
+                                            If TypeOf c Is Button AndAlso Replace(c.Text, "&", "") = sButton Then
+                                                CType(c, Button).PerformClick()
+                                                Exit For
+                                            End If
+                                        Next
+                                    Next
+                                End Sub
+        oTimer.Start()
+        Return oTimer
+    End Function
+
+    'a boarding booking of the customer's dog from today for three nights in run K1, as the wizard saves it
+    Friend Shared Function fn_booking(ByVal iCust As Integer) As Integer
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today.AddDays(3)) & ")")
+        Dim iBkNo As Integer = fn_scalar("select max(bk_no) from tblbooking")
+        Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_est_checkin_time, bi_checkin_time, bi_checkout_date, bi_est_checkout_time, bi_checkout_time) values (" & iBkNo & ", " & iPet & ", " & common.fn_SQLdate(Today) & ", '08:00', '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '')")
+        common.fn_sql_write("insert into tblrunoccupancy (ro_bk_no, ro_pet_no, ro_date, ro_run_no) values (" & iBkNo & ", " & iPet & ", " & common.fn_SQLdate(Today) & ", " & fn_scalar("select max(run_no) from tblrun") & ")")
+        Return iBkNo
+    End Function
+
     'gBk as the wizard's first page leaves it: a boarding stay from today for three nights
     Private Shared Sub pr_stay(ByVal iCust As Integer)
         common.gBk = New common.tBooking
@@ -159,6 +190,44 @@ Public Class Issue17Tests
                        CType(fn_member(f, "btnNext"), Button).PerformClick()
                        Assert.Equal("N", common.gBk.sAlloc)
                        f.Close()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cancelling_a_booking_sets_its_status_and_frees_its_run()
+        pr_run_sta(Sub()
+                       Dim iBkNo As Integer = fn_booking(fn_customer_with_dog())
+                       Dim lMessages As New List(Of String)
+                       Dim oTimer As Timer = fn_answering("Yes", lMessages)
+                       Dim oResult As DialogResult = common.fn_set_status(iBkNo, "", "C", "Boarding")
+                       oTimer.Stop()
+                       Assert.Equal(DialogResult.OK, oResult)
+                       Assert.Equal("C", CStr(fn_scalar("select bk_status from tblbooking where bk_no=" & iBkNo)))
+                       Assert.Equal(-1, CInt(fn_scalar("select ro_run_no from tblrunoccupancy where ro_bk_no=" & iBkNo)))
+                       Assert.Equal(1, CInt(fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_action='C'")))
+                       ' the same status again changes nothing
+                       Assert.Equal(DialogResult.Abort, common.fn_set_status(iBkNo, "C", "C", "Boarding"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Deleting_a_booking_removes_its_rows_unless_it_has_payments()
+        pr_run_sta(Sub()
+                       Dim iBkNo As Integer = fn_booking(fn_customer_with_dog())
+                       common.fn_sql_write("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_type, pay_ref, pay_surcharge, pay_total) values (" & iBkNo & ", 0, " & common.fn_SQLdate(Today) & ", 5, 'Cash', '', 0, 5)")
+                       Dim lMessages As New List(Of String)
+                       Dim oTimer As Timer = fn_answering("OK", lMessages)
+                       Assert.False(common.fn_check_and_delete_booking(iBkNo, "Boarding"))
+                       Assert.Equal(1, CInt(fn_scalar("select count(*) from tblbooking where bk_no=" & iBkNo)))
+
+                       common.fn_sql_write("delete from tblpayment where pay_bk_no=" & iBkNo)
+                       Assert.True(common.fn_check_and_delete_booking(iBkNo, "Boarding"))
+                       oTimer.Stop()
+                       Assert.Contains(lMessages, Function(m) m.Contains("delete all of its payments"))
+                       Assert.Equal(0, CInt(fn_scalar("select count(*) from tblbooking where bk_no=" & iBkNo)))
+                       Assert.Equal(0, CInt(fn_scalar("select count(*) from tblbookingitem where bi_bk_no=" & iBkNo)))
+                       Assert.Equal(0, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo)))
+                       Assert.Equal(1, CInt(fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_action='D'")))
                    End Sub)
     End Sub
 

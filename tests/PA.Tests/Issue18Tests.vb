@@ -3,14 +3,6 @@
 ' number after those already given.
 Public Class Issue18Tests
 
-    'a boarding booking of the customer's dog from today for three nights, as the wizard saves it
-    Private Shared Function fn_booking(ByVal iCust As Integer) As Integer
-        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today.AddDays(3)) & ")")
-        Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
-        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_est_checkin_time, bi_checkin_time, bi_checkout_date, bi_est_checkout_time, bi_checkout_time) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & common.fn_SQLdate(Today) & ", '08:00', '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '')")
-        Return iBkNo
-    End Function
-
     'the form with the keys its ShowDialog(booking, customer, pet) would set, shown
     Private Shared Sub pr_show(ByVal f As Form, ByVal iBkNo As Integer, ByVal iCust As Integer)
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
@@ -24,7 +16,7 @@ Public Class Issue18Tests
     Public Sub Check_in_records_the_arrival_time_on_the_booked_pet()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
-                                    Dim iBkNo As Integer = fn_booking(iCust)
+                                    Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
                                     Dim f As New frmXCheckIn
                                     pr_show(f, iBkNo, iCust)
                                     CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick()
@@ -39,8 +31,8 @@ Public Class Issue18Tests
     Public Sub Check_out_offers_the_invoice_number_after_the_highest_given()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
-                                    Dim iBkNo As Integer = fn_booking(iCust)
-                                    Dim iOther As Integer = fn_booking(iCust)
+                                    Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
+                                    Dim iOther As Integer = Issue17Tests.fn_booking(iCust)
                                     Dim iMax As Integer = CInt(Issue17Tests.fn_scalar("select max(bk_inv_no) from tblbooking"))
                                     common.fn_sql_write("update tblbooking set bk_inv_no=" & (iMax + 40) & " where bk_no=" & iOther)
                                     Dim f As New frmXCheckOut
