@@ -141,7 +141,7 @@ Public Class Issue24Tests
         Assert.Equal(Today.AddDays(2), CDate(fn_scalar("select ro_date from tblrunoccupancy where ro_date > getdate()")))
     End Sub
 
-    ' + joins text, cast(... as nvarchar) and convert(varchar, ...) (common.7.vb pr_synch_rates, common.12.vb)
+    ' + joins text, cast(... as nvarchar) and convert(varchar, ...) (common.7.vb, common.12.vb pr_adjust_cancellation)
     <Fact>
     Public Sub PlusJoinsTextAfterCastAndConvert()
         pr_connect_server(fn_db_name())
@@ -152,9 +152,13 @@ Public Class Issue24Tests
         common.fn_sql_write("delete from tblrate where cast(r_srv_no as nvarchar) + r_billtype not in (select cast(srv_no as nvarchar) + srv_bill_type from tblservice)")
         Assert.Equal("D", fn_scalar("select r_billtype from tblrate"))
         Assert.Equal(1, CInt(fn_scalar("select count(*) from tblrate")))
-        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_net_amt, ii_vat_percentage, ii_vat2_percentage) values (5, 42, 20, 0, 0)")
-        common.fn_sql_write("insert into tblinvextra (ie_bk_no, ie_desc, ie_unit_price, ie_quantity, ie_total, ie_vat_percentage, ie_vat2_percentage, ie_status) select ii_bk_no, '<<<Generated>>> (Pet ID:' + convert(varchar,ii_pet_no) + ')', -ii_net_amt, 1, -ii_net_amt, ii_vat_percentage, ii_vat2_percentage, 'C' from tblinvitem where ii_bk_no=5")
-        Assert.Equal("<<<Generated>>> (Pet ID:42)", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=5"))
+        ' a cancelled booking's service lines are reversed by extra lines named after the pet (common.12.vb pr_adjust_cancellation)
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_disc_value, bk_disc_type) values (1, 0, 'P')")
+        Dim iBkNo As Integer = common.fn_GetIdentity()
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_vat_percentage, ii_vat2_percentage) values (" & iBkNo & ", 42, " & iSrv & ", 1, 20, 20, 0, 0)")
+        common.pr_adjust_cancellation(iBkNo, "C")
+        Assert.Equal("<<<Generated>>> (Pet ID:42)", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
+        Assert.Equal(-20D, fn_scalar("select ie_total from tblinvextra where ie_bk_no=" & iBkNo))
     End Sub
 
     ' dateadd / datepart / datename with bare intervals, % and cast as money (XtraVaccine.vb, common.7.vb fn_datepart_d, reports.9.vb)
