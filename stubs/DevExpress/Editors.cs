@@ -308,8 +308,9 @@ namespace DevExpress.XtraEditors {
             if (IsPopupOpen || Properties.ReadOnly) return;
             var pc = GetPopupControl();
             if (pc == null || !RaiseQueryPopUp()) return;
-            var oldParent = pc.Parent; var oldVisible = pc.Visible;
+            var oldParent = pc.Parent; var oldVisible = pc.Visible; var oldLocation = pc.Location;
             var host = new ToolStripControlHost(pc) { AutoSize = false, Size = pc.Size, Margin = Padding.Empty, Padding = Padding.Empty };
+            pc.Location = Point.Empty; // Mono's host keeps the control's own location (its place on the form)
             pc.Visible = true;
             dropDown = new ToolStripDropDown { Padding = Padding.Empty, AutoClose = true };
             dropDown.Items.Add(host);
@@ -318,7 +319,7 @@ namespace DevExpress.XtraEditors {
             dropDown.Closed += (s, e) => {
                 var result = mode == PopupCloseMode.Cancel ? EditValue : GetPopupResult();
                 dropDown.Items.Clear();
-                if (oldParent != null) { pc.Visible = oldVisible; oldParent.Controls.Add(pc); }
+                if (oldParent != null) { pc.Visible = oldVisible; pc.Location = oldLocation; oldParent.Controls.Add(pc); }
                 dropDown = null;
                 RaisePopupClosed(mode, result);
             };
