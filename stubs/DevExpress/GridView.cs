@@ -1018,7 +1018,14 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 done = true;
                 if (commit) {
                     var v = cb.SelectedIndex >= 0 ? items[cb.SelectedIndex].Key : list ? old : cb.Text;
-                    if (!Equals(v, old)) { CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v)); SetCellValue(row, col.FieldName, col, v); }
+                    if (!Equals(v, old)) {
+                        CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v));
+                        SetCellValue(row, col.FieldName, col, v);
+                        // the in-place editor's choice reaches the repository item's SelectedIndexChanged, sent by an editor holding it
+                        var ed = edit.CreateEditor();
+                        ed.Properties.BeginInit(); ed.EditValue = v; ed.Properties.EndInit();
+                        edit.RaiseSelectedIndexChanged(ed, EventArgs.Empty);
+                    }
                 }
                 dgv.Controls.Remove(cb);
                 cb.Dispose();

@@ -38,6 +38,8 @@ Public Class Issue17Tests
     'customer screen write them; the connect's grid style as the Connect screen sets it
     Friend Shared Function fn_customer_with_dog() As Integer
         TestDb.pr_connect_fresh()
+        ' the system values the program's start reads
+        common.gTimeThreshold = common.fn_GetSystemValue("TIME_THRESHOLD")
         If common.gScheme Is Nothing Then
             common.gScheme = New DevExpress.XtraGrid.Design.XAppearances(common.fn_folder("system") & "\DevExpress.XtraGrid.Appearances.xml")
             common.gGridStyle = "Pastel#1"
