@@ -1,0 +1,129 @@
+' Issue 20 (documents, e-mail, SMS and letters), through the report builders and forms the program's menus call.
+' J4Rep: a fresh database with one customer, her dog and a booking from today, and the text of a previewed report.
+Module J4Rep
+    Public iCust, iPet, iBk As Integer
+
+    Sub pr_seed()
+        ' the merge library beside the program, as the build puts it in 002_PA/bin
+        Dim sLib As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "libPA_RTF.so")
+        If Not IO.File.Exists(sLib) Then IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(TestDb.StarterDb), "..", "bin", "libPA_RTF.so"), sLib)
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename, cust_addr1, cust_postcode, cust_email, cust_telno_mobile) values ('Smith', 'Jane', '1 High Street', 'AB1 2CD', 'jane@cust.test', '07700900123')")
+        iCust = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no, pet_feed_am, pet_dob) values (" & iCust & ", 'Rex', 1, 1, 1, 'Biscuits', " & common.fn_SQLdate(#1/1/2020#) & ")")
+        iPet = J2Ui.fn_scalar("select max(pet_no) from tblpet")
+        J2Ui.pr_booking(iCust, iPet)
+        iBk = J2Ui.fn_scalar("select max(bk_no) from tblbooking")
+        ' the contract's terms (System Setup "Text - Letters" only updates this row, which the starter database lacks)
+        common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('TRADING_TERMS', 'Terms and conditions')")
+        common.fn_sql_write("update tblbooking set bk_gross_amt=60, bk_amt_outstanding=60, bk_inv_date=" & common.fn_SQLdate(Date.Today) & " where bk_no=" & iBk)
+    End Sub
+
+    Function fn_text(ByVal ps As DevExpress.XtraPrinting.PrintingSystemBase) As String
+        Dim sb As New Text.StringBuilder
+        For Each p In ps.Pages
+            For Each r In DevExpress.XtraPrinting.PrintingSystemBase.Rows(p)
+                sb.AppendLine(String.Join(" ", r.Select(Function(i) i.Text)))
+            Next
+        Next
+        Return sb.ToString()
+    End Function
+
+    ''' <summary>Runs oBody (a builder with action "Preview"); the preview window's text is returned, oInPreview runs on its print control before it closes.</summary>
+    Function fn_preview(ByVal oBody As Action, Optional ByVal oInPreview As Action(Of DevExpress.XtraPrinting.Control.PrintControl) = Nothing, Optional ByVal aMore() As Object = Nothing, Optional ByVal bParameters As Boolean = False) As String
+        Dim sText As String = ""
+        Dim aSteps As New List(Of Object)
+        ' a report asking for its parameters first: its window is submitted as it stands
+        If bParameters Then aSteps.AddRange({"Form", CType(Sub(f As Form) fn_find_button(f, "Submit").PerformClick(), Action(Of Form))})
+        aSteps.AddRange({"Form", CType(Sub(f As Form)
+                                                                  Dim pc = f.Controls.OfType(Of DevExpress.XtraPrinting.Control.PrintControl)().First()
+                                                                  sText = fn_text(pc.PrintingSystem)
+                                                                  If oInPreview IsNot Nothing Then oInPreview(pc)
+                                                                  f.Close()
+                                                              End Sub, Action(Of Form))})
+        If aMore IsNot Nothing Then aSteps.AddRange(aMore)
+        J2Ui.fn_run(oBody, aSteps.ToArray())
+        Return sText
+    End Function
+
+    Function fn_find_button(ByVal c As Control, ByVal sText As String) As Button
+        For Each o As Control In c.Controls
+            If TypeOf o Is Button AndAlso o.Text = sText Then Return o
+            Dim b = fn_find_button(o, sText)
+            If b IsNot Nothing Then Return b
+        Next
+        Return Nothing
+    End Function
+End Module
+
+Public Class Issue20Tests
+    <Fact>
+    Public Sub BookingDocumentsPreviewTheCustomerAndBooking()
+        J4Rep.pr_seed()
+        Dim s = J4Rep.fn_preview(Sub() reports.pr_runreport_invoice(J4Rep.iBk, J4Rep.iCust, "Preview"))
+        Assert.Contains("Invoice", s) : Assert.Contains("Jane Smith", s) : Assert.Contains("60.00", s)
+        s = J4Rep.fn_preview(Sub() reports.pr_runreport_statement(J4Rep.iCust, Date.Today, Date.Today, "Preview"), bParameters:=True)
+        Assert.Contains("Statement of Account", s) : Assert.Contains("Jane Smith", s)
+        For Each oRun As Action In {Sub() reports.pr_runreport_contract(J4Rep.iBk, J4Rep.iCust, "Preview"), Sub() reports.pr_runreport_ack(J4Rep.iBk, J4Rep.iCust, "Preview"), Sub() reports.pr_runreport_conf(J4Rep.iBk, J4Rep.iCust, "Preview")}
+            Assert.Contains("Smith", J4Rep.fn_preview(oRun))
+        Next
+        ' the invoice of all the day's bookings
+        Assert.Contains("Jane Smith", J4Rep.fn_preview(Sub() reports.pr_runreport_invoice_all(" and bk_no=" & J4Rep.iBk, "Preview")))
+    End Sub
+
+    <Fact>
+    Public Sub DayListsAndCareSheetsListTheDaysPet()
+        J4Rep.pr_seed()
+        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_checkin(Date.Today, "Boarding", "Preview")))
+        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_feed_chart(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Rex", "Preview")))
+        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_medic_chart(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Rex", "Preview")))
+        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_runcard(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, Date.Today, "Preview")))
+        ' checking out in three days
+        common.fn_sql_write("update tblbookingitem set bi_checkout_date=" & common.fn_SQLdate(Date.Today.AddDays(3)))
+        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_checkout(Date.Today.AddDays(3), "Boarding", "Preview")))
+    End Sub
+
+    <Fact>
+    Public Sub PrintingFromThePreviewIsLoggedAndEmailingAttachesTheExport()
+        J4Rep.pr_seed()
+        preferences.gPrefs(661) = "D"
+        Dim sAttached As String = ""
+        J4Rep.fn_preview(Sub() reports.pr_runreport_statement(J4Rep.iCust, Date.Today, Date.Today, "Preview"),
+                         Sub(pc)
+                             pc.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.PrintDirect)
+                             pc.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.SendCsv)
+                         End Sub,
+                         {"frmXEmail", CType(Sub(f As Form)
+                                                 sAttached = String.Join("|", CType(J2Ui.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+                                                 Assert.Equal("jane@cust.test", J2Ui.fn_ctl(f, "txtTo").Text)
+                                                 f.Close()
+                                             End Sub, Action(Of Form))}, True)
+        Assert.Equal("Statement", J2Ui.fn_scalar("select hist_report from tblhistory where hist_type='Print'"))
+        Assert.EndsWith(".csv", sAttached)
+        Assert.Contains("Jane Smith", IO.File.ReadAllText(sAttached.Replace("\", "/")))
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSmsIsLoggedWithItsMergedText()
+        J4Rep.pr_seed()
+        inifile.pr_ini_write("Global", "SMSGatewayURL", "http://127.0.0.1:9")
+        Dim aMsgs = J2Ui.fn_run(Sub() Call New frmXSMS().ShowDialog(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet), "frmXSMS",
+                                Sub(f As Form)
+                                    J2Ui.fn_ctl(f, "memoText").Text = "Hello <cust_forename>, Rex is ready."
+                                    J2Ui.fn_ctl(f, "btnOK").PerformClick()
+                                    ' a failed send leaves the window open
+                                    f.Close()
+                                End Sub)
+        inifile.pr_ini_write("Global", "SMSGatewayURL", "")
+        Assert.Equal("Hello Jane, Rex is ready.", J2Ui.fn_scalar("select hist_msg from tblhistory where hist_type='SMS'"))
+        Assert.Equal("[Failed to send]", J2Ui.fn_scalar("select hist_subject from tblhistory where hist_type='SMS'"))
+    End Sub
+
+    <Fact>
+    Public Sub MsWordItemsSayTheyAreNoLongerSupported()
+        J4Rep.pr_seed()
+        Dim aMsgs = J2Ui.fn_run(Sub() msword.pr_create_MSW_report("Letter", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet))
+        Assert.Contains("no longer supported", String.Join(" ", aMsgs))
+    End Sub
+End Class
