@@ -121,6 +121,56 @@ Public Class Issue20Tests
     End Sub
 
     <Fact>
+    Public Sub RtfLettersAreMergedForThePetAndPreviewed()
+        J4Rep.pr_seed()
+        Dim sTemplate As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_test_letter.rtf")
+        IO.File.WriteAllText(sTemplate, "{\rtf1\ansi {\fonttbl{\f0 Arial;}}\f0 Dear <cust_forename> <cust_surname>,\par <petlist><pet_name> \par </petlist>}")
+        common.fn_sql_write("insert into tblrtf (rtf_name, rtf_path, rtf_locations, rtf_email_no, rtf_advanced) values ('Welcome', '" & sTemplate & "', 'A', 0, '')")
+        Dim s = J4Rep.fn_preview(Sub() msword.pr_create_RTF_report("Welcome", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Preview"))
+        Assert.Contains("Dear Jane Smith", s)
+        Assert.Contains("Rex", s)
+    End Sub
+
+    <Fact>
+    Public Sub CustomReportsRunFromTheirStoredLayout()
+        J4Rep.pr_seed()
+        Dim rpt As New DevExpress.XtraReports.UI.XtraReport With {.Name = "OwnList"}
+        Dim band As New DevExpress.XtraReports.UI.DetailBand()
+        band.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = "Our own list", .WidthF = 300, .HeightF = 25})
+        rpt.Bands.Add(band)
+        Dim ms As New IO.MemoryStream
+        rpt.SaveLayout(ms)
+        common.fn_sql_write("insert into tblcustom (custom_name, custom_locations1, custom_locations2, custom_email_no, custom_data) values ('Own list', 'O', 'D', 0, '" & Text.Encoding.UTF8.GetString(ms.ToArray()).Replace("'", "''") & "')")
+        Assert.Contains("Our own list", J4Rep.fn_preview(Sub() reports.pr_run_custom_report("Own list", Date.Today, Date.Today, Date.Today, 0, J4Rep.iCust, 0, "", 0, "Preview")))
+    End Sub
+
+    <Fact>
+    Public Sub EmailTemplatesGoByTheMailRoutePreference()
+        J4Rep.pr_seed()
+        common.fn_sql_write("insert into tblemail (email_subject, email_body, email_html) values ('Booking for <pet_name>', 'Dear <cust_forename>', 'N')")
+        common.fn_sql_write("insert into tblemailtemplate (et_name, et_email_no, et_locations) values ('Reminder', " & J2Ui.fn_scalar("select max(email_no) from tblemail") & ", 'D')")
+        Dim oRun As Action = Sub() reports.pr_run_email_template("Reminder", Date.Today, Date.Today, Date.Today, J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "B", 0, "")
+        ' D: the program's own e-mail window, filled from the template
+        preferences.gPrefs(661) = "D"
+        Dim sSubject As String = ""
+        J2Ui.fn_run(oRun, "frmXEmail", Sub(f As Form)
+                                           sSubject = J2Ui.fn_ctl(f, "txtSubject").Text
+                                           f.Close()
+                                       End Sub)
+        Assert.Equal("Booking for Rex", sSubject)
+        ' T: Thunderbird is looked for where Windows installs it
+        preferences.gPrefs(661) = "T"
+        Assert.Contains("Cannot find Thunderbird installation.", J2Ui.fn_run(oRun))
+        ' any other: Outlook, whose mail lands in the e-mail folder
+        preferences.gPrefs(661) = "U"
+        Dim sFolder As String = common.fn_folder("email").Replace("\", "/")
+        Dim aBefore = IO.Directory.GetFiles(sFolder, "*.eml")
+        J2Ui.fn_run(oRun)
+        Dim sMail As String = IO.File.ReadAllText(IO.Directory.GetFiles(sFolder, "*.eml").Except(aBefore).Single())
+        Assert.Contains("jane@cust.test", sMail) : Assert.Contains("Booking for Rex", sMail)
+    End Sub
+
+    <Fact>
     Public Sub MsWordItemsSayTheyAreNoLongerSupported()
         J4Rep.pr_seed()
         Dim aMsgs = J2Ui.fn_run(Sub() msword.pr_create_MSW_report("Letter", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet))
