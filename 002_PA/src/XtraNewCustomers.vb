@@ -61,8 +61,8 @@ Public Class XtraNewCustomers
             ' "totalspend" is that one booking's gross amount. Three customers from one source,
             ' two with first bookings of 100 and 50, gives 3, 2 and 150.
             sSQL = "select src_desc, COUNT(xxx.cust_no) as count_cust_src, " & _
-        "iif(isnull(count(x.bk_cust_no)),0,count(x.bk_cust_no)) as booked, " & _
-        "iif(isnull(sum(x.bkgrossamt)), 0, sum(x.bkgrossamt)) as totalspend " & _
+        "iif(isnull(count(bk_cust_no)),0,count(bk_cust_no)) as booked, " & _
+        "iif(isnull(sum(bkgrossamt)), 0, sum(bkgrossamt)) as totalspend " & _
         "from (select * from tblcustomer left join (select tblbooking.bk_cust_no, sum(bk_gross_amt) as bkgrossamt " & _
                                                    "from tblbooking right join (select cust_no, min(bk_no) as minbkno " & _
                                                     "from tblbooking, tblcustomer where cust_no=bk_cust_no and " & _

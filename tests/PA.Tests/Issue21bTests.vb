@@ -1,0 +1,56 @@
+' Issue 21 (the report list), J8's part: reports picked in the Reports list, their parameters typed
+' into the preview's panel and submitted, and the rows they show.
+Public Class Issue21bTests
+
+    'the program's default instance of a form (My.Forms), as the program's own code reaches it
+    Friend Shared Function fn_default_form(ByVal sName As String) As Object
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
+        Dim oForms As Object = GetType(common).Assembly.GetType("My.MyProject").GetProperty("Forms", flags).GetValue(Nothing, Nothing)
+        Return oForms.GetType().GetProperty(sName, flags).GetValue(oForms, Nothing)
+    End Function
+
+    'the report picked in the Reports list as a click picks it, each "label=value" entered in the
+    'editor under that label, then Submit; the rows on its pages
+    Friend Shared Function fn_run_report(ByVal sName As String, ByVal ParamArray sValues() As String) As String
+        Dim fMain As Form = fn_default_form("frmXMainMDI")
+        GetType(frmXMainMDI).GetField("bLoading", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fMain, False)
+        Dim oList = Issue17Tests.fn_member(fMain, "lstReports")
+        If Not oList.Items.Contains(sName) Then oList.Items.Add(sName)
+        oList.SelectedItem = Nothing
+        oList.SelectedItem = sName
+        Dim oPc As DevExpress.XtraPrinting.Control.PrintControl = Issue17Tests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1")
+        Dim oSubmit As Button = J4Rep.fn_find_button(oPc, "Submit")
+        For Each sPair As String In sValues
+            Dim sLabel As String = Split(sPair, "=")(0), sValue As String = Split(sPair, "=")(1)
+            Dim oPanel As Control = oSubmit.Parent
+            For i As Integer = 0 To oPanel.Controls.Count - 2
+                If TypeOf oPanel.Controls(i) Is Label AndAlso oPanel.Controls(i).Text = sLabel Then
+                    Dim oEd As Object = oPanel.Controls(i + 1)
+                    If TypeOf oEd Is DateTimePicker Then
+                        oEd.Value = CDate(sValue)
+                    ElseIf sValue = "True" Or sValue = "False" Then
+                        oEd.Checked = CBool(sValue)
+                    Else
+                        oEd.EditValue = sValue
+                    End If
+                End If
+            Next
+        Next
+        'the button is not on screen here, so its click is raised as a click on it raises it
+        If oSubmit IsNot Nothing Then GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oSubmit, New Object() {EventArgs.Empty})
+        Return J4Rep.fn_text(oPc.PrintingSystem)
+    End Function
+
+    <Fact>
+    Public Sub New_customers_counts_those_created_in_the_period_with_their_first_bookings_spend()
+        Dim sText As String = ""
+        Issue17Tests.pr_run_sta(Sub()
+                                    J4Rep.pr_seed()
+                                    preferences.pr_read_prefs()
+                                    common.fn_sql_write("update tblcustomer set cust_create_date=" & common.fn_SQLdate(Today) & " where cust_no=" & J4Rep.iCust)
+                                    sText = fn_run_report("New Customers", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(1), "yyyy-MM-dd"))
+                                End Sub)
+        Assert.Contains(" 1 1 " & Format(60, "c"), sText)
+    End Sub
+
+End Class
