@@ -102,7 +102,12 @@ namespace DevExpress.XtraReports.UI {
             foreach (var ch in x.Elements("Control")) c.Controls.Add(Make(ch));
             return c;
         }
-        public static void Load(XtraReport r, Stream s) { Load(r, XElement.Load(s)); }
+        /// <summary>Reads a layout; the "//" comment lines a layout file starts with (Report setup's import looks for them) are skipped.</summary>
+        public static void Load(XtraReport r, Stream s) {
+            var t = new StreamReader(s).ReadToEnd().TrimStart('\uFEFF');
+            while (t.StartsWith("//")) { int n = t.IndexOf('\n'); t = n < 0 ? "" : t.Substring(n + 1); }
+            Load(r, XElement.Parse(t));
+        }
         static void Load(XtraReport r, XElement x) {
             r.Bands.Clear(); r.Parameters.Clear(); r.CalculatedFields.Clear();
             Read(x, r, reportProps);

@@ -53,4 +53,41 @@ Public Class Issue21bTests
         Assert.Contains(" 1 1 " & Format(60, "c"), sText)
     End Sub
 
+    <Fact>
+    Public Sub A_custom_report_added_in_Report_setup_and_given_location_O_is_listed_and_previews_its_rows()
+        Dim sText As String = ""
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_j8_" & Guid.NewGuid.ToString("N") & ".repx")
+        J2Ui.pr_fresh()
+        preferences.pr_read_prefs()
+        common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('ZZ_NOTE', 'Custom layout row')")
+        'a layout file: its "//" header line, then a detail row showing the data's sys_value
+        Dim rpt As New DevExpress.XtraReports.UI.XtraReport With {.Name = "SystemList"}
+        Dim oDetail As New DevExpress.XtraReports.UI.DetailBand
+        Dim lbl As New DevExpress.XtraReports.UI.XRLabel With {.WidthF = 300}
+        lbl.DataBindings.Add("Text", Nothing, "sys_value")
+        oDetail.Controls.Add(lbl) : rpt.Bands.Add(oDetail)
+        Dim ms As New IO.MemoryStream : rpt.SaveLayout(ms)
+        IO.File.WriteAllText(sFile, "// custom report" & vbLf & Text.Encoding.UTF8.GetString(ms.ToArray()))
+        'Report setup: Custom > Add, the file picked in the open dialog
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXReports
+                        Dim oDlg As OpenFileDialog = Issue17Tests.fn_member(f, "dlgFind")
+                        oDlg.FileName = sFile
+                        f.GetType().GetMethod("pr_load_custom_report", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {"Add", 0})
+                        f.Dispose()
+                    End Sub, "DialogForm", CType(Sub(fd As Form) fd.DialogResult = DialogResult.OK, Action(Of Form)))
+        Assert.Equal("SystemList", J2Ui.fn_scalar("select custom_name from tblcustom"))
+        'its locations (Report setup's Modify) with O: the Reports screen lists it; picked, it previews
+        common.fn_sql_write("update tblcustom set custom_locations2='O'")
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim fMain As Form = fn_default_form("frmXMainMDI")
+                                    GetType(frmXMainMDI).GetField("bLoading", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fMain, False)
+                                    GetType(frmXMainMDI).GetMethod("pr_load_custom", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(fMain, Nothing)
+                                    Dim oList = Issue17Tests.fn_member(fMain, "lstCustom")
+                                    oList.SelectedItem = "SystemList"
+                                    sText = J4Rep.fn_text(Issue17Tests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1").PrintingSystem)
+                                End Sub)
+        Assert.Contains("Custom layout row", sText)
+    End Sub
+
 End Class
