@@ -460,7 +460,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public void SetFocusedRowCellValue(string fieldName, object value) => SetRowCellValue(focusedRow, fieldName, value);
         public void SetFocusedValue(object value) => SetFocusedRowCellValue(FocusedColumn, value);
 
+        int cellSets;
         void SetCellValue(int rowHandle, string field, GridColumn column, object value) {
+            cellSets++;
             var item = GetRow(rowHandle);
             if (item == null) return;
             var pd = props?.Find(field ?? "", true);
@@ -1020,11 +1022,13 @@ namespace DevExpress.XtraGrid.Views.Grid {
                     var v = cb.SelectedIndex >= 0 ? items[cb.SelectedIndex].Key : list ? old : cb.Text;
                     if (!Equals(v, old)) {
                         CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v));
-                        SetCellValue(row, col.FieldName, col, v);
-                        // the in-place editor's choice reaches the repository item's SelectedIndexChanged, sent by an editor holding it
+                        // the in-place editor's choice reaches the repository item's SelectedIndexChanged (sent by an editor
+                        // holding it) before the row has it; it is posted unless the handler set the cell or reloaded the rows
+                        var item = GetRow(row); int sets = cellSets;
                         var ed = edit.CreateEditor();
                         ed.Properties.BeginInit(); ed.EditValue = v; ed.Properties.EndInit();
                         edit.RaiseSelectedIndexChanged(ed, EventArgs.Empty);
+                        if (sets == cellSets && ReferenceEquals(GetRow(row), item)) SetCellValue(row, col.FieldName, col, v);
                     }
                 }
                 dgv.Controls.Remove(cb);
