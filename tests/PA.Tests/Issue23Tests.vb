@@ -99,6 +99,7 @@ Public Class Issue23Tests
     <Fact>
     Public Sub AutoBackupRunsOnceADayOnTheNamedPC()
         TestDb.pr_connect_fresh()
+        preferences.pr_read_prefs()
         Dim sFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_backup_" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(sFolder)
         preferences.gPrefs(106) = sFolder
@@ -155,6 +156,7 @@ Public Class Issue23Tests
     <Fact>
     Public Sub AutoSmsQueueTakesDueTextsOnce()
         TestDb.pr_connect_fresh()
+        preferences.pr_read_prefs()
         common.fn_sql_write("insert into tblsms (sms_code, sms_text, sms_auto_days, sms_auto_trigger, sms_bk_type) values ('REM', 'See you soon', 2, 'bs', '')")
         Dim iBk As Integer = fn_booking(Today.AddDays(1), Today.AddDays(4))
         fn_booking(Today.AddDays(10), Today.AddDays(12))
@@ -178,6 +180,7 @@ Public Class Issue23Tests
     <Fact>
     Public Sub OnlineSyncBringsBookingsInAndPutsTheSiteFilesUp()
         TestDb.pr_connect_fresh()
+        preferences.pr_read_prefs()
         Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
         Dim iHttp As Integer = fn_free_port(), iFtp As Integer = fn_free_port(), iSmtp As Integer = fn_free_port()
         Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
@@ -195,6 +198,9 @@ Public Class Issue23Tests
             Next
             wc.UploadString(sUrl & "/online/export_newinfo.php", "2000001|1|1|cust_surname|Online||cust_forename|Olive||cust_email|olive@example.org" & vbLf & "2000002|2|1|spec_no|1||pet_name|Rex||gender|Male")
             wc.UploadString(sUrl & "/online/export.php", "5001|2000001|" & Today.AddDays(3).ToString("yyyy-MM-dd") & "|" & Today.AddDays(5).ToString("yyyy-MM-dd") & "|25.00|1 High St|2000002|share|Likes walks||")
+            ' a check-in form filled in on the site for the same customer (number 1 in the fresh database)
+            wc.UploadString(sUrl & "/checkin/export_checkin.php", "exp|9001|1|ABC|customer|1|Mrs|Olive|Online|2 New Road|Townsend|||||AB1 2CD||07700900999|||||")
+            pr_pref(49, "Y")
             inifile.pr_ini_write("Global", "OnlineURL", sUrl)
             pr_pref(30, "127.0.0.1:" & iFtp)
             pr_pref(31, "lanrelix")
@@ -212,8 +218,11 @@ Public Class Issue23Tests
             Assert.Contains("olive@example.org", IO.File.ReadAllText(IO.Path.Combine(sRoot, "site", "customers.txt")))
             Assert.Contains("5001", IO.File.ReadAllText(IO.Path.Combine(sRoot, "site", "confirms.txt")))
             Assert.Equal("", wc.DownloadString(sUrl & "/online/export.php"))
+            Assert.Equal("2 New Road", CStr(fn_scalar("select cust_addr1 from tblcustomer where cust_no=" & iCust)))
+            Assert.Equal("", wc.DownloadString(sUrl & "/checkin/export_checkin.php"))
         Finally
             inifile.pr_ini_write("Global", "OnlineURL", "")
+            preferences.gPrefs(49) = "N"
             p.Kill()
             p.WaitForExit()
         End Try
@@ -279,6 +288,7 @@ Public Class Issue23Tests
     <Fact>
     Public Sub BookingAddedSendsItsEmailTemplate()
         TestDb.pr_connect_fresh()
+        preferences.pr_read_prefs()
         Dim iBk As Integer = fn_booking(Today.AddDays(7), Today.AddDays(9))
         common.fn_sql_write("insert into tblemail (email_subject, email_body, email_html) values ('Thank you for booking', 'See you soon', 'N')")
         common.fn_sql_write("insert into tblemailtemplate (et_name, et_desc, et_email_no, et_locations, et_triggers, et_bktype) values ('Thanks', 'Thanks', " & CInt(fn_scalar("select max(email_no) from tblemail")) & ", '', 'a', 'B')")
