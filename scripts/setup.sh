@@ -10,6 +10,7 @@ command -v cupsd >/dev/null || need+=(cups cups-client)
 [ -e /usr/lib/cups/backend/cups-pdf ] || need+=(printer-driver-cups-pdf)
 /usr/bin/python3 -c "import aiosmtpd, pyftpdlib" 2>/dev/null || need+=(python3-aiosmtpd python3-pyftpdlib)
 command -v gcc >/dev/null || need+=(gcc libc6-dev)
+command -v xdg-email >/dev/null || need+=(xdg-utils)
 if [ ${#need[@]} -gt 0 ]; then
   export DEBIAN_FRONTEND=noninteractive
   apt-get update -q >/dev/null

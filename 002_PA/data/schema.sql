@@ -63,6 +63,7 @@ INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('DB
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('BACKUP_HOURS', 'S', 'BACKUP_HOURS', '0');
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('TIME_THRESHOLD', 'S', 'TIME_THRESHOLD', '12:00');
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('TRADING_NAME', 'S', 'TRADING_NAME', '');
+INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('TRADING_TERMS', 'S', 'TRADING_TERMS', '');
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('LAST_BACKUP', 'S', 'LAST_BACKUP', '');
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('FIRST_TIME', 'S', 'FIRST_TIME', 'Y');
 INSERT INTO tblsystem (sys_id, sys_type, sys_description, sys_value) VALUES ('EMAIL_BODY_ACK', 'S', 'EMAIL_BODY_ACK', '');
