@@ -90,4 +90,31 @@ Public Class Issue21bTests
         Assert.Contains("Custom layout row", sText)
     End Sub
 
+    <Fact>
+    Public Sub Unconfirmed_bookings_need_an_include_ticked_and_then_list_the_unconfirmed_booking()
+        Dim sNone As String = "", sTicked As String = ""
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        Dim aMsgs As List(Of String) = J2Ui.fn_run(Sub()
+                                                       sNone = fn_run_report("Bookings (Unconfirmed)", "Include =False", "Include=False")
+                                                       sTicked = fn_run_report("Bookings (Unconfirmed)", "Include =True", "Include=False")
+                                                   End Sub)
+        'neither box ticked: the message, and no booking row
+        Assert.Contains("Please tick at least one of the include options.", aMsgs)
+        Assert.DoesNotContain("Smith", sNone)
+        'unconfirmed ticked: the booking (status '') with its customer and amount
+        Assert.Contains(J4Rep.iBk & " " & J4Rep.iCust & " Smith", sTicked)
+    End Sub
+
+    <Fact>
+    Public Sub Debtors_lists_the_booking_ending_in_the_period_with_its_outstanding_amount()
+        Dim sText As String = ""
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        common.fn_sql_write("update tblbooking set bk_paid_amt=20, bk_amt_outstanding=40 where bk_no=" & J4Rep.iBk)
+        J2Ui.fn_run(Sub() sText = fn_run_report("Debtors", "Start Date=" & Format(Today.AddDays(-7), "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(7), "yyyy-MM-dd")))
+        Assert.Contains("Smith", sText)
+        Assert.Contains(Format(40, "c"), sText)
+    End Sub
+
 End Class
