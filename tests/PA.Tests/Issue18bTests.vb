@@ -14,23 +14,35 @@ Public Class Issue18bTests
         Return iBkNo
     End Function
 
-    'answers the message boxes the body raises with Yes or OK and keeps their texts; a dialog
-    'named by sForm is worked once by oStep
-    Private Shared Function fn_answering(ByVal oBody As Action, Optional ByVal sForm As String = "", Optional ByVal oStep As Action(Of Form) = Nothing) As List(Of String)
+    'answers the message boxes the body raises with Yes or OK and keeps their texts; aSteps are
+    'pairs of a dialog's name and what to do on it, each done once, in turn
+    Private Shared Function fn_answering(ByVal oBody As Action, ParamArray aSteps() As Object) As List(Of String)
         Dim lTexts As New List(Of String)
+        Dim iStep As Integer = 0
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
-                                   If f.Visible AndAlso f.IsHandleCreated AndAlso f.GetType().Name = sForm AndAlso oStep IsNot Nothing Then
-                                       Dim oAct As Action(Of Form) = oStep
-                                       oStep = Nothing
-                                       f.BeginInvoke(New MethodInvoker(Sub() oAct(f)))
-                                       Exit For
-                                   ElseIf f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
+                                   If f.Visible AndAlso f.GetType().Name.Contains("MessageBox") Then
                                        Dim fi As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                                        If fi IsNot Nothing Then lTexts.Add(CStr(fi.GetValue(f)))
                                        f.DialogResult = If(lTexts.Count > 0 AndAlso lTexts(lTexts.Count - 1).Contains("?"), DialogResult.Yes, DialogResult.OK)
-                                       Exit For
+                                       Exit Sub
+                                   End If
+                               Next
+                               For Each f As Form In Application.OpenForms
+                                   If iStep < aSteps.Length AndAlso f.Visible AndAlso f.IsHandleCreated AndAlso Not f.InvokeRequired AndAlso f.GetType().Name = CStr(aSteps(iStep)) Then
+                                       Dim oAct As [Delegate] = aSteps(iStep + 1)
+                                       iStep += 2
+                                       f.BeginInvoke(New MethodInvoker(Sub()
+                                                                           Try
+                                                                               oAct.DynamicInvoke(f)
+                                                                           Catch ex As Exception
+                                                                               ' a failing step closes its dialog and is told as a message
+                                                                               lTexts.Add("error on " & f.Name & ": " & ex.GetBaseException().Message)
+                                                                               f.DialogResult = DialogResult.Cancel
+                                                                           End Try
+                                                                       End Sub))
+                                       Exit Sub
                                    End If
                                Next
                            End Sub
@@ -78,6 +90,7 @@ Public Class Issue18bTests
                                     Assert.Equal("Shampoo", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
                                     Assert.Equal(10D, CDec(Issue17Tests.fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
                                     Assert.Equal(62.1D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                    f.Dispose()
                                 End Sub)
     End Sub
 
@@ -212,6 +225,79 @@ Public Class Issue18bTests
                                     IO.File.Delete(common.fn_folder("data") & "\pa_cashdrawer.txt")
                                     Dim lTexts As List(Of String) = fn_answering(Sub() common.pr_opencashdrawer())
                                     Assert.Empty(lTexts)
+                                End Sub)
+    End Sub
+
+    'a boarding booking of the customer's dog from today for three nights at 15.00 a night, made
+    'through the booking wizard as Bookings "Add" runs it
+    Private Shared Function fn_wizard_booking(ByVal iCust As Integer) As Integer
+        common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (" & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ", " & Issue17Tests.fn_scalar("select max(srv_no) from tblservice") & ", 15, '', 'A')")
+        common.pr_set_rate_globals()
+        ' the preferences and system values as the program reads them at start-up
+        fn_answering(Sub() common.main_post())
+        fn_answering(Sub() common.pr_booking("Add", "Boarding", -1, iCust, Today, Today.AddDays(3), ""),
+                     "frmXBooking", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXPet", Sub(f)
+                                    Dim oView As Object = Issue17Tests.fn_member(f, "viewPets")
+                                    oView.FocusedRowHandle = 0
+                                    oView.SetRowCellValue(0, "book_in", "Y")
+                                    oView.SetRowCellValue(0, "bi_checkin_date", Today)
+                                    oView.SetRowCellValue(0, "bi_checkout_date", Today.AddDays(3))
+                                    CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick()
+                                End Sub,
+                     "frmXService", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXRun", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXInvoice", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick())
+        Return Issue17Tests.fn_scalar("select max(bk_no) from tblbooking where bk_cust_no=" & iCust)
+    End Function
+
+    'Check In a day late: frmXAdjust "Auto" moves the booking's start and frees the run for the missed night
+    <Fact>
+    Public Sub Check_in_a_day_late_adjusted_automatically_frees_the_missed_night()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim iBkNo As Integer = fn_wizard_booking(iCust)
+                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    Dim f As New frmXCheckIn
+                                    Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+                                    f.GetType().GetField("iBkNo", flags).SetValue(f, iBkNo)
+                                    f.GetType().GetField("iCustNo", flags).SetValue(f, iCust)
+                                    f.GetType().GetField("iPetno", flags).SetValue(f, iPet)
+                                    f.Show()
+                                    Application.DoEvents()
+                                    Issue17Tests.fn_member(f, "dtpCheckIn").DateTime = Today.AddDays(1)
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick(),
+                                                                                 "frmXAdjust", Sub(fAdj) CType(Issue17Tests.fn_member(fAdj, "btnAuto"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(fAdj, "btnAuto"), Nothing))
+                                    Assert.Empty(lTexts)
+                                    Assert.Equal(Today.AddDays(1), CDate(Issue17Tests.fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
+                                    Assert.Equal(Today.AddDays(1), CDate(Issue17Tests.fn_scalar("select bk_start_date from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(3, CInt(Issue17Tests.fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo)))
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
+    'a day care booking's pet checked in at 08:30 and out at 17:15 on the day, then the out time cleared
+    <Fact>
+    Public Sub Day_care_in_and_out_times_are_kept_per_day_and_00_00_clears_them()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today) & ", '18:00', '', 'D', " & common.fn_SQLdate(Today) & ")")
+                                    Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
+                                    common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkin_time, bi_checkout_date, bi_checkout_time) values (" & iBkNo & ", " & iPet & ", " & common.fn_SQLdate(Today) & ", '', " & common.fn_SQLdate(Today) & ", '')")
+                                    For Each sParent As String In New String() {"frmXMainCheckIn", "frmXMainCheckOut", "frmXMainCheckOut"}
+                                        Dim sTime As String = If(sParent = "frmXMainCheckIn", "08:30", If(Issue17Tests.fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo) = 0, "17:15", "00:00"))
+                                        fn_answering(Sub() Call New frmXCheckIn2().ShowDialog(iBkNo, iCust, iPet, Today, sParent), "frmXCheckIn2",
+                                                     Sub(f)
+                                                         Issue17Tests.fn_member(f, "dteCheckIn").EditValue = CDate(Today.ToString("yyyy-MM-dd") & " " & sTime)
+                                                         CType(Issue17Tests.fn_member(f, "btnCheckIn"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(f, "btnCheckIn"), Nothing)
+                                                     End Sub)
+                                        If sTime = "17:15" Then Assert.Equal("17:15", Issue17Tests.fn_scalar("select co_time from tblcheckout where co_bk_no=" & iBkNo & " and co_date=" & common.fn_SQLdate(Today)))
+                                    Next
+                                    Assert.Equal("08:30", Issue17Tests.fn_scalar("select ci_time from tblcheckin where ci_bk_no=" & iBkNo & " and ci_pet_no=" & iPet & " and ci_date=" & common.fn_SQLdate(Today)))
+                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo)))
                                 End Sub)
     End Sub
 
