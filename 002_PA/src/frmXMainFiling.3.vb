@@ -106,6 +106,8 @@ Partial Public Class frmXMainFiling
         mnuDailyOptionsMergeCells.Checked = inifile.fn_ini_read(Name, "chkMergeCells") = "Y"
         btnBookings.Checked = inifile.fn_ini_read(Name, "btnBookings") <> "" : btnConfirmed.Checked = inifile.fn_ini_read(Name, "btnConfirmed") <> "" : btnCancelled.Checked = inifile.fn_ini_read(Name, "btnCancelled") <> ""
         btnNoShow.Checked = inifile.fn_ini_read(Name, "btnNoShow") <> "" : btnProvisional.Checked = inifile.fn_ini_read(Name, "btnProvisional") <> "" : btnStandBy.Checked = inifile.fn_ini_read(Name, "btnStandBy") <> "" : btnOnline.Checked = inifile.fn_ini_read(Name, "btnOnline") <> ""
+        ' none saved pressed (the first opening): every status is shown
+        If Not (btnBookings.Checked Or btnConfirmed.Checked Or btnCancelled.Checked Or btnNoShow.Checked Or btnProvisional.Checked Or btnStandBy.Checked Or btnOnline.Checked) Then btnBookings.Checked = True : btnConfirmed.Checked = True : btnCancelled.Checked = True : btnNoShow.Checked = True : btnProvisional.Checked = True : btnStandBy.Checked = True : btnOnline.Checked = True
         sBookingsSearch = inifile.fn_ini_read(Name, "bookingsSearch") : sBookingsFieldName = inifile.fn_ini_read(Name, "bookingsFieldName") : sBookingsSearchOption = inifile.fn_ini_read(Name, "bookingsSearchOption")
         sCustomersSearch = inifile.fn_ini_read(Name, "customersSearch") : sCustomersFieldName = inifile.fn_ini_read(Name, "customersFieldName") : sCustomersSearchOption = inifile.fn_ini_read(Name, "customersSearchOption")
         sPetsSearch = inifile.fn_ini_read(Name, "petsSearch") : sPetsFieldName = inifile.fn_ini_read(Name, "petsFieldName") : sPetsSearchOption = inifile.fn_ini_read(Name, "petsSearchOption")
