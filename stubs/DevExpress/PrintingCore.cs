@@ -285,7 +285,8 @@ namespace DevExpress.XtraPrinting {
         public void OnDocumentChanged() { DocumentChanged?.Invoke(this, EventArgs.Empty); }
 
         public void AddCommandHandler(ICommandHandler handler) { handlers.Add(handler); }
-        public void SetCommandVisibility(PrintingSystemCommand command, CommandVisibility v) { visibility[command] = v; }
+        /// <summary>Shows or hides a command; the preview control's bars follow at once.</summary>
+        public void SetCommandVisibility(PrintingSystemCommand command, CommandVisibility v) { visibility[command] = v; OnDocumentChanged(); }
         public CommandVisibility GetCommandVisibility(PrintingSystemCommand command) => visibility.TryGetValue(command, out var v) ? v : CommandVisibility.All;
         public void ExecCommand(PrintingSystemCommand command) { ExecCommand(command, new object[0]); }
         /// <summary>Offers the command to the registered handlers first, then does the plain work itself.</summary>
@@ -345,7 +346,7 @@ namespace DevExpress.XtraPrinting {
         void SendMail(string file) {
             var e = ExportOptions.Email; Func<string, string> q = v => "\"" + (v ?? "").Replace("\"", "\\\"") + "\"";
             var to = new[] { e.RecipientAddress }.Concat(e.AdditionalRecipients.Select(r => r.Address)).Where(a => !string.IsNullOrEmpty(a));
-            try { System.Diagnostics.Process.Start("xdg-email", "--subject " + q(e.Subject) + " --body " + q(e.Body) + " --attach " + q(Path.GetFullPath(file)) + " " + string.Join(" ", to.Select(q))); }
+            try { System.Diagnostics.Process.Start("xdg-email", (string.IsNullOrEmpty(e.Subject) ? "" : "--subject " + q(e.Subject)) + (string.IsNullOrEmpty(e.Body) ? "" : " --body " + q(e.Body)) + " --attach " + q(Path.GetFullPath(file)) + " " + string.Join(" ", to.Select(q))); }
             catch (Exception ex) { MessageBox.Show(ex.Message, "Send via E-Mail"); }
         }
         internal void Export(string ext, string file) {

@@ -22,7 +22,8 @@ namespace DevExpress.XtraPrinting.Preview {
                 var cmd = item is PrintPreviewBarItem b ? b.Command : item is PrintPreviewBarCheckItem c ? c.Command : item is PrintPreviewSubItem s ? s.Command : PrintingSystemCommand.None;
                 if (cmd != PrintingSystemCommand.None) {
                     item.Enabled = doc || cmd == PrintingSystemCommand.Parameters || item is PrintPreviewSubItem;
-                    if (ps != null && ps.GetCommandVisibility(cmd) == CommandVisibility.None) item.Visibility = BarItemVisibility.Never;
+                    // the printing system's command visibility decides, over the item's own (Stop shows only while pages build, which here is never seen)
+                    if (ps != null) item.Visibility = ps.GetCommandVisibility(cmd) == CommandVisibility.None || cmd == PrintingSystemCommand.StopPageBuilding ? BarItemVisibility.Never : BarItemVisibility.Always;
                 }
                 if (item is ZoomBarEditItem z) { z.Enabled = doc; z.EditValue = Math.Round(control.Zoom * 100) + "%"; }
                 if (item is PrintPreviewStaticItem st && doc) {
