@@ -117,4 +117,28 @@ Public Class Issue21bTests
         Assert.Contains(Format(40, "c"), sText)
     End Sub
 
+    <Fact>
+    Public Sub A_listed_report_is_sent_by_e_mail_from_the_Reports_screen_with_its_export_attached()
+        Dim sAttached As String = "", bSendShown As Boolean, bExitShown As Boolean = True
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        preferences.gPrefs(661) = "D"
+        J2Ui.fn_run(Sub()
+                        fn_run_report("Vets")
+                        Dim fRep As Form = fn_default_form("frmXMainReports")
+                        For Each oItem As DevExpress.XtraBars.BarItem In CType(Issue17Tests.fn_member(fRep, "PrintBarManager1"), DevExpress.XtraBars.BarManager).Items
+                            If oItem.Caption = "Send via E-Mail..." Then bSendShown = oItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                            If oItem.Caption = "E&xit" Then bExitShown = oItem.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never
+                        Next
+                        CType(Issue17Tests.fn_member(fRep, "PrintControl1"), DevExpress.XtraPrinting.Control.PrintControl).PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.SendPdf)
+                    End Sub, "frmXEmail", CType(Sub(f As Form)
+                                                    sAttached = String.Join("|", CType(J2Ui.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+                                                    f.Close()
+                                                End Sub, Action(Of Form)))
+        Assert.True(bSendShown)
+        Assert.False(bExitShown)
+        Assert.EndsWith(".pdf", sAttached)
+        Assert.Contains("Vets", sAttached)
+    End Sub
+
 End Class
