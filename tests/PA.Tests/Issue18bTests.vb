@@ -9,6 +9,7 @@ Public Class Issue18bTests
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today) & ")")
         Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkin_time, bi_checkout_date, bi_checkout_time) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & common.fn_SQLdate(Today) & ", '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '')")
         common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_peak) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & Issue17Tests.fn_scalar("select max(srv_no) from tblservice") & ", 3, 20, 60, '')")
         common.pr_update_booking_totals(iBkNo)
         Return iBkNo
@@ -298,6 +299,52 @@ Public Class Issue18bTests
                                     Next
                                     Assert.Equal("08:30", Issue17Tests.fn_scalar("select ci_time from tblcheckin where ci_bk_no=" & iBkNo & " and ci_pet_no=" & iPet & " and ci_date=" & common.fn_SQLdate(Today)))
                                     Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo)))
+                                End Sub)
+    End Sub
+
+    'Check In's "Online updates ... click to refresh": the check-in form the owner filled in on the
+    'site (services stand-in) brings the dog's new microchip and medication in
+    <Fact>
+    Public Sub Online_check_in_form_pulled_from_the_check_in_screen_updates_the_pet()
+        Issue17Tests.pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+                                    l.Start()
+                                    Dim iHttp As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+                                    l.Stop()
+                                    Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
+                                    Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
+                                    Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, iHttp, iHttp + 1, iHttp + 2)) With {.UseShellExecute = False})
+                                    Dim sUrl As String = "http://127.0.0.1:" & iHttp
+                                    Try
+                                        Dim wc As New Net.WebClient
+                                        For i As Integer = 1 To 50
+                                            Try
+                                                wc.DownloadString(sUrl & "/checkin/export_checkin.php")
+                                                Exit For
+                                            Catch ex As Exception
+                                                Threading.Thread.Sleep(200)
+                                            End Try
+                                        Next
+                                        wc.UploadString(sUrl & "/checkin/export_checkin.php", "exp|9002|" & iBkNo & "|XYZ|pet||" & iPet & "||0|0||Bess|Y|Dry||Half a cup_twice|Y|Y|N|N||Y|900164000123456|Shy with cats|")
+                                        inifile.pr_ini_write("Global", "OnlineURL", sUrl)
+                                        preferences.gPrefs(49) = "Y"
+                                        online.gOnlineError = ""
+                                        Dim f As New frmXMainCheckIn
+                                        f.Show()
+                                        Application.DoEvents()
+                                        pr_call(f, "btnCheckInRefresh_Click", f, EventArgs.Empty)
+                                        Assert.Equal("", online.gOnlineError)
+                                        Assert.Equal("900164000123456", Issue17Tests.fn_scalar("select pet_microchip from tblpet where pet_no=" & iPet))
+                                        Assert.Equal("Y", Issue17Tests.fn_scalar("select bi_medication from tblbookingitem where bi_bk_no=" & iBkNo & " and bi_pet_no=" & iPet))
+                                        f.Dispose()
+                                    Finally
+                                        inifile.pr_ini_write("Global", "OnlineURL", "")
+                                        preferences.gPrefs(49) = "N"
+                                        p.Kill()
+                                        p.WaitForExit()
+                                    End Try
                                 End Sub)
     End Sub
 
