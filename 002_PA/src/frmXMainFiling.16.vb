@@ -670,6 +670,8 @@ Partial Public Class frmXMainFiling
     ''' handler. Setting the value it already has raises no change.
     ''' </summary>
     Private Sub radRunView_EditValueChanged(sender As Object, e As EventArgs) Handles radRunView.EditValueChanged
+        ' the View menu follows the radio, and FormClosing saves the menu's choice
+        mnuDailyViewAllocations.Checked = (radRunView.EditValue = "Allocations") : mnuDailyViewCounts.Checked = Not mnuDailyViewAllocations.Checked
         pr_populate_daily_view(0)
     End Sub
 

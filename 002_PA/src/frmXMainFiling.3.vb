@@ -128,6 +128,7 @@ Partial Public Class frmXMainFiling
         pr_set_combo_description(cmbDailyViewAnimal, inifile.fn_ini_read(Name, "cmbDailyViewAnimal"), 0)
         cmbDailySpan.SelectedItem = IIf(inifile.fn_ini_read(Name, "runViewSpan") = "", "1 week", inifile.fn_ini_read(Name, "runViewSpan"))
         radRunView.EditValue = IIf(inifile.fn_ini_read(Name, "viewAllocs") = "Counts", "Counts", "Allocations")
+        mnuDailyViewAllocations.Checked = (radRunView.EditValue = "Allocations") : mnuDailyViewCounts.Checked = Not mnuDailyViewAllocations.Checked
         dtpDailyView.DateTime = Date.Today : dtpPmt1.DateTime = Date.Today : dtpPmt2.DateTime = Date.Today
         inifile.pr_load_grid(Me, viewBookings, "") : inifile.pr_load_grid(Me, viewCustomers, "") : inifile.pr_load_grid(Me, viewPets, "") : inifile.pr_load_grid(Me, viewInvoices, "") : inifile.pr_load_grid(Me, viewAdhocs, "")
         inifile.pr_load_grid(Me, viewPayments, "") : inifile.pr_load_grid(Me, viewVets, "") : inifile.pr_load_grid(Me, viewAddress, "") : inifile.pr_load_grid(Me, viewInsurers, "")
