@@ -141,4 +141,13 @@ Public Class Issue21bTests
         Assert.Contains("Vets", sAttached)
     End Sub
 
+    <Fact>
+    Public Sub Invoices_from_the_list_preview_the_invoices_of_the_bookings_invoiced_in_the_period()
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        Dim sText As String = J4Rep.fn_preview(Sub() fn_run_report("Invoices", "Using=Invoice Date", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today, "yyyy-MM-dd")))
+        Assert.Contains("Jane Smith", sText)
+        Assert.Contains(Format(60, "c"), sText)
+    End Sub
+
 End Class
