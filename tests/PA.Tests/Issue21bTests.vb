@@ -150,4 +150,28 @@ Public Class Issue21bTests
         Assert.Contains(Format(60, "c"), sText)
     End Sub
 
+    <Fact>
+    Public Sub Run_view_summary_counts_pets_per_run_and_night_and_run_overload_lists_two_customers_bookings_in_a_one_place_run()
+        Dim sSummary As String = "", sOverload As String = ""
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        'the run for dogs, as System Setup's Runs saves it
+        common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (1, 1)")
+        'another customer's dog booked into the same one-place run for the same nights
+        common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename) values ('Brown', 'Tom')")
+        Dim iCust2 As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no) values (" & iCust2 & ", 'Fido', 1, 1, 1)")
+        J2Ui.pr_booking(iCust2, J2Ui.fn_scalar("select max(pet_no) from tblpet"))
+        common.fn_sql_write("update tblrunoccupancy set ro_run_no=1")
+        Dim sFrom As String = "Start Date=" & Format(Today, "yyyy-MM-dd"), sTo As String = "End Date=" & Format(Today.AddDays(6), "yyyy-MM-dd")
+        J2Ui.fn_run(Sub()
+                        sSummary = fn_run_report("Run View Summary", sFrom, sTo)
+                        sOverload = fn_run_report("Run Overload", sFrom, sTo)
+                    End Sub)
+        'two dogs in R1 on each of the four nights: 8 pet-nights
+        Assert.Contains("R1 2 2 2 2    8", sSummary)
+        'each night the two bookings side by side
+        Assert.Contains("Smith Rex " & (J4Rep.iBk + 1) & " Brown Fido", sOverload)
+    End Sub
+
 End Class
