@@ -146,6 +146,8 @@ Public Class Issue21bTests
         J4Rep.pr_seed()
         preferences.pr_read_prefs()
         Dim sText As String = J4Rep.fn_preview(Sub() fn_run_report("Invoices", "Using=Invoice Date", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today, "yyyy-MM-dd")))
+        'the choice the submit remembers, put back for the tests after this one
+        inifile.pr_ini_write("Reports_XtraBatchInvoices", "param_using", "")
         Assert.Contains("Jane Smith", sText)
         Assert.Contains(Format(60, "c"), sText)
     End Sub
