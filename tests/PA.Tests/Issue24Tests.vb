@@ -30,21 +30,26 @@ Public Class Issue24Tests
                                       End Sub)
         t.SetApartmentState(Threading.ApartmentState.STA)
         t.Start()
-        t.Join()
+        If Not t.Join(TimeSpan.FromMinutes(2)) Then
+            t.Abort()
+            Throw New TimeoutException("a dialog stayed open")
+        End If
         If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
     End Sub
 
-    ' New on frmXDatabase's SQL Server tab: pr_create_database restores system\blank.bak under the new name
-    Private Shared Sub pr_new_database(ByVal sDb As String)
+    ' New on frmXDatabase's SQL Server tab (btnNewSQL_Click): pr_create_database restores system\blank.bak under the new name
+    Private Shared Sub pr_new_database(ByVal sDb As String, Optional ByVal sServer As String = ".\SQLEXPRESS")
         IO.Directory.CreateDirectory(common.fn_folder("system").Replace("\", "/"))
         IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(TestDb.StarterDb), "..", "system", "blank.bak"), common.fn_folder("system").Replace("\", "/") & "/blank.bak", True)
-        common.gServer = False
-        common.gSQLServer = ".\SQLEXPRESS"
-        common.gDBName = sDb
-        common.gSQLUser = "sa"
-        common.gSQLPassword = ""
-        common.gSQLUDL = ""
-        pr_run_answering(Sub() common.pr_create_database())
+        pr_run_answering(Sub()
+                             Dim f As New frmXDatabase
+                             f.txtSQLServer.Text = sServer
+                             f.txtSQLDatabase.Text = sDb
+                             f.txtSQLUser.Text = "sa"
+                             ' the button's handler, as a click runs it (the form's Load, with its licence prompt, is not needed)
+                             f.GetType().GetMethod("btnNewSQL_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.btnNewSQL, EventArgs.Empty})
+                             f.Dispose()
+                         End Sub)
     End Sub
 
     ' Connect on the SQL Server tab, then the upgrade as at the program's first connect
@@ -53,8 +58,15 @@ Public Class Issue24Tests
         common.gConn.ConnectionString = ""
         common.pr_connect(Nothing, False)
         common.fn_sql_write("ALTER DATABASE SCOPED CONFIGURATION SET IDENTITY_CACHE = OFF")
-        If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
+        If bUpgrade Then Assert.True(fn_upgrade())
     End Sub
+
+    ' the upgrade as at the program's first connect; on a local instance (gServer) it reloads the stored procedures first, with a message
+    Private Shared Function fn_upgrade() As Boolean
+        Dim bOK As Boolean
+        pr_run_answering(Sub() bOK = dbupgrade.fn_dbupgrade(True))
+        Return bOK
+    End Function
 
     Private Shared Function fn_db_name() As String
         Return "pa_" & Guid.NewGuid.ToString("N").Substring(0, 8)
@@ -75,6 +87,10 @@ Public Class Issue24Tests
         Assert.Contains("Database " & sDb & " successfully created.", lstMessages)
         pr_new_database(sDb)
         Assert.Contains("Error creating database: Database '" & sDb & "' already exists. Choose a different database name.", lstMessages)
+        ' only on a local instance
+        pr_new_database(fn_db_name(), "kennelserver")
+        Assert.StartsWith("You can only create a database if you are connected to a local instance", lstMessages(0))
+        Assert.Equal(1, lstMessages.Count)
     End Sub
 
     <Fact>
@@ -82,9 +98,10 @@ Public Class Issue24Tests
         Dim sDb As String = fn_db_name()
         pr_connect_server(sDb, False)
         Assert.Equal("100", fn_scalar("select sys_value from tblsystem where sys_id='DB_VERSION'"))
-        Assert.True(dbupgrade.fn_dbupgrade(True))
+        Assert.True(fn_upgrade())
+        Assert.Equal({"Reloading stored procedures ..."}, lstMessages)
         Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
-        Assert.True(dbupgrade.fn_dbupgrade(True))
+        Assert.True(fn_upgrade())
     End Sub
 
     <Fact>
@@ -103,7 +120,7 @@ Public Class Issue24Tests
         Assert.Equal(".\SQLEXPRESS", CStr(rs(0)))
         Assert.Equal(sDb, CStr(rs(1)))
         rs.Close()
-        Assert.True(dbupgrade.fn_dbupgrade(True))
+        Assert.True(fn_upgrade())
         Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
     End Sub
 
