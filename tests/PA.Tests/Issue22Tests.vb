@@ -1,0 +1,277 @@
+' Issue 22, setup and administration (JOBS.md I): each job run through the forms as the program opens
+' them, on data entered through them, then the rules these jobs rest on.
+Public Class Issue22Tests
+
+#Region "the program's start and a driver for its dialogs"
+
+    Private Shared Sub pr_run_sta(ByVal oBody As Action)
+        Dim oError As Exception = Nothing
+        Dim t As New System.Threading.Thread(Sub()
+                                                 Try
+                                                     oBody()
+                                                 Catch ex As Exception
+                                                     oError = ex
+                                                 End Try
+                                             End Sub)
+        t.SetApartmentState(System.Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(4)) Then
+            t.Abort()
+            Throw New TimeoutException("the forms did not close")
+        End If
+        If oError IsNot Nothing Then Throw New Exception(oError.ToString(), oError)
+    End Sub
+
+    'a fresh upgraded database with the preferences read, as after the program's first start
+    Private Shared Sub pr_start()
+        If common.gScheme Is Nothing Then
+            common.gScheme = New DevExpress.XtraGrid.Design.XAppearances(common.fn_folder("system") & "\DevExpress.XtraGrid.Appearances.xml")
+            common.gGridStyle = "Pastel#1"
+        End If
+        TestDb.pr_connect_fresh()
+        Dim oDriver As New Driver
+        oDriver.Run(Sub() common.main_post())
+    End Sub
+
+    Private Shared Function fn_scalar(ByVal sSQL As String) As Object
+        Dim rdr = common.fn_select(sSQL)
+        Dim o As Object = Nothing
+        If rdr.Read() Then o = rdr(0)
+        rdr.Close()
+        Return o
+    End Function
+
+    Private Shared Function fn_count(ByVal sSQL As String) As Integer
+        Return CInt(fn_scalar("select count(*) from " & sSQL))
+    End Function
+
+    Private Shared Function fn_ctl(ByVal f As Form, ByVal sName As String) As Control
+        Dim a() As Control = f.Controls.Find(sName, True)
+        If a.Length = 0 Then Throw New Exception(f.Name & " has no control " & sName)
+        Return a(0)
+    End Function
+
+    'a member of a form that is not a control (a grid view, a bar item), through the form's own property
+    Private Shared Function fn_member(ByVal f As Object, ByVal sName As String) As Object
+        Dim p As Reflection.PropertyInfo = f.GetType().GetProperty(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        If p IsNot Nothing Then Return p.GetValue(f, Nothing)
+        Dim fi As Reflection.FieldInfo = f.GetType().GetField(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        If fi Is Nothing Then Throw New Exception(f.GetType().Name & " has no member " & sName)
+        Return fi.GetValue(f)
+    End Function
+
+    'a handler of a form, called as its control calls it
+    Private Shared Sub pr_handler(ByVal f As Object, ByVal sName As String, Optional ByVal e As Object = Nothing)
+        Dim m As Reflection.MethodInfo = f.GetType().GetMethod(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        If m Is Nothing Then Throw New Exception(f.GetType().Name & " has no handler " & sName)
+        m.Invoke(f, New Object() {Nothing, If(e, EventArgs.Empty)})
+    End Sub
+
+    Private Shared Sub pr_click(ByVal f As Form, ByVal sButton As String)
+        CType(fn_ctl(f, sButton), Button).PerformClick()
+    End Sub
+
+    Private Shared Function fn_all(ByVal c As Control) As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each cc As Control In c.Controls
+            l.Add(cc)
+            l.AddRange(fn_all(cc))
+        Next
+        Return l
+    End Function
+
+    ''' <summary>
+    ''' Works the program's modal dialogs from a timer: each step waits for the form it names to be on
+    ''' top, then acts on it. Message boxes are answered Yes (or OK) and their texts kept.
+    ''' </summary>
+    Private Class Driver
+        Public ReadOnly Steps As New List(Of KeyValuePair(Of String, Action(Of Form)))
+        Public ReadOnly Messages As New List(Of String)
+        Public ReadOnly Seen As New List(Of String)
+        Public sAnswer As String = "Yes"
+        Private iStep As Integer
+        Private iIdle As Integer
+        Private WithEvents oTimer As Timer
+
+        Public Sub Add(ByVal sForm As String, ByVal oAction As Action(Of Form))
+            Steps.Add(New KeyValuePair(Of String, Action(Of Form))(sForm, oAction))
+        End Sub
+
+        Public ReadOnly Property Done As Boolean
+            Get
+                Return iStep >= Steps.Count
+            End Get
+        End Property
+
+        Public ReadOnly Property Report As String
+            Get
+                Return "steps left " & (Steps.Count - iStep) & "; forms seen: " & String.Join(", ", Seen) & "; messages: " & String.Join(" | ", Messages)
+            End Get
+        End Property
+
+        Public Sub Run(ByVal oBody As Action)
+            oTimer = New Timer()
+            oTimer.Interval = 150
+            oTimer.Start()
+            Try
+                oBody()
+            Finally
+                oTimer.Stop()
+                oTimer.Dispose()
+            End Try
+        End Sub
+
+        Private Sub oTimer_Tick(sender As Object, e As EventArgs) Handles oTimer.Tick
+            Dim fTop As Form = Nothing
+            For Each f As Form In Application.OpenForms
+                If f.Visible Then fTop = f
+            Next
+            If fTop Is Nothing Then Exit Sub
+            If Not Seen.Contains(fTop.GetType().Name) Then Seen.Add(fTop.GetType().Name)
+            If fTop.GetType().Name.Contains("MessageBox") Then
+                pr_answer(fTop)
+                Exit Sub
+            End If
+            If iStep < Steps.Count AndAlso fTop.GetType().Name = Steps(iStep).Key Then
+                Dim oAction As Action(Of Form) = Steps(iStep).Value
+                iStep += 1
+                iIdle = 0
+                ' the step runs after this tick returns, so that this timer answers the dialogs it opens
+                Dim fStep As Form = fTop
+                fStep.BeginInvoke(New MethodInvoker(Sub()
+                                                        Try
+                                                            oAction(fStep)
+                                                        Catch ex As Exception
+                                                            Messages.Add("step failed: " & ex.Message)
+                                                            fStep.Close()
+                                                        End Try
+                                                    End Sub))
+            Else
+                ' a dialog no step waits for is closed after a while, so that a failing job ends
+                iIdle += 1
+                If iIdle > 60 Then
+                    Messages.Add("left open: " & fTop.GetType().Name)
+                    iIdle = 0
+                    fTop.Close()
+                End If
+            End If
+        End Sub
+
+        Private Sub pr_answer(ByVal f As Form)
+            Dim sText As String = ""
+            Dim fi As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If fi IsNot Nothing Then sText = CStr(fi.GetValue(f))
+            Messages.Add(f.Text & ": " & sText)
+            Dim oChosen As Button = Nothing
+            For Each c As Control In fn_all(f)
+                If TypeOf c Is Button Then
+                    Dim s As String = Replace(c.Text, "&", "")
+                    If s = sAnswer Or (s = "OK" And oChosen Is Nothing) Then oChosen = c
+                End If
+            Next
+            If oChosen Is Nothing Then
+                For Each c As Control In fn_all(f)
+                    If TypeOf c Is Button Then oChosen = c : Exit For
+                Next
+            End If
+            If oChosen IsNot Nothing Then oChosen.PerformClick() Else f.DialogResult = DialogResult.Yes
+        End Sub
+    End Class
+
+    'fills the named fields of an editor, then picks the first entry of every combo left empty and ticks
+    'the first entry of an unticked check list, as a user completing the form would
+    Private Shared Sub pr_fill(ByVal f As Form, ByVal aFields() As String)
+        For i As Integer = 0 To aFields.Length - 1 Step 2
+            fn_ctl(f, aFields(i)).Text = aFields(i + 1)
+        Next
+        For Each c As Control In fn_all(f)
+            If Not c.Visible Then Continue For
+            If TypeOf c Is DevExpress.XtraEditors.ComboBoxEdit Then
+                Dim o As Object = c
+                If o.SelectedIndex < 0 AndAlso o.Properties.Items.Count > 0 Then o.SelectedIndex = 0
+            ElseIf TypeOf c Is DevExpress.XtraEditors.CheckedListBoxControl Then
+                Dim o As Object = c
+                If o.CheckedItems.Count = 0 AndAlso o.Items.Count > 0 Then o.SetItemChecked(0, True)
+            End If
+        Next
+    End Sub
+
+#End Region
+
+    ' Job 82: every list of System Setup shown with the starting preferences takes a new row through its
+    ' editor, changes it, and removes it.
+    <Fact>
+    Public Sub System_setup_lists_add_modify_and_remove_rows()
+        ' list, table, column, editor field, value, changed value, further fields
+        Dim aLists As New List(Of String())
+        aLists.Add({"Animals", "tblspecies", "spec_desc", "txtAnimal", "Ferret", "Polecat"})
+        aLists.Add({"Categories", "tblbillcategory", "billcat_desc", "txtCategory", "Giant", "Huge"})
+        aLists.Add({"Breeds", "tblbreed", "breed_desc", "txtBreed", "Beagle", "Basset"})
+        aLists.Add({"Colours", "tblcolour", "col_desc", "txtColour", "Tan", "Fawn"})
+        aLists.Add({"Daily Notes", "tblcomments", "comm_code", "txtCommentsCode", "FED", "FED2", "txtCommentsText", "Fed twice"})
+        aLists.Add({"Extras", "tblextra", "ex_desc", "txtExtraDesc", "Toy", "Ball", "txtExtraNetAmt", "2.50"})
+        aLists.Add({"Feeds", "tblfeed", "fd_feedtype", "txtFeedType", "Dry", "Wet"})
+        aLists.Add({"Inoculations", "tblinnoculation", "inn_desc", "txtInnDesc", "Parvo", "Lepto"})
+        aLists.Add({"Payment Refs.", "tblpaymentref", "pr_desc", "txtPayRefText", "Ref A", "Ref B"})
+        aLists.Add({"Payment Types", "tblpaymenttype", "pt_desc", "txtCategory", "Voucher", "Token"})
+        aLists.Add({"Pet Score Types", "tblscoretype", "st_desc", "txtCategory", "Temper", "Mood"})
+        aLists.Add({"Run Type", "tblruntype", "rt_desc", "txtRunType", "Suite", "Deluxe"})
+        aLists.Add({"Runs", "tblrun", "run_code", "txtRunCode", "R1", "R2"})
+        aLists.Add({"Services", "tblservice", "srv_code", "txtSrvCode", "BATH", "WASH", "txtSrvDesc", "Bath"})
+        aLists.Add({"Source", "tblsource", "src_desc", "txtSrcDesc", "Web", "Radio"})
+        aLists.Add({"SMS Messages", "tblsms", "sms_code", "txtSMSCode", "REM", "REM2", "txtSMSText", "See you soon"})
+        aLists.Add({"Titles", "tbltitle", "title", "txtTitle", "Prof", "Rev"})
+        aLists.Add({"Transport Charges", "tblpickup", "pickup_zonecode", "txtZoneCode", "Z1", "Z2", "txtRate", "5"})
+        aLists.Add({"Transport Status", "tblpickupstatus", "ps_status", "txtCategory", "On way", "Arrived"})
+        aLists.Add({"Weights", "tblweight", "weight_max", "txtCategory", "40", "45"})
+        Dim lFailed As New List(Of String)
+        pr_run_sta(Sub()
+                       pr_start()
+                       ' the animal the breeds, feeds, inoculations and runs are for
+                       common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+                       For Each a As String() In aLists
+                           Dim sList As String = a(0), sTable As String = a(1), sCol As String = a(2), sField As String = a(3)
+                           Dim sNew As String = a(4), sChanged As String = a(5)
+                           Dim aExtra() As String = a.Skip(6).ToArray()
+                           Dim iAdded, iModified, iRemoved As Integer
+                           Dim oDriver As New Driver
+                           oDriver.Add("frmXSystemEdit", Sub(f)
+                                                             pr_fill(f, (New String() {sField, sNew}).Concat(aExtra).ToArray())
+                                                             pr_click(f, "btnOK")
+                                                         End Sub)
+                           oDriver.Add("frmXSystemEdit", Sub(f)
+                                                             pr_fill(f, {sField, sChanged})
+                                                             pr_click(f, "btnOK")
+                                                         End Sub)
+                           oDriver.Run(Sub()
+                                           Dim f As New frmXSystemSetup
+                                           f.Show()
+                                           Application.DoEvents()
+                                           Dim lst As Object = fn_ctl(f, "lstSetup")
+                                           lst.SelectedItem = sList
+                                           pr_handler(f, "mnuAdd_Click")
+                                           iAdded = fn_count(sTable & " where " & sCol & "='" & sNew & "'")
+                                           ' the new row is found in the grid and opened to modify
+                                           Dim oView As Object = fn_member(f, "viewSetup")
+                                           For i As Integer = 0 To oView.RowCount - 1
+                                               If CStr(oView.GetRowCellValue(i, sCol)) = sNew Then oView.FocusedRowHandle = i
+                                           Next
+                                           pr_handler(f, "mnuModify_Click")
+                                           iModified = fn_count(sTable & " where " & sCol & "='" & sChanged & "'")
+                                           For i As Integer = 0 To oView.RowCount - 1
+                                               If CStr(oView.GetRowCellValue(i, sCol)) = sChanged Then oView.FocusedRowHandle = i
+                                           Next
+                                           ' Breeds' and Runs' "Remove" list item hands on to the same handler
+                                           pr_handler(f, "mnuRemove_Click")
+                                           iRemoved = 1 - fn_count(sTable & " where " & sCol & "='" & sChanged & "'")
+                                           pr_click(f, "btnOK")
+                                       End Sub)
+                           If Not (oDriver.Done And iAdded = 1 And iModified = 1 And iRemoved = 1) Then
+                               lFailed.Add(sList & ": added " & iAdded & " modified " & iModified & " removed " & iRemoved & " " & oDriver.Report)
+                           End If
+                       Next
+                   End Sub)
+        Assert.True(lFailed.Count = 0, String.Join(vbLf, lFailed))
+    End Sub
+
+End Class
