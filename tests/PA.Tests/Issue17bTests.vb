@@ -1,0 +1,90 @@
+' Issue 17 (bookings), leftovers: acknowledging a new online booking from the main window's status item.
+Public Class Issue17bTests
+
+    ' the online "get" makes its day table in the first run of a session only; each test's fresh database is a new session
+    Private Shared Sub pr_first_run()
+        Dim iFound As Integer = 0
+        For Each fi As Reflection.FieldInfo In GetType(online).GetFields(Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+            If fi.Name.Contains("bFirstRun") AndAlso fi.FieldType Is GetType(Boolean) Then fi.SetValue(Nothing, True) : iFound += 1
+        Next
+        Assert.Equal(1, iFound)
+    End Sub
+
+    ' job 38: a booking made on the site (the services stand-in) comes in with the online "get", which
+    ' raises the notice; acknowledging it clears the notice and the open filing cabinet lists the booking
+    <Fact>
+    Public Sub AcknowledgingNewOnlineBookingsRefreshesTheScreens()
+        TestDb.pr_connect_fresh()
+        preferences.pr_read_prefs()
+        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
+        Dim aPorts As New List(Of Integer)
+        For i As Integer = 1 To 3
+            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            l.Start()
+            aPorts.Add(CType(l.LocalEndpoint, Net.IPEndPoint).Port)
+            l.Stop()
+        Next
+        Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
+        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, aPorts(0), aPorts(1), aPorts(2))) With {.UseShellExecute = False})
+        Dim sUrl As String = "http://127.0.0.1:" & aPorts(0)
+        Try
+            Dim wc As New Net.WebClient
+            For i As Integer = 1 To 50
+                Try
+                    wc.DownloadString(sUrl & "/online/export.php")
+                    Exit For
+                Catch ex As Exception
+                    Threading.Thread.Sleep(200)
+                End Try
+            Next
+            ' what the pet owner entered on the site: a new customer with a dog of a breed the site lists, and a stay
+            common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+            Dim iSpec As Integer = Issue17Tests.fn_scalar("select max(spec_no) from tblspecies")
+            common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no) values ('Labrador', " & iSpec & ")")
+            Dim iBreed As Integer = Issue17Tests.fn_scalar("select max(breed_no) from tblbreed")
+            wc.UploadString(sUrl & "/online/export_newinfo.php", "2000001|1|1|cust_surname|Newman||cust_forename|Nora||cust_email|nora@example.org" & vbLf & "2000002|2|1|spec_no|" & iSpec & "||pet_name|Bess||breed|" & iBreed & "||gender|Male")
+            wc.UploadString(sUrl & "/online/export.php", "5002|2000001|" & Today.AddDays(3).ToString("yyyy-MM-dd") & "|" & Today.AddDays(5).ToString("yyyy-MM-dd") & "|25.00|1 High St|2000002|share|Likes walks||")
+            ' the online settings as Preferences saves them
+            For Each kv As KeyValuePair(Of Integer, String) In New Dictionary(Of Integer, String) From {{49, "Y"}, {30, "127.0.0.1:" & aPorts(1)}, {31, "lanrelix"}, {32, "lanrelix"}}
+                common.fn_sql_write("delete from tblsystem where sys_id='gPref" & kv.Key & "'")
+                common.fn_sql_write("insert into tblsystem (sys_id, sys_type, sys_description, sys_value) values ('gPref" & kv.Key & "', 'S', 'gPref" & kv.Key & "', '" & kv.Value & "')")
+                preferences.gPrefs(kv.Key) = kv.Value
+            Next
+            inifile.pr_ini_write("Global", "OnlineURL", sUrl)
+            Dim bNotice As Boolean, bAfter As Boolean = True, iBefore As Integer = -1, iRows As Integer = -1, sStatus As String = ""
+            Dim oDialogs As New Dialogs
+            oDialogs.Run(Sub()
+                             Dim f As New frmXMainMDI
+                             f.Show()
+                             f.bookings_LinkClicked(Nothing, Nothing)
+                             Dim fFiling As Form = Application.OpenForms.Cast(Of Form).First(Function(x) x.Name = "frmXMainFiling" AndAlso Not x.InvokeRequired AndAlso x.Visible)
+                             Dim oView As Object = Issue17Tests.fn_member(fFiling, "viewBookings")
+                             Issue17Tests.fn_member(fFiling, "cmbBookingsShow").SelectedItem = "current and future"
+                             iBefore = oView.RowCount
+                             online.gOnlineError = ""
+                             pr_first_run()
+                             online.pr_online("")
+                             bNotice = online.gNewOnlineBooking
+                             f.GetType().GetMethod("mnuOnlineBookings_ItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, Nothing})
+                             bAfter = online.gNewOnlineBooking
+                             iRows = oView.RowCount
+                             If iRows > 0 Then sStatus = CStr(oView.GetRowCellValue(0, "bk_status"))
+                             Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Issue17Tests.fn_member(f, "mnuOnlineBookings").Visibility)
+                             f.Hide()
+                         End Sub)
+            Assert.Equal("", online.gOnlineError)
+            Assert.Equal(0, iBefore)
+            Assert.True(bNotice)
+            Assert.False(bAfter)
+            Assert.Equal(1, iRows)
+            Assert.Equal("O", sStatus)
+        Finally
+            inifile.pr_ini_write("Global", "OnlineURL", "")
+            preferences.gPrefs(49) = "N"
+            pr_first_run()
+            p.Kill()
+            p.WaitForExit()
+        End Try
+    End Sub
+
+End Class
