@@ -274,4 +274,85 @@ Public Class Issue22Tests
         Assert.True(lFailed.Count = 0, String.Join(vbLf, lFailed))
     End Sub
 
+    ' Job 83: Breeds' "Remove" list removes every breed of the animal picked, and only of that animal.
+    <Fact>
+    Public Sub Removing_all_breeds_of_an_animal_leaves_the_others()
+        Dim iLeft, iOther As Integer
+        pr_run_sta(Sub()
+                       pr_start()
+                       common.fn_sql_write("insert into tblspecies (spec_desc) values ('Cat')")
+                       common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+                       Dim iCat As Integer = fn_scalar("select spec_no from tblspecies where spec_desc='Cat'")
+                       Dim iDog As Integer = fn_scalar("select spec_no from tblspecies where spec_desc='Dog'")
+                       common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Siamese', " & iCat & ", 1)")
+                       common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Persian', " & iCat & ", 1)")
+                       common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no, breed_billcat_no) values ('Beagle', " & iDog & ", 1)")
+                       Dim oDriver As New Driver
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXSystemSetup
+                                       f.Show()
+                                       Application.DoEvents()
+                                       CType(fn_ctl(f, "lstSetup"), Object).SelectedItem = "Breeds"
+                                       pr_handler(f, "mnuRemoveBreed_Popup")
+                                       Dim oItem As Object = fn_member(f, "mnuRemoveBreedAll")
+                                       ' the menu lists the animals in order: Cat, Dog
+                                       Dim m As Reflection.MethodInfo = f.GetType().GetMethod("mnuRemoveBreedAll_ListItemClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       m.Invoke(f, New Object() {oItem, New DevExpress.XtraBars.ListItemClickEventArgs(oItem, 0)})
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                       iLeft = fn_count("tblbreed where breed_spec_no=" & iCat)
+                       iOther = fn_count("tblbreed where breed_spec_no=" & iDog)
+                   End Sub)
+        Assert.Equal(0, iLeft)
+        Assert.Equal(1, iOther)
+    End Sub
+
+    ' Job 84: the trading name typed on "Text - Letters" is saved with "Save" and shown again.
+    <Fact>
+    Public Sub Trading_name_is_saved_and_read_back()
+        Dim sShown As String = ""
+        pr_run_sta(Sub()
+                       pr_start()
+                       Dim oDriver As New Driver
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXSystemSetup
+                                       f.Show()
+                                       Application.DoEvents()
+                                       CType(fn_ctl(f, "lstSetup"), Object).SelectedItem = "Text - Letters"
+                                       fn_ctl(f, "txtTrading").Text = "Holloway Kennels"
+                                       pr_click(f, "btnSaveReports")
+                                       ' an unsaved change is cancelled: the saved text is read back
+                                       fn_ctl(f, "txtTrading").Text = "Unsaved"
+                                       pr_click(f, "btnCancelReports")
+                                       sShown = fn_ctl(f, "txtTrading").Text
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                       Assert.Equal("Holloway Kennels", common.fn_GetSystemValue("TRADING_NAME"))
+                   End Sub)
+        Assert.Equal("Holloway Kennels", sShown)
+    End Sub
+
+    ' Job 96: "Backup" writes a backup file of the database into the backup folder, and the list shows it.
+    <Fact>
+    Public Sub Backup_writes_a_file_the_list_shows()
+        Dim iRows As Integer
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       For Each sOld As String In IO.Directory.GetFiles(common.fn_folder("backup"), "bup_*.mdb")
+                           IO.File.Delete(sOld)
+                       Next
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXBackup
+                                       f.Show()
+                                       Application.DoEvents()
+                                       pr_click(f, "btnBackup")
+                                       iRows = fn_member(f, "viewBackups").RowCount
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                   End Sub)
+        Assert.Contains(oDriver.Messages, Function(s) s.Contains("Database was backed up to"))
+        Assert.Equal(1, iRows)
+    End Sub
+
 End Class
