@@ -355,4 +355,32 @@ Public Class Issue22Tests
         Assert.Equal(1, iRows)
     End Sub
 
+    ' Job 98: the query screen runs the SQL typed and shows its rows; a wrong query is reported, not thrown.
+    <Fact>
+    Public Sub Query_screen_runs_sql_and_reports_errors()
+        Dim sRows As String = ""
+        Dim iRows As Integer
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
+                       common.fn_sql_write("insert into tblspecies (spec_desc) values ('Cat')")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXQuery
+                                       f.Show()
+                                       Application.DoEvents()
+                                       fn_ctl(f, "txtSQL").Text = "select spec_desc from tblspecies order by spec_desc"
+                                       pr_click(f, "btnRun")
+                                       sRows = fn_ctl(f, "lblRows").Text
+                                       iRows = fn_member(f, "viewQuery").RowCount
+                                       fn_ctl(f, "txtSQL").Text = "select nothing from nowhere"
+                                       pr_click(f, "btnRun")
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                   End Sub)
+        Assert.Equal("Rows: 2", sRows)
+        Assert.Equal(2, iRows)
+        Assert.Contains(oDriver.Messages, Function(s) s.Contains("An error has occurred running your SQL query"))
+    End Sub
+
 End Class
