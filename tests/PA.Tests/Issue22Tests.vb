@@ -383,4 +383,39 @@ Public Class Issue22Tests
         Assert.Contains(oDriver.Messages, Function(s) s.Contains("An error has occurred running your SQL query"))
     End Sub
 
+    ' Job 97: the audit trail filtered by user deletes only the entries it shows.
+    <Fact>
+    Public Sub Audit_trail_deletes_the_filtered_entries_only()
+        Dim iShown, iAll As Integer
+        Dim sSel As String = ""
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       Dim sUser As String = common.gUser
+                       common.fn_sql_write("insert into tbluser (u_init) values ('AB')")
+                       common.gUser = "AB"
+                       common.pr_audit(1, "B", "A", 10D, Today, Today.AddDays(2))
+                       common.gUser = "SYS"
+                       common.pr_audit(2, "B", "D", 20D, Today, Today.AddDays(3))
+                       common.gUser = sUser
+                       iAll = fn_count("tblaudit")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXAudit
+                                       f.Show()
+                                       Application.DoEvents()
+                                       CType(fn_ctl(f, "cmbUser"), Object).SelectedItem = "AB"
+                                       sSel = CType(fn_ctl(f, "cmbUser"), Object).SelectedItem & "/" & CType(fn_ctl(f, "chkAudit"), Object).Checked
+                                       pr_click(f, "btnFilter")
+                                       iShown = fn_member(f, "viewAudit").RowCount
+                                       pr_click(f, "btnDelete")
+                                       pr_click(f, "btnFinish")
+                                   End Sub)
+                       iAll = fn_count("tblaudit where aud_init='SYS'") * 10 + fn_count("tblaudit where aud_init='AB'")
+                   End Sub)
+        Assert.True(1 = iShown, oDriver.Report & " rows " & iAll & " user " & sSel)
+        Assert.Contains(oDriver.Messages, Function(s) s.Contains("Deleted 1 audit record(s)."))
+        ' the other user's entry stays
+        Assert.Equal(10, iAll)
+    End Sub
+
 End Class
