@@ -418,4 +418,31 @@ Public Class Issue22Tests
         Assert.Equal(10, iAll)
     End Sub
 
+    ' Job 99: another workstation in the connections list is told to close, then removed from the list.
+    <Fact>
+    Public Sub Connections_close_and_remove_another_workstation()
+        Dim sValue As String = ""
+        Dim iLeft As Integer = -1
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       ' the row another workstation's heartbeat keeps
+                       common.fn_sql_write("insert into tblsystem (sys_id, sys_description, sys_value) values ('PC_1', 'PC_FRONTDESK_____JB', '')")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXConnections
+                                       f.Show()
+                                       Application.DoEvents()
+                                       Dim oView As Object = fn_member(f, "viewConn")
+                                       oView.FocusedRowHandle = 0
+                                       pr_handler(f, "editShutdown_Click")
+                                       sValue = fn_scalar("select sys_value from tblsystem where sys_id='PC_1'")
+                                       pr_handler(f, "editRemoveEntry_Click")
+                                       iLeft = fn_count("tblsystem where sys_id='PC_1'")
+                                       pr_click(f, "btnClose")
+                                   End Sub)
+                   End Sub)
+        Assert.True("Closing PetAdmin ..." = sValue, oDriver.Report)
+        Assert.Equal(0, iLeft)
+    End Sub
+
 End Class
