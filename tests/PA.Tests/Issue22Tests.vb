@@ -445,4 +445,25 @@ Public Class Issue22Tests
         Assert.Equal(0, iLeft)
     End Sub
 
+    ' Job 85: the check-out time threshold is saved as it is changed, and OK re-checks the bookings.
+    <Fact>
+    Public Sub Threshold_time_is_saved_and_bookings_rechecked()
+        Dim sSaved As String = ""
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXSystemSetup
+                                       f.Show()
+                                       Application.DoEvents()
+                                       CType(fn_ctl(f, "dtpThreshold"), Object).EditValue = Today.AddHours(10).AddMinutes(30)
+                                       sSaved = common.fn_GetSystemValue("TIME_THRESHOLD")
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                   End Sub)
+        Assert.Equal("10:30", sSaved)
+        Assert.Equal("10:30", common.gTimeThreshold)
+        Assert.Contains(oDriver.Messages, Function(s) s.Contains("The threshold time has been modified"))
+    End Sub
+
 End Class
