@@ -217,6 +217,7 @@ Public Class Issue22Tests
         aLists.Add({"Pet Score Types", "tblscoretype", "st_desc", "txtCategory", "Temper", "Mood"})
         aLists.Add({"Run Type", "tblruntype", "rt_desc", "txtRunType", "Suite", "Deluxe"})
         aLists.Add({"Runs", "tblrun", "run_code", "txtRunCode", "R1", "R2"})
+        aLists.Add({"Users", "tbluser", "u_name", "txtName", "Jo Bloggs", "Jo Brown", "txtInitials", "JB"})
         aLists.Add({"Services", "tblservice", "srv_code", "txtSrvCode", "BATH", "WASH", "txtSrvDesc", "Bath"})
         aLists.Add({"Source", "tblsource", "src_desc", "txtSrcDesc", "Web", "Radio"})
         aLists.Add({"SMS Messages", "tblsms", "sms_code", "txtSMSCode", "REM", "REM2", "txtSMSText", "See you soon"})
