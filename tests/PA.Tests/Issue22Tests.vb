@@ -467,4 +467,27 @@ Public Class Issue22Tests
         Assert.Contains(oDriver.Messages, Function(s) s.Contains("The threshold time has been modified"))
     End Sub
 
+    ' Job 100: the Outlook export writes the customers to a CSV file and hands it to Outlook as an attachment.
+    <Fact>
+    Public Sub Outlook_export_writes_the_customers()
+        Dim sResult As String = ""
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       common.fn_sql_write("insert into tblcustomer (cust_title, cust_forename, cust_surname) values ('Mrs', 'Ann', 'Rowntree')")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXOutlook
+                                       f.Show()
+                                       Application.DoEvents()
+                                       CType(fn_ctl(f, "rgExport"), Object).EditValue = "C"
+                                       pr_click(f, "btnOK")
+                                       sResult = fn_ctl(f, "lblResult").Text
+                                       f.Close()
+                                   End Sub)
+                   End Sub)
+        Assert.True(sResult.StartsWith("1 customers exported to "), sResult & " " & oDriver.Report)
+        Dim sFile As String = sResult.Substring("1 customers exported to ".Length).Replace("\", "/")
+        Assert.Contains("""Rowntree""", IO.File.ReadAllText(sFile))
+    End Sub
+
 End Class
