@@ -68,13 +68,15 @@ namespace DevExpress.XtraEditors {
         protected override void OnClick(EventArgs e) { base.OnClick(e); properties.RaiseClick(this, e); }
         protected override void OnDoubleClick(EventArgs e) { base.OnDoubleClick(e); properties.RaiseDoubleClick(this, e); }
         protected override void OnEnter(EventArgs e) { base.OnEnter(e); properties.RaiseEnter(this, e); }
-        protected override void OnLeave(EventArgs e) { base.OnLeave(e); properties.RaiseLeave(this, e); }
+        protected override void OnLeave(EventArgs e) { CommitText(); base.OnLeave(e); properties.RaiseLeave(this, e); }
+        /// <summary>Takes the text typed into the inner editor as the user's value (on leaving the editor).</summary>
+        protected virtual void CommitText() { }
         protected override void OnKeyDown(KeyEventArgs e) { base.OnKeyDown(e); properties.RaiseKeyDown(this, e); }
         protected override void OnKeyUp(KeyEventArgs e) { base.OnKeyUp(e); properties.RaiseKeyUp(this, e); }
         protected override void OnKeyPress(KeyPressEventArgs e) { base.OnKeyPress(e); properties.RaiseKeyPress(this, e); }
         protected override void OnMouseDown(MouseEventArgs e) { base.OnMouseDown(e); properties.RaiseMouseDown(this, e); }
         protected override void OnMouseUp(MouseEventArgs e) { base.OnMouseUp(e); properties.RaiseMouseUp(this, e); }
-        protected override void OnValidating(CancelEventArgs e) { base.OnValidating(e); properties.RaiseValidating(this, e); }
+        protected override void OnValidating(CancelEventArgs e) { CommitText(); base.OnValidating(e); properties.RaiseValidating(this, e); }
 
         /// <summary>The value being edited; setting it shows it and raises EditValueChanging and EditValueChanged.</summary>
         [Bindable(true)]
@@ -427,27 +429,40 @@ namespace DevExpress.XtraEditors {
         public new RepositoryItemLookUpEdit Properties => (RepositoryItemLookUpEdit)base.Properties;
     }
 
-    /// <summary>A date editor hosting a DateTimePicker; a null edit value shows blank.</summary>
+    /// <summary>A date editor: a text box whose typed date is taken on leaving it, and a MonthCalendar popup; a null edit value shows blank.</summary>
     public partial class DateEdit : PopupBaseEdit {
+        MonthCalendar calendar;
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemDateEdit();
         public new RepositoryItemDateEdit Properties => (RepositoryItemDateEdit)base.Properties;
-        protected override bool HasOwnDropDown => true;
-        protected DateTimePicker Picker => Inner as DateTimePicker;
         protected override Control CreateInner() {
-            var p = new DateTimePicker { Format = DateTimePickerFormat.Short };
-            p.ValueChanged += (s, e) => { if (!UpdatingInner) SetEditValueCore(TimePart(p.Value), true); };
-            p.DropDown += (s, e) => { if (!UpdatingInner) RaisePopupShown(); };
-            p.CloseUp += (s, e) => { if (IsPopupOpen) { IsPopupOpen = false; Properties.RaiseClosed(this, new ClosedEventArgs(PopupCloseMode.Normal)); } };
-            p.KeyDown += (s, e) => { if ((e.KeyCode == Keys.Delete || e.KeyCode == Keys.Back) && Properties.AllowNullInput && !Properties.ReadOnly) SetEditValueCore(null, false); };
-            return p;
+            var t = (TextBox)base.CreateInner();
+            t.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) CommitText(); else if (e.KeyCode == Keys.Down && e.Alt) ShowPopup(); };
+            return t;
         }
+        /// <summary>Typed text waits until the editor is left (or Enter is pressed).</summary>
+        protected override void TextTyped(string text) { }
+        protected override void CommitText() {
+            if (Box == null || Properties.ReadOnly || UpdatingInner) return;
+            var s = Box.Text.Trim();
+            if (s == GetInnerText()) return;
+            object v = null;
+            if (s.Length > 0) { if (DateTime.TryParseExact(s, PickerFormat(), null, System.Globalization.DateTimeStyles.None, out var d) || DateTime.TryParse(s, out d)) v = d; else { RefreshInner(); return; } }
+            if (v is DateTime dt && (dt < Properties.MinValue || (Properties.MaxValue > Properties.MinValue && dt > Properties.MaxValue))) { RefreshInner(); return; }
+            SetEditValueCore(v, true);
+            RefreshInner();
+        }
+        protected override Control GetPopupControl() {
+            calendar = new MonthCalendar { MaxSelectionCount = 1, Font = Font };
+            if (Properties.MinValue > DateTimePicker.MinimumDateTime) calendar.MinDate = Properties.MinValue;
+            if (Properties.MaxValue > Properties.MinValue && Properties.MaxValue < DateTimePicker.MaximumDateTime) calendar.MaxDate = Properties.MaxValue;
+            var v = DateTime; if (v > calendar.MinDate && v < calendar.MaxDate) calendar.SetDate(v);
+            calendar.DateSelected += (s, e) => ClosePopup();
+            var panel = new Panel { Size = calendar.Size, Font = Font }; // Mono's drop-down host shifts a MonthCalendar hosted directly
+            panel.Controls.Add(calendar);
+            return panel;
+        }
+        protected override object GetPopupResult() => calendar == null ? EditValue : (object)TimePart(calendar.SelectionStart);
         protected virtual DateTime TimePart(DateTime d) => d.Date;
-        protected override void ApplyProperties() {
-            var p = Picker; if (p == null) return;
-            p.Enabled = !Properties.ReadOnly;
-            if (Properties.MinValue > DateTimePicker.MinimumDateTime) p.MinDate = Properties.MinValue;
-            if (Properties.MaxValue > Properties.MinValue && Properties.MaxValue < DateTimePicker.MaximumDateTime) p.MaxDate = Properties.MaxValue;
-        }
         /// <summary>The .NET format the picker shows: the mask or display format, "d" as the short date.</summary>
         protected virtual string PickerFormat() {
             var f = !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : Properties.DisplayFormat.FormatString;
@@ -458,18 +473,8 @@ namespace DevExpress.XtraEditors {
             if (f == "T") return System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern;
             return f;
         }
-        protected override void UpdateInner() {
-            var p = Picker; if (p == null) return;
-            p.Format = DateTimePickerFormat.Custom;
-            var v = EditValue;
-            DateTime d;
-            if (v is DateTime dt) d = dt;
-            else if (v != null && !(v is DBNull) && DateTime.TryParse(v.ToString(), out var parsed)) d = parsed;
-            else { p.CustomFormat = " "; return; }
-            p.CustomFormat = PickerFormat();
-            if (d < p.MinDate) d = p.MinDate; if (d > p.MaxDate) d = p.MaxDate;
-            if (p.Value != d) p.Value = d;
-        }
+        protected override string GetInnerText() { var v = EditValue; return v is DateTime d ? d.ToString(PickerFormat()) : base.GetInnerText(); }
+        protected override void OnEditValueChanged(EventArgs e) { RefreshInner(); base.OnEditValueChanged(e); }
         /// <summary>The date; DateTime.MinValue when the value is empty.</summary>
         public DateTime DateTime {
             get { var v = EditValue; if (v is DateTime d) return d; if (v != null && !(v is DBNull) && DateTime.TryParse(v.ToString(), out var p)) return p; return DateTime.MinValue; }
@@ -480,39 +485,42 @@ namespace DevExpress.XtraEditors {
             set { if (value is string s) value = string.IsNullOrWhiteSpace(s) ? null : (DateTime.TryParse(s, out var d) ? (object)d : null); base.EditValue = value; }
         }
         public override string Text { get => EditValue == null || EditValue is DBNull ? "" : (EditValue is DateTime d ? d.ToString(PickerFormat()) : base.Text); set => EditValue = value; }
-        public override void ShowPopup() { Picker?.Focus(); }
-        public override void ClosePopup() { }
         public event Calendar.SpecialCalendarDateEventHandler SpecialCalendarDate { add => Properties.SpecialCalendarDate += value; remove => Properties.SpecialCalendarDate -= value; }
         public int SelectionLength { get; set; }
         public int SelectionStart { get; set; }
     }
 
-    /// <summary>A time editor hosting an up-down DateTimePicker; EditValue and Time are DateTimes.</summary>
+    /// <summary>A time editor: a text box whose typed time is taken on leaving it; EditValue and Time are DateTimes.</summary>
     public partial class TimeEdit : ButtonEdit {
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemTimeEdit();
         public new RepositoryItemTimeEdit Properties => (RepositoryItemTimeEdit)base.Properties;
         protected override bool HasOwnDropDown => true;
-        protected DateTimePicker Picker => Inner as DateTimePicker;
         protected override Control CreateInner() {
-            var p = new DateTimePicker { Format = DateTimePickerFormat.Custom, ShowUpDown = true };
-            p.ValueChanged += (s, e) => { if (!UpdatingInner) SetEditValueCore(p.Value, true); };
-            p.KeyDown += (s, e) => { if ((e.KeyCode == Keys.Delete || e.KeyCode == Keys.Back) && Properties.AllowNullInput && !Properties.ReadOnly) SetEditValueCore(null, false); };
-            return p;
+            var t = (TextBox)base.CreateInner();
+            t.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) CommitText(); };
+            return t;
         }
+        /// <summary>Typed text waits until the editor is left (or Enter is pressed); the time keeps the old value's date.</summary>
+        protected override void TextTyped(string text) { }
+        protected override void CommitText() {
+            if (Box == null || Properties.ReadOnly || UpdatingInner) return;
+            var s = Box.Text.Trim();
+            if (s == GetInnerText()) return;
+            object v = null;
+            if (s.Length > 0) {
+                if (!DateTime.TryParseExact(s, PickerFormat(), null, System.Globalization.DateTimeStyles.None, out var d) && !DateTime.TryParse(s, out d)) { RefreshInner(); return; }
+                v = (EditValue is DateTime old ? old.Date : DateTime.Today).Add(d.TimeOfDay);
+            }
+            SetEditValueCore(v, true);
+            RefreshInner();
+        }
+        protected override string GetInnerText() { var v = EditValue; return v is DateTime d ? d.ToString(PickerFormat()) : base.GetInnerText(); }
+        protected override void OnEditValueChanged(EventArgs e) { RefreshInner(); base.OnEditValueChanged(e); }
         string PickerFormat() {
             var f = !string.IsNullOrEmpty(Properties.Mask.EditMask) ? Properties.Mask.EditMask : Properties.DisplayFormat.FormatString;
             if (string.IsNullOrEmpty(f) || f == "t") return System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.ShortTimePattern;
             if (f == "T") return System.Globalization.CultureInfo.CurrentCulture.DateTimeFormat.LongTimePattern;
             return f;
-        }
-        protected override void ApplyProperties() { base.ApplyProperties(); if (Picker != null) Picker.Enabled = !Properties.ReadOnly; }
-        protected override void UpdateInner() {
-            var p = Picker; if (p == null) return;
-            var v = EditValue;
-            if (!(v is DateTime d)) { if (v != null && !(v is DBNull) && DateTime.TryParse(v.ToString(), out var parsed)) d = parsed; else { p.CustomFormat = " "; return; } }
-            p.CustomFormat = PickerFormat();
-            if (d < DateTimePicker.MinimumDateTime) d = DateTimePicker.MinimumDateTime;
-            if (p.Value != d) p.Value = d;
         }
         public override object EditValue {
             get => base.EditValue;
@@ -536,7 +544,13 @@ namespace DevExpress.XtraEditors {
         protected override Control CreateInner() {
             var n = new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, TextAlign = HorizontalAlignment.Right };
             n.ValueChanged += (s, e) => { if (!UpdatingInner) SetEditValueCore(n.Value, true); };
+            n.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) CommitText(); };
+            n.Enter += (s, e) => n.Select(0, n.Text.Length);
             return n;
+        }
+        protected override void CommitText() {
+            var n = Numeric; if (n == null || Properties.ReadOnly) return;
+            if (decimal.TryParse(n.Text, out var d) && d != n.Value) n.Value = Math.Max(n.Minimum, Math.Min(n.Maximum, d));
         }
         protected override void ApplyProperties() {
             var n = Numeric; if (n == null) return;
