@@ -490,4 +490,34 @@ Public Class Issue22Tests
         Assert.Contains("""Rowntree""", IO.File.ReadAllText(sFile))
     End Sub
 
+    ' Job 95: an event is added, renamed and deleted on the events screen; a name is required.
+    <Fact>
+    Public Sub Events_added_renamed_and_deleted()
+        Dim iAdded, iRenamed, iLeft As Integer
+        Dim oDriver As New Driver
+        pr_run_sta(Sub()
+                       pr_start()
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXEvents
+                                       f.Show()
+                                       Application.DoEvents()
+                                       pr_click(f, "btnAdd")
+                                       fn_ctl(f, "txtName").Text = "Summer Show"
+                                       fn_ctl(f, "txtTime").Text = "10:00"
+                                       pr_click(f, "btnAdd")
+                                       iAdded = fn_count("tblevent where ev_name='Summer Show'")
+                                       fn_member(f, "viewEvents").FocusedRowHandle = 0
+                                       fn_ctl(f, "txtName").Text = "Autumn Show"
+                                       pr_click(f, "btnSave")
+                                       iRenamed = fn_count("tblevent where ev_name='Autumn Show'")
+                                       fn_member(f, "viewEvents").FocusedRowHandle = 0
+                                       pr_click(f, "btnDelete")
+                                       iLeft = fn_count("tblevent")
+                                       pr_click(f, "btnOK")
+                                   End Sub)
+                   End Sub)
+        Assert.Contains(oDriver.Messages, Function(s) s.Contains("Please enter the event name."))
+        Assert.True(iAdded = 1 And iRenamed = 1 And iLeft = 0, iAdded & iRenamed & iLeft & " " & oDriver.Report)
+    End Sub
+
 End Class
