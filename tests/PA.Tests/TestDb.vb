@@ -19,6 +19,9 @@ Module TestDb
         common.gDBPassword = ""
         common.gSQLServer = ""
         common.gSQLUDL = ""
+        ' A fresh database has no users, so nobody is logged on.
+        common.gUser = ""
+        common.gUserName = ""
         common.pr_connect(Nothing, False)
         If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
     End Sub
