@@ -72,14 +72,6 @@ Public Class EventHandlerTests
         common.pr_connect()
     End Sub
 
-    Private Shared Function fn_scalar(ByVal sSQL As String) As Object
-        Dim rdr As Object = common.fn_select(sSQL)
-        Dim o As Object = Nothing
-        If rdr.Read() Then o = rdr(0)
-        rdr.Close()
-        Return o
-    End Function
-
     'a control of a form by its name
     Private Shared Function fn_ctl(ByVal f As Form, ByVal sName As String) As Control
         Dim a() As Control = f.Controls.Find(sName, True)

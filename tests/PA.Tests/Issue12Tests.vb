@@ -2,14 +2,6 @@
 Public Class Issue12Tests
     Private ReadOnly d1 As Date = #5/1/2024#, d2 As Date = #5/4/2024#
 
-    Private Shared Function fn_one(ByVal sSql As String) As Object
-        Dim rs = common.fn_select(sSql)
-        Dim v As Object = Nothing
-        If rs.Read Then v = rs(0)
-        rs.Close()
-        Return v
-    End Function
-
     ' A customer (no title on the second), a pet and two bookings, written as the program writes them.
     Private Sub pr_data()
         TestDb.pr_connect_fresh()
@@ -29,18 +21,18 @@ Public Class Issue12Tests
     <Fact>
     Public Sub DateLiteralsCompareWithStoredDates()
         pr_data()
-        Assert.Equal(1, CInt(fn_one("select distinct bk_no from tblbooking,tblcustomer,tblbookingitem where bk_cust_no=cust_no and bk_no=bi_bk_no and bi_checkout_date= " & fn_SQLdate(d2))))
-        Assert.Equal(2, CInt(fn_one("select count(*) from tblrunoccupancy where ro_date between " & fn_SQLdate(d1) & " and " & fn_SQLdate(d1.AddDays(1)))))
-        Assert.Equal(d1, fn_one("select bk_start_date from tblbooking where bk_no=1"))
+        Assert.Equal(1, CInt(fn_scalar("select distinct bk_no from tblbooking,tblcustomer,tblbookingitem where bk_cust_no=cust_no and bk_no=bi_bk_no and bi_checkout_date= " & fn_SQLdate(d2))))
+        Assert.Equal(2, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_date between " & fn_SQLdate(d1) & " and " & fn_SQLdate(d1.AddDays(1)))))
+        Assert.Equal(d1, fn_scalar("select bk_start_date from tblbooking where bk_no=1"))
     End Sub
 
     <Fact>
     Public Sub AmpersandAndPlusConcatenateByJetsRules()
         pr_data()
-        Assert.Equal("Payment ()", fn_one("select 'Payment (' & cust_title & ')' from tblcustomer where cust_no=2"))
-        Assert.Equal("Smith (Mr)", fn_one("select cust_surname + ' (' + cust_title + ')' as cust_surname from tblcustomer where cust_no=1"))
-        Assert.Equal(DBNull.Value, fn_one("select cust_surname + ' (' + cust_title + ')' as cust_surname from tblcustomer where cust_no=2"))
-        Assert.Equal(11D, fn_one("select bk_gross_amt + 1 from tblbooking where bk_no=1"))
+        Assert.Equal("Payment ()", fn_scalar("select 'Payment (' & cust_title & ')' from tblcustomer where cust_no=2"))
+        Assert.Equal("Smith (Mr)", fn_scalar("select cust_surname + ' (' + cust_title + ')' as cust_surname from tblcustomer where cust_no=1"))
+        Assert.Equal(DBNull.Value, fn_scalar("select cust_surname + ' (' + cust_title + ')' as cust_surname from tblcustomer where cust_no=2"))
+        Assert.Equal(11D, fn_scalar("select bk_gross_amt + 1 from tblbooking where bk_no=1"))
     End Sub
 
     <Fact>
@@ -57,12 +49,12 @@ Public Class Issue12Tests
     <Fact>
     Public Sub VbaFunctionsAndQuotedIntervals()
         pr_data()
-        Assert.Equal(0, CInt(fn_one("select iif(isnull(cust_title), 0, 1) from tblcustomer where cust_no=2")))
-        Assert.Equal(1, CInt(fn_one("select count(*) from tblcustomer where ucase(left(cust_surname,1)) = 'S'")))
-        Assert.Equal("2y ", fn_one("select int(DateDiff('d', " & fn_SQLdate(#1/1/2020#) & ", " & fn_SQLdate(#1/1/2022#) & ") / 365) & 'y ' from tblsystem where sys_id='DB_VERSION'"))
-        Assert.Equal(3, CInt(fn_one("select count(*) from tblrunoccupancy oldo, tblrunoccupancy newo where oldo.ro_pet_no=newo.ro_pet_no and newo.ro_date= dateadd('d',1,oldo.ro_date)")))
-        Assert.Equal("#2024-5-1 09:00#", fn_one("select '#' & datepart('yyyy', bk_start_date) & '-' & datepart('m', bk_start_date) & '-' & datepart('d', bk_start_date) & ' ' & '09:00' & '#' as StartTime from tblbooking where bk_no=1"))
-        Assert.Equal(4, CInt(fn_one("select weekday(bk_start_date) from tblbooking where bk_no=1")))
+        Assert.Equal(0, CInt(fn_scalar("select iif(isnull(cust_title), 0, 1) from tblcustomer where cust_no=2")))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblcustomer where ucase(left(cust_surname,1)) = 'S'")))
+        Assert.Equal("2y ", fn_scalar("select int(DateDiff('d', " & fn_SQLdate(#1/1/2020#) & ", " & fn_SQLdate(#1/1/2022#) & ") / 365) & 'y ' from tblsystem where sys_id='DB_VERSION'"))
+        Assert.Equal(3, CInt(fn_scalar("select count(*) from tblrunoccupancy oldo, tblrunoccupancy newo where oldo.ro_pet_no=newo.ro_pet_no and newo.ro_date= dateadd('d',1,oldo.ro_date)")))
+        Assert.Equal("#2024-5-1 09:00#", fn_scalar("select '#' & datepart('yyyy', bk_start_date) & '-' & datepart('m', bk_start_date) & '-' & datepart('d', bk_start_date) & ' ' & '09:00' & '#' as StartTime from tblbooking where bk_no=1"))
+        Assert.Equal(4, CInt(fn_scalar("select weekday(bk_start_date) from tblbooking where bk_no=1")))
     End Sub
 
     <Fact>
@@ -74,7 +66,7 @@ Public Class Issue12Tests
         Assert.Equal(Globalization.CultureInfo.CurrentCulture.DateTimeFormat.GetAbbreviatedMonthName(3), dt.Rows(0)("the_month"))
         Assert.Equal(11, CInt(dt.Rows(0)("the_sort")))
         Assert.Equal(2023, CInt(dt.Rows(0)("the_year")))
-        Assert.Equal(7.5R, CDbl(fn_one("select SUM(bk_gross_amt) / COUNT(bk_no) from tblbooking")))
+        Assert.Equal(7.5R, CDbl(fn_scalar("select SUM(bk_gross_amt) / COUNT(bk_no) from tblbooking")))
     End Sub
 
     <Fact>
@@ -84,21 +76,21 @@ Public Class Issue12Tests
         fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_peak, ii_quantity, ii_rate) values (1, 1, 2, '', 3, '10')")
         fn_sql_write("insert into tbldiscount (disc_bk_no, disc_srv_no, disc_peak, disc_pet_no, disc_value) values (1, 1, '', 1, 25)")
         fn_sql_write("update tblinvitem left join tbldiscount on tblinvitem.ii_srv_no = tbldiscount.disc_srv_no and tblinvitem.ii_pet_no = tbldiscount.disc_pet_no and tblinvitem.ii_peak = tbldiscount.disc_peak and tblinvitem.ii_bk_no = tbldiscount.disc_bk_no set ii_net_amt = ii_quantity * ii_rate - (ii_quantity * ii_rate * " & fn_isnull("disc_value", "0") & " / 100), ii_disc = " & fn_isnull("disc_value", "0") & " where ii_bk_no=1")
-        Assert.Equal(15D, fn_one("select ii_net_amt from tblinvitem where ii_srv_no=1"))
-        Assert.Equal(30D, fn_one("select ii_net_amt from tblinvitem where ii_srv_no=2"))
+        Assert.Equal(15D, fn_scalar("select ii_net_amt from tblinvitem where ii_srv_no=1"))
+        Assert.Equal(30D, fn_scalar("select ii_net_amt from tblinvitem where ii_srv_no=2"))
     End Sub
 
     <Fact>
     Public Sub SelectIntoAndReaderTypes()
         pr_data()
         fn_sql_write("select max(bk_inv_date) as max_date, bk_cust_no into temp_activity from tblbooking group by bk_cust_no")
-        Assert.Equal(#6/20/2024#, fn_one("select max_date from temp_activity"))
+        Assert.Equal(#6/20/2024#, fn_scalar("select max_date from temp_activity"))
         Dim rs = common.fn_select("select sys_value from tblsystem where sys_id='DB_VERSION'")
         rs.Read()
         Assert.Equal("110800", rs("SYS_VALUE"))
         rs.Close()
-        Assert.Equal(1, CInt(fn_one("select count(*) from tblcustomer where cust_surname = 'SMITH'")))
-        Assert.Equal("adams", fn_one("select cust_surname from tblcustomer order by cust_surname"))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblcustomer where cust_surname = 'SMITH'")))
+        Assert.Equal("adams", fn_scalar("select cust_surname from tblcustomer order by cust_surname"))
         Dim dt As DataTable = fn_select_da("select 0 as run_no, '' as run_code, bk_gross_amt from tblsystem, tblbooking where 0=1")
         Assert.Equal({GetType(Integer), GetType(String), GetType(Decimal)}, {dt.Columns(0).DataType, dt.Columns(1).DataType, dt.Columns(2).DataType})
     End Sub
@@ -119,8 +111,8 @@ Public Class Issue12Tests
         Assert.Equal(2, n)
         pr_begin_transaction()
         fn_sql_write("insert into tblcolour (col_desc) values ('Black')")
-        Assert.Equal(1, CInt(fn_one("select count(*) from tblcolour")))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblcolour")))
         pr_rollback_transaction()
-        Assert.Equal(0, CInt(fn_one("select count(*) from tblcolour")))
+        Assert.Equal(0, CInt(fn_scalar("select count(*) from tblcolour")))
     End Sub
 End Class

@@ -8,7 +8,7 @@ Public Class Issue16Tests
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
-        J2Ui.pr_add_pet(J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), "Rex")
+        J2Ui.pr_add_pet(fn_scalar("select min(cust_no) from tblcustomer"), "Rex")
         J2Ui.fn_run(Sub()
                         Dim f As New frmXMainFiling
                         f.Show()
@@ -63,7 +63,7 @@ Public Class Issue16Tests
                         Application.DoEvents()
                         Assert.Equal(Date.Today, J2Ui.fn_ctl(f, "dtpPickup").DateTime.Date)
                         Assert.Equal(Date.Today, J2Ui.fn_ctl(f, "dtpMovements2").DateTime.Date)
-                        Assert.Equal(CInt(J2Ui.fn_scalar("select count(*) from tblservice")), J2Ui.fn_ctl(f, "lstTodayServices").ItemCount)
+                        Assert.Equal(CInt(fn_scalar("select count(*) from tblservice")), J2Ui.fn_ctl(f, "lstTodayServices").ItemCount)
                         f.Close()
                     End Sub)
     End Sub
@@ -74,12 +74,12 @@ Public Class Issue16Tests
         J2Ui.pr_fresh()
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
-        Dim iCust As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
         J2Ui.pr_add_pet(iCust, "Rex")
-        Dim iPet As Integer = J2Ui.fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
+        Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
         common.fn_sql_write("insert into tblresource (res_desc, res_bk_type, res_start_time, res_end_time, res_max, res_day, res_inactive) values ('Table 1', 'G', '09:00', '17:00', 0, '', '')")
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCust & ", 'G', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ")")
-        Dim iBk As Integer = J2Ui.fn_scalar("select max(bk_no) from tblbooking"), iRes As Integer = J2Ui.fn_scalar("select max(res_no) from tblresource")
+        Dim iBk As Integer = fn_scalar("select max(bk_no) from tblbooking"), iRes As Integer = fn_scalar("select max(res_no) from tblresource")
         common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPet & ", " & sToday & ", " & sToday & ", '10:00', '11:00')")
         common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date, d_start_time, d_end_time, d_resource_no, d_desc) values (" & iBk & ", " & iPet & ", " & sToday & ", '10:00', '11:00', " & iRes & ", 'wash')")
         preferences.gPrefs(809) = "Y"
@@ -96,7 +96,7 @@ Public Class Issue16Tests
                         Application.DoEvents()
                         f.Close()
                     End Sub)
-        Assert.Equal("12:00-13:00|12:00-13:00", J2Ui.fn_scalar("select (select d_start_time || '-' || d_end_time from tbldiary) || '|' || (select bi_est_checkin_time || '-' || bi_est_checkout_time from tblbookingitem)"))
+        Assert.Equal("12:00-13:00|12:00-13:00", fn_scalar("select (select d_start_time || '-' || d_end_time from tbldiary) || '|' || (select bi_est_checkin_time || '-' || bi_est_checkout_time from tblbookingitem)"))
     End Sub
 
     ' jobs 21-22: the check-in list of the day shows the pet arriving; the check-out list of its leaving day shows it once checked in
@@ -105,9 +105,9 @@ Public Class Issue16Tests
         J2Ui.pr_fresh()
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
-        Dim iCust As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
         J2Ui.pr_add_pet(iCust, "Rex")
-        J2Ui.pr_booking(iCust, J2Ui.fn_scalar("select max(pet_no) from tblpet"))
+        J2Ui.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
         J2Ui.fn_run(Sub()
                         Dim f As New frmXMainCheckIn
                         f.Show()
@@ -146,6 +146,6 @@ Public Class Issue16Tests
                         Application.DoEvents()
                         f.Close()
                     End Sub)
-        Assert.Equal("Call the vet again", J2Ui.fn_scalar("select Subject from tblscheduletask"))
+        Assert.Equal("Call the vet again", fn_scalar("select Subject from tblscheduletask"))
     End Sub
 End Class

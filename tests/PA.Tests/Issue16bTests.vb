@@ -8,9 +8,9 @@ Public Class Issue16bTests
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     preferences.pr_read_prefs()
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
-                                    common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K2', " & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ", 2, -1, -1, '')")
-                                    Dim iRun2 As Integer = Issue17Tests.fn_scalar("select max(run_no) from tblrun")
-                                    common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & iRun2 & ", " & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ")")
+                                    common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K2', " & fn_scalar("select max(spec_no) from tblspecies") & ", 2, -1, -1, '')")
+                                    Dim iRun2 As Integer = fn_scalar("select max(run_no) from tblrun")
+                                    common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & iRun2 & ", " & fn_scalar("select max(spec_no) from tblspecies") & ")")
                                     Dim f As New frmXMainFiling
                                     f.Show()
                                     Application.DoEvents()
@@ -36,9 +36,9 @@ Public Class Issue16bTests
                                     preferences.pr_read_prefs()
                                     ' the booking as the wizard's run step and Finish leave it: allocated, every night in K1
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
-                                    common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K2', " & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ", 2, -1, -1, '')")
-                                    Dim iRun2 As Integer = Issue17Tests.fn_scalar("select max(run_no) from tblrun")
-                                    common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & iRun2 & ", " & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ")")
+                                    common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K2', " & fn_scalar("select max(spec_no) from tblspecies") & ", 2, -1, -1, '')")
+                                    Dim iRun2 As Integer = fn_scalar("select max(run_no) from tblrun")
+                                    common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (" & iRun2 & ", " & fn_scalar("select max(spec_no) from tblspecies") & ")")
                                     common.fn_sql_write("update tblbooking set bk_alloc='Y', bk_run_lock='' where bk_no=" & iBkNo)
                                     common.fn_sql_write("update tblrunoccupancy set ro_ignore='', ro_gap='', ro_isolated='' where ro_bk_no=" & iBkNo)
                                     Dim f As New frmXMainFiling
@@ -49,7 +49,7 @@ Public Class Issue16bTests
                                     ' the animal chosen in the Run View's combo
                                     Dim cmb As DevExpress.XtraEditors.ComboBoxEdit = Issue17Tests.fn_member(f, "cmbDailyViewAnimal")
                                     For i As Integer = 0 To cmb.Properties.Items.Count - 1
-                                        If CType(cmb.Properties.Items(i), common.comboPair).Value = CInt(Issue17Tests.fn_scalar("select max(spec_no) from tblspecies")) Then cmb.SelectedIndex = i
+                                        If CType(cmb.Properties.Items(i), common.comboPair).Value = CInt(fn_scalar("select max(spec_no) from tblspecies")) Then cmb.SelectedIndex = i
                                     Next
                                     ' Allocations, as the radio shows it (a saved "Counts" of an earlier closing may hold)
                                     Issue17Tests.fn_member(f, "radRunView").EditValue = "Allocations"
@@ -70,7 +70,7 @@ Public Class Issue16bTests
                                     Dim fl As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
                                     tView.GetMethod("RaiseMouseDown", fl).Invoke(oView, New Object() {New MouseEventArgs(MouseButtons.Left, 1, rc1.X + 5, rc1.Y + 5, 0)})
                                     tView.GetMethod("RaiseMouseUp", fl).Invoke(oView, New Object() {New MouseEventArgs(MouseButtons.Left, 1, rc2.X + 5, rc2.Y + 5, 0)})
-                                    Assert.Equal(iRun2, CInt(Issue17Tests.fn_scalar("select ro_run_no from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
+                                    Assert.Equal(iRun2, CInt(fn_scalar("select ro_run_no from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
                                     f.Close()
                                     ' the next opening shows the allocations again
                                     Assert.Equal("Allocations", inifile.fn_ini_read("frmXMainFiling", "viewAllocs"))

@@ -19,14 +19,6 @@ Public Class Issue17Tests
         If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
     End Sub
 
-    Friend Shared Function fn_scalar(ByVal sSQL As String) As Object
-        Dim rs = common.fn_select(sSQL)
-        Dim o As Object = Nothing
-        If rs.Read() Then o = rs(0)
-        rs.Close()
-        Return o
-    End Function
-
     'a member of a form by its name (controls, grid views and bar items alike)
     Friend Shared Function fn_member(ByVal f As Form, ByVal sName As String) As Object
         Dim p As Reflection.PropertyInfo = f.GetType().GetProperty(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)

@@ -39,9 +39,9 @@ Public Class Issue17bTests
             Next
             ' what the pet owner entered on the site: a new customer with a dog of a breed the site lists, and a stay
             common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
-            Dim iSpec As Integer = Issue17Tests.fn_scalar("select max(spec_no) from tblspecies")
+            Dim iSpec As Integer = fn_scalar("select max(spec_no) from tblspecies")
             common.fn_sql_write("insert into tblbreed (breed_desc, breed_spec_no) values ('Labrador', " & iSpec & ")")
-            Dim iBreed As Integer = Issue17Tests.fn_scalar("select max(breed_no) from tblbreed")
+            Dim iBreed As Integer = fn_scalar("select max(breed_no) from tblbreed")
             wc.UploadString(sUrl & "/online/export_newinfo.php", "2000001|1|1|cust_surname|Newman||cust_forename|Nora||cust_email|nora@example.org" & vbLf & "2000002|2|1|spec_no|" & iSpec & "||pet_name|Bess||breed|" & iBreed & "||gender|Male")
             wc.UploadString(sUrl & "/online/export.php", "5002|2000001|" & Today.AddDays(3).ToString("yyyy-MM-dd") & "|" & Today.AddDays(5).ToString("yyyy-MM-dd") & "|25.00|1 High St|2000002|share|Likes walks||")
             ' the online settings as Preferences saves them

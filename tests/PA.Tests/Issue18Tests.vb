@@ -8,7 +8,7 @@ Public Class Issue18Tests
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
         f.GetType().GetField("iBkNo", flags).SetValue(f, iBkNo)
         f.GetType().GetField("iCustNo", flags).SetValue(f, iCust)
-        f.GetType().GetField("iPetno", flags).SetValue(f, CInt(Issue17Tests.fn_scalar("select max(pet_no) from tblpet")))
+        f.GetType().GetField("iPetno", flags).SetValue(f, CInt(fn_scalar("select max(pet_no) from tblpet")))
         f.Show()
     End Sub
 
@@ -20,9 +20,9 @@ Public Class Issue18Tests
                                     Dim f As New frmXCheckIn
                                     pr_show(f, iBkNo, iCust)
                                     CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick()
-                                    Dim sTime As String = Issue17Tests.fn_scalar("select bi_checkin_time from tblbookingitem where bi_bk_no=" & iBkNo)
+                                    Dim sTime As String = fn_scalar("select bi_checkin_time from tblbookingitem where bi_bk_no=" & iBkNo)
                                     Assert.NotEqual("", sTime)
-                                    Assert.Equal(Today, CDate(Issue17Tests.fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
+                                    Assert.Equal(Today, CDate(fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
                                     f.Dispose()
                                 End Sub)
     End Sub
@@ -33,7 +33,7 @@ Public Class Issue18Tests
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
                                     Dim iOther As Integer = Issue17Tests.fn_booking(iCust)
-                                    Dim iMax As Integer = CInt(Issue17Tests.fn_scalar("select max(bk_inv_no) from tblbooking"))
+                                    Dim iMax As Integer = CInt(fn_scalar("select max(bk_inv_no) from tblbooking"))
                                     common.fn_sql_write("update tblbooking set bk_inv_no=" & (iMax + 40) & " where bk_no=" & iOther)
                                     Dim f As New frmXCheckOut
                                     pr_show(f, iBkNo, iCust)

@@ -8,9 +8,9 @@ Public Class Issue18bTests
         Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today) & ")")
-        Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
-        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkin_time, bi_checkout_date, bi_checkout_time) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & common.fn_SQLdate(Today) & ", '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '')")
-        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_peak) values (" & iBkNo & ", " & Issue17Tests.fn_scalar("select max(pet_no) from tblpet") & ", " & Issue17Tests.fn_scalar("select max(srv_no) from tblservice") & ", 3, 20, 60, '')")
+        Dim iBkNo As Integer = fn_scalar("select max(bk_no) from tblbooking")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkin_time, bi_checkout_date, bi_checkout_time) values (" & iBkNo & ", " & fn_scalar("select max(pet_no) from tblpet") & ", " & common.fn_SQLdate(Today) & ", '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '')")
+        common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_peak) values (" & iBkNo & ", " & fn_scalar("select max(pet_no) from tblpet") & ", " & fn_scalar("select max(srv_no) from tblservice") & ", 3, 20, 60, '')")
         common.pr_update_booking_totals(iBkNo)
         Return iBkNo
     End Function
@@ -77,7 +77,7 @@ Public Class Issue18bTests
     Public Sub Invoice_with_a_discount_and_an_extra_saves_its_totals_on_Finish()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
                                     Assert.Equal(60D, CDec(Issue17Tests.fn_member(f, "txtSubTotal").EditValue))
                                     common.gExtra.sDesc = "Shampoo"
@@ -88,9 +88,9 @@ Public Class Issue18bTests
                                     Issue17Tests.fn_member(f, "RadioGroup1").EditValue = "Percent"
                                     Issue17Tests.fn_member(f, "txtDiscPercent").EditValue = 10.0
                                     fn_answering(Sub() pr_call(f, "btnNext_Click", f, EventArgs.Empty))
-                                    Assert.Equal("Shampoo", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
-                                    Assert.Equal(10D, CDec(Issue17Tests.fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(62.1D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal("Shampoo", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
+                                    Assert.Equal(10D, CDec(fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(62.1D, CDec(fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
                                     f.Dispose()
                                 End Sub)
     End Sub
@@ -100,7 +100,7 @@ Public Class Issue18bTests
     Public Sub Paid_in_full_by_card_records_the_balance_with_its_surcharge()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
                                     Dim lTexts As List(Of String) = fn_answering(Sub() pr_call(f, "pr_paid_in_full", "Card 2.5%"))
                                     Assert.Contains("surcharge", lTexts(0))
@@ -112,9 +112,9 @@ Public Class Issue18bTests
                                     Assert.Equal("Card 2.5%", rs(3))
                                     Assert.Equal("Paid in full", rs(4))
                                     rs.Close()
-                                    Assert.Equal(0D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(60D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(1, CInt(Issue17Tests.fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P'")))
+                                    Assert.Equal(0D, CDec(fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(60D, CDec(fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(1, CInt(fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P'")))
                                     f.Dispose()
                                 End Sub)
     End Sub
@@ -124,7 +124,7 @@ Public Class Issue18bTests
     Public Sub Payment_added_from_the_invoice_lands_and_leaves_the_balance_owing()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cash')")
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
                                     fn_answering(Sub() pr_call(f, "mnuPaymentsAdd_ItemClick", f, Nothing), "frmXSystemEdit",
@@ -133,9 +133,9 @@ Public Class Issue18bTests
                                                      Issue17Tests.fn_member(fPay, "cmbPayType").Text = "Cash"
                                                      CType(Issue17Tests.fn_member(fPay, "btnOK"), Button).PerformClick()
                                                  End Sub)
-                                    Assert.Equal(25D, CDec(Issue17Tests.fn_scalar("select pay_amount from tblpayment where pay_bk_no=" & iBkNo)))
-                                    Assert.Equal("Cash", Issue17Tests.fn_scalar("select pay_type from tblpayment where pay_bk_no=" & iBkNo))
-                                    Assert.Equal(25D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(25D, CDec(fn_scalar("select pay_amount from tblpayment where pay_bk_no=" & iBkNo)))
+                                    Assert.Equal("Cash", fn_scalar("select pay_type from tblpayment where pay_bk_no=" & iBkNo))
+                                    Assert.Equal(25D, CDec(fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
                                     Assert.Equal(25D, CDec(Issue17Tests.fn_member(f, "txtPaid").EditValue))
                                     f.Dispose()
                                 End Sub)
@@ -146,11 +146,11 @@ Public Class Issue18bTests
     Public Sub Payment_modified_then_deleted_follows_on_the_booking_and_the_audit()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cheque')")
                                     common.fn_sql_write("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_surcharge, pay_total, pay_type, pay_ref) values (" & iBkNo & ", " & iCust & ", " & common.fn_SQLdate(Today) & ", 25, 0, 25, 'Cash', '')")
                                     common.pr_update_booking_paid_amt(iBkNo)
-                                    Dim iPayNo As Integer = Issue17Tests.fn_scalar("select max(pay_no) from tblpayment")
+                                    Dim iPayNo As Integer = fn_scalar("select max(pay_no) from tblpayment")
                                     Dim fPay As New frmXSystemEdit
                                     Dim oResult As DialogResult
                                     fn_answering(Sub() oResult = fPay.ShowDialog("Modify", "tblpayment", iPayNo, iCust), "frmXSystemEdit",
@@ -160,15 +160,15 @@ Public Class Issue18bTests
                                                      CType(Issue17Tests.fn_member(f, "btnOK"), Button).PerformClick()
                                                  End Sub)
                                     Assert.Equal(DialogResult.OK, oResult)
-                                    Assert.Equal("Cheque", Issue17Tests.fn_scalar("select pay_type from tblpayment where pay_no=" & iPayNo))
-                                    Assert.Equal(40D, CDec(Issue17Tests.fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(20D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(1, CInt(Issue17Tests.fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P' and aud_action='M'")))
+                                    Assert.Equal("Cheque", fn_scalar("select pay_type from tblpayment where pay_no=" & iPayNo))
+                                    Assert.Equal(40D, CDec(fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(20D, CDec(fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(1, CInt(fn_scalar("select count(*) from tblaudit where aud_key=" & iBkNo & " and aud_type='P' and aud_action='M'")))
                                     Dim oDeleted As DialogResult
                                     fn_answering(Sub() oDeleted = common.fn_delete("tblpayment", "pay_no", iPayNo))
                                     Assert.Equal(DialogResult.OK, oDeleted)
-                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblpayment where pay_bk_no=" & iBkNo)))
-                                    Assert.Equal(60D, CDec(Issue17Tests.fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(fn_scalar("select count(*) from tblpayment where pay_bk_no=" & iBkNo)))
+                                    Assert.Equal(60D, CDec(fn_scalar("select bk_amt_outstanding from tblbooking where bk_no=" & iBkNo)))
                                 End Sub)
     End Sub
 
@@ -187,15 +187,15 @@ Public Class Issue18bTests
                                                  End Sub)
                                     Assert.Equal(DialogResult.OK, oResult)
                                     Dim iBkNo As Integer = common.gParamKey
-                                    Assert.Equal("A", Issue17Tests.fn_scalar("select bk_status from tblbooking where bk_no=" & iBkNo))
-                                    Assert.Equal(iCust, CInt(Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(12D, CDec(Issue17Tests.fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal("Food bag", Issue17Tests.fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
+                                    Assert.Equal("A", fn_scalar("select bk_status from tblbooking where bk_no=" & iBkNo))
+                                    Assert.Equal(iCust, CInt(fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(12D, CDec(fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal("Food bag", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
                                     Dim oDeleted As DialogResult
                                     fn_answering(Sub() oDeleted = common.fn_delete("tblbooking", "bk_no", iBkNo))
                                     Assert.Equal(DialogResult.OK, oDeleted)
-                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblinvextra where ie_bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(fn_scalar("select count(*) from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(fn_scalar("select count(*) from tblinvextra where ie_bk_no=" & iBkNo)))
                                 End Sub)
     End Sub
 
@@ -204,7 +204,7 @@ Public Class Issue18bTests
     Public Sub Next_invoice_number_fills_an_empty_number_and_asks_before_replacing_one()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iCust As Integer = Issue17Tests.fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_inv_no, bk_status) values (" & iCust & ", 207, 'A')")
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
                                     Dim oInvNo As Control = Issue17Tests.fn_member(f, "txtInvNo")
@@ -233,7 +233,7 @@ Public Class Issue18bTests
     'through the booking wizard as Bookings "Add" runs it
     Private Shared Function fn_wizard_booking(ByVal iCust As Integer) As Integer
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
-        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (" & Issue17Tests.fn_scalar("select max(spec_no) from tblspecies") & ", " & Issue17Tests.fn_scalar("select max(srv_no) from tblservice") & ", 15, '', 'A')")
+        common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (" & fn_scalar("select max(spec_no) from tblspecies") & ", " & fn_scalar("select max(srv_no) from tblservice") & ", 15, '', 'A')")
         common.pr_set_rate_globals()
         ' the preferences and system values as the program reads them at start-up
         fn_answering(Sub() common.main_post())
@@ -250,7 +250,7 @@ Public Class Issue18bTests
                      "frmXService", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
                      "frmXRun", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
                      "frmXInvoice", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick())
-        Return Issue17Tests.fn_scalar("select max(bk_no) from tblbooking where bk_cust_no=" & iCust)
+        Return fn_scalar("select max(bk_no) from tblbooking where bk_cust_no=" & iCust)
     End Function
 
     'Check In a day late: frmXAdjust "Auto" moves the booking's start and frees the run for the missed night
@@ -259,7 +259,7 @@ Public Class Issue18bTests
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = fn_wizard_booking(iCust)
-                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     Dim f As New frmXCheckIn
                                     Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
                                     f.GetType().GetField("iBkNo", flags).SetValue(f, iBkNo)
@@ -271,10 +271,10 @@ Public Class Issue18bTests
                                     Dim lTexts As List(Of String) = fn_answering(Sub() CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick(),
                                                                                  "frmXAdjust", Sub(fAdj) CType(Issue17Tests.fn_member(fAdj, "btnAuto"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(fAdj, "btnAuto"), Nothing))
                                     Assert.Empty(lTexts)
-                                    Assert.Equal(Today.AddDays(1), CDate(Issue17Tests.fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
-                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
-                                    Assert.Equal(Today.AddDays(1), CDate(Issue17Tests.fn_scalar("select bk_start_date from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(3, CInt(Issue17Tests.fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo)))
+                                    Assert.Equal(Today.AddDays(1), CDate(fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
+                                    Assert.Equal(0, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
+                                    Assert.Equal(Today.AddDays(1), CDate(fn_scalar("select bk_start_date from tblbooking where bk_no=" & iBkNo)))
+                                    Assert.Equal(3, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo)))
                                     f.Dispose()
                                 End Sub)
     End Sub
@@ -284,21 +284,21 @@ Public Class Issue18bTests
     Public Sub Day_care_in_and_out_times_are_kept_per_day_and_00_00_clears_them()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
-                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today) & ", '18:00', '', 'D', " & common.fn_SQLdate(Today) & ")")
-                                    Dim iBkNo As Integer = Issue17Tests.fn_scalar("select max(bk_no) from tblbooking")
+                                    Dim iBkNo As Integer = fn_scalar("select max(bk_no) from tblbooking")
                                     common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkin_time, bi_checkout_date, bi_checkout_time) values (" & iBkNo & ", " & iPet & ", " & common.fn_SQLdate(Today) & ", '', " & common.fn_SQLdate(Today) & ", '')")
                                     For Each sParent As String In New String() {"frmXMainCheckIn", "frmXMainCheckOut", "frmXMainCheckOut"}
-                                        Dim sTime As String = If(sParent = "frmXMainCheckIn", "08:30", If(Issue17Tests.fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo) = 0, "17:15", "00:00"))
+                                        Dim sTime As String = If(sParent = "frmXMainCheckIn", "08:30", If(fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo) = 0, "17:15", "00:00"))
                                         fn_answering(Sub() Call New frmXCheckIn2().ShowDialog(iBkNo, iCust, iPet, Today, sParent), "frmXCheckIn2",
                                                      Sub(f)
                                                          Issue17Tests.fn_member(f, "dteCheckIn").EditValue = CDate(Today.ToString("yyyy-MM-dd") & " " & sTime)
                                                          CType(Issue17Tests.fn_member(f, "btnCheckIn"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(f, "btnCheckIn"), Nothing)
                                                      End Sub)
-                                        If sTime = "17:15" Then Assert.Equal("17:15", Issue17Tests.fn_scalar("select co_time from tblcheckout where co_bk_no=" & iBkNo & " and co_date=" & common.fn_SQLdate(Today)))
+                                        If sTime = "17:15" Then Assert.Equal("17:15", fn_scalar("select co_time from tblcheckout where co_bk_no=" & iBkNo & " and co_date=" & common.fn_SQLdate(Today)))
                                     Next
-                                    Assert.Equal("08:30", Issue17Tests.fn_scalar("select ci_time from tblcheckin where ci_bk_no=" & iBkNo & " and ci_pet_no=" & iPet & " and ci_date=" & common.fn_SQLdate(Today)))
-                                    Assert.Equal(0, CInt(Issue17Tests.fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo)))
+                                    Assert.Equal("08:30", fn_scalar("select ci_time from tblcheckin where ci_bk_no=" & iBkNo & " and ci_pet_no=" & iPet & " and ci_date=" & common.fn_SQLdate(Today)))
+                                    Assert.Equal(0, CInt(fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo)))
                                 End Sub)
     End Sub
 
@@ -308,7 +308,7 @@ Public Class Issue18bTests
     Public Sub Online_check_in_form_pulled_from_the_check_in_screen_updates_the_pet()
         Issue17Tests.pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
-                                    Dim iPet As Integer = Issue17Tests.fn_scalar("select max(pet_no) from tblpet")
+                                    Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
                                     l.Start()
                                     Dim iHttp As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
@@ -336,8 +336,8 @@ Public Class Issue18bTests
                                         Application.DoEvents()
                                         pr_call(f, "btnCheckInRefresh_Click", f, EventArgs.Empty)
                                         Assert.Equal("", online.gOnlineError)
-                                        Assert.Equal("900164000123456", Issue17Tests.fn_scalar("select pet_microchip from tblpet where pet_no=" & iPet))
-                                        Assert.Equal("Y", Issue17Tests.fn_scalar("select bi_medication from tblbookingitem where bi_bk_no=" & iBkNo & " and bi_pet_no=" & iPet))
+                                        Assert.Equal("900164000123456", fn_scalar("select pet_microchip from tblpet where pet_no=" & iPet))
+                                        Assert.Equal("Y", fn_scalar("select bi_medication from tblbookingitem where bi_bk_no=" & iBkNo & " and bi_pet_no=" & iPet))
                                         f.Dispose()
                                     Finally
                                         inifile.pr_ini_write("Global", "OnlineURL", "")

@@ -12,14 +12,6 @@ Module J2Ui
         common.gTimeThreshold = common.fn_GetSystemValue("TIME_THRESHOLD")
     End Sub
 
-    Function fn_scalar(ByVal sSQL As String) As Object
-        Dim rs = common.fn_select(sSQL)
-        Dim o As Object = Nothing
-        If rs.Read() Then o = rs(0)
-        rs.Close()
-        Return o
-    End Function
-
     Function fn_ctl(ByVal f As Form, ByVal sName As String) As Object
         Dim a() As Control = f.Controls.Find(sName, True)
         If a.Length > 0 Then Return a(0)
@@ -131,16 +123,16 @@ Public Class Issue19Tests
                         fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
         Assert.Equal("Smith|John|Acme|1 High Street|LS1 1AA|07700|j@example.com|Jane|Bites|Likes dogs",
-                     J2Ui.fn_scalar("select cust_surname || '|' || cust_forename || '|' || cust_company_name || '|' || cust_addr1 || '|' || cust_postcode || '|' || cust_telno_mobile || '|' || cust_email || '|' || cust_contact_name || '|' || cust_warning || '|' || cust_notes from tblcustomer"))
-        Dim iCust As Integer = J2Ui.fn_scalar("select cust_no from tblcustomer")
+                     fn_scalar("select cust_surname || '|' || cust_forename || '|' || cust_company_name || '|' || cust_addr1 || '|' || cust_postcode || '|' || cust_telno_mobile || '|' || cust_email || '|' || cust_contact_name || '|' || cust_warning || '|' || cust_notes from tblcustomer"))
+        Dim iCust As Integer = fn_scalar("select cust_no from tblcustomer")
         J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Modify", iCust), "frmXCustomer",
                     Sub(f)
                         Assert.Equal("Smith", fn_ctl(f, "txtSurname").Text)
                         fn_ctl(f, "txtSurname").Text = "Smithe"
                         fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
-        Assert.Equal("Smithe", J2Ui.fn_scalar("select cust_surname from tblcustomer where cust_no=" & iCust))
-        Assert.Equal(1, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+        Assert.Equal("Smithe", fn_scalar("select cust_surname from tblcustomer where cust_no=" & iCust))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblcustomer")))
     End Sub
 
     ' job 43: Save refuses a customer without a surname
@@ -154,7 +146,7 @@ Public Class Issue19Tests
                                     f.DialogResult = DialogResult.Cancel
                                 End Sub)
         Assert.Contains("Please enter a surname.", aMsgs)
-        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+        Assert.Equal(0, CInt(fn_scalar("select count(*) from tblcustomer")))
     End Sub
 
     ' job 44: the Australian path lists the table's localities for the postcode and fills the address
@@ -184,7 +176,7 @@ Public Class Issue19Tests
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
-        Dim iSmith As Integer = J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
+        Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
         common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_spec_no, inn_duration_months, inn_mandatory) values ('Rabies', -1, 12, 'Y')")
         J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
                     Sub(f)
@@ -200,11 +192,11 @@ Public Class Issue19Tests
                         fn_ctl(f, "mnuDocsAdd").PerformClick() : d.SetFocusedRowCellValue("pd_desc", "Insurance") : d.SetFocusedRowCellValue("pd_path", "/tmp/x.txt") : d.UpdateCurrentRow()
                         fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
-        Assert.Equal(iSmith & "|Rex|1|1|1|985000111", J2Ui.fn_scalar("select pet_cust_no || '|' || pet_name || '|' || pet_spec_no || '|' || pet_breed_no || '|' || pet_vet_no || '|' || pet_microchip from tblpet"))
-        Assert.Equal(1, CInt(J2Ui.fn_scalar("select count(*) from tblpetinnoculation where pi_innoculation_date=" & common.fn_SQLdate(Date.Today))))
-        Assert.Equal("31.5|Metacam|Insurance", J2Ui.fn_scalar("select ifnull((select group_concat(pw_weight) from tblpetweight), '') || '|' || ifnull((select group_concat(pm_medic_notes) from tblpetmedic), '') || '|' || ifnull((select group_concat(pd_desc) from tblpetdocument), '')"))
+        Assert.Equal(iSmith & "|Rex|1|1|1|985000111", fn_scalar("select pet_cust_no || '|' || pet_name || '|' || pet_spec_no || '|' || pet_breed_no || '|' || pet_vet_no || '|' || pet_microchip from tblpet"))
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblpetinnoculation where pi_innoculation_date=" & common.fn_SQLdate(Date.Today))))
+        Assert.Equal("31.5|Metacam|Insurance", fn_scalar("select ifnull((select group_concat(pw_weight) from tblpetweight), '') || '|' || ifnull((select group_concat(pm_medic_notes) from tblpetmedic), '') || '|' || ifnull((select group_concat(pd_desc) from tblpetdocument), '')"))
         ' Change Owner: the pet is copied to the customer picked and the old record hidden
-        Dim iRex As Integer = J2Ui.fn_scalar("select pet_no from tblpet")
+        Dim iRex As Integer = fn_scalar("select pet_no from tblpet")
         J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Modify", iSmith, iRex), "frmXPetDetails",
                     Sub(f) fn_ctl(f, "btnChangeOwner").PerformClick(),
                     "frmXCustList", Sub(f)
@@ -215,8 +207,8 @@ Public Class Issue19Tests
                                         fn_ctl(f, "btnOK").PerformClick()
                                     End Sub,
                     "frmXPetDetails", Sub(f) fn_ctl(f, "btnSave").PerformClick())
-        Assert.Equal(iSmith & ":Y," & iBrown & ":N", J2Ui.fn_scalar("select group_concat(pet_cust_no || ':' || pet_deceased) from (select * from tblpet order by pet_no)"))
-        Assert.Equal(2, CInt(J2Ui.fn_scalar("select count(*) from tblpetweight")))
+        Assert.Equal(iSmith & ":Y," & iBrown & ":N", fn_scalar("select group_concat(pet_cust_no || ':' || pet_deceased) from (select * from tblpet order by pet_no)"))
+        Assert.Equal(2, CInt(fn_scalar("select count(*) from tblpetweight")))
     End Sub
 
     ' job 49: the stand-in camera's frame is saved as a PNG in the photos folder
@@ -248,7 +240,7 @@ Public Class Issue19Tests
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
-        Dim iSmith As Integer = J2Ui.fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
+        Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
         J2Ui.pr_add_pet(iSmith, "Rex")
         common.fn_sql_write("insert into tblcustdocument (cd_cust_no, cd_desc, cd_path) values (" & iSmith & ", 'card', '/tmp/x.txt')")
         Dim fnFocus = Sub(v As Object, sCol As String, o As Object)
@@ -264,17 +256,17 @@ Public Class Issue19Tests
                         fnFocus(fn_ctl(f, "viewCustomers"), "cust_no", iBrown)
                         Assert.Equal("Brown", fn_ctl(f, "viewCustomers").GetFocusedRowCellValue("cust_surname"))
                         fn_ctl(f, "mnuCustomersMerge").PerformClick()
-                        Assert.Equal("1|" & iBrown & "|" & iBrown, J2Ui.fn_scalar("select (select count(*) from tblcustomer) || '|' || (select pet_cust_no from tblpet) || '|' || (select cd_cust_no from tblcustdocument)"))
+                        Assert.Equal("1|" & iBrown & "|" & iBrown, fn_scalar("select (select count(*) from tblcustomer) || '|' || (select pet_cust_no from tblpet) || '|' || (select cd_cust_no from tblcustdocument)"))
                         f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabpets")
                         Application.DoEvents()
                         fn_ctl(f, "viewPets").FocusedRowHandle = 0
                         fn_ctl(f, "mnuPetsRemove").PerformClick()
-                        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblpet")))
+                        Assert.Equal(0, CInt(fn_scalar("select count(*) from tblpet")))
                         f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabcustomers")
                         Application.DoEvents()
                         fn_ctl(f, "viewCustomers").FocusedRowHandle = 0
                         fn_ctl(f, "mnuCustomersRemove").PerformClick()
-                        Assert.Equal(0, CInt(J2Ui.fn_scalar("select count(*) from tblcustomer")))
+                        Assert.Equal(0, CInt(fn_scalar("select count(*) from tblcustomer")))
                         f.Close()
                     End Sub,
                     "frmXCustList", Sub(f)
@@ -289,9 +281,9 @@ Public Class Issue19Tests
         J2Ui.pr_fresh()
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
-        Dim iCust As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
         J2Ui.pr_add_pet(iCust, "Rex")
-        J2Ui.pr_booking(iCust, J2Ui.fn_scalar("select max(pet_no) from tblpet"))
+        J2Ui.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
         J2Ui.fn_run(Sub() Call New frmXDailyNotes().ShowDialog(), "frmXDailyNotes",
                     Sub(f)
                         fn_ctl(f, "dtpDate").DateTime = Date.Today
@@ -301,7 +293,7 @@ Public Class Issue19Tests
                         v.SetRowCellValue(0, "bkcomm_text", "Ate well")
                         fn_ctl(f, "btnOK").PerformClick()
                     End Sub)
-        Assert.Equal("Ate well", J2Ui.fn_scalar("select bkcomm_text from tblbookingcomments where bkcomm_date=" & common.fn_SQLdate(Date.Today)))
+        Assert.Equal("Ate well", fn_scalar("select bkcomm_text from tblbookingcomments where bkcomm_date=" & common.fn_SQLdate(Date.Today)))
     End Sub
 
     ' jobs 51-53: a vet, an address book entry and an insurer added through their screens
@@ -323,6 +315,6 @@ Public Class Issue19Tests
                         fn_ctl(f, "txtName").Text = "PetCover"
                         fn_ctl(f, "btnOK").PerformClick()
                     End Sub)
-        Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", J2Ui.fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
+        Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
     End Sub
 End Class

@@ -10,11 +10,11 @@ Module J4Rep
         J2Ui.pr_fresh()
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename, cust_addr1, cust_postcode, cust_email, cust_telno_mobile) values ('Smith', 'Jane', '1 High Street', 'AB1 2CD', 'jane@cust.test', '07700900123')")
-        iCust = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        iCust = fn_scalar("select max(cust_no) from tblcustomer")
         common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no, pet_feed_am, pet_dob) values (" & iCust & ", 'Rex', 1, 1, 1, 'Biscuits', " & common.fn_SQLdate(#1/1/2020#) & ")")
-        iPet = J2Ui.fn_scalar("select max(pet_no) from tblpet")
+        iPet = fn_scalar("select max(pet_no) from tblpet")
         J2Ui.pr_booking(iCust, iPet)
-        iBk = J2Ui.fn_scalar("select max(bk_no) from tblbooking")
+        iBk = fn_scalar("select max(bk_no) from tblbooking")
         ' the contract's terms (System Setup "Text - Letters" only updates this row, which the starter database lacks)
         common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('TRADING_TERMS', 'Terms and conditions')")
         common.fn_sql_write("update tblbooking set bk_gross_amt=60, bk_amt_outstanding=60, bk_inv_date=" & common.fn_SQLdate(Date.Today) & " where bk_no=" & iBk)
@@ -99,7 +99,7 @@ Public Class Issue20Tests
                                                  Assert.Equal("jane@cust.test", J2Ui.fn_ctl(f, "txtTo").Text)
                                                  f.Close()
                                              End Sub, Action(Of Form))}, True)
-        Assert.Equal("Statement", J2Ui.fn_scalar("select hist_report from tblhistory where hist_type='Print'"))
+        Assert.Equal("Statement", fn_scalar("select hist_report from tblhistory where hist_type='Print'"))
         Assert.EndsWith(".csv", sAttached)
         Assert.Contains("Jane Smith", IO.File.ReadAllText(sAttached.Replace("\", "/")))
     End Sub
@@ -116,8 +116,8 @@ Public Class Issue20Tests
                                     f.Close()
                                 End Sub)
         inifile.pr_ini_write("Global", "SMSGatewayURL", "")
-        Assert.Equal("Hello Jane, Rex is ready.", J2Ui.fn_scalar("select hist_msg from tblhistory where hist_type='SMS'"))
-        Assert.Equal("[Failed to send]", J2Ui.fn_scalar("select hist_subject from tblhistory where hist_type='SMS'"))
+        Assert.Equal("Hello Jane, Rex is ready.", fn_scalar("select hist_msg from tblhistory where hist_type='SMS'"))
+        Assert.Equal("[Failed to send]", fn_scalar("select hist_subject from tblhistory where hist_type='SMS'"))
     End Sub
 
     <Fact>
@@ -148,7 +148,7 @@ Public Class Issue20Tests
     Public Sub EmailTemplatesGoByTheMailRoutePreference()
         J4Rep.pr_seed()
         common.fn_sql_write("insert into tblemail (email_subject, email_body, email_html) values ('Booking for <pet_name>', 'Dear <cust_forename>', 'N')")
-        common.fn_sql_write("insert into tblemailtemplate (et_name, et_email_no, et_locations) values ('Reminder', " & J2Ui.fn_scalar("select max(email_no) from tblemail") & ", 'D')")
+        common.fn_sql_write("insert into tblemailtemplate (et_name, et_email_no, et_locations) values ('Reminder', " & fn_scalar("select max(email_no) from tblemail") & ", 'D')")
         Dim oRun As Action = Sub() reports.pr_run_email_template("Reminder", Date.Today, Date.Today, Date.Today, J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "B", 0, "")
         ' D: the program's own e-mail window, filled from the template
         preferences.gPrefs(661) = "D"

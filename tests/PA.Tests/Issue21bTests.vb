@@ -76,7 +76,7 @@ Public Class Issue21bTests
                         f.GetType().GetMethod("pr_load_custom_report", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {"Add", 0})
                         f.Dispose()
                     End Sub, "DialogForm", CType(Sub(fd As Form) fd.DialogResult = DialogResult.OK, Action(Of Form)))
-        Assert.Equal("SystemList", J2Ui.fn_scalar("select custom_name from tblcustom"))
+        Assert.Equal("SystemList", fn_scalar("select custom_name from tblcustom"))
         'its locations (Report setup's Modify) with O: the Reports screen lists it; picked, it previews
         common.fn_sql_write("update tblcustom set custom_locations2='O'")
         Issue17Tests.pr_run_sta(Sub()
@@ -161,9 +161,9 @@ Public Class Issue21bTests
         common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (1, 1)")
         'another customer's dog booked into the same one-place run for the same nights
         common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename) values ('Brown', 'Tom')")
-        Dim iCust2 As Integer = J2Ui.fn_scalar("select max(cust_no) from tblcustomer")
+        Dim iCust2 As Integer = fn_scalar("select max(cust_no) from tblcustomer")
         common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no) values (" & iCust2 & ", 'Fido', 1, 1, 1)")
-        J2Ui.pr_booking(iCust2, J2Ui.fn_scalar("select max(pet_no) from tblpet"))
+        J2Ui.pr_booking(iCust2, fn_scalar("select max(pet_no) from tblpet"))
         common.fn_sql_write("update tblrunoccupancy set ro_run_no=1")
         Dim sFrom As String = "Start Date=" & Format(Today, "yyyy-MM-dd"), sTo As String = "End Date=" & Format(Today.AddDays(6), "yyyy-MM-dd")
         J2Ui.fn_run(Sub()

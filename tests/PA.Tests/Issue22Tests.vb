@@ -33,14 +33,6 @@ Public Class Issue22Tests
         oDriver.Run(Sub() common.main_post())
     End Sub
 
-    Private Shared Function fn_scalar(ByVal sSQL As String) As Object
-        Dim rdr = common.fn_select(sSQL)
-        Dim o As Object = Nothing
-        If rdr.Read() Then o = rdr(0)
-        rdr.Close()
-        Return o
-    End Function
-
     Private Shared Function fn_count(ByVal sSQL As String) As Integer
         Return CInt(fn_scalar("select count(*) from " & sSQL))
     End Function

@@ -12,14 +12,6 @@ Public Class Issue23Tests
         preferences.gPrefs(iPref) = sValue
     End Sub
 
-    Private Shared Function fn_scalar(ByVal sSQL As String) As Object
-        Dim rs = common.fn_select(sSQL)
-        Dim o As Object = Nothing
-        If rs.Read() Then o = rs(0)
-        rs.Close()
-        Return o
-    End Function
-
     Private Shared Sub pr_tick(ByVal f As Form)
         f.GetType().GetMethod("Timer1_Tick", C_FLAGS).Invoke(f, {f, EventArgs.Empty})
     End Sub

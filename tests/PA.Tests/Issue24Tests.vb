@@ -72,14 +72,6 @@ Public Class Issue24Tests
         Return "pa_" & Guid.NewGuid.ToString("N").Substring(0, 8)
     End Function
 
-    Private Shared Function fn_scalar(ByVal sSql As String) As Object
-        Dim rs = common.fn_select(sSql)
-        rs.Read()
-        Dim v As Object = rs(0)
-        rs.Close()
-        Return v
-    End Function
-
     <Fact>
     Public Sub NewDatabaseIsRestoredFromBlankBak()
         Dim sDb As String = fn_db_name()

@@ -25,4 +25,13 @@ Module TestDb
         common.pr_connect(Nothing, False)
         If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
     End Sub
+
+    ' The first column of the first row, or Nothing when there is no row.
+    Function fn_scalar(ByVal sSQL As String) As Object
+        Dim rs = common.fn_select(sSQL)
+        Dim o As Object = Nothing
+        If rs.Read() Then o = rs(0)
+        rs.Close()
+        Return o
+    End Function
 End Module
