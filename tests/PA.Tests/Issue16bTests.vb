@@ -4,7 +4,7 @@ Public Class Issue16bTests
     ' job 23: a booking as the wizard saves it is listed on the Bookings and the Invoices tabs at the first opening
     <Fact>
     Public Sub FilingCabinetListsTheBookingAndItsInvoice()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     preferences.pr_read_prefs()
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
@@ -31,7 +31,7 @@ Public Class Issue16bTests
     ' job 33: the Run View shows the pet in its run, and dragging the cell to another run's row moves it there
     <Fact>
     Public Sub RunViewShowsThePetAndDragMovesItToAnotherRun()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     preferences.pr_read_prefs()
                                     ' the booking as the wizard's run step and Finish leave it: allocated, every night in K1

@@ -4,21 +4,6 @@
 Public Class Issue17Tests
 
     'runs a test body on a single-threaded apartment, as WinForms needs, and passes its failure on
-    Friend Shared Sub pr_run_sta(ByVal oBody As Action)
-        Dim oError As Exception = Nothing
-        Dim t As New System.Threading.Thread(Sub()
-                                                 Try
-                                                     oBody()
-                                                 Catch ex As Exception
-                                                     oError = ex
-                                                 End Try
-                                             End Sub)
-        t.SetApartmentState(System.Threading.ApartmentState.STA)
-        t.Start()
-        t.Join()
-        If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
-    End Sub
-
     'a member of a form by its name (controls, grid views and bar items alike)
     Friend Shared Function fn_member(ByVal f As Form, ByVal sName As String) As Object
         Dim p As Reflection.PropertyInfo = f.GetType().GetProperty(sName, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)

@@ -14,7 +14,7 @@ Public Class Issue18Tests
 
     <Fact>
     Public Sub Check_in_records_the_arrival_time_on_the_booked_pet()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
                                     Dim f As New frmXCheckIn
@@ -29,7 +29,7 @@ Public Class Issue18Tests
 
     <Fact>
     Public Sub Check_out_offers_the_invoice_number_after_the_highest_given()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
                                     Dim iOther As Integer = Issue17Tests.fn_booking(iCust)

@@ -75,7 +75,7 @@ Public Class Issue18bTests
 
     <Fact>
     Public Sub Invoice_with_a_discount_and_an_extra_saves_its_totals_on_Finish()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
@@ -98,7 +98,7 @@ Public Class Issue18bTests
     'the booking's invoice paid in full by a card with a 2.5% surcharge, as "Paid in Full" lists it
     <Fact>
     Public Sub Paid_in_full_by_card_records_the_balance_with_its_surcharge()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
@@ -122,7 +122,7 @@ Public Class Issue18bTests
     'Payments "Add" on the invoice: 25.00 in cash entered on the payment screen
     <Fact>
     Public Sub Payment_added_from_the_invoice_lands_and_leaves_the_balance_owing()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cash')")
@@ -144,7 +144,7 @@ Public Class Issue18bTests
     'Filing Payments "Modify": the payment changed to 40.00 by cheque; then "Delete" takes it away
     <Fact>
     Public Sub Payment_modified_then_deleted_follows_on_the_booking_and_the_audit()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Cheque')")
@@ -175,7 +175,7 @@ Public Class Issue18bTests
     'Bookings "Adhoc Invoice": a bag of food at 12.00 for the chosen customer, Finish; then deleted
     <Fact>
     Public Sub Adhoc_invoice_is_saved_as_its_own_booking_and_deleted_with_its_extras()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim fInv As New frmXInvoice
                                     Dim oResult As DialogResult
@@ -202,7 +202,7 @@ Public Class Issue18bTests
     'the invoice's "Next Inv. No." fills an empty number, and asks before it replaces one
     <Fact>
     Public Sub Next_invoice_number_fills_an_empty_number_and_asks_before_replacing_one()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_inv_no, bk_status) values (" & iCust & ", 207, 'A')")
@@ -222,7 +222,7 @@ Public Class Issue18bTests
     'the cash drawer is left alone while data\pa_cashdrawer.txt is missing
     <Fact>
     Public Sub Cash_drawer_is_not_driven_without_its_marker_file()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     IO.File.Delete(common.fn_folder("data") & "\pa_cashdrawer.txt")
                                     Dim lTexts As List(Of String) = fn_answering(Sub() common.pr_opencashdrawer())
                                     Assert.Empty(lTexts)
@@ -256,7 +256,7 @@ Public Class Issue18bTests
     'Check In a day late: frmXAdjust "Auto" moves the booking's start and frees the run for the missed night
     <Fact>
     Public Sub Check_in_a_day_late_adjusted_automatically_frees_the_missed_night()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = fn_wizard_booking(iCust)
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
@@ -282,7 +282,7 @@ Public Class Issue18bTests
     'a day care booking's pet checked in at 08:30 and out at 17:15 on the day, then the out time cleared
     <Fact>
     Public Sub Day_care_in_and_out_times_are_kept_per_day_and_00_00_clears_them()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today) & ", '18:00', '', 'D', " & common.fn_SQLdate(Today) & ")")
@@ -306,7 +306,7 @@ Public Class Issue18bTests
     'site (services stand-in) brings the dog's new microchip and medication in
     <Fact>
     Public Sub Online_check_in_form_pulled_from_the_check_in_screen_updates_the_pet()
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)

@@ -44,7 +44,7 @@ Public Class Issue21bTests
     <Fact>
     Public Sub New_customers_counts_those_created_in_the_period_with_their_first_bookings_spend()
         Dim sText As String = ""
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     J4Rep.pr_seed()
                                     preferences.pr_read_prefs()
                                     common.fn_sql_write("update tblcustomer set cust_create_date=" & common.fn_SQLdate(Today) & " where cust_no=" & J4Rep.iCust)
@@ -79,7 +79,7 @@ Public Class Issue21bTests
         Assert.Equal("SystemList", fn_scalar("select custom_name from tblcustom"))
         'its locations (Report setup's Modify) with O: the Reports screen lists it; picked, it previews
         common.fn_sql_write("update tblcustom set custom_locations2='O'")
-        Issue17Tests.pr_run_sta(Sub()
+        pr_run_sta(Sub()
                                     Dim fMain As Form = fn_default_form("frmXMainMDI")
                                     GetType(frmXMainMDI).GetField("bLoading", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fMain, False)
                                     GetType(frmXMainMDI).GetMethod("pr_load_custom", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(fMain, Nothing)

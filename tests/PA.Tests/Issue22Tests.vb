@@ -4,24 +4,6 @@ Public Class Issue22Tests
 
 #Region "the program's start and a driver for its dialogs"
 
-    Private Shared Sub pr_run_sta(ByVal oBody As Action)
-        Dim oError As Exception = Nothing
-        Dim t As New System.Threading.Thread(Sub()
-                                                 Try
-                                                     oBody()
-                                                 Catch ex As Exception
-                                                     oError = ex
-                                                 End Try
-                                             End Sub)
-        t.SetApartmentState(System.Threading.ApartmentState.STA)
-        t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(4)) Then
-            t.Abort()
-            Throw New TimeoutException("the forms did not close")
-        End If
-        If oError IsNot Nothing Then Throw New Exception(oError.ToString(), oError)
-    End Sub
-
     'a fresh upgraded database with the preferences read, as after the program's first start
     Private Shared Sub pr_start()
         If common.gScheme Is Nothing Then

@@ -26,6 +26,25 @@ Module TestDb
         If bUpgrade Then Assert.True(dbupgrade.fn_dbupgrade(True))
     End Sub
 
+    ' Runs a step that opens forms on its own STA thread, as the program's UI thread would, and hands on its error.
+    Sub pr_run_sta(ByVal oBody As Action)
+        Dim oError As Exception = Nothing
+        Dim t As New System.Threading.Thread(Sub()
+                                                 Try
+                                                     oBody()
+                                                 Catch ex As Exception
+                                                     oError = ex
+                                                 End Try
+                                             End Sub)
+        t.SetApartmentState(System.Threading.ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(4)) Then
+            t.Abort()
+            Throw New TimeoutException("the forms did not close")
+        End If
+        If oError IsNot Nothing Then Throw New Exception(oError.ToString(), oError)
+    End Sub
+
     ' The first column of the first row, or Nothing when there is no row.
     Function fn_scalar(ByVal sSQL As String) As Object
         Dim rs = common.fn_select(sSQL)
