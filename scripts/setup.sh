@@ -17,7 +17,10 @@ if [ ${#need[@]} -gt 0 ]; then
   apt-get install -y -q --no-install-recommends "${need[@]}" >/dev/null
 fi
 # Mono's printing reaches printers through CUPS: a page printed here becomes a PDF file.
-if ! lpstat -r >/dev/null 2>&1; then (cupsd || /usr/sbin/cupsd) >/dev/null 2>&1 || true; sleep 1; fi
+if ! lpstat -r 2>/dev/null | grep -q 'is running'; then
+  (cupsd || /usr/sbin/cupsd) >/dev/null 2>&1 || true
+  for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q 'is running' && break; sleep 0.5; done
+fi
 if ! lpstat -p PDF >/dev/null 2>&1; then
   lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd >/dev/null 2>&1 || true
   lpadmin -d PDF >/dev/null 2>&1 || true
