@@ -603,7 +603,7 @@ namespace DevExpress.XtraEditors {
         void Toggle() {
             var s = CheckState;
             var next = s == CheckState.Checked ? (Properties.AllowGrayed ? CheckState.Indeterminate : CheckState.Unchecked) : s == CheckState.Indeterminate ? CheckState.Unchecked : CheckState.Checked;
-            SetEditValueCore(Properties.GetValueByState(next), true);
+            SetEditValueCore(Properties.GetValueByState(next), true); RefreshInner();
         }
         protected override void ApplyProperties() { if (Check != null) { Check.Text = Properties.Caption; Check.ThreeState = Properties.AllowGrayed; } }
         protected override void UpdateInner() { if (Check != null) Check.CheckState = CheckState; }
