@@ -542,7 +542,7 @@ namespace DevExpress.XtraEditors {
         protected NumericUpDown Numeric => Inner as NumericUpDown;
         public SpinEdit() { base.EditValue = 0m; }
         protected override Control CreateInner() {
-            var n = new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue, TextAlign = HorizontalAlignment.Right };
+            var n = new NumericUpDown { Minimum = decimal.MinValue, Maximum = decimal.MaxValue }; // Mono draws no right-aligned text in a narrow box
             n.ValueChanged += (s, e) => { if (!UpdatingInner) SetEditValueCore(n.Value, true); };
             n.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) CommitText(); };
             n.Enter += (s, e) => n.Select(0, n.Text.Length);
