@@ -278,6 +278,8 @@ namespace DevExpress.XtraPrinting {
         public Action<bool> ShowParameters;
         /// <summary>Builds the pages when a print or export command finds none.</summary>
         public Action EnsureDocument;
+        /// <summary>Fills the parameters panel of the preview control given, for a report that did not ask for them.</summary>
+        public Action<IPrintControl> OfferParameters;
         internal IPrintControl Control;
 
         internal void OnPageSettingsChanged() { PageSettingsChanged?.Invoke(this, EventArgs.Empty); Rebuild?.Invoke(); }
@@ -444,7 +446,9 @@ namespace DevExpress.XtraPrinting {
                                       Tuple.Create(PrintingSystemCommand.ExportFile, "Export Document..."), Tuple.Create(PrintingSystemCommand.SendFile, "Send via E-Mail...") })
                 if (GetCommandVisibility(c.Item1) != CommandVisibility.None) bar.Items.Add(c.Item2, null, (s, e) => ExecCommand(c.Item1));
             bar.Items.Add("Close", null, (s, e) => dlg.Close());
-            dlg.Controls.Add(new Control.PrintControl { Dock = DockStyle.Fill, PrintingSystem = this });
+            var pc = new Control.PrintControl { Dock = DockStyle.Fill, PrintingSystem = this };
+            dlg.Controls.Add(pc);
+            if (GetCommandVisibility(PrintingSystemCommand.Parameters) != CommandVisibility.None) OfferParameters?.Invoke(pc);
             dlg.Controls.Add(bar);
             if (modal) { dlg.ShowDialog(owner); dlg.Dispose(); } else dlg.Show(owner);
         }

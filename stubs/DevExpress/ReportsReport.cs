@@ -95,6 +95,8 @@ namespace DevExpress.XtraReports.UI {
             // page settings changed in the preview lay the report out again, unless other reports' pages were appended to it
             PrintingSystem.Rebuild = () => { if (built && PrintingSystem.Pages.Count == ownPages) { if (building) rebuildAfter = true; else BuildDocument(); } };
             PrintingSystem.EnsureDocument = () => EnsureDocument(true);
+            // a report built without asking still shows its visible parameters in the preview's panel, to change and submit
+            PrintingSystem.OfferParameters = pc => { if (!RequestParameters && Parameters.Cast<Parameter>().Any(p => p.Visible)) ((XtraPrinting.Control.PrintControl)pc).RequestParameters(this); };
         }
         bool built, building, rebuildAfter; int ownPages;
         public PrintingSystem PrintingSystem { get; }
