@@ -875,6 +875,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                     edit = a2.RepositoryItem;
                 }
                 if (edit is RepositoryItemComboBox combo) { e.Cancel = true; ShowComboEditor(e.RowIndex, col, combo); }
+                else if (edit is RepositoryItemPopupContainerEdit pop) { e.Cancel = true; ShowPopupEditor(e.RowIndex, col, pop); }
             };
             EventHandler textChanged = (s, e) => {
                 var cell = dgv.CurrentCell;
@@ -1042,6 +1043,25 @@ namespace DevExpress.XtraGrid.Views.Grid {
             cb.Focus();
             ShownEditor?.Invoke(this, EventArgs.Empty);
             if (list) cb.DroppedDown = true;
+        }
+
+        /// <summary>A popup container cell: an editor over the cell opens the item's popup, its events reach the item's handlers.</summary>
+        void ShowPopupEditor(int row, GridColumn col, RepositoryItemPopupContainerEdit item) {
+            var dgv = Dgv;
+            var ed = (DevExpress.XtraEditors.PopupContainerEdit)item.CreateEditor();
+            ed.Bounds = dgv.GetCellDisplayRectangle(DgvIndexOf(col), row, false);
+            ed.EditValue = GetRowCellValue(row, col);
+            ed.QueryPopUp += (s, a) => item.RaiseQueryPopUp(s, a);
+            ed.Popup += (s, a) => item.RaisePopup(s, a);
+            ed.QueryResultValue += (s, a) => item.RaiseQueryResultValue(s, a);
+            ed.CloseUp += (s, a) => item.RaiseCloseUp(s, a);
+            ed.Closed += (s, a) => {
+                item.RaiseClosed(s, a);
+                dgv.BeginInvoke((Action)(() => { dgv.Controls.Remove(ed); ed.Dispose(); HiddenEditor?.Invoke(this, EventArgs.Empty); }));
+            };
+            dgv.Controls.Add(ed);
+            ShownEditor?.Invoke(this, EventArgs.Empty);
+            ed.ShowPopup();
         }
 
         int previewHeight;
