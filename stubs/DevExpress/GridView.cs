@@ -576,6 +576,10 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 bool b = Building; Building = true;
                 try { bs.Position = value; } finally { Building = b; }
                 SetCurrentCell(value);
+            } else if (Dgv != null && Dgv.CurrentCell != null) {
+                // no row focused: the grid shows none either, so a click on any row focuses it
+                bool b = Building; Building = true;
+                try { Dgv.CurrentCell = null; Dgv.ClearSelection(); } finally { Building = b; }
             }
             if (prev != value || force) FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, value));
         }
