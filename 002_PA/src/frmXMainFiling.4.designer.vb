@@ -19,6 +19,7 @@ Partial Class frmXMainFiling
         Me.viewCustomers.OptionsBehavior.Editable = False
         Me.viewCustomers.OptionsMenu.EnableColumnMenu = False
         Me.viewCustomers.OptionsSelection.EnableAppearanceFocusedCell = False
+        Me.viewCustomers.OptionsSelection.MultiSelect = True
         Me.viewCustomers.OptionsView.ColumnAutoWidth = False
         Me.viewCustomers.OptionsView.RowAutoHeight = True
         Me.viewCustomers.OptionsView.ShowGroupPanel = False

@@ -257,7 +257,7 @@ skip_record:
         pr_runreport_conf(iBkNo, iCustNo, sMenuAction)
     End Sub
 
-    Private Sub mnuInvoicesPrintContract_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub mnuInvoicesPrintContract_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuInvoicesPreviewContract.ItemClick
         Dim iBkNo, iCustNo As Integer
 
         e.Item.Manager.CloseMenus()

@@ -184,6 +184,13 @@ Partial Public Class frmXMainFiling
         pr_runreport_conf(viewBookings.GetFocusedRowCellValue("bk_no"), viewBookings.GetFocusedRowCellValue("cust_no"), sMenuAction)
     End Sub
 
+    Private Sub mnuBookingsPreviewContract_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuBookingsPreviewContract.ItemClick
+        e.Item.Manager.CloseMenus()
+        If viewBookings.SelectedRowsCount = 0 Then Exit Sub
+        If fn_access_allowed(access_index.C_ACCESS_RPT_CONTRACTS, True) = False Then Exit Sub
+        pr_runreport_contract(viewBookings.GetFocusedRowCellValue("bk_no"), viewBookings.GetFocusedRowCellValue("cust_no"), sMenuAction)
+    End Sub
+
     Private Sub mnuBookingsPreviewInv_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuBookingsPreviewInv.ItemClick
         e.Item.Manager.CloseMenus()
         If viewBookings.SelectedRowsCount = 0 Then Exit Sub
