@@ -71,6 +71,8 @@ Public Class frmXDays
                 chkAllPets.Enabled = False
             End If
         Next
+        ' the suite's list box holds its first item selected once filled; Load then shows that pet
+        If lstPet.ItemCount > 0 Then lstPet.SelectedIndex = 0
         bLoaded = True
 
     End Sub

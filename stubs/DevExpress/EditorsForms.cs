@@ -294,6 +294,7 @@ namespace DevExpress.XtraEditors {
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
         public int ItemCount => Items.Count;
+        public string ToolTip { get; set; }
         public object GetItem(int index) => index >= 0 && index < Items.Count ? Items[index] : null;
         public object GetItemValue(int index) { var i = GetItem(index); if (i is ListBoxItem li) return li.Value; return string.IsNullOrEmpty(ValueMember) ? i : FilterItemOnProperty(i, ValueMember); }
         public bool HotTrackItems { get; set; }
