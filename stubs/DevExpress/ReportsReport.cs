@@ -515,6 +515,8 @@ namespace DevExpress.XtraReports.UI {
             }
         }
 
+        /// <summary>Group footers with no group header of their level: printed once, after all the rows, inner level first.</summary>
+        List<GroupFooterBand> LoneFooters() { var hs = Headers(); return report.Bands.Cast<Band>().OfType<GroupFooterBand>().Where(f => !hs.Any(h => h.Level == f.Level)).OrderBy(f => f.Level).ToList(); }
         /// <summary>Runs the report over its rows and returns the laid-out pages.</summary>
         public List<Page> Build() {
             var rep = (XtraReport)report;
@@ -533,6 +535,7 @@ namespace DevExpress.XtraReports.UI {
                 StartPage();
                 Flow(report.Bands[BandKind.ReportHeader]);
                 Walk(Headers(), 0, allRows);
+                foreach (var f in LoneFooters()) { Row = allRows.LastOrDefault(); RowIndex = allRows.Count - 1; Flow(f); }
                 Flow(report.Bands[BandKind.ReportFooter]);
                 EndPage(true);
                 for (int i = 0; i < pages.Count; i++)
@@ -556,6 +559,7 @@ namespace DevExpress.XtraReports.UI {
                 Row = allRows.FirstOrDefault(); RowIndex = Row == null ? -1 : 0;
                 put(report.Bands[BandKind.ReportHeader]);
                 Walk(Headers(), 0, allRows);
+                foreach (var f in LoneFooters()) { Row = allRows.LastOrDefault(); RowIndex = allRows.Count - 1; put(f); }
                 put(report.Bands[BandKind.ReportFooter]);
                 report.OnAfterPrint(EventArgs.Empty);
                 return yy - y0;
