@@ -381,7 +381,7 @@ namespace DevExpress.XtraEditors {
         protected override void OnEditValueChanged(EventArgs e) {
             base.OnEditValueChanged(e);
             int i = IndexOfValue(EditValue);
-            if (i != lastIndex) { lastIndex = i; OnSelectedIndexChanged(EventArgs.Empty); }
+            if (i != lastIndex || i >= 0) { lastIndex = i; OnSelectedIndexChanged(EventArgs.Empty); } // another item at the same place (the list was refilled) is a new selection too
         }
         protected virtual void OnSelectedIndexChanged(EventArgs e) => Properties.RaiseSelectedIndexChanged(this, e);
         public event EventHandler SelectedIndexChanged { add => Properties.SelectedIndexChanged += value; remove => Properties.SelectedIndexChanged -= value; }
