@@ -19,6 +19,7 @@ namespace DevExpress.XtraScheduler {
 
         /// <summary>One row of the list: an appointment, or the free slot of a day (and resource).</summary>
         sealed class Row { public Appointment Apt; public AppointmentViewInfo Info; public DateTime Day; public Resource Res; }
+        List<ListViewItem> keep;
 
         public SchedulerControl() {
             list.Columns.Add("Time", 110); list.Columns.Add("Appointment", 320); list.Columns.Add("Resource", 120);
@@ -28,7 +29,11 @@ namespace DevExpress.XtraScheduler {
             selectedInterval = new TimeInterval(start, TimeSpan.FromMinutes(30));
             list.SelectedIndexChanged += (s, e) => OnSelectionChanged();
             list.DoubleClick += (s, e) => { OnDoubleClick(e); EditSelected(); };
-            list.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) ShowMenu(e.Location); };
+            // a right click on the empty part of the list keeps the selected appointments (the list would drop them) and shows the day menu
+            list.MouseDown += (s, e) => keep = e.Button == MouseButtons.Right && list.GetItemAt(e.X, e.Y) == null ? list.SelectedItems.Cast<ListViewItem>().ToList() : null;
+            list.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) { keep?.ForEach(i => i.Selected = true); ShowMenu(e.Location); } };
+            // Mono hands Shift+Up/Down to the form as navigation unless the list takes them as input
+            list.PreviewKeyDown += (s, e) => { if (e.Shift && (e.KeyCode == Keys.Up || e.KeyCode == Keys.Down)) e.IsInputKey = true; };
             list.KeyDown += List_KeyDown;
             list.ItemDrag += List_ItemDrag;
             list.DragOver += (s, e) => e.Effect = e.Data.GetDataPresent(typeof(Row)) ? DragDropEffects.Move : DragDropEffects.None;
@@ -273,7 +278,7 @@ namespace DevExpress.XtraScheduler {
 
         /// <summary>Builds the default or appointment menu, lets PreparePopupMenu/PopupMenuShowing change it, and shows it.</summary>
         void ShowMenu(Point at) {
-            var r = Current;
+            var r = keep != null ? null : Current;
             var onApt = r?.Apt != null;
             var menu = new SchedulerPopupMenu(onApt ? SchedulerMenuItemId.AppointmentMenu : SchedulerMenuItemId.DefaultMenu);
             if (onApt) {
