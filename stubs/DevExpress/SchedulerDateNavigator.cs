@@ -113,6 +113,17 @@ namespace DevExpress.XtraScheduler {
             BoldedDates = bold.ToArray();
         }
 
+        // the month calendar raises no MouseClick or MouseDoubleClick; the suite's navigator does, after its selection
+        int lastUp; Point lastPt;
+        protected override void OnMouseUp(MouseEventArgs e) {
+            base.OnMouseUp(e);
+            int now = Environment.TickCount;
+            bool dbl = lastUp != 0 && now - lastUp <= SystemInformation.DoubleClickTime
+                && Math.Abs(e.X - lastPt.X) <= SystemInformation.DoubleClickSize.Width && Math.Abs(e.Y - lastPt.Y) <= SystemInformation.DoubleClickSize.Height;
+            lastUp = dbl ? 0 : now; lastPt = e.Location;
+            if (dbl) OnMouseDoubleClick(new MouseEventArgs(e.Button, 2, e.X, e.Y, e.Delta)); else OnMouseClick(new MouseEventArgs(e.Button, 1, e.X, e.Y, e.Delta));
+        }
+
         public CalendarHitInfo GetHitInfo(Point pt) {
             var h = HitTest(pt);
             return new CalendarHitInfo(pt, h.HitArea == HitArea.Date, h.Time);
