@@ -17,7 +17,10 @@ Partial Public Class frmXEditor
         ' Nothing is changed yet, so Save waits for an edit.
         paSave.Enabled = False
 
-        Return MyBase.ShowDialog()
+        Dim result As DialogResult = MyBase.ShowDialog()
+        ' The callers offer the file last saved here as the report's path.
+        gRTFFilename = sFilename
+        Return result
     End Function
 
 End Class

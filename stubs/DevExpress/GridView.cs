@@ -839,6 +839,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 bool on = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
                 if (!Equals(cell.EditedFormattedValue, !on)) return;
                 object nv = col?.ColumnEdit is RepositoryItemCheckEdit edit ? edit.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
+                if (!Validate(ref nv)) { dgv.CancelEdit(); return; }
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, col, nv));
                 SetCellValue(e.RowIndex, col.FieldName, col, nv);
                 dgv.CancelEdit();
@@ -898,6 +899,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 var col = ColumnOf(cell.ColumnIndex);
                 bool on = Equals(cell.EditedFormattedValue, true);
                 object v = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked) : on;
+                if (!Validate(ref v)) { dgv.CancelEdit(); return; }
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, col, v));
                 var t = col == null ? null : FieldType(col.FieldName);
                 if (t == typeof(bool) || t == typeof(bool?)) dgv.CommitEdit(DataGridViewDataErrorContexts.Commit);
@@ -1006,6 +1008,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
         }
 
         /// <summary>Edits a cell whose editor is a combo box, image combo box or look-up in a drop-down list over the cell.</summary>
+        /// <summary>An in-place editor's value about to be posted goes through ValidatingEditor, which may refuse or change it.</summary>
+        bool Validate(ref object v) { var a = new BaseContainerValidateEditorEventArgs(v); ValidatingEditor?.Invoke(this, a); v = a.Value; return a.Valid; }
+
         void ShowComboEditor(int row, GridColumn col, RepositoryItemComboBox edit) {
             var dgv = Dgv;
             var items = new List<KeyValuePair<object, string>>();
@@ -1025,7 +1030,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 done = true;
                 if (commit) {
                     var v = cb.SelectedIndex >= 0 ? items[cb.SelectedIndex].Key : list ? old : cb.Text;
-                    if (!Equals(v, old)) {
+                    if (!Equals(v, old) && Validate(ref v)) {
                         CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v));
                         // the in-place editor's choice reaches the repository item's SelectedIndexChanged (sent by an editor
                         // holding it) before the row has it; it is posted unless the handler set the cell or reloaded the rows
