@@ -30,6 +30,7 @@ namespace DevExpress.XtraScheduler {
             list.SelectedIndexChanged += (s, e) => OnSelectionChanged();
             list.DoubleClick += (s, e) => { OnDoubleClick(e); EditSelected(); };
             // a right click on the empty part of the list keeps the selected appointments (the list would drop them) and shows the day menu
+            list.MouseDown += (s, e) => list.Focus();  // a click gives the list the keyboard (Delete, Shift+Up/Down), which Mono leaves elsewhere
             list.MouseDown += (s, e) => keep = e.Button == MouseButtons.Right && list.GetItemAt(e.X, e.Y) == null ? list.SelectedItems.Cast<ListViewItem>().ToList() : null;
             list.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) { keep?.ForEach(i => i.Selected = true); ShowMenu(e.Location); } };
             // Mono hands Shift+Up/Down to the form as navigation unless the list takes them as input
