@@ -81,7 +81,8 @@ namespace DevExpress.XtraReports.UI {
             x.Add(new XElement("CalculatedFields", r.CalculatedFields.Cast<CalculatedField>().Select(f => new XElement("CalculatedField", new XAttribute("Name", f.Name), new XAttribute("Expression", f.Expression ?? ""),
                 new XAttribute("DataMember", f.DataMember ?? ""), new XAttribute("FieldType", f.FieldType)))));
             x.Add(new XElement("Bands", r.Bands.Cast<Band>().Select(Control)));
-            var w = new StreamWriter(s, new System.Text.UTF8Encoding(false)); w.Write(x.ToString()); w.Flush();
+            // a layout file opens with "///" comment lines, as Report setup's import checks
+            var w = new StreamWriter(s, new System.Text.UTF8Encoding(false)); w.Write("/// " + r.Name + "\n" + x.ToString()); w.Flush();
         }
         static XRControl Make(XElement x) {
             var t = typeof(XRControl).Assembly.GetType("DevExpress.XtraReports.UI." + (string)x.Attribute("Type")) ?? typeof(XRLabel);
