@@ -268,7 +268,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 dgv.ReadOnly = !OptionsBehavior.Editable || OptionsBehavior.ReadOnly;
                 dgv.ScrollBars = VertScrollVisibility == ScrollVisibility.Never ? ScrollBars.Horizontal : ScrollBars.Both;
                 if (!Appearance.Row.BackColor.IsEmpty) dgv.DefaultCellStyle.BackColor = Appearance.Row.BackColor;
-                if (!Appearance.Empty.BackColor.IsEmpty) dgv.BackgroundColor = Appearance.Empty.BackColor;
+                // a transparent empty area shows the panel behind it (a transparent background is never painted by Mono, leaving old rows on screen)
+                if (!Appearance.Empty.BackColor.IsEmpty) dgv.BackgroundColor = Appearance.Empty.BackColor.A == 0 ? SystemColors.Control : Appearance.Empty.BackColor;
                 if (!Appearance.SelectedRow.BackColor.IsEmpty) dgv.DefaultCellStyle.SelectionBackColor = Appearance.SelectedRow.BackColor;
                 if (!Appearance.SelectedRow.ForeColor.IsEmpty) dgv.DefaultCellStyle.SelectionForeColor = Appearance.SelectedRow.ForeColor;
                 if (!Appearance.HorzLine.BackColor.IsEmpty) dgv.GridColor = Appearance.HorzLine.BackColor;
