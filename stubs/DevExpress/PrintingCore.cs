@@ -410,7 +410,8 @@ namespace DevExpress.XtraPrinting {
             pd.BeginPrint += (s, e) => { i = pd.PrinterSettings.PrintRange == PrintRange.SomePages ? Math.Max(0, pd.PrinterSettings.FromPage - 1) : 0; };
             pd.PrintPage += (s, e) => {
                 if (i >= Pages.Count) { e.HasMorePages = false; return; }
-                e.Graphics.PageUnit = GraphicsUnit.Display;
+                // hundredths of an inch as points scaled by 0.72 (libgdiplus draws text in Display units as if they were points)
+                e.Graphics.PageUnit = GraphicsUnit.Point; e.Graphics.ScaleTransform(0.72f, 0.72f);
                 var hm = e.PageSettings.HardMarginX; var vm = e.PageSettings.HardMarginY;
                 e.Graphics.TranslateTransform(-hm, -vm);
                 PageRenderer.Draw(e.Graphics, Pages[i], Graph.PageBackColor, Watermark);
