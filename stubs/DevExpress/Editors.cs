@@ -773,7 +773,7 @@ namespace DevExpress.XtraEditors {
             for (int i = 0; i < n; i++) {
                 var item = Properties.Items[i]; int index = i;
                 var rb = new RadioButton { Text = item.Description, Enabled = item.Enabled && !Properties.ReadOnly, AutoSize = true, Tag = item, AutoCheck = false, Anchor = AnchorStyles.Left, Margin = Padding.Empty };
-                rb.Click += (s, e) => { if (!Properties.ReadOnly) SetEditValueCore(Properties.Items[index].Value, true); };
+                rb.Click += (s, e) => { if (!Properties.ReadOnly) { SetEditValueCore(Properties.Items[index].Value, true); RefreshInner(); } };
                 HookInner(rb);
                 t.Controls.Add(rb, i % cols, i / cols);
             }
