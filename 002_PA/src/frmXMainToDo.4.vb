@@ -17,6 +17,12 @@ Partial Public Class frmXMainToDo
         Loop
         rdr.Close()
         bIgnoreServices = False
+        ' the report items get the output menu (Preview / Email / Print / Print x 2) that PopupPrint_BeforePopup serves
+        For Each mnu As DevExpress.XtraBars.BarButtonItem In New DevExpress.XtraBars.BarButtonItem() {mnuTasksPreviewTasks, mnuPickupPreviewPickup, mnuServicesPreviewServices, mnuMovementsPreviewMovement}
+            mnu.ButtonStyle = DevExpress.XtraBars.BarButtonStyle.DropDown
+            mnu.ActAsDropDown = True
+            mnu.DropDownControl = PopupPrint
+        Next
         bLoaded = True
         pr_refresh_gridstyle()
         pr_refresh()
