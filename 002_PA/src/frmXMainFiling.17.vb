@@ -9,6 +9,7 @@ Partial Public Class frmXMainFiling
         pr_load_custom_reports()
         pr_load_email_templates()
         pr_load_RTF_reports()
+        pr_load_builtin_reports()
         ' Runs after the loaders, so that the items added from the database get the output menu too.
         For Each mnuBar As DevExpress.XtraBars.BarSubItem In New DevExpress.XtraBars.BarSubItem() {mnuBookingsReport, mnuCustomersReport, mnuPetsReport, mnuInvoicesReport, mnuAdhocsReport, mnuPmtsReport, mnuDailyReport, mnuVetsReport, mnuAddrReport}
             pr_load_print_popup(mnuBar)
@@ -99,6 +100,22 @@ Partial Public Class frmXMainFiling
             Next
         End While
         rdrRTF.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The Run View's Run Card, Run View Summary and Run View Detail items show only when their Tag
+    ''' holds Active: the report's rep_active, as on the Check In screen.
+    ''' </summary>
+    Private Sub pr_load_builtin_reports()
+        Dim data_load As OleDb.OleDbDataReader = fn_select("select rep_name, rep_active from tblreport")
+        Do While data_load.Read
+            Select Case data_load("rep_name")
+                Case "Run Cards" : mnuDailyPreviewRunCard.Tag = data_load("rep_active")
+                Case "Run View Summary" : mnuDailyPreviewSummary.Tag = data_load("rep_active")
+                Case "Run View Detail" : mnuDailyPreviewDetail.Tag = data_load("rep_active")
+            End Select
+        Loop
+        data_load.Close()
     End Sub
 
     Private Sub pr_clear_menu_items(ByVal sTag As String, ByVal mnuBar As DevExpress.XtraBars.BarSubItem)
