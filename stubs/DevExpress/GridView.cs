@@ -534,6 +534,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 var item = bs.AddNew();
                 (item as IEditableObject)?.EndEdit();
                 bs.EndEdit();
+                // the grid shows the committed row once (Mono's DataGridView keeps a blank row for the pending one)
+                bs.ResetBindings(false);
             } finally { Building = b; }
             SetFocusedRow(RowCount - 1, false);
             InitNewRow?.Invoke(this, new InitNewRowEventArgs(focusedRow));
