@@ -211,7 +211,7 @@ Partial Public Class frmXReports
     Private Sub viewTemplate_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles viewTemplate.RowClick
         If e.Clicks = 2 Then mnuTemplateModify_ItemClick(sender, Nothing)
     End Sub
-    Private Sub editTriggerPetAdmin_CustomDisplayText(sender As Object, e As DevExpress.XtraEditors.Controls.CustomDisplayTextEventArgs) Handles editTriggerPetAdmin.CustomDisplayText
+    Private Sub editTriggerPetAdmin_CustomDisplayText(sender As Object, e As DevExpress.XtraEditors.Controls.CustomDisplayTextEventArgs) Handles editTriggerLanreLix.CustomDisplayText
         Dim iCount As Integer
         iCount = Len(viewReport.GetFocusedRowCellValue("rep_triggers"))
         e.DisplayText = "Auto Email " & IIf(iCount <> 0, "(" & iCount & ") ", " ") & "..."
@@ -232,7 +232,7 @@ Partial Public Class frmXReports
         e.DisplayText = "Auto Email " & IIf(iCount <> 0, "(" & iCount & ") ", " ") & "..."
     End Sub
     Private Sub viewReport_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles viewReport.CustomRowCellEdit
-        If e.Column.Name = "petadmintriggers" Then
+        If e.Column.Name = "lanrelixtriggers" Then
             Select Case CStr(viewReport.GetRowCellValue(e.RowHandle, "rep_name"))
                 Case "Acknowledgement"
                 Case "Confirmation"
@@ -245,11 +245,11 @@ Partial Public Class frmXReports
                 Case Else
                     Exit Sub
             End Select
-            e.RepositoryItem = editTriggerPetAdmin
+            e.RepositoryItem = editTriggerLanreLix
         End If
     End Sub
     Private Sub viewReport_ShowingEditor(sender As Object, e As ComponentModel.CancelEventArgs) Handles viewReport.ShowingEditor
-        If viewReport.FocusedColumn.Name = "petadmintriggers" Then
+        If viewReport.FocusedColumn.Name = "lanrelixtriggers" Then
             Select Case CStr(viewReport.GetFocusedRowCellValue("rep_name"))
                 Case "Acknowledgement"
                 Case "Confirmation"
