@@ -171,6 +171,43 @@ Public Class Issue20Tests
     End Sub
 
     <Fact>
+    Public Sub AddressLabelsAreLaidOutInThePreviewAndPrintTheChosenCustomers()
+        J4Rep.pr_seed()
+        common.fn_sql_write("update tblcustomer set cust_nopromotion=''")
+        ' Add: the layout is entered in the preview's parameters and kept when the preview closes
+        J4Rep.fn_preview(Sub() reports.fn_runreport_label_sheet("Add", -1),
+                         Sub(pc)
+                             Dim p As Control = pc.Controls.OfType(Of Panel)().First(Function(c) c.Controls.Count > 0)
+                             Dim aBoxes = p.Controls(0).Controls.OfType(Of TextBox)().ToList()
+                             aBoxes(0).Text = "L7163" : aBoxes(2).Text = "991"
+                             J4Rep.fn_find_button(p, "Submit").PerformClick()
+                         End Sub)
+        Assert.Equal(991, CInt(fn_scalar("select ls_width from tbllabelsheet where ls_name='L7163'")))
+        ' Show: the stored sheet lists the chosen customers only
+        common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename, cust_addr1, cust_nopromotion) values ('Brown', 'Tom', '22 Mill Road', '')")
+        Dim s = J4Rep.fn_preview(Sub() reports.fn_runreport_label_sheet("Show", fn_scalar("select max(ls_no) from tbllabelsheet"), New ArrayList From {J4Rep.iCust}))
+        Assert.Contains("1 High Street", s) : Assert.DoesNotContain("Mill Road", s)
+    End Sub
+
+    <Fact>
+    Public Sub LogsListTheMessagesOfTheirKind()
+        J4Rep.pr_seed()
+        For Each sType As String In {"SMS", "Print", "Email Direct"}
+            common.fn_sql_write("insert into tblhistory (hist_cust_no, hist_bk_no, hist_date, hist_type, hist_report, hist_destination, hist_subject, hist_msg) values (" & J4Rep.iCust & ", " & J4Rep.iBk & ", " & common.fn_SQLdate(Date.Today) & ", '" & sType & "', 'R " & sType & "', '', '', '')")
+        Next
+        Dim aSeen As New List(Of String)
+        For Each sKind As String In {"S", "P", "E"}
+            J2Ui.fn_run(Sub() Call New frmXHistory().ShowDialog(sKind), "frmXHistory",
+                        Sub(f As Form)
+                            Dim v As DevExpress.XtraGrid.Views.Grid.GridView = J2Ui.fn_ctl(f, "viewHistory")
+                            aSeen.Add(v.RowCount & " " & v.GetRowCellValue(0, "hist_report"))
+                            f.Close()
+                        End Sub)
+        Next
+        Assert.Equal({"1 R SMS", "1 R Print", "1 R Email Direct"}, aSeen.ToArray())
+    End Sub
+
+    <Fact>
     Public Sub MsWordItemsSayTheyAreNoLongerSupported()
         J4Rep.pr_seed()
         Dim aMsgs = J2Ui.fn_run(Sub() msword.pr_create_MSW_report("Letter", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet))
