@@ -246,8 +246,11 @@ namespace DevExpress.XtraEditors {
         int position = -1;
         public int SplitterPosition {
             get => position < 0 ? split.SplitterDistance : (FixedPanel == SplitFixedPanel.Panel2 ? SizeAlong - split.SplitterDistance - split.SplitterWidth : split.SplitterDistance);
-            set { position = value; ApplyPosition(); }
+            set { position = value; ApplyPosition(); SizePanels(); }
         }
+        // the panels take their size as soon as the control has one, so that the designer anchors their controls to it
+        protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); split.Size = ClientSize; ApplyPosition(); SizePanels(); }
+        void SizePanels() { Panel1.Size = split.Panel1.ClientSize; Panel2.Size = split.Panel2.ClientSize; }
         int SizeAlong => Horizontal ? split.Width : split.Height;
         void ApplyPosition() {
             if (position < 0) return;
