@@ -294,7 +294,8 @@ namespace DevExpress.XtraEditors {
         protected virtual Control GetPopupControl() => null;
         protected virtual object GetPopupResult() => EditValue;
         protected override void OnButtonClicked(EditorButton button) {
-            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) ShowPopup();
+            // the first button opens the popup, whatever its kind (the suite's action button index is 0)
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown || Properties.Buttons.IndexOf(button) == 0) ShowPopup();
         }
         protected bool RaiseQueryPopUp() { var e = new CancelEventArgs(); Properties.RaiseQueryPopUp(this, e); return !e.Cancel; }
         protected void RaisePopupShown() { IsPopupOpen = true; Properties.RaisePopup(this, EventArgs.Empty); }
