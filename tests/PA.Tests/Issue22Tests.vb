@@ -494,4 +494,115 @@ Public Class Issue22Tests
         Assert.True(iAdded = 1 And iRenamed = 1 And iLeft = 0, iAdded & iRenamed & iLeft & " " & oDriver.Report)
     End Sub
 
+    ' Job 92: values changed on the preferences' tabs are stored with "Save" and read back when the screen opens again.
+    <Fact>
+    Public Sub Preferences_saved_and_read_back()
+        Dim sRate, sTraining, sServer, sShown As String
+        sRate = "" : sTraining = "" : sServer = "" : sShown = ""
+        Dim oDriver As New Driver
+        oDriver.Add("frmXPreferences", Sub(f)
+                                           fn_ctl(f, "txtRate1").Text = "Summer"
+                                           CType(fn_ctl(f, "chkT1"), Object).Checked = True
+                                           fn_ctl(f, "txtSMTPServer").Text = "127.0.0.1"
+                                           pr_click(f, "btnOK")
+                                       End Sub)
+        oDriver.Add("frmXPreferences", Sub(f)
+                                           sShown = fn_ctl(f, "txtRate1").Text
+                                           pr_click(f, "btnCancel")
+                                       End Sub)
+        pr_run_sta(Sub()
+                       pr_start()
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXPreferences
+                                       f.ShowDialog()
+                                       f = New frmXPreferences
+                                       f.ShowDialog()
+                                   End Sub)
+                       sRate = fn_scalar("select sys_value from tblsystem where sys_id='gPref181'")
+                       sTraining = fn_scalar("select sys_value from tblsystem where sys_id='gPref803'")
+                       sServer = fn_scalar("select sys_value from tblsystem where sys_id='gPref650'")
+                   End Sub)
+        Assert.True("Summer" = sRate And "Y" = sTraining And "127.0.0.1" = sServer, sRate & "/" & sTraining & "/" & sServer & " " & oDriver.Report)
+        Assert.Equal("Summer", sShown)
+    End Sub
+
+    ' Job 93: an RTF report is added with its file opened in the RTF editor (the path stays when the editor saved
+    ' nothing new), and a report text translation is added.
+    <Fact>
+    Public Sub Report_setup_adds_rtf_report_and_translation()
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue22_welcome.rtf")
+        IO.File.WriteAllText(sFile, "{\rtf1 Welcome\par}")
+        Dim sPath As String = ""
+        Dim iTrans As Integer
+        Dim oDriver As New Driver
+        oDriver.Add("frmXSystemEdit", Sub(f)
+                                          fn_ctl(f, "txtRTFName").Text = "Welcome letter"
+                                          fn_ctl(f, "txtRTFPath").Text = sFile
+                                          pr_click(f, "btnRTFEditor")
+                                          pr_click(f, "btnOK")
+                                      End Sub)
+        oDriver.Add("frmXEditor", Sub(f) f.Close())
+        oDriver.Add("frmXSystemEdit", Sub(f)
+                                          fn_ctl(f, "txtTransFrom").Text = "Invoice"
+                                          fn_ctl(f, "txtTransTo").Text = "Facture"
+                                          pr_click(f, "btnOK")
+                                      End Sub)
+        pr_run_sta(Sub()
+                       pr_start()
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXReports
+                                       f.Show()
+                                       Application.DoEvents()
+                                       Dim fl As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+                                       f.GetType().GetMethod("mnuRTFAdd_ItemClick", fl).Invoke(f, New Object() {Nothing, Nothing})
+                                       f.GetType().GetMethod("mnuTransAdd_ItemClick", fl).Invoke(f, New Object() {Nothing, Nothing})
+                                       f.Close()
+                                   End Sub)
+                       sPath = fn_scalar("select rtf_path from tblrtf where rtf_name='Welcome letter'")
+                       iTrans = fn_count("tbltranslate where trans_from='Invoice' and trans_to='Facture'")
+                   End Sub)
+        Assert.True(sFile = sPath, sPath & " " & oDriver.Report)
+        Assert.DoesNotContain(oDriver.Messages, Function(s) s.Contains("change the path"))
+        Assert.Equal(1, iTrans)
+    End Sub
+
+    ' Job 94: a run of a training course is added from the course picked, and a day added to its schedule moves the
+    ' run's start to the first scheduled day.
+    <Fact>
+    Public Sub Training_run_added_and_scheduled()
+        Dim iRuns, iDays As Integer
+        Dim dStart As Date
+        Dim oDriver As New Driver
+        oDriver.Add("frmXTrainingDays", Sub(f)
+                                            pr_handler(f, "mnuAdd_Click")
+                                            f.Close()
+                                        End Sub)
+        pr_run_sta(Sub()
+                       pr_start()
+                       common.fn_sql_write("insert into tbltraining (tr_name, tr_duration, tr_places) values ('Puppy Basics', 6, 8)")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXTraining
+                                       f.Show()
+                                       Application.DoEvents()
+                                       pr_handler(f, "mnuAdd_Click")
+                                       CType(fn_ctl(f, "cmbCourse"), Object).SelectedIndex = 0
+                                       pr_click(f, "btnAddOK")
+                                       iRuns = fn_count("tbltrainitem where ti_places=8 and ti_duration=6")
+                                       pr_handler(f, "mnuSchedule_Click")
+                                       f.Close()
+                                   End Sub)
+                       iDays = fn_count("tbltrainday where td_time='09:00'")
+                       dStart = CDate(fn_scalar("select ti_startdate from tbltrainitem"))
+                   End Sub)
+        Assert.True(iRuns = 1 And iDays = 1, iRuns & "/" & iDays & " " & oDriver.Report)
+        Assert.Equal(Today, dStart.Date)
+    End Sub
+
+    ' Job 13: remote support with no support program in the system folder does nothing and raises nothing.
+    <Fact>
+    Public Sub Remote_support_without_its_program_does_nothing()
+        Assert.False(IO.File.Exists(common.fn_folder("system").Replace("\", "/") & "/TeamViewerQS.exe"))
+        common.pr_remote_support()
+    End Sub
+
 End Class
