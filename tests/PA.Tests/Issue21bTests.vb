@@ -176,4 +176,23 @@ Public Class Issue21bTests
         Assert.Contains("Smith Rex " & (J4Rep.iBk + 1) & " Brown Fido", sOverload)
     End Sub
 
+    <Fact>
+    Public Sub Movements_list_a_pet_moved_to_another_run_overnight_and_inoculation_expiry_a_pet_whose_inoculation_lapses_during_its_stay()
+        Dim sMoves As String = "", sInocs As String = ""
+        J4Rep.pr_seed()
+        preferences.pr_read_prefs()
+        'the last two nights in a second run
+        common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_inactive) values ('R2', 1, 1, '')")
+        common.fn_sql_write("update tblrunoccupancy set ro_run_no=(select max(run_no) from tblrun) where ro_date>=" & common.fn_SQLdate(Today.AddDays(2)))
+        'a 12-month inoculation given so that it lapses the day before the pet leaves
+        common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_duration_months, inn_spec_no) values ('Kennel Cough', 12, 1)")
+        common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (" & J4Rep.iPet & ", (select max(inn_no) from tblinnoculation), " & common.fn_SQLdate(Today.AddDays(2).AddMonths(-12)) & ")")
+        J2Ui.fn_run(Sub()
+                        sMoves = fn_run_report("Movements", "Start Date=" & Format(Today, "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(3), "yyyy-MM-dd"))
+                        sInocs = fn_run_report("Inoculation Expiry", "Kennel Cough=True")
+                    End Sub)
+        Assert.Contains("Rex Smith Dog R1 R2", sMoves)
+        Assert.Contains("Kennel Cough " & Format(Today.AddDays(2), "d"), sInocs)
+    End Sub
+
 End Class
