@@ -611,6 +611,11 @@ Partial Public Class frmXPreferences
         If chkSMSAutoSend.Checked And txtSMSAutoSendPC.Text = "" Then txtSMSAutoSendPC.Text = Environment.MachineName
     End Sub
 
+    Private Sub chkFTP_CheckedChanged(sender As Object, e As EventArgs) Handles chkFTP.CheckedChanged
+        ' Ticking "Controlling PC" names this PC as the one that runs the online get and put.
+        If chkFTP.Checked And txtFTPPC.Text = "" Then txtFTPPC.Text = Environment.MachineName
+    End Sub
+
     Private Sub cmbEmail_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbEmail.SelectedIndexChanged
         ' The server settings and the test are used only for direct SMTP.
         Dim bDirect As Boolean = (cmbEmail.SelectedIndex = 2)
