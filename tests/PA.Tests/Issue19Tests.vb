@@ -317,4 +317,31 @@ Public Class Issue19Tests
                     End Sub)
         Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
     End Sub
+
+    ' job 48 (scores): a value ticked for each score type adds up into the pet's score, whose band names it
+    <Fact>
+    Public Sub PetScoresAddUpAndTheirBandIsSaved()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        common.fn_sql_write("insert into tblscorevalue (sv_st_no, sv_desc, sv_value) values (1, 'Calm', 2)")
+        common.fn_sql_write("insert into tblscorevalue (sv_st_no, sv_desc, sv_value) values (2, 'Never', 3)")
+        common.fn_sql_write("insert into tblscoreresult (sr_desc, sr_min, sr_max) values ('Easy', 4, 6)")
+        Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer")
+        Dim sTotal As String = ""
+        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
+                    Sub(f)
+                        fn_ctl(f, "txtName").Text = "Rex"
+                        fn_ctl(f, "cmbAnimal").SelectedIndex = 0
+                        fn_ctl(f, "cmbBreed").SelectedIndex = 0
+                        For i As Integer = 0 To 1
+                            fn_ctl(f, "cmbScoreType").SelectedIndex = i
+                            fn_ctl(f, "lstScores").SetItemChecked(0, True)
+                        Next
+                        sTotal = fn_ctl(f, "txtTotalScore").Text & "|" & fn_ctl(f, "txtScoreText").Text
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        Assert.Equal("5|Easy", sTotal)
+        Assert.Equal("5|Easy|2", fn_scalar("select pet_score || '|' || pet_score_desc || '|' || (select count(*) from tblpetscore where ps_pet_no=pet_no) from tblpet"))
+    End Sub
 End Class
