@@ -87,4 +87,41 @@ Public Class Issue17bTests
         End Try
     End Sub
 
+    ' job 27 (a stand-by booked by day, "Day Only"): the days step opens on the first pet, a day
+    ' clicked on its calendar is listed, and Next keeps only the picked day, the others being gaps
+    <Fact>
+    Public Sub DaysStepOpensOnTheFirstPetAndKeepsThePickedDay()
+        pr_run_sta(Sub()
+                       Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                       common.gBk = New common.tBooking
+                       common.gBk.iBkNo = -1
+                       common.gBk.iCustNo = iCust
+                       common.gBk.sBookingType = "Boarding"
+                       common.gBk.sStatus = "S"
+                       common.gBk.dStartDate = Today
+                       common.gBk.dEndDate = Today.AddDays(2)
+                       ReDim common.gBk.aPets(1)
+                       common.gBk.aPets(0).iPetno = fn_scalar("select max(pet_no) from tblpet")
+                       common.gBk.aPets(0).sPetName = "Bess"
+                       common.gBk.aPets(0).sBreedDesc = "Labrador"
+                       common.gBk.aPets(0).sSpecDesc = "Dog"
+                       common.gBk.aPets(0).sPetWarning = ""
+                       common.gBk.aPets(0).dStartDate = Today
+                       common.gBk.aPets(0).dEndDate = Today.AddDays(2)
+                       common.gBk.aPets(0).idays = 3
+                       common.pr_initialise_run_dates("Y")
+                       Dim f As New frmXDays
+                       f.Show()
+                       Assert.Equal(0, CInt(Issue17Tests.fn_member(f, "iLastPet")))
+                       Dim cal As DevExpress.XtraScheduler.DateNavigator = Issue17Tests.fn_member(f, "cal")
+                       cal.SetSelectionRange(Today.AddDays(1), Today.AddDays(1))
+                       GetType(DevExpress.XtraScheduler.DateNavigator).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cal, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+                       Assert.Equal(1, CInt(Issue17Tests.fn_member(f, "lst").Items.Count))
+                       CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick()
+                       Assert.Equal(DialogResult.Yes, f.DialogResult)
+                       Assert.Equal({"Y", "", "Y"}, common.gBk.aPets(0).aRuns.Take(3).Select(Function(r) r.sGap).ToArray())
+                       f.Close()
+                   End Sub)
+    End Sub
+
 End Class
