@@ -19,6 +19,17 @@ namespace DevExpress.XtraEditors {
         public DefaultBoolean ShowMdiChildCaptionInParentTitle { get; set; }
         public string HtmlText { get => Text; set => Text = value; }
         public Image IconOptionsImage { get; set; }
+        bool disposeAfterModal;
+        /// <summary>A dialog that disposes itself while closing (after a message box of its own) leaves Mono's modal loop waiting: its disposal waits until the dialog has returned.</summary>
+        protected override void Dispose(bool disposing) {
+            if (disposing && Modal && IsHandleCreated) {
+                if (!disposeAfterModal) { disposeAfterModal = true; EventHandler h = null; h = (s, e) => { if (Modal) return; Application.Idle -= h; Dispose(); }; Application.Idle += h; }
+                return;
+            }
+            base.Dispose(disposing);
+        }
+        public new DialogResult ShowDialog() { var r = base.ShowDialog(); if (disposeAfterModal) Dispose(); return r; }
+        public new DialogResult ShowDialog(IWin32Window owner) { var r = base.ShowDialog(owner); if (disposeAfterModal) Dispose(); return r; }
     }
 
 
