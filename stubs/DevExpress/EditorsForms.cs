@@ -181,6 +181,12 @@ namespace DevExpress.XtraEditors {
         public string ToolTipTitle { get; set; }
         public bool AllowGlyphSkinning { get; set; }
         public object StyleController { get; set; }
+        /// <summary>Mono draws no caption on a button lower than its text line and margins (the small "Load" and "click to refresh" buttons), so it is drawn here.</summary>
+        protected override void OnPaint(PaintEventArgs e) {
+            base.OnPaint(e);
+            if (Text.Length > 0 && base.Image == null && ClientSize.Height < TextRenderer.MeasureText(Text, Font).Height + 8)
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, Enabled ? ForeColor : SystemColors.GrayText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
+        }
         /// <summary>Shows the image of ImageOptions (or of its image list) where Location puts it.</summary>
         internal void ApplyImage() {
             var img = ImageOptions.Image ?? ImageCollection.GetImageListImage(ImageOptions.ImageList, ImageOptions.ImageIndex);
