@@ -767,7 +767,7 @@ namespace DevExpress.XtraEditors {
             var t = Table; if (t == null) return;
             t.SuspendLayout();
             t.Controls.Clear(); t.ColumnStyles.Clear(); t.RowStyles.Clear();
-            int n = Properties.Items.Count, cols = Properties.Columns > 0 ? Properties.Columns : Math.Max(1, n), rows = Math.Max(1, (n + cols - 1) / cols);
+            int n = Properties.Items.Count, cols = Properties.Columns > 0 ? Properties.Columns : AutoColumns(), rows = Math.Max(1, (n + cols - 1) / cols);
             t.ColumnCount = cols; t.RowCount = rows;
             for (int c = 0; c < cols; c++) t.ColumnStyles.Add(new ColumnStyle(SizeType.Percent, 100f / cols));
             for (int r = 0; r < rows; r++) t.RowStyles.Add(new RowStyle(SizeType.Percent, 100f / rows));
@@ -780,6 +780,9 @@ namespace DevExpress.XtraEditors {
             }
             t.ResumeLayout();
         }
+        /// <summary>Columns 0: as many columns as the items need when stacked to the editor's height.</summary>
+        int AutoColumns() { int n = Properties.Items.Count, fit = Math.Max(1, Height / Math.Max(1, Font.Height + 6)); return Math.Max(1, (n + fit - 1) / fit); }
+        protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); if (Properties.Columns <= 0 && Table != null && Table.ColumnCount != AutoColumns()) { ApplyPropertiesQuietly(); RefreshInner(); } }
         protected override void UpdateInner() {
             var t = Table; if (t == null) return;
             if (t.Controls.Count != Properties.Items.Count) ApplyProperties();
