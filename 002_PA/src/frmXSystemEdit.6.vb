@@ -1024,6 +1024,7 @@ Partial Public Class frmXSystemEdit
                         ' rate rows commit together.
                         common.pr_synch_rates()  'to capture new service
                         common.pr_commit_transaction()
+                        common.pr_set_rate_globals()  'the new service's billing type counts from its first booking
                     Case Is = "Modify"
                         common.pr_begin_transaction()
                         common.fn_sql_write("update tblservice set srv_code='" + common.fn_Quotes(txtSrvCode.Text) + "'," + _
