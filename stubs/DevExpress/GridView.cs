@@ -234,7 +234,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 foreach (var c in shown) {
                     var t = FieldType(c.FieldName);
                     DataGridViewColumn col = t == typeof(bool) || t == typeof(bool?) || c.ColumnEdit is RepositoryItemCheckEdit
-                        ? (DataGridViewColumn)new DataGridViewCheckBoxColumn() : new DataGridViewTextBoxColumn();
+                        ? (DataGridViewColumn)new DataGridViewCheckBoxColumn { CellTemplate = new GridCheckCell() } : new DataGridViewTextBoxColumn();
                     col.Tag = c;
                     col.Name = c.Name.Length > 0 ? c.Name : c.FieldName;
                     col.HeaderText = HeaderText(c);
@@ -1184,6 +1184,34 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (a.Handled) return a.Merge;
             }
             return Equals(v1, v2) || Convert.ToString(v1) == Convert.ToString(v2);
+        }
+    }
+
+    /// <summary>A check column's cell: Mono reads its box from the cell's raw value ("Y" shows as unticked), posts the box's true/false
+    /// as it is ("False" into a text field) and centres the box in the whole row with its preview; here the box shows the view's value,
+    /// posts the column editor's ValueChecked / ValueUnchecked and sits in the middle of the cell.</summary>
+    internal class GridCheckCell : DataGridViewCheckBoxCell {
+        RepositoryItemCheckEdit Edit => (OwningColumn?.Tag as GridColumn)?.ColumnEdit as RepositoryItemCheckEdit;
+        protected override object GetValue(int rowIndex) {
+            var c = OwningColumn?.Tag as GridColumn;
+            if (c?.View == null || rowIndex < 0 || rowIndex >= c.View.RowCount) return base.GetValue(rowIndex);
+            var v = c.View.GetRowCellValue(rowIndex, c);
+            return Edit != null ? Edit.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
+        }
+        public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter) =>
+            Edit != null ? Edit.GetValueByState(Equals(formattedValue, true) ? CheckState.Checked : CheckState.Unchecked) : base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+        /// <summary>The box in the middle of the cell above the row's divider (where the preview is drawn).</summary>
+        Rectangle Box(Rectangle cell, int rowIndex) {
+            int h = cell.Height - (rowIndex >= 0 ? DataGridView.Rows.SharedRow(rowIndex).DividerHeight : 0);
+            return new Rectangle(cell.X + (cell.Width - 13) / 2, cell.Y + (h - 13) / 2, 13, 13);
+        }
+        protected override Rectangle GetContentBounds(Graphics graphics, DataGridViewCellStyle cellStyle, int rowIndex) =>
+            DataGridView == null || rowIndex < 0 ? Rectangle.Empty : Box(new Rectangle(Point.Empty, Size), rowIndex);
+        protected override void Paint(Graphics graphics, Rectangle clipBounds, Rectangle cellBounds, int rowIndex, DataGridViewElementStates elementState, object value, object formattedValue, string errorText, DataGridViewCellStyle cellStyle, DataGridViewAdvancedBorderStyle advancedBorderStyle, DataGridViewPaintParts paintParts) {
+            base.Paint(graphics, clipBounds, cellBounds, rowIndex, elementState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts & ~DataGridViewPaintParts.ContentForeground);
+            bool on = Equals(IsInEditMode && EditingCellValueChanged ? EditingCellFormattedValue : formattedValue, true);
+            if ((paintParts & DataGridViewPaintParts.ContentForeground) != 0)
+                CheckBoxRenderer.DrawCheckBox(graphics, Box(cellBounds, rowIndex).Location, on ? System.Windows.Forms.VisualStyles.CheckBoxState.CheckedNormal : System.Windows.Forms.VisualStyles.CheckBoxState.UncheckedNormal);
         }
     }
 
