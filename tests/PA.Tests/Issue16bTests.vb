@@ -77,4 +77,60 @@ Public Class Issue16bTests
                                 End Sub)
     End Sub
 
+    ' job 19: the diary's "Screen > Properties ..." opens the booking of the selected appointment; the note typed there is saved on it
+    <Fact>
+    Public Sub DiaryScreenPropertiesOpensTheAppointmentsBooking()
+        J2Ui.pr_fresh()
+        J2Ui.pr_dog_and_vet()
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
+        J2Ui.pr_add_pet(iCust, "Rex")
+        Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
+        common.fn_sql_write("insert into tblresource (res_desc, res_bk_type, res_start_time, res_end_time, res_max, res_day, res_inactive) values ('Table 1', 'G', '09:00', '17:00', 0, '', '')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCust & ", 'G', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ")")
+        Dim iBk As Integer = fn_scalar("select max(bk_no) from tblbooking"), iRes As Integer = fn_scalar("select max(res_no) from tblresource")
+        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPet & ", " & sToday & ", " & sToday & ", '10:00', '11:00')")
+        common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date, d_start_time, d_end_time, d_resource_no, d_desc) values (" & iBk & ", " & iPet & ", " & sToday & ", '10:00', '11:00', " & iRes & ", 'wash')")
+        preferences.gPrefs(809) = "Y"
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXMainAvailability
+                        f.Show()
+                        Application.DoEvents()
+                        f.pr_set_tab_page("Grooming")
+                        Application.DoEvents()
+                        Dim oList As ListView = CType(J2Ui.fn_ctl(f, "SchedulerControl1"), Control).Controls.OfType(Of ListView)().First()
+                        oList.Items(oList.Items.Count - 1).Selected = True
+                        GetType(frmXMainAvailability).GetMethod("pr_popup_properties", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                        f.Close()
+                    End Sub, "frmXBkProp", CType(Sub(fp As Form)
+                                                     J2Ui.fn_ctl(fp, "memoNotes").Text = "Nervous with dryers"
+                                                     J2Ui.fn_ctl(fp, "btnOK").PerformClick()
+                                                 End Sub, Action(Of Form)))
+        Assert.Equal("Nervous with dryers", fn_scalar("select bk_memo from tblbooking where bk_no=" & iBk))
+    End Sub
+
+    ' job 24: a booking's reminder task given "Reminder > 1 day" from the To Do menu is saved with that reminder
+    <Fact>
+    Public Sub ToDoBookingTaskGivenAReminderKeepsIt()
+        J2Ui.pr_fresh()
+        preferences.gPrefs(147) = "2"
+        preferences.gPrefs(148) = "before start date"
+        J2Ui.fn_run(Sub()
+                        Dim f As New frmXMainToDo
+                        f.Show()
+                        Application.DoEvents()
+                        f.pr_provisional_reminder(7, 3, "Smith", Date.Today.AddDays(5), "")
+                        Application.DoEvents()
+                        Dim oSch As Object = J2Ui.fn_ctl(f, "schTasks")
+                        oSch.Start = Date.Today.AddDays(3)
+                        Dim oList As ListView = CType(oSch, Control).Controls.OfType(Of ListView)().First()
+                        oList.Items(oList.Items.Count - 1).Selected = True
+                        GetType(frmXMainToDo).GetMethod("pr_popup_1day", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, EventArgs.Empty})
+                        Application.DoEvents()
+                        f.Close()
+                    End Sub)
+        Assert.Equal("Reminder: 1 day|7", fn_scalar("select Description || '|' || tsk_bk_no from tblscheduletask"))
+        Assert.Contains("TimeBeforeStart=""1.00:00:00""", CStr(fn_scalar("select ReminderInfo from tblscheduletask")))
+    End Sub
+
 End Class
