@@ -780,8 +780,8 @@ namespace DevExpress.XtraEditors {
             }
             t.ResumeLayout();
         }
-        /// <summary>Columns 0: as many columns as the items need when stacked to the editor's height.</summary>
-        int AutoColumns() { int n = Properties.Items.Count, fit = Math.Max(1, Height / Math.Max(1, Font.Height + 6)); return Math.Max(1, (n + fit - 1) / fit); }
+        /// <summary>Columns 0: as many columns as the widest option fits across the editor.</summary>
+        int AutoColumns() { int n = Properties.Items.Count, w = 1; foreach (RadioGroupItem i in Properties.Items) w = Math.Max(w, TextRenderer.MeasureText(i.Description ?? "", Font).Width + 24); return Math.Max(1, Math.Min(n, Width / w)); }
         protected override void OnSizeChanged(EventArgs e) { base.OnSizeChanged(e); if (Properties.Columns <= 0 && Table != null && Table.ColumnCount != AutoColumns()) { ApplyPropertiesQuietly(); RefreshInner(); } }
         protected override void UpdateInner() {
             var t = Table; if (t == null) return;
