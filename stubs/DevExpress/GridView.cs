@@ -1062,13 +1062,20 @@ namespace DevExpress.XtraGrid.Views.Grid {
             var dgv = Dgv;
             var ed = (DevExpress.XtraEditors.PopupContainerEdit)item.CreateEditor();
             ed.Bounds = dgv.GetCellDisplayRectangle(DgvIndexOf(col), row, false);
-            ed.EditValue = GetRowCellValue(row, col);
+            var old = GetRowCellValue(row, col); var rowItem = GetRow(row);
+            ed.EditValue = old;
             ed.QueryPopUp += (s, a) => item.RaiseQueryPopUp(s, a);
             ed.Popup += (s, a) => item.RaisePopup(s, a);
             ed.QueryResultValue += (s, a) => item.RaiseQueryResultValue(s, a);
             ed.CloseUp += (s, a) => item.RaiseCloseUp(s, a);
             ed.Closed += (s, a) => {
                 item.RaiseClosed(s, a);
+                // the value the popup gave back is posted to the row, unless the handlers reloaded the rows meanwhile
+                object v = ed.EditValue;
+                if (a.CloseMode != PopupCloseMode.Cancel && !Equals(v, old) && ReferenceEquals(GetRow(row), rowItem) && Validate(ref v)) {
+                    CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(row, col, v));
+                    SetCellValue(row, col.FieldName, col, v);
+                }
                 dgv.BeginInvoke((Action)(() => { dgv.Controls.Remove(ed); ed.Dispose(); HiddenEditor?.Invoke(this, EventArgs.Empty); }));
             };
             dgv.Controls.Add(ed);
