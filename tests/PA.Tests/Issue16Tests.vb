@@ -68,9 +68,8 @@ Public Class Issue16Tests
                     End Sub)
     End Sub
 
-    ' job 18: an appointment moved in the grooming diary moves its diary row and the pet's booked times
-    <Fact>
-    Public Sub DiaryAppointmentMovedUpdatesDiaryAndBooking()
+    ' Smith's dog Rex booked for grooming today 10:00-11:00 on Table 1, with its diary row, and grooming shown; gives the booking
+    Friend Shared Function fn_grooming_today() As Integer
         J2Ui.pr_fresh()
         J2Ui.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
@@ -83,6 +82,13 @@ Public Class Issue16Tests
         common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPet & ", " & sToday & ", " & sToday & ", '10:00', '11:00')")
         common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date, d_start_time, d_end_time, d_resource_no, d_desc) values (" & iBk & ", " & iPet & ", " & sToday & ", '10:00', '11:00', " & iRes & ", 'wash')")
         preferences.gPrefs(809) = "Y"
+        Return iBk
+    End Function
+
+    ' job 18: an appointment moved in the grooming diary moves its diary row and the pet's booked times
+    <Fact>
+    Public Sub DiaryAppointmentMovedUpdatesDiaryAndBooking()
+        fn_grooming_today()
         J2Ui.fn_run(Sub()
                         Dim f As New frmXMainAvailability
                         f.Show()

@@ -80,18 +80,7 @@ Public Class Issue16bTests
     ' job 19: the diary's "Screen > Properties ..." opens the booking of the selected appointment; the note typed there is saved on it
     <Fact>
     Public Sub DiaryScreenPropertiesOpensTheAppointmentsBooking()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
-        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
-        Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        J2Ui.pr_add_pet(iCust, "Rex")
-        Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
-        common.fn_sql_write("insert into tblresource (res_desc, res_bk_type, res_start_time, res_end_time, res_max, res_day, res_inactive) values ('Table 1', 'G', '09:00', '17:00', 0, '', '')")
-        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCust & ", 'G', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ")")
-        Dim iBk As Integer = fn_scalar("select max(bk_no) from tblbooking"), iRes As Integer = fn_scalar("select max(res_no) from tblresource")
-        common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_checkout_date, bi_est_checkin_time, bi_est_checkout_time) values (" & iBk & ", " & iPet & ", " & sToday & ", " & sToday & ", '10:00', '11:00')")
-        common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date, d_start_time, d_end_time, d_resource_no, d_desc) values (" & iBk & ", " & iPet & ", " & sToday & ", '10:00', '11:00', " & iRes & ", 'wash')")
-        preferences.gPrefs(809) = "Y"
+        Dim iBk As Integer = Issue16Tests.fn_grooming_today()
         J2Ui.fn_run(Sub()
                         Dim f As New frmXMainAvailability
                         f.Show()
