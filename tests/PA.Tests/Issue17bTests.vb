@@ -16,27 +16,11 @@ Public Class Issue17bTests
     Public Sub AcknowledgingNewOnlineBookingsRefreshesTheScreens()
         TestDb.pr_connect_fresh()
         preferences.pr_read_prefs()
-        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
-        Dim aPorts As New List(Of Integer)
-        For i As Integer = 1 To 3
-            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-            l.Start()
-            aPorts.Add(CType(l.LocalEndpoint, Net.IPEndPoint).Port)
-            l.Stop()
-        Next
-        Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
-        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, aPorts(0), aPorts(1), aPorts(2))) With {.UseShellExecute = False})
+        Dim sRoot As String = "", aPorts As Integer() = Nothing
+        Dim p As Process = TestDb.fn_start_services(sRoot, aPorts)
         Dim sUrl As String = "http://127.0.0.1:" & aPorts(0)
         Try
             Dim wc As New Net.WebClient
-            For i As Integer = 1 To 50
-                Try
-                    wc.DownloadString(sUrl & "/online/export.php")
-                    Exit For
-                Catch ex As Exception
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
             ' what the pet owner entered on the site: a new customer with a dog of a breed the site lists, and a stay
             common.fn_sql_write("insert into tblspecies (spec_desc) values ('Dog')")
             Dim iSpec As Integer = fn_scalar("select max(spec_no) from tblspecies")

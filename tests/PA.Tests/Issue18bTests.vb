@@ -309,24 +309,11 @@ Public Class Issue18bTests
         pr_run_sta(Sub()
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
-                                    Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-                                    l.Start()
-                                    Dim iHttp As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-                                    l.Stop()
-                                    Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
-                                    Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
-                                    Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, iHttp, iHttp + 1, iHttp + 2)) With {.UseShellExecute = False})
-                                    Dim sUrl As String = "http://127.0.0.1:" & iHttp
+                                    Dim sRoot As String = "", aPorts As Integer() = Nothing
+                                    Dim p As Process = TestDb.fn_start_services(sRoot, aPorts)
+                                    Dim sUrl As String = "http://127.0.0.1:" & aPorts(0)
                                     Try
                                         Dim wc As New Net.WebClient
-                                        For i As Integer = 1 To 50
-                                            Try
-                                                wc.DownloadString(sUrl & "/checkin/export_checkin.php")
-                                                Exit For
-                                            Catch ex As Exception
-                                                Threading.Thread.Sleep(200)
-                                            End Try
-                                        Next
                                         wc.UploadString(sUrl & "/checkin/export_checkin.php", "exp|9002|" & iBkNo & "|XYZ|pet||" & iPet & "||0|0||Bess|Y|Dry||Half a cup_twice|Y|Y|N|N||Y|900164000123456|Shy with cats|")
                                         inifile.pr_ini_write("Global", "OnlineURL", sUrl)
                                         preferences.gPrefs(49) = "Y"

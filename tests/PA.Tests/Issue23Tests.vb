@@ -173,21 +173,12 @@ Public Class Issue23Tests
     Public Sub OnlineSyncBringsBookingsInAndPutsTheSiteFilesUp()
         TestDb.pr_connect_fresh()
         preferences.pr_read_prefs()
-        Dim sRoot As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
-        Dim iHttp As Integer = fn_free_port(), iFtp As Integer = fn_free_port(), iSmtp As Integer = fn_free_port()
-        Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
-        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, iHttp, iFtp, iSmtp)) With {.UseShellExecute = False})
-        Dim sUrl As String = "http://127.0.0.1:" & iHttp
+        Dim sRoot As String = "", aPorts As Integer() = Nothing
+        Dim p As Process = TestDb.fn_start_services(sRoot, aPorts)
+        Dim iFtp As Integer = aPorts(1)
+        Dim sUrl As String = "http://127.0.0.1:" & aPorts(0)
         Try
             Dim wc As New Net.WebClient
-            For i As Integer = 1 To 50
-                Try
-                    wc.DownloadString(sUrl & "/online/export.php")
-                    Exit For
-                Catch ex As Exception
-                    Threading.Thread.Sleep(200)
-                End Try
-            Next
             wc.UploadString(sUrl & "/online/export_newinfo.php", "2000001|1|1|cust_surname|Online||cust_forename|Olive||cust_email|olive@example.org" & vbLf & "2000002|2|1|spec_no|1||pet_name|Rex||gender|Male")
             wc.UploadString(sUrl & "/online/export.php", "5001|2000001|" & Today.AddDays(3).ToString("yyyy-MM-dd") & "|" & Today.AddDays(5).ToString("yyyy-MM-dd") & "|25.00|1 High St|2000002|share|Likes walks||")
             ' a check-in form filled in on the site for the same customer (number 1 in the fresh database)
@@ -219,14 +210,6 @@ Public Class Issue23Tests
             p.WaitForExit()
         End Try
     End Sub
-
-    Private Shared Function fn_free_port() As Integer
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim iPort As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
-        Return iPort
-    End Function
 
     ' The rollover puts the open screens back on today's date.
     <Fact>

@@ -45,6 +45,31 @@ Module TestDb
         If oError IsNot Nothing Then Throw New Exception(oError.ToString(), oError)
     End Sub
 
+    ' Starts the services stand-in (stubs/services) on three free ports (http, ftp, smtp) under a fresh folder and
+    ' waits until its web side answers; gives the process, the folder and the ports.
+    Function fn_start_services(ByRef sRoot As String, ByRef aPorts As Integer()) As Process
+        sRoot = IO.Path.Combine(IO.Path.GetTempPath(), "pa_svc_" & Guid.NewGuid.ToString("N"))
+        aPorts = New Integer(2) {}
+        For i As Integer = 0 To 2
+            Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+            l.Start()
+            aPorts(i) = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+            l.Stop()
+        Next
+        Dim sScript As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "stubs", "services", "services.py"))
+        Dim p As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", String.Format("""{0}"" --root ""{1}"" --http-port {2} --ftp-port {3} --smtp-port {4}", sScript, sRoot, aPorts(0), aPorts(1), aPorts(2))) With {.UseShellExecute = False})
+        Dim wc As New Net.WebClient
+        For i As Integer = 1 To 50
+            Try
+                wc.DownloadString("http://127.0.0.1:" & aPorts(0) & "/online/export.php")
+                Exit For
+            Catch ex As Exception
+                Threading.Thread.Sleep(200)
+            End Try
+        Next
+        Return p
+    End Function
+
     ' The first column of the first row, or Nothing when there is no row.
     Function fn_scalar(ByVal sSQL As String) As Object
         Dim rs = common.fn_select(sSQL)
