@@ -321,13 +321,22 @@ namespace DevExpress.XtraEditors {
             dropDown.Closing += (s, e) => { if (e.CloseReason == ToolStripDropDownCloseReason.Keyboard) mode = PopupCloseMode.Cancel; };
             dropDown.Closed += (s, e) => {
                 var result = mode == PopupCloseMode.Cancel ? EditValue : GetPopupResult();
+                if (pc.ContainsFocus) Focus();
                 dropDown.Items.Clear();
                 if (oldParent != null) { pc.Visible = oldVisible; pc.Location = oldLocation; oldParent.Controls.Add(pc); }
                 dropDown = null;
                 RaisePopupClosed(mode, result);
             };
             dropDown.Show(this, new Point(0, Height));
+            FocusTarget(pc)?.Focus(); // Mono's drop-down keeps the keys unless a control on it has the focus
             RaisePopupShown();
+        }
+        static Control FocusTarget(Control c) {
+            if (c.CanSelect) return c;
+            var kids = new List<Control>(); foreach (Control k in c.Controls) kids.Add(k);
+            kids.Sort((a, b) => a.TabIndex.CompareTo(b.TabIndex));
+            foreach (var k in kids) { var t = FocusTarget(k); if (t != null) return t; }
+            return null;
         }
         public virtual void ClosePopup() { if (dropDown != null) dropDown.Close(ToolStripDropDownCloseReason.CloseCalled); }
         public virtual void CancelPopup() { if (dropDown != null) dropDown.Close(ToolStripDropDownCloseReason.Keyboard); }
