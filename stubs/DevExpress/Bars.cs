@@ -649,7 +649,7 @@ namespace DevExpress.XtraBars {
             if (host == null) host = form;
             if (old != null) { old.Parent?.Controls.Remove(old); old.Dispose(); }
             if (bar.DockStyle == BarDockStyle.Left || bar.DockStyle == BarDockStyle.Right) { strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow; strip.Dock = bar.DockStyle == BarDockStyle.Left ? DockStyle.Left : DockStyle.Right; }
-            else if (bar.DockStyle == BarDockStyle.Bottom) strip.Dock = DockStyle.Bottom;
+            else if (bar.DockStyle == BarDockStyle.Bottom) { strip.Dock = DockStyle.Bottom; strip.CanOverflow = false; } // as a status strip: Mono's overflow, laid out late, put a link back over the first one
             host.Controls.Add(strip);
             if (host is CustomBarDockControl dc) dc.FitToStrips();
         }
