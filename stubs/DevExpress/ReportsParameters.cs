@@ -57,18 +57,18 @@ namespace DevExpress.XtraReports.Parameters {
         public Control Editor { get; set; }
         public object Value { get => Parameter.Value; set => Parameter.Value = value; }
         internal static Control DefaultEditor(Parameter p) {
-            if (p.Type == typeof(DateTime)) return new DateTimePicker { Format = DateTimePickerFormat.Short };
+            if (p.Type == typeof(DateTime)) return new DevExpress.XtraEditors.DateEdit(); // a text box and a month calendar, as on the program's screens
             if (p.Type == typeof(bool)) return new CheckBox { Text = p.Description };
             return new TextBox();
         }
         /// <summary>Shows the parameter's value in its editor.</summary>
         internal void ShowValue() {
             var v = Parameter.Value;
+            if (Parameter.Type == typeof(DateTime) && !(v is DateTime d0 && d0 >= DateTimePicker.MinimumDateTime)) v = DateTime.Today;
             var ev = Editor?.GetType().GetProperties().FirstOrDefault(q => q.Name == "EditValue" && q.CanWrite);
             try {
                 if (ev != null) ev.SetValue(Editor, v);
                 else if (Editor is CheckBox cb) cb.Checked = v is bool b && b;
-                else if (Editor is DateTimePicker dp) { if (v is DateTime d && d >= dp.MinDate && d <= dp.MaxDate) dp.Value = d; else dp.Value = DateTime.Today; }
                 else if (Editor != null) Editor.Text = Convert.ToString(v);
             } catch (Exception) { }
         }
@@ -78,7 +78,6 @@ namespace DevExpress.XtraReports.Parameters {
             var ev = Editor?.GetType().GetProperties().FirstOrDefault(q => q.Name == "EditValue" && q.CanWrite);
             if (ev != null) v = ev.GetValue(Editor);
             else if (Editor is CheckBox cb) v = cb.Checked;
-            else if (Editor is DateTimePicker dp) v = dp.Value.Date;
             else v = Editor?.Text;
             if (v is string s && Parameter.Type != typeof(string)) v = Parameter.Parse(s, Parameter.Type);
             else if (v != null && !(v is DBNull) && Parameter.Type != null && !Parameter.Type.IsInstanceOfType(v)) { try { v = Convert.ChangeType(v, Parameter.Type); } catch (Exception) { } }
