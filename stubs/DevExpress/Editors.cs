@@ -462,7 +462,7 @@ namespace DevExpress.XtraEditors {
             RefreshInner();
         }
         protected override Control GetPopupControl() {
-            calendar = new MonthCalendar { MaxSelectionCount = 1, Font = Font };
+            calendar = new MonthCalendar { MaxSelectionCount = 1, Font = CalendarFont(Font) };
             if (Properties.MinValue > DateTimePicker.MinimumDateTime) calendar.MinDate = Properties.MinValue;
             if (Properties.MaxValue > Properties.MinValue && Properties.MaxValue < DateTimePicker.MaximumDateTime) calendar.MaxDate = Properties.MaxValue;
             var v = DateTime; if (v > calendar.MinDate && v < calendar.MaxDate) calendar.SetDate(v);
@@ -472,6 +472,12 @@ namespace DevExpress.XtraEditors {
             return panel;
         }
         protected override object GetPopupResult() => calendar == null ? EditValue : (object)TimePart(calendar.SelectionStart);
+        /// <summary>Mono's MonthCalendar makes a day's cell Font.Height tall and draws no day whose text is taller (DejaVu Sans is): Arial then.</summary>
+        static Font CalendarFont(Font f) {
+            using (var b = new Bitmap(1, 1)) using (var g = Graphics.FromImage(b))
+                foreach (var c in new[] { f, new Font("Arial", f.Size, f.Style) }) if (g.MeasureString("30", c).Height <= c.Height) return c;
+            return f;
+        }
         protected virtual DateTime TimePart(DateTime d) => d.Date;
         /// <summary>The .NET format the picker shows: the mask or display format, "d" as the short date.</summary>
         protected virtual string PickerFormat() {
