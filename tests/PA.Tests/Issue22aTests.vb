@@ -48,7 +48,7 @@ Public Class Issue22aTests
                                                      J2Ui.fn_ctl(f, "dtpTo").DateTime = Date.Today.AddDays(1)
                                                      J2Ui.fn_ctl(f, "rgSet").EditValue = "P"
                                                      J2Ui.fn_ctl(f, "btnSet").PerformClick()
-                                                     J2Ui.fn_ctl(f, "ssUpdate").PerformClick()
+                                                     Issue29Tests.pr_click_drawn(f, "Update Bookings ...")
                                                      f.Close()
                                                  End Sub,
                             "frmXRateChange", Sub(f)
