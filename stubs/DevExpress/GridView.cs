@@ -466,9 +466,11 @@ namespace DevExpress.XtraGrid.Views.Grid {
             cellSets++;
             var item = GetRow(rowHandle);
             if (item == null) return;
+            DropEdit(rowHandle, field ?? "");
             var pd = props?.Find(field ?? "", true);
+            // a value the row's column cannot hold ("" in a date column) is refused by the row: the cell keeps its value
             if (item is DataRowView drv && drv.Row.Table.Columns.Contains(field))
-                drv.Row[field] = value == null || value is string str && str.Length == 0 && drv.Row.Table.Columns[field].DataType != typeof(string) ? DBNull.Value : value;
+                try { drv.Row[field] = value ?? DBNull.Value; } catch (ArgumentException) { return; }
             else if (pd != null) pd.SetValue(item, ConvertTo(value, pd.PropertyType));
             else {
                 var k = Key(item);
@@ -543,6 +545,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public void DeleteRow(int rowHandle) {
             var item = GetRow(rowHandle);
             if (item == null) return;
+            DropEdit(rowHandle, null);
             bool b = Building; Building = true;
             try { if (item is DataRowView drv) drv.Row.Delete(); else bs.RemoveAt(rowHandle); } finally { Building = b; }
             SetFocusedRow(focusedRow, rowHandle == focusedRow);
@@ -552,6 +555,15 @@ namespace DevExpress.XtraGrid.Views.Grid {
         public bool UpdateCurrentRow() { CloseEditor(); bs?.EndEdit(); return true; }
         public bool PostEditor() { if (Dgv != null && Dgv.IsCurrentCellDirty) Dgv.CommitEdit(DataGridViewDataErrorContexts.Commit); return true; }
         public void CloseEditor() { if (Dgv != null && Dgv.IsCurrentCellInEditMode) { PostEditor(); Dgv.EndEdit(); } }
+        /// <summary>Cancels the DataGridView's open edit (of the given row's field, or any when none is given) so that its
+        /// old text is not written later over a value the program set, or into the row that moves under it.</summary>
+        void DropEdit(int rowHandle, string field) {
+            var c = Dgv?.CurrentCell;
+            if (c == null || !Dgv.IsCurrentCellInEditMode || validating || field != null && (c.RowIndex != rowHandle || ColumnOf(c.ColumnIndex)?.FieldName != field)) return;
+            edit = null;
+            Dgv.CancelEdit();
+        }
+        bool validating;
         public void HideEditor() { Dgv?.CancelEdit(); Dgv?.EndEdit(); }
         public void ShowEditor() { if (Dgv != null && Dgv.CurrentCell != null) Dgv.BeginEdit(true); }
         public bool IsEditing => Dgv != null && Dgv.IsCurrentCellInEditMode;
@@ -913,7 +925,8 @@ namespace DevExpress.XtraGrid.Views.Grid {
             dgv.CellValidating += (s, e) => {
                 if (!active() || !dgv.IsCurrentCellInEditMode) return;
                 var a = new BaseContainerValidateEditorEventArgs(e.FormattedValue);
-                ValidatingEditor?.Invoke(this, a);
+                validating = true;
+                try { ValidatingEditor?.Invoke(this, a); } finally { validating = false; }
                 var col = ColumnOf(e.ColumnIndex);
                 var t = col == null ? null : FieldType(col.FieldName);
                 object v = a.Value;
