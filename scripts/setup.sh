@@ -5,6 +5,7 @@ set -euo pipefail
 need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+command -v openbox >/dev/null || need+=(openbox)
 command -v sqlite3 >/dev/null || need+=(sqlite3)
 command -v cupsd >/dev/null || need+=(cups cups-client)
 [ -e /usr/lib/cups/backend/cups-pdf ] || need+=(printer-driver-cups-pdf)

@@ -3,6 +3,8 @@ using System;
 using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
+using System.Reflection;
+using System.Runtime.InteropServices;
 using System.Windows.Forms;
 using DevExpress.Utils;
 using DevExpress.LookAndFeel;
@@ -30,6 +32,19 @@ namespace DevExpress.XtraEditors {
         }
         public new DialogResult ShowDialog() { var r = base.ShowDialog(); if (disposeAfterModal) Dispose(); return r; }
         public new DialogResult ShowDialog(IWin32Window owner) { var r = base.ShowDialog(owner); if (disposeAfterModal) Dispose(); return r; }
+        /// <summary>Mono hides a window by unmapping it only; under a window manager a form hidden straight after Show was then
+        /// mapped by the manager anyway, left on screen blank and active with the keys. Hiding also withdraws it (ICCCM).</summary>
+        protected override void SetVisibleCore(bool value) {
+            base.SetVisibleCore(value);
+            var x11 = typeof(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11");
+            var display = (IntPtr?)x11?.GetField("DisplayHandle", BindingFlags.Static | BindingFlags.NonPublic)?.GetValue(null) ?? IntPtr.Zero;
+            if (value || !IsHandleCreated || !TopLevel || display == IntPtr.Zero) return;
+            var hwnd = typeof(Form).Assembly.GetType("System.Windows.Forms.Hwnd").GetMethod("ObjectFromHandle").Invoke(null, new object[] { Handle });
+            lock (x11.GetField("XlibLock", BindingFlags.Static | BindingFlags.NonPublic).GetValue(null))
+                XWithdrawWindow(display, (IntPtr)hwnd.GetType().GetProperty("WholeWindow").GetValue(hwnd), XDefaultScreen(display));
+        }
+        [DllImport("libX11")] static extern int XWithdrawWindow(IntPtr display, IntPtr window, int screen);
+        [DllImport("libX11")] static extern int XDefaultScreen(IntPtr display);
     }
 
 
