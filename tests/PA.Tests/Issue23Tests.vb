@@ -231,31 +231,65 @@ Public Class Issue23Tests
         Assert.Equal(Today, dShown.Date)
     End Sub
 
-    ' With a user time-out, the idle main window counts down and logs off back to Logon.
+    ' With a user time-out, the idle main window counts down and logs off back to Logon; the user logs on again
+    ' there and is logged off again. Logon is refreshed when it is activated, so its display has a window manager
+    ' as start.sh gives it: each time it comes back its password box is empty and the user's time-out is read again.
     <Fact>
     Public Sub IdleLogOffReturnsToLogon()
         TestDb.pr_connect_fresh()
-        common.fn_sql_write("insert into tbluser (u_init, u_name, u_password, u_state, u_timeout) values ('JB', 'Jo Bloggs', '', '', 3)")
+        common.fn_sql_write("insert into tbluser (u_init, u_name, u_password, u_state, u_timeout) values ('JB', 'Jo Bloggs', '" & preferences.fn_encode_password("secret") & "', '', 3)")
         common.fn_SetSystemValue("FIRST_TIME", "N")
         pr_pref(130, "N")
-        Dim iTicks As Integer, bLogon As Boolean
+        Dim aTicks As New List(Of Integer), aPasswords As New List(Of String), aTimeouts As New List(Of Integer)
+        Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
+        Threading.Thread.Sleep(1000)
         Dim oDialogs As New Dialogs
-        oDialogs.Run(Sub()
-                         common.gUser = "JB"
-                         common.gTimeout = 3
-                         Dim f As New frmXMainMDI
-                         f.Show()
-                         While f.Visible AndAlso iTicks < 10
-                             pr_tick(f)
-                             iTicks += 1
-                         End While
-                         Dim fLogon As Form = Dialogs.fn_shown("frmXLogon")
-                         bLogon = fLogon IsNot Nothing AndAlso fLogon.Visible
-                         If fLogon IsNot Nothing Then fLogon.Hide()
-                     End Sub)
-        common.gTimeout = 0
-        Assert.InRange(iTicks, 3, 5)
-        Assert.True(bLogon)
+        Try
+            oDialogs.Run(Sub()
+                             common.gUser = "JB"
+                             common.gTimeout = 3
+                             Dim f As Form = New frmXMainMDI
+                             f.Show()
+                             For iRound As Integer = 1 To 3
+                                 Dim iTicks As Integer = 0
+                                 While f.Visible AndAlso iTicks < 10
+                                     pr_tick(f)
+                                     iTicks += 1
+                                 End While
+                                 aTicks.Add(iTicks)
+                                 Dim fLogon As Form = Dialogs.fn_shown("frmXLogon")
+                                 If fLogon Is Nothing Then Exit For
+                                 Dim txtPassword As Control = fLogon.Controls.Find("txtPassword", True)(0)
+                                 Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
+                                 ' Logon's refresh when it is shown, and after a logon there when it is activated
+                                 Dim dUntil As Date = Now.AddSeconds(5)
+                                 While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound > 1 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
+                                     Application.DoEvents()
+                                     Threading.Thread.Sleep(20)
+                                 End While
+                                 If iRound = 1 Then
+                                     cmbInitials.SelectedIndex = 0
+                                 Else
+                                     aPasswords.Add(txtPassword.Text)
+                                     aTimeouts.Add(common.gTimeout)
+                                     If iRound = 3 Then Exit For
+                                 End If
+                                 ' the main window's timer ticks on while Logon is up: hidden, it keeps the count full
+                                 pr_tick(f)
+                                 txtPassword.Text = "secret"
+                                 CType(fLogon.Controls.Find("btnLogon", True)(0), Button).PerformClick()
+                                 f = Dialogs.fn_shown("frmXMainMDI")
+                                 If f Is Nothing Then Exit For
+                             Next
+                         End Sub)
+        Finally
+            oWM.Kill()
+            common.gTimeout = 0
+        End Try
+        Assert.Equal(3, aTicks.Count)
+        Assert.All(aTicks, Sub(i) Assert.InRange(i, 3, 5))
+        Assert.Equal({"", ""}, aPasswords)
+        Assert.Equal({3, 3}, aTimeouts)
     End Sub
 
     ' A "Booking Added" e-mail template goes to the booking's customer by the Outlook route
