@@ -9,9 +9,11 @@ export MONO_IOMAP=all MONO_REGISTRY_PATH="$PWD/002_PA/registry"
 bash scripts/machine-guid.sh "$MONO_REGISTRY_PATH"
 passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-  # The runner sits beside the tests, so the program's folders (fn_folder) are made in the test output.
+  # The runner sits beside the tests, so the program's folders (fn_folder) are made in the test output. The tests run
+  # in the runner's own domain: unloading a second one finalizes the forms left open, and Mono's X11 driver then fails
+  # in a control's double-buffer finalizer, so the runner ended before its summary.
   cp -n "$runner_dir"/* "$(dirname "$dll")"/
-  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noshadow 2>&1); rc=$?
+  out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noshadow -noappdomain 2>&1); rc=$?
   echo "$out"
   line=$(echo "$out" | grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+" | tail -1)
   total=$(echo "$line" | sed -E 's/.*Total: ([0-9]+).*/\1/'); errors=$(echo "$line" | sed -E 's/.*Errors: ([0-9]+).*/\1/')

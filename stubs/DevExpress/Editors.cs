@@ -474,10 +474,13 @@ namespace DevExpress.XtraEditors {
         protected override object GetPopupResult() => calendar == null ? EditValue : (object)TimePart(calendar.SelectionStart);
         /// <summary>Mono's MonthCalendar makes a day's cell Font.Height tall and draws no day whose text is taller (DejaVu Sans is): Arial then.</summary>
         static Font CalendarFont(Font f) {
-            using (var b = new Bitmap(1, 1)) using (var g = Graphics.FromImage(b))
-                foreach (var c in new[] { f, new Font("Arial", f.Size, f.Style) }) if (g.MeasureString("30", c).Height <= c.Height) return c;
-            return f;
+            using (var b = new Bitmap(1, 1)) using (var g = Graphics.FromImage(b)) {
+                if (g.MeasureString("30", f).Height <= f.Height) return f;
+                if (!calendarFonts.TryGetValue((f.Size, f.Style), out var a)) calendarFonts[(f.Size, f.Style)] = a = new Font("Arial", f.Size, f.Style);
+                return g.MeasureString("30", a).Height <= a.Height ? a : f;
+            }
         }
+        static readonly Dictionary<(float, FontStyle), Font> calendarFonts = new Dictionary<(float, FontStyle), Font>(); // one a size, kept: none left to the finalizer
         protected virtual DateTime TimePart(DateTime d) => d.Date;
         /// <summary>The .NET format the picker shows: the mask or display format, "d" as the short date.</summary>
         protected virtual string PickerFormat() {
