@@ -361,7 +361,7 @@ namespace DevExpress.XtraBars {
             ed.EditValueChanged += (s, e) => EditValue = ed.EditValue;
             ed.Enter += (s, e) => ShowingEditor?.Invoke(this, EventArgs.Empty);
             ed.Leave += (s, e) => HiddenEditor?.Invoke(this, EventArgs.Empty);
-            var h = new ToolStripControlHost(ed) { AutoSize = false, Width = ed.Width, Height = EditHeight > 0 ? EditHeight : 22 };
+            var h = new DevExpress.XtraEditors.ControlHost(ed) { AutoSize = false, Width = ed.Width, Height = EditHeight > 0 ? EditHeight : 22 };
             yield return Register(h, link);
             if (!string.IsNullOrEmpty(Caption) && !inMenu) { }
         }

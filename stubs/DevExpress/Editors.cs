@@ -10,6 +10,13 @@ using DevExpress.XtraEditors.Repository;
 using DevExpress.XtraEditors.Mask;
 
 namespace DevExpress.XtraEditors {
+    /// <summary>A tool strip host of a control, as Mono's but for its finalizer: Mono's host disposes its control from the
+    /// finalizer thread as well, so a popup's or a bar's editor was disposed there while in use or after its own buffers.</summary>
+    internal class ControlHost : ToolStripControlHost {
+        public ControlHost(Control c) : base(c) { }
+        protected override void Dispose(bool disposing) { if (disposing) base.Dispose(true); }
+    }
+
     /// <summary>A control hosting one WinForms editor (the inner control), with an edit value and settings.</summary>
     public partial class BaseEdit : Control, ISupportInitialize {
         readonly RepositoryItem properties;
@@ -312,7 +319,7 @@ namespace DevExpress.XtraEditors {
             var pc = GetPopupControl();
             if (pc == null || !RaiseQueryPopUp()) return;
             var oldParent = pc.Parent; var oldVisible = pc.Visible; var oldLocation = pc.Location;
-            var host = new ToolStripControlHost(pc) { AutoSize = false, Size = pc.Size, Margin = Padding.Empty, Padding = Padding.Empty };
+            var host = new ControlHost(pc) { AutoSize = false, Size = pc.Size, Margin = Padding.Empty, Padding = Padding.Empty };
             pc.Location = Point.Empty; // Mono's host keeps the control's own location (its place on the form)
             pc.Visible = true;
             dropDown = new ToolStripDropDown { Padding = Padding.Empty, AutoClose = true };

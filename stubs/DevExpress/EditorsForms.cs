@@ -248,7 +248,7 @@ namespace DevExpress.XtraEditors {
         }
         public void ShowDropDown() {
             if (DropDownControl is DevExpress.XtraBars.PopupMenu pm) pm.ShowPopup(PointToScreen(new Point(0, Height)));
-            else if (DropDownControl is Control c) { var dd = new ToolStripDropDown(); dd.Items.Add(new ToolStripControlHost(c)); dd.Show(this, new Point(0, Height)); }
+            else if (DropDownControl is Control c) { var dd = new ToolStripDropDown(); dd.Items.Add(new ControlHost(c)); dd.Show(this, new Point(0, Height)); }
         }
         public void HideDropDown() { if (DropDownControl is DevExpress.XtraBars.PopupMenu pm) pm.HidePopup(); }
     }
