@@ -10,8 +10,8 @@ bash scripts/machine-guid.sh "$MONO_REGISTRY_PATH"
 passed=0; failed=0; status=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   # The runner sits beside the tests, so the program's folders (fn_folder) are made in the test output. The tests run
-  # in the runner's own domain: unloading a second one finalizes the forms left open, and Mono's X11 driver then fails
-  # in a control's double-buffer finalizer, so the runner ended before its summary.
+  # in the runner's own domain: unloading a second one finalizes what the tests left open under a time limit, and a
+  # finalizer that failed there ended the runner before its summary.
   cp -n "$runner_dir"/* "$(dirname "$dll")"/
   out=$(xvfb-run -a -s "-screen 0 1280x1024x24" mono "$(dirname "$dll")/xunit.console.exe" "$dll" -noshadow -noappdomain 2>&1); rc=$?
   echo "$out"

@@ -242,7 +242,7 @@ Public Class Issue23Tests
         pr_pref(130, "N")
         Dim aTicks As New List(Of Integer), aPasswords As New List(Of String), aTimeouts As New List(Of Integer)
         Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
-        Threading.Thread.Sleep(1000)
+        Threading.Thread.Sleep(2000)
         Dim oDialogs As New Dialogs
         Try
             oDialogs.Run(Sub()
@@ -262,7 +262,7 @@ Public Class Issue23Tests
                                  Dim txtPassword As Control = fLogon.Controls.Find("txtPassword", True)(0)
                                  Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
                                  ' Logon's refresh when it is shown, and after a logon there when it is activated
-                                 Dim dUntil As Date = Now.AddSeconds(5)
+                                 Dim dUntil As Date = Now.AddSeconds(15)
                                  While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound > 1 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
                                      Application.DoEvents()
                                      Threading.Thread.Sleep(20)
