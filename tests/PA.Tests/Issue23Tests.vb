@@ -261,7 +261,9 @@ Public Class Issue23Tests
                                  If fLogon Is Nothing Then Exit For
                                  Dim txtPassword As Control = fLogon.Controls.Find("txtPassword", True)(0)
                                  Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
-                                 ' Logon's refresh when it is shown, and after a logon there when it is activated
+                                 ' Logon's refresh when it is shown, and after a logon there when it is activated (the
+                                 ' window manager may leave the focus where it was until the user clicks the window)
+                                 If iRound > 1 Then fLogon.Activate()
                                  Dim dUntil As Date = Now.AddSeconds(15)
                                  While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound > 1 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
                                      Application.DoEvents()
