@@ -282,6 +282,7 @@ Public Class Issue23Tests
                                  CType(fLogon.Controls.Find("btnLogon", True)(0), Button).PerformClick()
                                  f = Dialogs.fn_shown("frmXMainMDI")
                                  If f Is Nothing Then Exit For
+                                 f.Activate() ' the user goes on in the main window, so Logon is activated anew when it comes back
                              Next
                          End Sub)
         Finally

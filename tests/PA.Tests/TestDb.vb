@@ -3,6 +3,18 @@
 ' A fresh copy of the starter database (002_PA/data/lanrelixdb.mdb, made by the build from schema.sql),
 ' connected as frmXDatabase's Connect does it.
 Module TestDb
+    ' Mono finalizes every object still alive when the runner ends, after it has written the results; there libgdiplus
+    ' can free a font twice, and the runner then hangs in Mono's crash report. It ends with its own exit code first.
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            Console.Out.Flush()
+                                                            pr_exit(Environment.ExitCode)
+                                                        End Sub
+    End Sub
+    <Runtime.InteropServices.DllImport("libc", EntryPoint:="_exit")>
+    Private Sub pr_exit(ByVal iCode As Integer)
+    End Sub
+
     Public ReadOnly StarterDb As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "..", "002_PA", "data", "lanrelixdb.mdb"))
 
     Function fn_fresh_copy() As String
