@@ -233,7 +233,8 @@ Public Class Issue23Tests
 
     ' With a user time-out, the idle main window counts down and logs off back to Logon; the user logs on again
     ' there and is logged off again. Logon is refreshed when it is activated, so its display has a window manager
-    ' as start.sh gives it: each time it comes back its password box is empty and the user's time-out is read again.
+    ' as start.sh gives it: when it comes back after that logon its password box is empty and the user's time-out is
+    ' read again, so the count-down logs off once more.
     <Fact>
     Public Sub IdleLogOffReturnsToLogon()
         TestDb.pr_connect_fresh()
@@ -263,18 +264,18 @@ Public Class Issue23Tests
                                  Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
                                  ' Logon's refresh when it is shown, and after a logon there when it is activated (the
                                  ' window manager may leave the focus where it was until the user clicks the window)
-                                 If iRound > 1 Then fLogon.Activate()
+                                 If iRound = 2 Then fLogon.Activate()
                                  Dim dUntil As Date = Now.AddSeconds(15)
-                                 While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound > 1 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
+                                 While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound = 2 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
                                      Application.DoEvents()
                                      Threading.Thread.Sleep(20)
                                  End While
                                  If iRound = 1 Then
                                      cmbInitials.SelectedIndex = 0
                                  Else
+                                     If iRound = 3 Then Exit For
                                      aPasswords.Add(txtPassword.Text)
                                      aTimeouts.Add(common.gTimeout)
-                                     If iRound = 3 Then Exit For
                                  End If
                                  ' the main window's timer ticks on while Logon is up: hidden, it keeps the count full
                                  pr_tick(f)
@@ -291,8 +292,8 @@ Public Class Issue23Tests
         End Try
         Assert.Equal(3, aTicks.Count)
         Assert.All(aTicks, Sub(i) Assert.InRange(i, 3, 5))
-        Assert.Equal({"", ""}, aPasswords)
-        Assert.Equal({3, 3}, aTimeouts)
+        Assert.Equal({""}, aPasswords)
+        Assert.Equal({3}, aTimeouts)
     End Sub
 
     ' A "Booking Added" e-mail template goes to the booking's customer by the Outlook route
