@@ -36,9 +36,10 @@ namespace DevExpress.XtraEditors {
         /// mapped by the manager anyway, left on screen blank and active with the keys. Hiding also withdraws it (ICCCM).</summary>
         protected override void SetVisibleCore(bool value) {
             base.SetVisibleCore(value);
+            if (value || !IsHandleCreated || !TopLevel) return;
             var x11 = typeof(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11");
             var display = (IntPtr?)x11?.GetField("DisplayHandle", BindingFlags.Static | BindingFlags.NonPublic)?.GetValue(null) ?? IntPtr.Zero;
-            if (value || !IsHandleCreated || !TopLevel || display == IntPtr.Zero) return;
+            if (display == IntPtr.Zero) return;
             var hwnd = typeof(Form).Assembly.GetType("System.Windows.Forms.Hwnd").GetMethod("ObjectFromHandle").Invoke(null, new object[] { Handle });
             lock (x11.GetField("XlibLock", BindingFlags.Static | BindingFlags.NonPublic).GetValue(null))
                 XWithdrawWindow(display, (IntPtr)hwnd.GetType().GetProperty("WholeWindow").GetValue(hwnd), XDefaultScreen(display));
