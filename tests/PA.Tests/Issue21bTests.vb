@@ -26,9 +26,7 @@ Public Class Issue21bTests
             For i As Integer = 0 To oPanel.Controls.Count - 2
                 If TypeOf oPanel.Controls(i) Is Label AndAlso oPanel.Controls(i).Text = sLabel Then
                     Dim oEd As Object = oPanel.Controls(i + 1)
-                    If TypeOf oEd Is DateTimePicker Then
-                        oEd.Value = CDate(sValue)
-                    ElseIf sValue = "True" Or sValue = "False" Then
+                    If sValue = "True" Or sValue = "False" Then
                         oEd.Checked = CBool(sValue)
                     Else
                         oEd.EditValue = sValue

@@ -30,22 +30,18 @@ Public Class Issue28Tests
                         J2Ui.fn_ctl(f, "mnuDocsAdd").PerformClick() : J2Ui.fn_ctl(f, "mnuDocsAdd").PerformClick()
                         pr_click(f, "gcDocs", "GridColumn25", 0) : dgv.EditingControl.Text = "Card"
                         pr_click(f, "gcDocs", "GridColumn25", 1) : dgv.EditingControl.Text = "Insurance"
-                        ' Browse…: the open dialog picks the file as its Open button does
+                        ' Browse…: the open dialog (the next step) picks the file as its Open button does
                         Issue17Tests.fn_member(f, "dlgFind").FileName = sFile
-                        Dim tm As New Timer With {.Interval = 300}
-                        AddHandler tm.Tick, Sub()
-                                                Dim fd As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible And o.GetType().Name = "DialogForm")
-                                                If fd Is Nothing Then Exit Sub
-                                                tm.Stop()
-                                                GetType(FileDialog).GetMethod("CleanupOnClose", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Issue17Tests.fn_member(f, "dlgFind"), Nothing)
-                                                fd.DialogResult = DialogResult.OK
-                                            End Sub
-                        tm.Start()
                         pr_click(f, "gcDocs", "GridColumn24", 1)
                         pr_click(f, "gcDocs", "GridColumn25", 0)
                         J2Ui.fn_ctl(f, "mnuDocsRemove").PerformClick()
                         J2Ui.fn_ctl(f, "btnSave").PerformClick()
-                    End Sub)
+                    End Sub,
+                    "DialogForm", Sub(fd As Form)
+                                      Dim oDlg As FileDialog = Application.OpenForms.OfType(Of frmXCustomer)().First().dlgFind
+                                      GetType(FileDialog).GetMethod("CleanupOnClose", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oDlg, Nothing)
+                                      fd.DialogResult = DialogResult.OK
+                                  End Sub)
         Assert.Equal("Insurance|" & sFile, fn_scalar("select group_concat(cd_desc || '|' || cd_path) from tblcustdocument"))
     End Sub
 
