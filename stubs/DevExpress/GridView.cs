@@ -851,9 +851,9 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || e.RowIndex < 0 || !(dgv[e.ColumnIndex, e.RowIndex] is DataGridViewCheckBoxCell cell) || dgv.IsCurrentCellDirty) return;
                 var col = ColumnOf(e.ColumnIndex);
                 var v = GetRowCellValue(e.RowIndex, col);
-                bool on = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
+                bool on = col != null && CellEditor(e.RowIndex, col) is RepositoryItemCheckEdit check ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
                 if (!Equals(cell.EditedFormattedValue, !on)) return;
-                object nv = col?.ColumnEdit is RepositoryItemCheckEdit edit ? edit.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
+                object nv = CellEditor(e.RowIndex, col) is RepositoryItemCheckEdit edit ? edit.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
                 if (!Validate(ref nv)) { dgv.CancelEdit(); return; }
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, col, nv));
                 SetCellValue(e.RowIndex, col.FieldName, col, nv);
@@ -913,7 +913,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || !dgv.IsCurrentCellDirty || !(dgv.CurrentCell is DataGridViewCheckBoxCell cell)) return;
                 var col = ColumnOf(cell.ColumnIndex);
                 bool on = Equals(cell.EditedFormattedValue, true);
-                object v = col?.ColumnEdit is RepositoryItemCheckEdit check ? check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked) : on;
+                object v = col != null && CellEditor(cell.RowIndex, col) is RepositoryItemCheckEdit check ? check.GetValueByState(on ? CheckState.Checked : CheckState.Unchecked) : on;
                 if (!Validate(ref v)) { dgv.CancelEdit(); return; }
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(cell.RowIndex, col, v));
                 var t = col == null ? null : FieldType(col.FieldName);
@@ -1129,7 +1129,7 @@ namespace DevExpress.XtraGrid.Views.Grid {
             if (col == null || e.RowIndex < 0 || e.RowIndex >= RowCount) return;
             var v = GetRowCellValue(e.RowIndex, col);
             if (Dgv.Columns[e.ColumnIndex] is DataGridViewCheckBoxColumn) {
-                var check = col.ColumnEdit as RepositoryItemCheckEdit;
+                var check = CellEditor(e.RowIndex, col) as RepositoryItemCheckEdit;
                 e.Value = check != null ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
             } else e.Value = DisplayText(e.RowIndex, col, v);
             e.FormattingApplied = true;
@@ -1209,17 +1209,17 @@ namespace DevExpress.XtraGrid.Views.Grid {
 
     /// <summary>A check column's cell: Mono reads its box from the cell's raw value ("Y" shows as unticked), posts the box's true/false
     /// as it is ("False" into a text field) and centres the box in the whole row with its preview; here the box shows the view's value,
-    /// posts the column editor's ValueChecked / ValueUnchecked and sits in the middle of the cell.</summary>
+    /// posts the ValueChecked / ValueUnchecked of the cell's editor (CustomRowCellEdit's, else the column's) and sits in the middle of the cell.</summary>
     internal class GridCheckCell : DataGridViewCheckBoxCell {
-        RepositoryItemCheckEdit Edit => (OwningColumn?.Tag as GridColumn)?.ColumnEdit as RepositoryItemCheckEdit;
+        RepositoryItemCheckEdit Edit(int rowIndex) => OwningColumn?.Tag is GridColumn c && c.View != null ? c.View.CellEditor(rowIndex, c) as RepositoryItemCheckEdit : null;
         protected override object GetValue(int rowIndex) {
             var c = OwningColumn?.Tag as GridColumn;
             if (c?.View == null || rowIndex < 0 || rowIndex >= c.View.RowCount) return base.GetValue(rowIndex);
             var v = c.View.GetRowCellValue(rowIndex, c);
-            return Edit != null ? Edit.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
+            return Edit(rowIndex) is RepositoryItemCheckEdit edit ? edit.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
         }
         public override object ParseFormattedValue(object formattedValue, DataGridViewCellStyle cellStyle, TypeConverter formattedValueTypeConverter, TypeConverter valueTypeConverter) =>
-            Edit != null ? Edit.GetValueByState(Equals(formattedValue, true) ? CheckState.Checked : CheckState.Unchecked) : base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
+            Edit(RowIndex) is RepositoryItemCheckEdit edit ? edit.GetValueByState(Equals(formattedValue, true) ? CheckState.Checked : CheckState.Unchecked) : base.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter);
         /// <summary>The box in the middle of the cell above the row's divider (where the preview is drawn).</summary>
         Rectangle Box(Rectangle cell, int rowIndex) {
             int h = cell.Height - (rowIndex >= 0 ? DataGridView.Rows.SharedRow(rowIndex).DividerHeight : 0);

@@ -6,7 +6,7 @@ Imports System.Reflection
 Public Class Issue28Tests
 
     ' a left click on a grid cell, as the mouse gives it to the grid
-    Private Shared Sub pr_click(ByVal f As Form, ByVal sGrid As String, ByVal sCol As String, ByVal iRow As Integer)
+    Friend Shared Sub pr_click(ByVal f As Form, ByVal sGrid As String, ByVal sCol As String, ByVal iRow As Integer)
         Dim dgv As DataGridView = CType(J2Ui.fn_ctl(f, sGrid), Control).Controls.OfType(Of DataGridView)().First()
         Dim r As Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns(sCol).Index, iRow, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
