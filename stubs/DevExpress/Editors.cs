@@ -310,7 +310,7 @@ namespace DevExpress.XtraEditors {
             IsPopupOpen = false;
             var cu = new CloseUpEventArgs(value, mode != PopupCloseMode.Cancel) { CloseMode = mode };
             Properties.RaiseCloseUp(this, cu);
-            if (cu.AcceptValue && mode != PopupCloseMode.Cancel) SetEditValueCore(cu.Value, true);
+            if (cu.AcceptValue && mode != PopupCloseMode.Cancel) { SetEditValueCore(cu.Value, true); RefreshInner(); }
             Properties.RaiseClosed(this, new ClosedEventArgs(mode));
         }
         /// <summary>Opens the popup below the editor after QueryPopUp lets it.</summary>
