@@ -222,6 +222,7 @@ namespace DevExpress.XtraBars {
             if (Alignment == BarItemLinkAlignment.Right && !(v.Owner is ToolStripDropDown)) v.Alignment = ToolStripItemAlignment.Right;
             if (Appearance.IsFontSet) v.Font = Appearance.Font; else if (ItemAppearance.Normal.IsFontSet) v.Font = ItemAppearance.Normal.Font;
             if (!Appearance.ForeColor.IsEmpty) v.ForeColor = Appearance.ForeColor; else if (!ItemAppearance.Normal.ForeColor.IsEmpty) v.ForeColor = ItemAppearance.Normal.ForeColor;
+            if (!Appearance.BackColor.IsEmpty) v.BackColor = Appearance.BackColor; else if (!ItemAppearance.Normal.BackColor.IsEmpty) v.BackColor = ItemAppearance.Normal.BackColor;
         }
         /// <summary>Acts as a click on the item: ItemClick here, then on the manager.</summary>
         public void PerformClick() => PerformClick(null);
@@ -244,6 +245,7 @@ namespace DevExpress.XtraBars {
             v.MouseEnter += (s, e) => { if (Manager != null) Manager.HighlightedLink = link; };
             v.DoubleClickEnabled = ItemDoubleClick != null;
             v.DoubleClick += (s, e) => ItemDoubleClick?.Invoke(this, new ItemClickEventArgs(this, link));
+            if (v is ToolStripMenuItem) v.MouseUp += (s, e) => { if (e.Clicks == 2) ItemDoubleClick?.Invoke(this, new ItemClickEventArgs(this, link)); }; // Mono's menu item takes a double click as a click
             if (v is ToolStripMenuItem mi && ItemShortcut.IsExist) { try { mi.ShortcutKeys = ItemShortcut.Key; } catch (Exception) { } }
             Views.Add(v);
             UpdateView(v);
