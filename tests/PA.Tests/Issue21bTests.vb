@@ -54,7 +54,7 @@ Public Class Issue21bTests
     <Fact>
     Public Sub A_custom_report_added_in_Report_setup_and_given_location_O_is_listed_and_previews_its_rows()
         Dim sText As String = ""
-        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_j8_" & Guid.NewGuid.ToString("N") & ".repx")
+        Dim sFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pa_j8_" & Guid.NewGuid.ToString("N"))).FullName, "custom.repx") ' a folder of its own, as in Issue28Tests
         J2Ui.pr_fresh()
         preferences.pr_read_prefs()
         common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('ZZ_NOTE', 'Custom layout row')")

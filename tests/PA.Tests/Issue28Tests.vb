@@ -20,7 +20,8 @@ Public Class Issue28Tests
     <Fact>
     Public Sub CustomerDocumentPickedWithBrowseIsSavedWithItsPath()
         J2Ui.pr_fresh()
-        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_doc_" & Guid.NewGuid.ToString("N") & ".txt")
+        ' in a folder of its own: Mono's open dialog, shown in a folder with pictures, can deadlock when closed while it makes their thumbnails
+        Dim sFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pa_doc_" & Guid.NewGuid.ToString("N"))).FullName, "insurance.txt")
         IO.File.WriteAllText(sFile, "insurance")
         J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
                     Sub(f)
