@@ -34,7 +34,7 @@ namespace DevExpress.XtraEditors {
         public new DialogResult ShowDialog(IWin32Window owner) { var r = base.ShowDialog(owner); if (disposeAfterModal) Dispose(); return r; }
         /// <summary>Mono hides a window by unmapping it only; under a window manager a form hidden straight after Show was then
         /// mapped by the manager anyway, left on screen blank and active with the keys. Hiding also withdraws it (ICCCM), and
-        /// when it held the activation or the focus the application's next visible form is activated, as Windows does.</summary>
+        /// when it held the activation or the focus its owner, else the application's next visible top-level form, is activated, as Windows does.</summary>
         protected override void SetVisibleCore(bool value) {
             bool held = !value && (ContainsFocus || ActiveForm == this);
             base.SetVisibleCore(value);
@@ -46,8 +46,8 @@ namespace DevExpress.XtraEditors {
             lock (x11.GetField("XlibLock", BindingFlags.Static | BindingFlags.NonPublic).GetValue(null))
                 XWithdrawWindow(display, (IntPtr)hwnd.GetType().GetProperty("WholeWindow").GetValue(hwnd), XDefaultScreen(display));
             Form next = null;
-            foreach (Form f in Application.OpenForms) if (held && f != this && f.Visible) next = f;
-            next?.Activate();
+            foreach (Form f in Application.OpenForms) if (held && f != this && f.Visible && f.TopLevel) next = f;
+            (held && Owner?.Visible == true && Owner.TopLevel ? Owner : next)?.Activate();
         }
         [DllImport("libX11")] static extern int XWithdrawWindow(IntPtr display, IntPtr window, int screen);
         [DllImport("libX11")] static extern int XDefaultScreen(IntPtr display);
