@@ -45,9 +45,10 @@ namespace DevExpress.XtraEditors {
             var hwnd = typeof(Form).Assembly.GetType("System.Windows.Forms.Hwnd").GetMethod("ObjectFromHandle").Invoke(null, new object[] { Handle });
             lock (x11.GetField("XlibLock", BindingFlags.Static | BindingFlags.NonPublic).GetValue(null))
                 XWithdrawWindow(display, (IntPtr)hwnd.GetType().GetProperty("WholeWindow").GetValue(hwnd), XDefaultScreen(display));
-            Form next = null;
-            foreach (Form f in Application.OpenForms) if (held && f != this && f.Visible && f.TopLevel) next = f;
-            (held && Owner?.Visible == true && Owner.TopLevel ? Owner : next)?.Activate();
+            if (!held) return;
+            Form next = Owner?.Visible == true && Owner.TopLevel ? Owner : null;
+            if (next == null) foreach (Form f in Application.OpenForms) if (f != this && f.Visible && f.TopLevel) next = f;
+            next?.Activate();
         }
         [DllImport("libX11")] static extern int XWithdrawWindow(IntPtr display, IntPtr window, int screen);
         [DllImport("libX11")] static extern int XDefaultScreen(IntPtr display);

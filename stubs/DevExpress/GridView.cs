@@ -851,9 +851,10 @@ namespace DevExpress.XtraGrid.Views.Grid {
                 if (!active() || e.RowIndex < 0 || !(dgv[e.ColumnIndex, e.RowIndex] is DataGridViewCheckBoxCell cell) || dgv.IsCurrentCellDirty) return;
                 var col = ColumnOf(e.ColumnIndex);
                 var v = GetRowCellValue(e.RowIndex, col);
-                bool on = col != null && CellEditor(e.RowIndex, col) is RepositoryItemCheckEdit check ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
+                var check = col == null ? null : CellEditor(e.RowIndex, col) as RepositoryItemCheckEdit;
+                bool on = check != null ? check.GetStateByValue(v) == CheckState.Checked : v is bool b && b;
                 if (!Equals(cell.EditedFormattedValue, !on)) return;
-                object nv = CellEditor(e.RowIndex, col) is RepositoryItemCheckEdit edit ? edit.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
+                object nv = check != null ? check.GetValueByState(on ? CheckState.Unchecked : CheckState.Checked) : (object)!on;
                 if (!Validate(ref nv)) { dgv.CancelEdit(); return; }
                 CellValueChanging?.Invoke(this, new CellValueChangedEventArgs(e.RowIndex, col, nv));
                 SetCellValue(e.RowIndex, col.FieldName, col, nv);
