@@ -149,6 +149,17 @@ Friend Class Dialogs
         If oError IsNot Nothing Then Throw New Exception(oError.Message, oError)
     End Sub
 
+    ' runs oBody as Run does, with openbox managing the test display's windows, as start.sh runs the program
+    Public Sub RunUnderWindowManager(ByVal oBody As Action)
+        Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
+        Threading.Thread.Sleep(2000)
+        Try
+            Run(oBody)
+        Finally
+            oWM.Kill()
+        End Try
+    End Sub
+
     Private Sub oTimer_Tick(sender As Object, e As EventArgs) Handles oTimer.Tick
         Dim fTop As Form = Nothing
         For Each f As Form In Application.OpenForms
@@ -174,6 +185,16 @@ Friend Class Dialogs
             aSeen.Add(fTop)
         End If
     End Sub
+
+    ' pumps the messages for up to iSecs seconds, until fDone
+    Public Shared Function fn_wait(ByVal iSecs As Integer, ByVal fDone As Func(Of Boolean)) As Boolean
+        Dim dUntil As Date = Now.AddSeconds(iSecs)
+        Do Until fDone() OrElse Now > dUntil
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Return fDone()
+    End Function
 
     ' the shown form of that name (forms of earlier tests' threads stay in Application.OpenForms)
     Public Shared Function fn_shown(ByVal sName As String) As Form

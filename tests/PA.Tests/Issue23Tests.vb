@@ -265,11 +265,7 @@ Public Class Issue23Tests
                                  ' Logon's refresh when it is shown, and after a logon there when it is activated (the
                                  ' window manager may leave the focus where it was until the user clicks the window)
                                  If iRound = 2 Then fLogon.Activate()
-                                 Dim dUntil As Date = Now.AddSeconds(15)
-                                 While (cmbInitials.Properties.Items.Count = 0 OrElse (iRound = 2 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))) AndAlso Now < dUntil
-                                     Application.DoEvents()
-                                     Threading.Thread.Sleep(20)
-                                 End While
+                                 Dialogs.fn_wait(15, Function() Not (cmbInitials.Properties.Items.Count = 0 OrElse (iRound = 2 AndAlso (common.gTimeout = 0 OrElse txtPassword.Text <> ""))))
                                  If iRound = 1 Then
                                      cmbInitials.SelectedIndex = 0
                                  Else

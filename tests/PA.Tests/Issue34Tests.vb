@@ -14,39 +14,24 @@ Public Class Issue34Tests
         inifile.pr_ini_write("Global", "Screen", "")
         inifile.pr_ini_write("Global", "ScreenSection", "")
         Dim bToDoLoaded As Boolean, bFiling As Boolean
-        Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
-        Threading.Thread.Sleep(2000)
         Dim oDialogs As New Dialogs
-        Try
-            oDialogs.Run(Sub()
-                             Dim fLogon As New frmXLogon
-                             fLogon.Show()
-                             Application.DoEvents()
-                             Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
-                             cmbInitials.SelectedIndex = 0
-                             fLogon.Controls.Find("txtPassword", True)(0).Text = "secret"
-                             CType(fLogon.Controls.Find("btnLogon", True)(0), Button).PerformClick()
-                             ' pumps the messages for up to iSecs seconds, until fDone
-                             Dim fn_wait As Func(Of Integer, Func(Of Boolean), Boolean) = Function(iSecs, fDone)
-                                                                                           Dim dUntil As Date = Now.AddSeconds(iSecs)
-                                                                                           Do Until fDone() OrElse Now > dUntil
-                                                                                               Application.DoEvents()
-                                                                                               Threading.Thread.Sleep(20)
-                                                                                           Loop
-                                                                                           Return fDone()
-                                                                                       End Function
-                             ' the main window's timer runs the start-up, which loads To Do and hides it; the window
-                             ' manager then settles
-                             bToDoLoaded = fn_wait(15, Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmXMainToDo" AndAlso Not f.InvokeRequired))
-                             fn_wait(2, Function() False)
-                             ' the user presses F2 on the keyboard: X gives it to the focused window
-                             Process.Start(New ProcessStartInfo("xdotool", "key F2") With {.UseShellExecute = False}).WaitForExit()
-                             bFiling = fn_wait(10, Function() Dialogs.fn_shown("frmXMainFiling") IsNot Nothing)
-                             Dialogs.fn_shown("frmXMainMDI")?.Hide()
-                         End Sub)
-        Finally
-            oWM.Kill()
-        End Try
+        oDialogs.RunUnderWindowManager(Sub()
+                                           Dim fLogon As New frmXLogon
+                                           fLogon.Show()
+                                           Application.DoEvents()
+                                           Dim cmbInitials As Object = fLogon.Controls.Find("cmbInitials", True)(0)
+                                           cmbInitials.SelectedIndex = 0
+                                           fLogon.Controls.Find("txtPassword", True)(0).Text = "secret"
+                                           CType(fLogon.Controls.Find("btnLogon", True)(0), Button).PerformClick()
+                                           ' the main window's timer runs the start-up, which loads To Do and hides it; the window
+                                           ' manager then settles
+                                           bToDoLoaded = Dialogs.fn_wait(15, Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Name = "frmXMainToDo" AndAlso Not f.InvokeRequired))
+                                           Dialogs.fn_wait(2, Function() False)
+                                           ' the user presses F2 on the keyboard: X gives it to the focused window
+                                           Process.Start(New ProcessStartInfo("xdotool", "key F2") With {.UseShellExecute = False}).WaitForExit()
+                                           bFiling = Dialogs.fn_wait(10, Function() Dialogs.fn_shown("frmXMainFiling") IsNot Nothing)
+                                           Dialogs.fn_shown("frmXMainMDI")?.Hide()
+                                       End Sub)
         Assert.True(bToDoLoaded)
         Assert.True(bFiling)
     End Sub

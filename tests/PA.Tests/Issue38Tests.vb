@@ -10,32 +10,22 @@ Public Class Issue38Tests
         TestDb.pr_connect_fresh()
         common.fn_SetSystemValue("FIRST_TIME", "N")
         Dim sFront As String = "", sActive As String = ""
-        Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
-        Threading.Thread.Sleep(2000)
         Dim oDialogs As New Dialogs
-        Try
-            oDialogs.Run(Sub()
-                             Dim f As New frmXMainMDI
-                             Dim fn_call As Action(Of String, Object()) = Sub(sName, aArgs) f.GetType().GetMethod(sName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, aArgs)
-                             f.Show()
-                             Application.DoEvents()
-                             For Each sKey As String In {"6", "3", "6"}
-                                 fn_call("pr_do_functionkey", {sKey})
-                                 Application.DoEvents()
-                             Next
-                             fn_call("mnuHelpAbout_ItemClick", {Nothing, Nothing})
-                             Dim dUntil As Date = Now.AddSeconds(2)
-                             Do Until Now > dUntil
-                                 Application.DoEvents()
-                                 Threading.Thread.Sleep(20)
-                             Loop
-                             sActive = f.ActiveMdiChild?.Name
-                             sFront = f.Controls.OfType(Of MdiClient)().First().Controls.Cast(Of Control)().First(Function(c) c.Visible).Name
-                             f.Hide()
-                         End Sub)
-        Finally
-            oWM.Kill()
-        End Try
+        oDialogs.RunUnderWindowManager(Sub()
+                                           Dim f As New frmXMainMDI
+                                           Dim fn_call As Action(Of String, Object()) = Sub(sName, aArgs) f.GetType().GetMethod(sName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, aArgs)
+                                           f.Show()
+                                           Application.DoEvents()
+                                           For Each sKey As String In {"6", "3", "6"}
+                                               fn_call("pr_do_functionkey", {sKey})
+                                               Application.DoEvents()
+                                           Next
+                                           fn_call("mnuHelpAbout_ItemClick", {Nothing, Nothing})
+                                           Dialogs.fn_wait(2, Function() False)
+                                           sActive = f.ActiveMdiChild?.Name
+                                           sFront = f.Controls.OfType(Of MdiClient)().First().Controls.Cast(Of Control)().First(Function(c) c.Visible).Name
+                                           f.Hide()
+                                       End Sub)
         Assert.Contains("frmXAbout", oDialogs.Forms)
         Assert.Equal({"frmXMainFiling", "frmXMainFiling"}, {sFront, sActive})
     End Sub
