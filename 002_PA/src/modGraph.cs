@@ -19,7 +19,15 @@ namespace PA
 			modWebcam.SendMessage(modWebcam.hHwnd, 1054, 0, 0);
 			Bitmap bitmap;
 			IDataObject dataObject = Clipboard.GetDataObject();
+			if (dataObject == null)
+			{
+				return null;
+			}
 			bitmap = (Bitmap)(object)(Image)dataObject.GetData(typeof(Bitmap));
+			if (bitmap == null)
+			{
+				return null;
+			}
 			checked
 			{
 				int num2 = default(int);
