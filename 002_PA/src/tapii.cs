@@ -535,15 +535,15 @@ namespace PA
 			{
 				TapiCustomer tapiCustomer = new TapiCustomer();
 				tapiCustomer.cust_no = RuntimeHelpers.GetObjectValue(oleDbDataReader["cust_no"]);
-				tapiCustomer.cust_title = RuntimeHelpers.GetObjectValue(oleDbDataReader["cust_title"]);
-				tapiCustomer.cust_forename = RuntimeHelpers.GetObjectValue(oleDbDataReader["cust_forename"]);
-				tapiCustomer.cust_surname = RuntimeHelpers.GetObjectValue(oleDbDataReader["cust_surname"]);
+				tapiCustomer.cust_title = Convert.ToString(oleDbDataReader["cust_title"]);
+				tapiCustomer.cust_forename = Convert.ToString(oleDbDataReader["cust_forename"]);
+				tapiCustomer.cust_surname = Convert.ToString(oleDbDataReader["cust_surname"]);
 				// Numbers are stored as digits only so they compare with the digits-only caller
 				// number in fn_find_tapi_customer.
-				tapiCustomer.cust_telno_home = fn_phonedigits(Conversions.ToString(oleDbDataReader["cust_telno_home"]));
-				tapiCustomer.cust_telno_work = fn_phonedigits(Conversions.ToString(oleDbDataReader["cust_telno_work"]));
-				tapiCustomer.cust_telno_mobile = fn_phonedigits(Conversions.ToString(oleDbDataReader["cust_telno_mobile"]));
-				tapiCustomer.cust_telno_mobile2 = fn_phonedigits(Conversions.ToString(oleDbDataReader["cust_telno_mobile2"]));
+				tapiCustomer.cust_telno_home = fn_phonedigits(Convert.ToString(oleDbDataReader["cust_telno_home"]));
+				tapiCustomer.cust_telno_work = fn_phonedigits(Convert.ToString(oleDbDataReader["cust_telno_work"]));
+				tapiCustomer.cust_telno_mobile = fn_phonedigits(Convert.ToString(oleDbDataReader["cust_telno_mobile"]));
+				tapiCustomer.cust_telno_mobile2 = fn_phonedigits(Convert.ToString(oleDbDataReader["cust_telno_mobile2"]));
 				arTapiCust.Add(tapiCustomer);
 			}
 			oleDbDataReader.Close();
