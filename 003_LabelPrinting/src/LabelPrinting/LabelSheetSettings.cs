@@ -81,7 +81,7 @@ namespace LabelPrinting
                     LabelColumnSpacing = 10;
                     LabelRows = 8;
                     LabelRowSpacing = 0;
-                    Margins = new Margins(28, 28, 51, 24);
+                    Margins = new Margins(18, 18, 51, 24);
                     break;
                 case LabelKind.L7163:
                 case LabelKind.J8163:
