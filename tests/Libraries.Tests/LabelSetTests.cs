@@ -50,6 +50,15 @@ public class LabelSetTests
         return false;
     }
 
+    // The leftmost column of a sheet that holds ink.
+    static int FirstInkX(Bitmap sheet)
+    {
+        for (int x = 0; x < sheet.Width; x++)
+            for (int y = 0; y < sheet.Height; y++)
+                if (sheet.GetPixel(x, y).GetBrightness() < 0.5f) return x;
+        return -1;
+    }
+
     [Fact]
     public void ReadsCsvIntoNameLineAndSixAddressLines()
     {
@@ -90,5 +99,13 @@ public class LabelSetTests
         var l7163 = new LabelSet(LabelKind.L7163).DefaultPageSettings;
         Assert.False(fallback.Landscape);
         Assert.Equal(l7163.Margins, fallback.Margins);
+    }
+
+    [Fact]
+    public void TwoColumnSheetsOfOneLabelWidthStartAtTheSameSideMargin()
+    {
+        var l7162 = new SheetPrinter(Csv(1), LabelKind.L7162).PrintSheets()[0];
+        var l7163 = new SheetPrinter(Csv(1), LabelKind.L7163).PrintSheets()[0];
+        Assert.Equal(FirstInkX(l7163), FirstInkX(l7162));
     }
 }
