@@ -116,7 +116,7 @@ Public Class Issue24Tests
         Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
     End Sub
 
-    ' UPDATE ... SET ... FROM t LEFT JOIN, isnull(a, b) and T-SQL's division of money (common.4.vb pr_update_booking_totals)
+    ' UPDATE ... SET ... FROM t LEFT JOIN, isnull(a, b) and T-SQL's division of money (common.BookingTotals.vb pr_update_booking_totals)
     <Fact>
     Public Sub UpdateFromLeftJoinWithIsnull()
         pr_connect_server(fn_db_name())
@@ -131,7 +131,7 @@ Public Class Issue24Tests
         Assert.Equal(35.5, CDbl(fn_scalar("select bk_gross_amt from tblbooking where bk_no=" & iBkNo)))
     End Sub
 
-    ' convert(datetime, '...') dates (fn_SQLdate) in UPDATE ... FROM t INNER JOIN (subquery) (common.6.vb pr_thresholdchange)
+    ' convert(datetime, '...') dates (fn_SQLdate) in UPDATE ... FROM t INNER JOIN (subquery) (common.ThresholdAndAlerts.vb pr_thresholdchange)
     <Fact>
     Public Sub ConvertDatetimeInUpdateFromInnerJoin()
         pr_connect_server(fn_db_name())
@@ -150,7 +150,7 @@ Public Class Issue24Tests
         Assert.Equal(Today.AddDays(2), CDate(fn_scalar("select ro_date from tblrunoccupancy where ro_date > getdate()")))
     End Sub
 
-    ' + joins text, cast(... as nvarchar) and convert(varchar, ...) (common.7.vb, common.12.vb pr_adjust_cancellation)
+    ' + joins text, cast(... as nvarchar) and convert(varchar, ...) (common.SyncRatesAndInitialise.vb, common.GridAndCustomColumns.vb pr_adjust_cancellation)
     <Fact>
     Public Sub PlusJoinsTextAfterCastAndConvert()
         pr_connect_server(fn_db_name())
@@ -161,7 +161,7 @@ Public Class Issue24Tests
         common.fn_sql_write("delete from tblrate where cast(r_srv_no as nvarchar) + r_billtype not in (select cast(srv_no as nvarchar) + srv_bill_type from tblservice)")
         Assert.Equal("D", fn_scalar("select r_billtype from tblrate"))
         Assert.Equal(1, CInt(fn_scalar("select count(*) from tblrate")))
-        ' a cancelled booking's service lines are reversed by extra lines named after the pet (common.12.vb pr_adjust_cancellation)
+        ' a cancelled booking's service lines are reversed by extra lines named after the pet (common.GridAndCustomColumns.vb pr_adjust_cancellation)
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_disc_value, bk_disc_type) values (1, 0, 'P')")
         Dim iBkNo As Integer = common.fn_GetIdentity()
         common.fn_sql_write("insert into tblinvitem (ii_bk_no, ii_pet_no, ii_srv_no, ii_quantity, ii_rate, ii_net_amt, ii_vat_percentage, ii_vat2_percentage) values (" & iBkNo & ", 42, " & iSrv & ", 1, 20, 20, 0, 0)")
@@ -170,7 +170,7 @@ Public Class Issue24Tests
         Assert.Equal(-20D, fn_scalar("select ie_total from tblinvextra where ie_bk_no=" & iBkNo))
     End Sub
 
-    ' dateadd / datepart / datename with bare intervals, % and cast as money (XtraVaccine.vb, common.7.vb fn_datepart_d, reports.9.vb)
+    ' dateadd / datepart / datename with bare intervals, % and cast as money (XtraVaccine.vb, common.SyncRatesAndInitialise.vb fn_datepart_d, reports.RunSummaryAndLabels.vb)
     <Fact>
     Public Sub DateFunctionsTakeBareIntervals()
         pr_connect_server(fn_db_name())
@@ -178,7 +178,7 @@ Public Class Issue24Tests
         common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (1, " & common.fn_GetIdentity() & ", " & common.fn_SQLdate(New Date(2026, 1, 31)) & ")")
         Assert.Equal(New Date(2027, 1, 31), CDate(fn_scalar("select dateadd(m, inn_duration_months, pi_innoculation_date) as expire, * from tblpetinnoculation, tblinnoculation where pi_inn_no=inn_no and pi_pet_no=1 order by 1 desc")))
         Assert.Equal(New Date(2026, 2, 3), CDate(fn_scalar("select dateadd(" & common.fn_datepart_d & ",3, pi_innoculation_date) from tblpetinnoculation")))
-        ' reports.9.vb fn_report_sales_totals: cast(... as money), datename, datepart and % (financial year from April)
+        ' reports.RunSummaryAndLabels.vb fn_report_sales_totals: cast(... as money), datename, datepart and % (financial year from April)
         common.fn_sql_write("insert into tblpayment (pay_bk_no, pay_cust_no, pay_date, pay_amount, pay_type, pay_total) values (1, 1, " & common.fn_SQLdate(New Date(2026, 1, 31)) & ", 12.5, 'Cash', 12.5)")
         Dim dt As DataTable = common.fn_select_da(reports.fn_report_sales_totals("pay_date", 4, True))
         Assert.Equal(12.5D, dt.Rows(0)("the_total"))
@@ -187,7 +187,7 @@ Public Class Issue24Tests
         Assert.Equal(2025, dt.Rows(0)("the_year"))
     End Sub
 
-    ' T-SQL DDL: int identity(1,1), nvarchar(max), defaults; top n (dbupgrade.2.vb tblbatchextra, msword.vb, frmXRecurring.3.vb)
+    ' T-SQL DDL: int identity(1,1), nvarchar(max), defaults; top n (dbupgrade.TenToEleven.vb tblbatchextra, msword.vb, frmXRecurring.CreateBooking.vb)
     <Fact>
     Public Sub IdentityColumnsAndTop()
         pr_connect_server(fn_db_name())
@@ -201,7 +201,7 @@ Public Class Issue24Tests
         Assert.Equal("(Rabies)", fn_scalar("select cast(t_inocs_n as nvarchar(max)) from temp24"))
     End Sub
 
-    ' CASE ... END as an operand of + (fn_iif), as common.4.vb pr_PopulateXCombo lists the vets
+    ' CASE ... END as an operand of + (fn_iif), as common.BookingTotals.vb pr_PopulateXCombo lists the vets
     <Fact>
     Public Sub CaseExpressionJoinsTextWithPlus()
         pr_connect_server(fn_db_name())
@@ -211,7 +211,7 @@ Public Class Issue24Tests
         Assert.Equal("Pawcare, Mill Lane, Leeds, LS1 1AA (0113 000)", cmb.Properties.Items(0).ToString)
     End Sub
 
-    ' backup database (common.13.vb pr_auto_backup) writes a copy; restore database (common.vb pr_create_database) brings it back under a new name
+    ' backup database (common.AutoBackup.vb pr_auto_backup) writes a copy; restore database (common.vb pr_create_database) brings it back under a new name
     <Fact>
     Public Sub BackupAndRestoreDatabaseCopyTheFile()
         pr_connect_server(fn_db_name())
