@@ -1,22 +1,22 @@
-' The pet screen's Medication grid (issue 21): its AM / Noon tick boxes post the editor's "Y" / "N" when the grid ends
+' The pet screen's Medication grid: its AM / Noon tick boxes post the editor's "Y" / "N" when the grid ends
 ' their edit, as the pet is saved.
 Public Class GridCheckTests
 
     <Fact>
     Public Sub MedicationTimesTickedOnThePetScreenAreSavedAsYN()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         Dim iCust As Integer = fn_scalar("select cust_no from tblcustomer")
-        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iCust), "frmXPetDetails",
+        UiDriver.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iCust), "frmXPetDetails",
                     Sub(f)
-                        J2Ui.fn_ctl(f, "txtName").Text = "Rex"
-                        J2Ui.fn_ctl(f, "cmbAnimal").SelectedIndex = 0
-                        J2Ui.fn_ctl(f, "cmbBreed").SelectedIndex = 0
-                        J2Ui.fn_ctl(f, "tab").SelectedTabPage = J2Ui.fn_ctl(f, "tabmedic")
-                        Dim m = J2Ui.fn_ctl(f, "viewMedic")
-                        J2Ui.fn_ctl(f, "mnuMedicAdd").PerformClick() : m.CloseEditor() : m.SetFocusedRowCellValue("pm_medic_notes", "Metacam")
-                        Dim dgv As DataGridView = CType(J2Ui.fn_ctl(f, "gcMedic"), Control).Controls.OfType(Of DataGridView)().First()
+                        UiDriver.fn_ctl(f, "txtName").Text = "Rex"
+                        UiDriver.fn_ctl(f, "cmbAnimal").SelectedIndex = 0
+                        UiDriver.fn_ctl(f, "cmbBreed").SelectedIndex = 0
+                        UiDriver.fn_ctl(f, "tab").SelectedTabPage = UiDriver.fn_ctl(f, "tabmedic")
+                        Dim m = UiDriver.fn_ctl(f, "viewMedic")
+                        UiDriver.fn_ctl(f, "mnuMedicAdd").PerformClick() : m.CloseEditor() : m.SetFocusedRowCellValue("pm_medic_notes", "Metacam")
+                        Dim dgv As DataGridView = CType(UiDriver.fn_ctl(f, "gcMedic"), Control).Controls.OfType(Of DataGridView)().First()
                         ' AM ticked, Noon entered and left unticked: the grid ends each edit with the box's state
                         For Each sCol As String In {"GridColumn12", "GridColumn13"}
                             dgv.CurrentCell = dgv(sCol, 0)
@@ -28,7 +28,7 @@ Public Class GridCheckTests
                             dgv.EndEdit()
                         Next
                         Assert.Equal(True, dgv("GridColumn12", 0).FormattedValue)
-                        J2Ui.fn_ctl(f, "btnSave").PerformClick()
+                        UiDriver.fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
         Assert.Equal("Y|N|Metacam", fn_scalar("select pm_medic_am || '|' || pm_medic_noon || '|' || pm_medic_notes from tblpetmedic"))
     End Sub

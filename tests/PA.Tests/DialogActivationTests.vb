@@ -1,7 +1,7 @@
 Imports System.Reflection
 
-' Issue 38: a dialog shown from a work screen and closed leaves the work screen that was in front in front.
-Public Class Issue38Tests
+' A dialog shown from a work screen and closed leaves the work screen that was in front in front.
+Public Class DialogActivationTests
 
     ' Filing Cabinet, then Check In, then Filing Cabinet again in front; About is shown and closed (under openbox, as
     ' start.sh runs the program)

@@ -1,6 +1,6 @@
-' Issue 19 (customers, pets, vets and contacts), through the program's forms as the Filing screen opens them.
-' J2Ui is shared with Issue16Tests: a fresh database with the preferences read, and a driver for modal dialogs.
-Module J2Ui
+' Customers, pets, vets and contacts, through the program's forms as the Filing screen opens them.
+' UiDriver is shared with WorkScreenTests: a fresh database with the preferences read, and a driver for modal dialogs.
+Module UiDriver
     Sub pr_fresh()
         TestDb.pr_connect_fresh()
         If common.gScheme Is Nothing Then
@@ -108,13 +108,13 @@ Module J2Ui
     End Sub
 End Module
 
-Public Class Issue19Tests
+Public Class CustomerAndPetTests
 
-    ' job 43: a customer added with its fields and documents, then modified
+    ' a customer added with its fields and documents, then modified
     <Fact>
     Public Sub CustomerAddedWithEveryFieldThenModified()
-        J2Ui.pr_fresh()
-        J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
+        UiDriver.pr_fresh()
+        UiDriver.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
                     Sub(f)
                         fn_ctl(f, "txtSurname").Text = "Smith" : fn_ctl(f, "txtForename").Text = "John" : fn_ctl(f, "txtCompany").Text = "Acme"
                         fn_ctl(f, "txtAddr1").Text = "1 High Street" : fn_ctl(f, "txtPostcode").Text = "LS1 1AA" : fn_ctl(f, "txtMobile").Text = "07700"
@@ -125,7 +125,7 @@ Public Class Issue19Tests
         Assert.Equal("Smith|John|Acme|1 High Street|LS1 1AA|07700|j@example.com|Jane|Bites|Likes dogs",
                      fn_scalar("select cust_surname || '|' || cust_forename || '|' || cust_company_name || '|' || cust_addr1 || '|' || cust_postcode || '|' || cust_telno_mobile || '|' || cust_email || '|' || cust_contact_name || '|' || cust_warning || '|' || cust_notes from tblcustomer"))
         Dim iCust As Integer = fn_scalar("select cust_no from tblcustomer")
-        J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Modify", iCust), "frmXCustomer",
+        UiDriver.fn_run(Sub() Call New frmXCustomer().ShowDialog("Modify", iCust), "frmXCustomer",
                     Sub(f)
                         Assert.Equal("Smith", fn_ctl(f, "txtSurname").Text)
                         fn_ctl(f, "txtSurname").Text = "Smithe"
@@ -135,11 +135,11 @@ Public Class Issue19Tests
         Assert.Equal(1, CInt(fn_scalar("select count(*) from tblcustomer")))
     End Sub
 
-    ' job 43: Save refuses a customer without a surname
+    ' Save refuses a customer without a surname
     <Fact>
     Public Sub CustomerWithoutSurnameIsNotSaved()
-        J2Ui.pr_fresh()
-        Dim aMsgs = J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
+        UiDriver.pr_fresh()
+        Dim aMsgs = UiDriver.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
                                 Sub(f)
                                     fn_ctl(f, "txtForename").Text = "John"
                                     fn_ctl(f, "btnSave").PerformClick()
@@ -149,13 +149,13 @@ Public Class Issue19Tests
         Assert.Equal(0, CInt(fn_scalar("select count(*) from tblcustomer")))
     End Sub
 
-    ' job 44: the Australian path lists the table's localities for the postcode and fills the address
+    ' the Australian path lists the table's localities for the postcode and fills the address
     <Fact>
     Public Sub PostcodeLookupFromTheAustralianTable()
-        J2Ui.pr_fresh()
+        UiDriver.pr_fresh()
         common.fn_sql_write("insert into tblauspostcode (aus_postcode, aus_locality, aus_state) values ('2000', 'SYDNEY', 'NSW')")
         common.fn_sql_write("insert into tblauspostcode (aus_postcode, aus_locality, aus_state) values ('3000', 'MELBOURNE', 'VIC')")
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         Dim f As New Form, lb As New DevExpress.XtraEditors.ListBoxControl, bError As Boolean
                         Dim txtAddr2b As New TextBox With {.Name = "txtAddr2b"}, txtCounty As New TextBox With {.Name = "txtCounty"}, txtPostcode As New TextBox With {.Name = "txtPostcode"}
                         f.Controls.AddRange(New Control() {txtAddr2b, txtCounty, txtPostcode, lb})
@@ -169,16 +169,16 @@ Public Class Issue19Tests
                     End Sub)
     End Sub
 
-    ' job 48: a pet added with its vaccination, weight, medication and document, then moved to another owner
+    ' a pet added with its vaccination, weight, medication and document, then moved to another owner
     <Fact>
     Public Sub PetAddedWithWeightsMedicationAndDocumentsThenChangesOwner()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
         Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
         common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_spec_no, inn_duration_months, inn_mandatory) values ('Rabies', -1, 12, 'Y')")
-        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
+        UiDriver.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
                     Sub(f)
                         fn_ctl(f, "txtName").Text = "Rex"
                         fn_ctl(f, "cmbAnimal").SelectedIndex = 0
@@ -197,7 +197,7 @@ Public Class Issue19Tests
         Assert.Equal("31.5|Metacam|Insurance", fn_scalar("select ifnull((select group_concat(pw_weight) from tblpetweight), '') || '|' || ifnull((select group_concat(pm_medic_notes) from tblpetmedic), '') || '|' || ifnull((select group_concat(pd_desc) from tblpetdocument), '')"))
         ' Change Owner: the pet is copied to the customer picked and the old record hidden
         Dim iRex As Integer = fn_scalar("select pet_no from tblpet")
-        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Modify", iSmith, iRex), "frmXPetDetails",
+        UiDriver.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Modify", iSmith, iRex), "frmXPetDetails",
                     Sub(f) fn_ctl(f, "btnChangeOwner").PerformClick(),
                     "frmXCustList", Sub(f)
                                         Dim v = fn_ctl(f, "viewCustomers")
@@ -211,13 +211,13 @@ Public Class Issue19Tests
         Assert.Equal(2, CInt(fn_scalar("select count(*) from tblpetweight")))
     End Sub
 
-    ' job 49: the stand-in camera's frame is saved as a PNG in the photos folder
+    ' the stand-in camera's frame is saved as a PNG in the photos folder
     <Fact>
     Public Sub PetPhotoTakenWithTheStandInCamera()
-        J2Ui.pr_fresh()
+        UiDriver.pr_fresh()
         Dim sFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_photos_" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(sFolder)
-        J2Ui.fn_run(Sub() Call New frmXWebcam().ShowDialog(7, "Rex"),
+        UiDriver.fn_run(Sub() Call New frmXWebcam().ShowDialog(7, "Rex"),
                     "VideoCaptureDeviceForm", Sub(f) f.DialogResult = DialogResult.OK,
                     "frmXWebcam", Sub(f)
                                       fn_ctl(f, "txtFolder").Text = sFolder
@@ -232,23 +232,23 @@ Public Class Issue19Tests
         Assert.Equal(IO.Path.Combine(sFolder, "Rex_7.png"), common.gWebcamImagePath.Replace("\", "/"))
     End Sub
 
-    ' jobs 46, 50, 45: from the filing cabinet, Smith is merged into Brown (pets and documents move), Brown's pet is
+    ' from the filing cabinet, Smith is merged into Brown (pets and documents move), Brown's pet is
     ' deleted, then Brown is deleted
     <Fact>
     Public Sub CustomersMergedPetDeletedCustomerDeleted()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
         Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer"), iBrown As Integer = iSmith + 1
-        J2Ui.pr_add_pet(iSmith, "Rex")
+        UiDriver.pr_add_pet(iSmith, "Rex")
         common.fn_sql_write("insert into tblcustdocument (cd_cust_no, cd_desc, cd_path) values (" & iSmith & ", 'card', '/tmp/x.txt')")
         Dim fnFocus = Sub(v As Object, sCol As String, o As Object)
                           For i As Integer = 0 To v.RowCount - 1
                               If CStr(v.GetRowCellValue(i, sCol)) Like CStr(o) & "*" Then v.FocusedRowHandle = i
                           Next
                       End Sub
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainFiling
                         f.Show()
                         f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabcustomers")
@@ -275,16 +275,16 @@ Public Class Issue19Tests
                                     End Sub)
     End Sub
 
-    ' job 54: a note typed against a pet in a run today is kept for its booking and date
+    ' a note typed against a pet in a run today is kept for its booking and date
     <Fact>
     Public Sub DailyNoteKeptPerBookingPetAndDay()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        J2Ui.pr_add_pet(iCust, "Rex")
-        J2Ui.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
-        J2Ui.fn_run(Sub() Call New frmXDailyNotes().ShowDialog(), "frmXDailyNotes",
+        UiDriver.pr_add_pet(iCust, "Rex")
+        UiDriver.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
+        UiDriver.fn_run(Sub() Call New frmXDailyNotes().ShowDialog(), "frmXDailyNotes",
                     Sub(f)
                         fn_ctl(f, "dtpDate").DateTime = Date.Today
                         Dim v = fn_ctl(f, "viewNotes")
@@ -296,21 +296,21 @@ Public Class Issue19Tests
         Assert.Equal("Ate well", fn_scalar("select bkcomm_text from tblbookingcomments where bkcomm_date=" & common.fn_SQLdate(Date.Today)))
     End Sub
 
-    ' jobs 51-53: a vet, an address book entry and an insurer added through their screens
+    ' a vet, an address book entry and an insurer added through their screens
     <Fact>
     Public Sub VetAddressBookAndInsurerAdded()
-        J2Ui.pr_fresh()
-        J2Ui.fn_run(Sub() Call New frmXVetDetail().ShowDialog("Add"), "frmXVetDetail",
+        UiDriver.pr_fresh()
+        UiDriver.fn_run(Sub() Call New frmXVetDetail().ShowDialog("Add"), "frmXVetDetail",
                     Sub(f)
                         fn_ctl(f, "txtPractice").Text = "Leeds Vets" : fn_ctl(f, "txtEmail").Text = "vet@example.com"
                         fn_ctl(f, "btnSave").PerformClick()
                     End Sub)
-        J2Ui.fn_run(Sub() Call New frmXAddressBook().ShowDialog("Add"), "frmXAddressBook",
+        UiDriver.fn_run(Sub() Call New frmXAddressBook().ShowDialog("Add"), "frmXAddressBook",
                     Sub(f)
                         fn_ctl(f, "txtSurname").Text = "Groomer"
                         fn_ctl(f, "btnOK").PerformClick()
                     End Sub)
-        J2Ui.fn_run(Sub() Call New frmXInsurerDetail().ShowDialog("Add"), "frmXInsurerDetail",
+        UiDriver.fn_run(Sub() Call New frmXInsurerDetail().ShowDialog("Add"), "frmXInsurerDetail",
                     Sub(f)
                         fn_ctl(f, "txtName").Text = "PetCover"
                         fn_ctl(f, "btnOK").PerformClick()
@@ -318,18 +318,18 @@ Public Class Issue19Tests
         Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
     End Sub
 
-    ' job 48 (scores): a value ticked for each score type adds up into the pet's score, whose band names it
+    ' a value ticked for each score type adds up into the pet's score, whose band names it
     <Fact>
     Public Sub PetScoresAddUpAndTheirBandIsSaved()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblscorevalue (sv_st_no, sv_desc, sv_value) values (1, 'Calm', 2)")
         common.fn_sql_write("insert into tblscorevalue (sv_st_no, sv_desc, sv_value) values (2, 'Never', 3)")
         common.fn_sql_write("insert into tblscoreresult (sr_desc, sr_min, sr_max) values ('Easy', 4, 6)")
         Dim iSmith As Integer = fn_scalar("select min(cust_no) from tblcustomer")
         Dim sTotal As String = ""
-        J2Ui.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
+        UiDriver.fn_run(Sub() Call New frmXPetDetails().ShowDialog("Add", iSmith), "frmXPetDetails",
                     Sub(f)
                         fn_ctl(f, "txtName").Text = "Rex"
                         fn_ctl(f, "cmbAnimal").SelectedIndex = 0

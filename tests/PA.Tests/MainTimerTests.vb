@@ -1,7 +1,7 @@
-' Issue 23: what runs by itself, through the main window's timer and the routines it calls: the first
+' What runs by itself, through the main window's timer and the routines it calls: the first
 ' tick's checks, the daily backup, the overdue flash, the auto-SMS queue, the online sync against the
 ' services stand-in, the day rollover, idle log-off and the automatic e-mails.
-Public Class Issue23Tests
+Public Class MainTimerTests
 
     Private Const C_FLAGS As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
 

@@ -1,5 +1,5 @@
-' Issue 24: the SQL Server path (a SQLOLEDB or .udl connection), run through the program's own code.
-Public Class Issue24Tests
+' The SQL Server path (a SQLOLEDB or .udl connection), run through the program's own code.
+Public Class SqlServerTests
 
     Private Shared ReadOnly lstMessages As New List(Of String)
 

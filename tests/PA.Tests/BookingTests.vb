@@ -1,7 +1,7 @@
-' Jobs of issue 17 (bookings), run through the wizard's forms as the program shows them: the pet
+' Bookings, run through the wizard's forms as the program shows them: the pet
 ' step lists the customer's pets and books one in with the booking's dates; the run step lists the
 ' booked pets and allocates a run over the stay.
-Public Class Issue17Tests
+Public Class BookingTests
 
     'runs a test body on a single-threaded apartment, as WinForms needs, and passes its failure on
     'a member of a form by its name (controls, grid views and bar items alike)

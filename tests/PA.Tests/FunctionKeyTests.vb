@@ -1,6 +1,6 @@
-' Issue 34: the function keys straight after a logon that reopens no screen, pressed on the display's keyboard
+' The function keys straight after a logon that reopens no screen, pressed on the display's keyboard
 ' (under openbox, as start.sh runs the program) with no click first.
-Public Class Issue34Tests
+Public Class FunctionKeyTests
 
     ' F2 set to Customers: after the logon the main window's first tick loads the To Do screen out of view, and F2
     ' then opens the Filing Cabinet on Customers.

@@ -1,5 +1,5 @@
-' Issue 17 (bookings), leftovers: acknowledging a new online booking from the main window's status item.
-Public Class Issue17bTests
+' Bookings: acknowledging a new online booking from the main window's status item.
+Public Class OnlineBookingAndDaysStepTests
 
     ' the online "get" makes its day table in the first run of a session only; each test's fresh database is a new session
     Private Shared Sub pr_first_run()
@@ -10,7 +10,7 @@ Public Class Issue17bTests
         Assert.Equal(1, iFound)
     End Sub
 
-    ' job 38: a booking made on the site (the services stand-in) comes in with the online "get", which
+    ' a booking made on the site (the services stand-in) comes in with the online "get", which
     ' raises the notice; acknowledging it clears the notice and the open filing cabinet lists the booking
     <Fact>
     Public Sub AcknowledgingNewOnlineBookingsRefreshesTheScreens()
@@ -42,8 +42,8 @@ Public Class Issue17bTests
                              f.Show()
                              f.bookings_LinkClicked(Nothing, Nothing)
                              Dim fFiling As Form = Application.OpenForms.Cast(Of Form).First(Function(x) x.Name = "frmXMainFiling" AndAlso Not x.InvokeRequired AndAlso x.Visible)
-                             Dim oView As Object = Issue17Tests.fn_member(fFiling, "viewBookings")
-                             Issue17Tests.fn_member(fFiling, "cmbBookingsShow").SelectedItem = "current and future"
+                             Dim oView As Object = BookingTests.fn_member(fFiling, "viewBookings")
+                             BookingTests.fn_member(fFiling, "cmbBookingsShow").SelectedItem = "current and future"
                              iBefore = oView.RowCount
                              online.gOnlineError = ""
                              pr_first_run()
@@ -53,7 +53,7 @@ Public Class Issue17bTests
                              bAfter = online.gNewOnlineBooking
                              iRows = oView.RowCount
                              If iRows > 0 Then sStatus = CStr(oView.GetRowCellValue(0, "bk_status"))
-                             Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, Issue17Tests.fn_member(f, "mnuOnlineBookings").Visibility)
+                             Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, BookingTests.fn_member(f, "mnuOnlineBookings").Visibility)
                              f.Hide()
                          End Sub)
             Assert.Equal("", online.gOnlineError)
@@ -71,12 +71,12 @@ Public Class Issue17bTests
         End Try
     End Sub
 
-    ' job 27 (a stand-by booked by day, "Day Only"): the days step opens on the first pet, a day
+    ' a stand-by booked by day ("Day Only"): the days step opens on the first pet, a day
     ' clicked on its calendar is listed, and Next keeps only the picked day, the others being gaps
     <Fact>
     Public Sub DaysStepOpensOnTheFirstPetAndKeepsThePickedDay()
         pr_run_sta(Sub()
-                       Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                       Dim iCust As Integer = BookingTests.fn_customer_with_dog()
                        common.gBk = New common.tBooking
                        common.gBk.iBkNo = -1
                        common.gBk.iCustNo = iCust
@@ -96,12 +96,12 @@ Public Class Issue17bTests
                        common.pr_initialise_run_dates("Y")
                        Dim f As New frmXDays
                        f.Show()
-                       Assert.Equal(0, CInt(Issue17Tests.fn_member(f, "iLastPet")))
-                       Dim cal As DevExpress.XtraScheduler.DateNavigator = Issue17Tests.fn_member(f, "cal")
+                       Assert.Equal(0, CInt(BookingTests.fn_member(f, "iLastPet")))
+                       Dim cal As DevExpress.XtraScheduler.DateNavigator = BookingTests.fn_member(f, "cal")
                        cal.SetSelectionRange(Today.AddDays(1), Today.AddDays(1))
                        GetType(DevExpress.XtraScheduler.DateNavigator).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cal, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
-                       Assert.Equal(1, CInt(Issue17Tests.fn_member(f, "lst").Items.Count))
-                       CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick()
+                       Assert.Equal(1, CInt(BookingTests.fn_member(f, "lst").Items.Count))
+                       CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick()
                        Assert.Equal(DialogResult.Yes, f.DialogResult)
                        Assert.Equal({"Y", "", "Y"}, common.gBk.aPets(0).aRuns.Take(3).Select(Function(r) r.sGap).ToArray())
                        f.Close()

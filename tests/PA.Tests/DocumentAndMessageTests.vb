@@ -1,19 +1,19 @@
-' Issue 20 (documents, e-mail, SMS and letters), through the report builders and forms the program's menus call.
-' J4Rep: a fresh database with one customer, her dog and a booking from today, and the text of a previewed report.
-Module J4Rep
+' Documents, e-mail, SMS and letters, through the report builders and forms the program's menus call.
+' ReportData: a fresh database with one customer, her dog and a booking from today, and the text of a previewed report.
+Module ReportData
     Public iCust, iPet, iBk As Integer
 
     Sub pr_seed()
         ' the merge library beside the program, as the build puts it in 002_PA/bin
         Dim sLib As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "libPA_RTF.so")
         If Not IO.File.Exists(sLib) Then IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(TestDb.StarterDb), "..", "bin", "libPA_RTF.so"), sLib)
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename, cust_addr1, cust_postcode, cust_email, cust_telno_mobile) values ('Smith', 'Jane', '1 High Street', 'AB1 2CD', 'jane@cust.test', '07700900123')")
         iCust = fn_scalar("select max(cust_no) from tblcustomer")
         common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no, pet_feed_am, pet_dob) values (" & iCust & ", 'Rex', 1, 1, 1, 'Biscuits', " & common.fn_SQLdate(#1/1/2020#) & ")")
         iPet = fn_scalar("select max(pet_no) from tblpet")
-        J2Ui.pr_booking(iCust, iPet)
+        UiDriver.pr_booking(iCust, iPet)
         iBk = fn_scalar("select max(bk_no) from tblbooking")
         ' the contract's terms (System Setup "Text - Letters" only updates this row, which the starter database lacks)
         common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('TRADING_TERMS', 'Terms and conditions')")
@@ -43,7 +43,7 @@ Module J4Rep
                                                                   f.Close()
                                                               End Sub, Action(Of Form))})
         If aMore IsNot Nothing Then aSteps.AddRange(aMore)
-        J2Ui.fn_run(oBody, aSteps.ToArray())
+        UiDriver.fn_run(oBody, aSteps.ToArray())
         Return sText
     End Function
 
@@ -57,46 +57,46 @@ Module J4Rep
     End Function
 End Module
 
-Public Class Issue20Tests
+Public Class DocumentAndMessageTests
     <Fact>
     Public Sub BookingDocumentsPreviewTheCustomerAndBooking()
-        J4Rep.pr_seed()
-        Dim s = J4Rep.fn_preview(Sub() reports.pr_runreport_invoice(J4Rep.iBk, J4Rep.iCust, "Preview"))
+        ReportData.pr_seed()
+        Dim s = ReportData.fn_preview(Sub() reports.pr_runreport_invoice(ReportData.iBk, ReportData.iCust, "Preview"))
         Assert.Contains("Invoice", s) : Assert.Contains("Jane Smith", s) : Assert.Contains("60.00", s)
-        s = J4Rep.fn_preview(Sub() reports.pr_runreport_statement(J4Rep.iCust, Date.Today, Date.Today, "Preview"), bParameters:=True)
+        s = ReportData.fn_preview(Sub() reports.pr_runreport_statement(ReportData.iCust, Date.Today, Date.Today, "Preview"), bParameters:=True)
         Assert.Contains("Statement of Account", s) : Assert.Contains("Jane Smith", s)
-        For Each oRun As Action In {Sub() reports.pr_runreport_contract(J4Rep.iBk, J4Rep.iCust, "Preview"), Sub() reports.pr_runreport_ack(J4Rep.iBk, J4Rep.iCust, "Preview"), Sub() reports.pr_runreport_conf(J4Rep.iBk, J4Rep.iCust, "Preview")}
-            Assert.Contains("Smith", J4Rep.fn_preview(oRun))
+        For Each oRun As Action In {Sub() reports.pr_runreport_contract(ReportData.iBk, ReportData.iCust, "Preview"), Sub() reports.pr_runreport_ack(ReportData.iBk, ReportData.iCust, "Preview"), Sub() reports.pr_runreport_conf(ReportData.iBk, ReportData.iCust, "Preview")}
+            Assert.Contains("Smith", ReportData.fn_preview(oRun))
         Next
         ' the invoice of all the day's bookings
-        Assert.Contains("Jane Smith", J4Rep.fn_preview(Sub() reports.pr_runreport_invoice_all(" and bk_no=" & J4Rep.iBk, "Preview")))
+        Assert.Contains("Jane Smith", ReportData.fn_preview(Sub() reports.pr_runreport_invoice_all(" and bk_no=" & ReportData.iBk, "Preview")))
     End Sub
 
     <Fact>
     Public Sub DayListsAndCareSheetsListTheDaysPet()
-        J4Rep.pr_seed()
-        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_checkin(Date.Today, "Boarding", "Preview")))
-        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_feed_chart(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Rex", "Preview")))
-        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_medic_chart(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Rex", "Preview")))
-        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_runcard(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, Date.Today, "Preview")))
+        ReportData.pr_seed()
+        Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_checkin(Date.Today, "Boarding", "Preview")))
+        Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_feed_chart(ReportData.iBk, ReportData.iCust, ReportData.iPet, "Rex", "Preview")))
+        Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_medic_chart(ReportData.iBk, ReportData.iCust, ReportData.iPet, "Rex", "Preview")))
+        Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_runcard(ReportData.iBk, ReportData.iCust, ReportData.iPet, Date.Today, "Preview")))
         ' checking out in three days
         common.fn_sql_write("update tblbookingitem set bi_checkout_date=" & common.fn_SQLdate(Date.Today.AddDays(3)))
-        Assert.Contains("Rex", J4Rep.fn_preview(Sub() reports.pr_runreport_checkout(Date.Today.AddDays(3), "Boarding", "Preview")))
+        Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_checkout(Date.Today.AddDays(3), "Boarding", "Preview")))
     End Sub
 
     <Fact>
     Public Sub PrintingFromThePreviewIsLoggedAndEmailingAttachesTheExport()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.gPrefs(661) = "D"
         Dim sAttached As String = ""
-        J4Rep.fn_preview(Sub() reports.pr_runreport_statement(J4Rep.iCust, Date.Today, Date.Today, "Preview"),
+        ReportData.fn_preview(Sub() reports.pr_runreport_statement(ReportData.iCust, Date.Today, Date.Today, "Preview"),
                          Sub(pc)
                              pc.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.PrintDirect)
                              pc.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.SendCsv)
                          End Sub,
                          {"frmXEmail", CType(Sub(f As Form)
-                                                 sAttached = String.Join("|", CType(J2Ui.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
-                                                 Assert.Equal("jane@cust.test", J2Ui.fn_ctl(f, "txtTo").Text)
+                                                 sAttached = String.Join("|", CType(UiDriver.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+                                                 Assert.Equal("jane@cust.test", UiDriver.fn_ctl(f, "txtTo").Text)
                                                  f.Close()
                                              End Sub, Action(Of Form))}, True)
         Assert.Equal("Statement", fn_scalar("select hist_report from tblhistory where hist_type='Print'"))
@@ -106,12 +106,12 @@ Public Class Issue20Tests
 
     <Fact>
     Public Sub AFailedSmsIsLoggedWithItsMergedText()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         inifile.pr_ini_write("Global", "SMSGatewayURL", "http://127.0.0.1:9")
-        Dim aMsgs = J2Ui.fn_run(Sub() Call New frmXSMS().ShowDialog(J4Rep.iBk, J4Rep.iCust, J4Rep.iPet), "frmXSMS",
+        Dim aMsgs = UiDriver.fn_run(Sub() Call New frmXSMS().ShowDialog(ReportData.iBk, ReportData.iCust, ReportData.iPet), "frmXSMS",
                                 Sub(f As Form)
-                                    J2Ui.fn_ctl(f, "memoText").Text = "Hello <cust_forename>, Rex is ready."
-                                    J2Ui.fn_ctl(f, "btnOK").PerformClick()
+                                    UiDriver.fn_ctl(f, "memoText").Text = "Hello <cust_forename>, Rex is ready."
+                                    UiDriver.fn_ctl(f, "btnOK").PerformClick()
                                     ' a failed send leaves the window open
                                     f.Close()
                                 End Sub)
@@ -122,18 +122,18 @@ Public Class Issue20Tests
 
     <Fact>
     Public Sub RtfLettersAreMergedForThePetAndPreviewed()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         Dim sTemplate As String = IO.Path.Combine(IO.Path.GetTempPath(), "pa_test_letter.rtf")
         IO.File.WriteAllText(sTemplate, "{\rtf1\ansi {\fonttbl{\f0 Arial;}}\f0 Dear <cust_forename> <cust_surname>,\par <petlist><pet_name> \par </petlist>}")
         common.fn_sql_write("insert into tblrtf (rtf_name, rtf_path, rtf_locations, rtf_email_no, rtf_advanced) values ('Welcome', '" & sTemplate & "', 'A', 0, '')")
-        Dim s = J4Rep.fn_preview(Sub() msword.pr_create_RTF_report("Welcome", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "Preview"))
+        Dim s = ReportData.fn_preview(Sub() msword.pr_create_RTF_report("Welcome", ReportData.iBk, ReportData.iCust, ReportData.iPet, "Preview"))
         Assert.Contains("Dear Jane Smith", s)
         Assert.Contains("Rex", s)
     End Sub
 
     <Fact>
     Public Sub CustomReportsRunFromTheirStoredLayout()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         Dim rpt As New DevExpress.XtraReports.UI.XtraReport With {.Name = "OwnList"}
         Dim band As New DevExpress.XtraReports.UI.DetailBand()
         band.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = "Our own list", .WidthF = 300, .HeightF = 25})
@@ -141,65 +141,65 @@ Public Class Issue20Tests
         Dim ms As New IO.MemoryStream
         rpt.SaveLayout(ms)
         common.fn_sql_write("insert into tblcustom (custom_name, custom_locations1, custom_locations2, custom_email_no, custom_data) values ('Own list', 'O', 'D', 0, '" & Text.Encoding.UTF8.GetString(ms.ToArray()).Replace("'", "''") & "')")
-        Assert.Contains("Our own list", J4Rep.fn_preview(Sub() reports.pr_run_custom_report("Own list", Date.Today, Date.Today, Date.Today, 0, J4Rep.iCust, 0, "", 0, "Preview")))
+        Assert.Contains("Our own list", ReportData.fn_preview(Sub() reports.pr_run_custom_report("Own list", Date.Today, Date.Today, Date.Today, 0, ReportData.iCust, 0, "", 0, "Preview")))
     End Sub
 
     <Fact>
     Public Sub EmailTemplatesGoByTheMailRoutePreference()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         common.fn_sql_write("insert into tblemail (email_subject, email_body, email_html) values ('Booking for <pet_name>', 'Dear <cust_forename>', 'N')")
         common.fn_sql_write("insert into tblemailtemplate (et_name, et_email_no, et_locations) values ('Reminder', " & fn_scalar("select max(email_no) from tblemail") & ", 'D')")
-        Dim oRun As Action = Sub() reports.pr_run_email_template("Reminder", Date.Today, Date.Today, Date.Today, J4Rep.iBk, J4Rep.iCust, J4Rep.iPet, "B", 0, "")
+        Dim oRun As Action = Sub() reports.pr_run_email_template("Reminder", Date.Today, Date.Today, Date.Today, ReportData.iBk, ReportData.iCust, ReportData.iPet, "B", 0, "")
         ' D: the program's own e-mail window, filled from the template
         preferences.gPrefs(661) = "D"
         Dim sSubject As String = ""
-        J2Ui.fn_run(oRun, "frmXEmail", Sub(f As Form)
-                                           sSubject = J2Ui.fn_ctl(f, "txtSubject").Text
+        UiDriver.fn_run(oRun, "frmXEmail", Sub(f As Form)
+                                           sSubject = UiDriver.fn_ctl(f, "txtSubject").Text
                                            f.Close()
                                        End Sub)
         Assert.Equal("Booking for Rex", sSubject)
         ' T: Thunderbird is looked for where Windows installs it
         preferences.gPrefs(661) = "T"
-        Assert.Contains("Cannot find Thunderbird installation.", J2Ui.fn_run(oRun))
+        Assert.Contains("Cannot find Thunderbird installation.", UiDriver.fn_run(oRun))
         ' any other: Outlook, whose mail lands in the e-mail folder
         preferences.gPrefs(661) = "U"
         Dim sFolder As String = common.fn_folder("email").Replace("\", "/")
         Dim aBefore = IO.Directory.GetFiles(sFolder, "*.eml")
-        J2Ui.fn_run(oRun)
+        UiDriver.fn_run(oRun)
         Dim sMail As String = IO.File.ReadAllText(IO.Directory.GetFiles(sFolder, "*.eml").Except(aBefore).Single())
         Assert.Contains("jane@cust.test", sMail) : Assert.Contains("Booking for Rex", sMail)
     End Sub
 
     <Fact>
     Public Sub AddressLabelsAreLaidOutInThePreviewAndPrintTheChosenCustomers()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         common.fn_sql_write("update tblcustomer set cust_nopromotion=''")
         ' Add: the layout is entered in the preview's parameters and kept when the preview closes
-        J4Rep.fn_preview(Sub() reports.fn_runreport_label_sheet("Add", -1),
+        ReportData.fn_preview(Sub() reports.fn_runreport_label_sheet("Add", -1),
                          Sub(pc)
                              Dim p As Control = pc.Controls.OfType(Of Panel)().First(Function(c) c.Controls.Count > 0)
                              Dim aBoxes = p.Controls(0).Controls.OfType(Of TextBox)().ToList()
                              aBoxes(0).Text = "L7163" : aBoxes(2).Text = "991"
-                             J4Rep.fn_find_button(p, "Submit").PerformClick()
+                             ReportData.fn_find_button(p, "Submit").PerformClick()
                          End Sub)
         Assert.Equal(991, CInt(fn_scalar("select ls_width from tbllabelsheet where ls_name='L7163'")))
         ' Show: the stored sheet lists the chosen customers only
         common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename, cust_addr1, cust_nopromotion) values ('Brown', 'Tom', '22 Mill Road', '')")
-        Dim s = J4Rep.fn_preview(Sub() reports.fn_runreport_label_sheet("Show", fn_scalar("select max(ls_no) from tbllabelsheet"), New ArrayList From {J4Rep.iCust}))
+        Dim s = ReportData.fn_preview(Sub() reports.fn_runreport_label_sheet("Show", fn_scalar("select max(ls_no) from tbllabelsheet"), New ArrayList From {ReportData.iCust}))
         Assert.Contains("1 High Street", s) : Assert.DoesNotContain("Mill Road", s)
     End Sub
 
     <Fact>
     Public Sub LogsListTheMessagesOfTheirKind()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         For Each sType As String In {"SMS", "Print", "Email Direct"}
-            common.fn_sql_write("insert into tblhistory (hist_cust_no, hist_bk_no, hist_date, hist_type, hist_report, hist_destination, hist_subject, hist_msg) values (" & J4Rep.iCust & ", " & J4Rep.iBk & ", " & common.fn_SQLdate(Date.Today) & ", '" & sType & "', 'R " & sType & "', '', '', '')")
+            common.fn_sql_write("insert into tblhistory (hist_cust_no, hist_bk_no, hist_date, hist_type, hist_report, hist_destination, hist_subject, hist_msg) values (" & ReportData.iCust & ", " & ReportData.iBk & ", " & common.fn_SQLdate(Date.Today) & ", '" & sType & "', 'R " & sType & "', '', '', '')")
         Next
         Dim aSeen As New List(Of String)
         For Each sKind As String In {"S", "P", "E"}
-            J2Ui.fn_run(Sub() Call New frmXHistory().ShowDialog(sKind), "frmXHistory",
+            UiDriver.fn_run(Sub() Call New frmXHistory().ShowDialog(sKind), "frmXHistory",
                         Sub(f As Form)
-                            Dim v As DevExpress.XtraGrid.Views.Grid.GridView = J2Ui.fn_ctl(f, "viewHistory")
+                            Dim v As DevExpress.XtraGrid.Views.Grid.GridView = UiDriver.fn_ctl(f, "viewHistory")
                             aSeen.Add(v.RowCount & " " & v.GetRowCellValue(0, "hist_report"))
                             f.Close()
                         End Sub)
@@ -209,8 +209,8 @@ Public Class Issue20Tests
 
     <Fact>
     Public Sub MsWordItemsSayTheyAreNoLongerSupported()
-        J4Rep.pr_seed()
-        Dim aMsgs = J2Ui.fn_run(Sub() msword.pr_create_MSW_report("Letter", J4Rep.iBk, J4Rep.iCust, J4Rep.iPet))
+        ReportData.pr_seed()
+        Dim aMsgs = UiDriver.fn_run(Sub() msword.pr_create_MSW_report("Letter", ReportData.iBk, ReportData.iCust, ReportData.iPet))
         Assert.Contains("no longer supported", String.Join(" ", aMsgs))
     End Sub
 End Class

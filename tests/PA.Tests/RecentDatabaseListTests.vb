@@ -1,7 +1,7 @@
-' Issue 29: the stand-in's popups and bottom bars as a user meets them (jobs 4 and 87; job 87 in Issue22aTests).
-Public Class Issue29Tests
+' The stand-in's popups and bottom bars as a user meets them (those of Date Ranges in RatesRightsAndLayoutTests).
+Public Class RecentDatabaseListTests
 
-    ' Job 4: Delete on a database picked in the Connect screen's "Previously Connected ..." list asks, removes it, and
+    ' Delete on a database picked in the Connect screen's "Previously Connected ..." list asks, removes it, and
     ' the list the screen saves leaves it out. The key goes where the X server hands it: to the window with the focus.
     <Fact>
     Public Sub Delete_in_the_recent_list_forgets_that_database()

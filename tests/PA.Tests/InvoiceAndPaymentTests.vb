@@ -1,11 +1,11 @@
-' Jobs of issue 18 on invoices and payments, run through frmXInvoice as the Check Out screen and
+' Invoices and payments, run through frmXInvoice as the Check Out screen and
 ' the filing cabinet open it: a booking's invoice with a discount and an extra, an adhoc invoice,
 ' payments with surcharges, paid in full, and the next invoice number.
-Public Class Issue18bTests
+Public Class InvoiceAndPaymentTests
 
     'a customer's dog booked for three nights of boarding at 20.00 a night, as the wizard saves it
     Private Shared Function fn_booked() As Integer
-        Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+        Dim iCust As Integer = BookingTests.fn_customer_with_dog()
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date, bk_inv_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '', 'B', " & common.fn_SQLdate(Today) & ", " & common.fn_SQLdate(Today) & ")")
         Dim iBkNo As Integer = fn_scalar("select max(bk_no) from tblbooking")
@@ -79,14 +79,14 @@ Public Class Issue18bTests
                                     Dim iBkNo As Integer = fn_booked()
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
-                                    Assert.Equal(60D, CDec(Issue17Tests.fn_member(f, "txtSubTotal").EditValue))
+                                    Assert.Equal(60D, CDec(BookingTests.fn_member(f, "txtSubTotal").EditValue))
                                     common.gExtra.sDesc = "Shampoo"
                                     common.gExtra.dPrice = 4.5
                                     common.gExtra.iQuantity = 2
-                                    Dim arInv As ArrayList = Issue17Tests.fn_member(f, "arInv")
+                                    Dim arInv As ArrayList = BookingTests.fn_member(f, "arInv")
                                     arInv.Add(New frmXInvoice.InvRecord(0, "", "", "Shampoo", 0, "", 4.5, 2, 9, 0, "E", 0, 0, 0, 0))
-                                    Issue17Tests.fn_member(f, "RadioGroup1").EditValue = "Percent"
-                                    Issue17Tests.fn_member(f, "txtDiscPercent").EditValue = 10.0
+                                    BookingTests.fn_member(f, "RadioGroup1").EditValue = "Percent"
+                                    BookingTests.fn_member(f, "txtDiscPercent").EditValue = 10.0
                                     fn_answering(Sub() pr_call(f, "btnNext_Click", f, EventArgs.Empty))
                                     Assert.Equal("Shampoo", fn_scalar("select ie_desc from tblinvextra where ie_bk_no=" & iBkNo))
                                     Assert.Equal(10D, CDec(fn_scalar("select bk_disc_value from tblbooking where bk_no=" & iBkNo)))
@@ -129,14 +129,14 @@ Public Class Issue18bTests
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
                                     fn_answering(Sub() pr_call(f, "mnuPaymentsAdd_ItemClick", f, Nothing), "frmXSystemEdit",
                                                  Sub(fPay)
-                                                     Issue17Tests.fn_member(fPay, "txtPmtAmt").Text = "25"
-                                                     Issue17Tests.fn_member(fPay, "cmbPayType").Text = "Cash"
-                                                     CType(Issue17Tests.fn_member(fPay, "btnOK"), Button).PerformClick()
+                                                     BookingTests.fn_member(fPay, "txtPmtAmt").Text = "25"
+                                                     BookingTests.fn_member(fPay, "cmbPayType").Text = "Cash"
+                                                     CType(BookingTests.fn_member(fPay, "btnOK"), Button).PerformClick()
                                                  End Sub)
                                     Assert.Equal(25D, CDec(fn_scalar("select pay_amount from tblpayment where pay_bk_no=" & iBkNo)))
                                     Assert.Equal("Cash", fn_scalar("select pay_type from tblpayment where pay_bk_no=" & iBkNo))
                                     Assert.Equal(25D, CDec(fn_scalar("select bk_paid_amt from tblbooking where bk_no=" & iBkNo)))
-                                    Assert.Equal(25D, CDec(Issue17Tests.fn_member(f, "txtPaid").EditValue))
+                                    Assert.Equal(25D, CDec(BookingTests.fn_member(f, "txtPaid").EditValue))
                                     f.Dispose()
                                 End Sub)
     End Sub
@@ -155,9 +155,9 @@ Public Class Issue18bTests
                                     Dim oResult As DialogResult
                                     fn_answering(Sub() oResult = fPay.ShowDialog("Modify", "tblpayment", iPayNo, iCust), "frmXSystemEdit",
                                                  Sub(f)
-                                                     Issue17Tests.fn_member(f, "txtPmtAmt").Text = "40"
-                                                     Issue17Tests.fn_member(f, "cmbPayType").Text = "Cheque"
-                                                     CType(Issue17Tests.fn_member(f, "btnOK"), Button).PerformClick()
+                                                     BookingTests.fn_member(f, "txtPmtAmt").Text = "40"
+                                                     BookingTests.fn_member(f, "cmbPayType").Text = "Cheque"
+                                                     CType(BookingTests.fn_member(f, "btnOK"), Button).PerformClick()
                                                  End Sub)
                                     Assert.Equal(DialogResult.OK, oResult)
                                     Assert.Equal("Cheque", fn_scalar("select pay_type from tblpayment where pay_no=" & iPayNo))
@@ -176,13 +176,13 @@ Public Class Issue18bTests
     <Fact>
     Public Sub Adhoc_invoice_is_saved_as_its_own_booking_and_deleted_with_its_extras()
         pr_run_sta(Sub()
-                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
                                     Dim fInv As New frmXInvoice
                                     Dim oResult As DialogResult
                                     fn_answering(Sub() oResult = fInv.ShowDialog("Adhoc", 0, iCust), "frmXInvoice",
                                                  Sub(f)
-                                                     CType(Issue17Tests.fn_member(f, "arInv"), ArrayList).Add(New frmXInvoice.InvRecord(0, "", "", "Food bag", 0, "", 12, 1, 12, 0, "E", 0, 0, 0, 0))
-                                                     CType(Issue17Tests.fn_member(f, "btnNext"), Control).Select()
+                                                     CType(BookingTests.fn_member(f, "arInv"), ArrayList).Add(New frmXInvoice.InvRecord(0, "", "", "Food bag", 0, "", 12, 1, 12, 0, "E", 0, 0, 0, 0))
+                                                     CType(BookingTests.fn_member(f, "btnNext"), Control).Select()
                                                      f.GetType().GetMethod("btnNext_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {f, EventArgs.Empty})
                                                  End Sub)
                                     Assert.Equal(DialogResult.OK, oResult)
@@ -207,7 +207,7 @@ Public Class Issue18bTests
                                     Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_inv_no, bk_status) values (" & iCust & ", 207, 'A')")
                                     Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
-                                    Dim oInvNo As Control = Issue17Tests.fn_member(f, "txtInvNo")
+                                    Dim oInvNo As Control = BookingTests.fn_member(f, "txtInvNo")
                                     oInvNo.Text = ""
                                     pr_call(f, "btnNextInvNo_Click", f, EventArgs.Empty)
                                     Assert.Equal("208", oInvNo.Text)
@@ -238,18 +238,18 @@ Public Class Issue18bTests
         ' the preferences and system values as the program reads them at start-up
         fn_answering(Sub() common.main_post())
         fn_answering(Sub() common.pr_booking("Add", "Boarding", -1, iCust, Today, Today.AddDays(3), ""),
-                     "frmXBooking", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXBooking", Sub(f) CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick(),
                      "frmXPet", Sub(f)
-                                    Dim oView As Object = Issue17Tests.fn_member(f, "viewPets")
+                                    Dim oView As Object = BookingTests.fn_member(f, "viewPets")
                                     oView.FocusedRowHandle = 0
                                     oView.SetRowCellValue(0, "book_in", "Y")
                                     oView.SetRowCellValue(0, "bi_checkin_date", Today)
                                     oView.SetRowCellValue(0, "bi_checkout_date", Today.AddDays(3))
-                                    CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick()
+                                    CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick()
                                 End Sub,
-                     "frmXService", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
-                     "frmXRun", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick(),
-                     "frmXInvoice", Sub(f) CType(Issue17Tests.fn_member(f, "btnNext"), Button).PerformClick())
+                     "frmXService", Sub(f) CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXRun", Sub(f) CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick(),
+                     "frmXInvoice", Sub(f) CType(BookingTests.fn_member(f, "btnNext"), Button).PerformClick())
         Return fn_scalar("select max(bk_no) from tblbooking where bk_cust_no=" & iCust)
     End Function
 
@@ -257,7 +257,7 @@ Public Class Issue18bTests
     <Fact>
     Public Sub Check_in_a_day_late_adjusted_automatically_frees_the_missed_night()
         pr_run_sta(Sub()
-                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
                                     Dim iBkNo As Integer = fn_wizard_booking(iCust)
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     Dim f As New frmXCheckIn
@@ -267,9 +267,9 @@ Public Class Issue18bTests
                                     f.GetType().GetField("iPetno", flags).SetValue(f, iPet)
                                     f.Show()
                                     Application.DoEvents()
-                                    Issue17Tests.fn_member(f, "dtpCheckIn").DateTime = Today.AddDays(1)
-                                    Dim lTexts As List(Of String) = fn_answering(Sub() CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick(),
-                                                                                 "frmXAdjust", Sub(fAdj) CType(Issue17Tests.fn_member(fAdj, "btnAuto"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(fAdj, "btnAuto"), Nothing))
+                                    BookingTests.fn_member(f, "dtpCheckIn").DateTime = Today.AddDays(1)
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() CType(BookingTests.fn_member(f, "btnCheckIn"), Button).PerformClick(),
+                                                                                 "frmXAdjust", Sub(fAdj) CType(BookingTests.fn_member(fAdj, "btnAuto"), Control).GetType().GetMethod("PerformClick").Invoke(BookingTests.fn_member(fAdj, "btnAuto"), Nothing))
                                     Assert.Empty(lTexts)
                                     Assert.Equal(Today.AddDays(1), CDate(fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
                                     Assert.Equal(0, CInt(fn_scalar("select count(*) from tblrunoccupancy where ro_bk_no=" & iBkNo & " and ro_date=" & common.fn_SQLdate(Today))))
@@ -283,7 +283,7 @@ Public Class Issue18bTests
     <Fact>
     Public Sub Day_care_in_and_out_times_are_kept_per_day_and_00_00_clears_them()
         pr_run_sta(Sub()
-                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
                                     Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet")
                                     common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_start_date, bk_start_time, bk_end_date, bk_end_time, bk_status, bk_type, bk_create_date) values (" & iCust & ", " & common.fn_SQLdate(Today) & ", '08:00', " & common.fn_SQLdate(Today) & ", '18:00', '', 'D', " & common.fn_SQLdate(Today) & ")")
                                     Dim iBkNo As Integer = fn_scalar("select max(bk_no) from tblbooking")
@@ -292,8 +292,8 @@ Public Class Issue18bTests
                                         Dim sTime As String = If(sParent = "frmXMainCheckIn", "08:30", If(fn_scalar("select count(*) from tblcheckout where co_bk_no=" & iBkNo) = 0, "17:15", "00:00"))
                                         fn_answering(Sub() Call New frmXCheckIn2().ShowDialog(iBkNo, iCust, iPet, Today, sParent), "frmXCheckIn2",
                                                      Sub(f)
-                                                         Issue17Tests.fn_member(f, "dteCheckIn").EditValue = CDate(Today.ToString("yyyy-MM-dd") & " " & sTime)
-                                                         CType(Issue17Tests.fn_member(f, "btnCheckIn"), Control).GetType().GetMethod("PerformClick").Invoke(Issue17Tests.fn_member(f, "btnCheckIn"), Nothing)
+                                                         BookingTests.fn_member(f, "dteCheckIn").EditValue = CDate(Today.ToString("yyyy-MM-dd") & " " & sTime)
+                                                         CType(BookingTests.fn_member(f, "btnCheckIn"), Control).GetType().GetMethod("PerformClick").Invoke(BookingTests.fn_member(f, "btnCheckIn"), Nothing)
                                                      End Sub)
                                         If sTime = "17:15" Then Assert.Equal("17:15", fn_scalar("select co_time from tblcheckout where co_bk_no=" & iBkNo & " and co_date=" & common.fn_SQLdate(Today)))
                                     Next

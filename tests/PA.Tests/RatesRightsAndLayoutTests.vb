@@ -1,16 +1,16 @@
-' Issue 22, jobs 86-91 (future rates and re-pricing, peak/low dates, user rights, collar/label layouts and their
-' printing, run maps), through the forms System Setup, Date Ranges and the Filing screen open. The driver is J2Ui.
-Public Class Issue22aTests
+' Future rates and re-pricing, peak/low dates, user rights, collar/label layouts and their printing, and run
+' maps, through the forms System Setup, Date Ranges and the Filing screen open. The driver is UiDriver.
+Public Class RatesRightsAndLayoutTests
 
     ' a dog boarding from today for three nights with a WASH service (billed by animal) each day, at 20 standard, 25 peak
     Private Shared Function fn_booking_with_service() As Integer
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblpet (pet_name, pet_cust_no, pet_spec_no, pet_breed_no) values ('Rex', 1, 1, 1)")
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('WASH', 'Wash', 'B', 'A', '')")
         Dim iSrv As Integer = CInt(fn_scalar("select max(srv_no) from tblservice"))
-        J2Ui.pr_booking(1, 1)
+        UiDriver.pr_booking(1, 1)
         For i As Integer = 0 To 3
             common.fn_sql_write("insert into tblserviceitem (si_bk_no, si_pet_no, si_srv_no, si_date, si_units, si_peak) values (1, 1, " & iSrv & ", " & common.fn_SQLdate(Date.Today.AddDays(i)) & ", 1, '')")
         Next
@@ -21,19 +21,19 @@ Public Class Issue22aTests
         Return iSrv
     End Function
 
-    ' Jobs 86 and 87: ticking future rates copies the current ones with the future date; a peak day set in Date Ranges
+    ' ticking future rates copies the current ones with the future date; a peak day set in Date Ranges
     ' and "Update Bookings ..." there re-prices the booking: the peak day at the peak rate, the others at the standard one.
     <Fact>
     Public Sub Future_rates_copied_then_peak_day_repriced_by_update_bookings()
         Dim iSrv As Integer = fn_booking_with_service()
-        Dim aMsgs = J2Ui.fn_run(Sub()
+        Dim aMsgs = UiDriver.fn_run(Sub()
                                     Dim f As New frmXSystemSetup
                                     f.Show()
                                     Application.DoEvents()
-                                    J2Ui.fn_ctl(f, "lstSetup").SelectedItem = "Rates (Future)"
+                                    UiDriver.fn_ctl(f, "lstSetup").SelectedItem = "Rates (Future)"
                                     Application.DoEvents()
                                     ' the tick as a click gives it: checked, then the box's handler
-                                    J2Ui.fn_ctl(f, "chkFuture").Checked = True
+                                    UiDriver.fn_ctl(f, "chkFuture").Checked = True
                                     f.GetType().GetMethod("chkFuture_CheckStateChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {Nothing, EventArgs.Empty})
                                     Application.DoEvents()
                                     f.Close()
@@ -42,18 +42,18 @@ Public Class Issue22aTests
         Assert.Equal(2, CInt(fn_scalar("select count(*) from tblrate where r_date is not null and r_srv_no=" & iSrv)))
         Assert.Equal(2, CInt(fn_scalar("select count(*) from tblrate where r_date is null and r_srv_no=" & iSrv)))
 
-        aMsgs = J2Ui.fn_run(Sub() Call New frmXPeakDateRange().ShowDialog(),
+        aMsgs = UiDriver.fn_run(Sub() Call New frmXPeakDateRange().ShowDialog(),
                             "frmXPeakDateRange", Sub(f)
-                                                     J2Ui.fn_ctl(f, "dtpFrom").DateTime = Date.Today.AddDays(1)
-                                                     J2Ui.fn_ctl(f, "dtpTo").DateTime = Date.Today.AddDays(1)
-                                                     J2Ui.fn_ctl(f, "rgSet").EditValue = "P"
-                                                     J2Ui.fn_ctl(f, "btnSet").PerformClick()
-                                                     Issue29Tests.pr_click_drawn(f, "Update Bookings ...")
+                                                     UiDriver.fn_ctl(f, "dtpFrom").DateTime = Date.Today.AddDays(1)
+                                                     UiDriver.fn_ctl(f, "dtpTo").DateTime = Date.Today.AddDays(1)
+                                                     UiDriver.fn_ctl(f, "rgSet").EditValue = "P"
+                                                     UiDriver.fn_ctl(f, "btnSet").PerformClick()
+                                                     RecentDatabaseListTests.pr_click_drawn(f, "Update Bookings ...")
                                                      f.Close()
                                                  End Sub,
                             "frmXRateChange", Sub(f)
-                                                  J2Ui.fn_ctl(f, "rg").EditValue = 0
-                                                  J2Ui.fn_ctl(f, "btnApply").PerformClick()
+                                                  UiDriver.fn_ctl(f, "rg").EditValue = 0
+                                                  UiDriver.fn_ctl(f, "btnApply").PerformClick()
                                               End Sub)
         Assert.Equal("P", fn_scalar("select h_state from tblholiday where h_date=" & common.fn_SQLdate(Date.Today.AddDays(1))))
         Assert.Contains("Invoice items integrity check reports ok.", aMsgs)
@@ -61,37 +61,37 @@ Public Class Issue22aTests
         Assert.Equal("3x20;1x25P", fn_scalar("select group_concat(ii_quantity || 'x' || ii_rate || ii_peak, ';') from (select * from tblinvitem order by ii_peak)"))
     End Sub
 
-    ' Job 86: "Update Bookings ..." re-prices with the changed current rate; the future rate keeps its own date and value
+    ' "Update Bookings ..." re-prices with the changed current rate; the future rate keeps its own date and value
     <Fact>
     Public Sub Rate_change_reprices_with_the_current_rate_and_keeps_the_future_one()
         Dim iSrv As Integer = fn_booking_with_service()
         common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype, r_date) values (1, " & iSrv & ", 30, '', 'A', " & common.fn_SQLdate(Date.Today.AddDays(30)) & ")")
         common.fn_sql_write("update tblrate set r_srv_rate=22 where r_date is null and r_peak=''")
-        J2Ui.fn_run(Sub() Call New frmXRateChange().ShowDialog(),
+        UiDriver.fn_run(Sub() Call New frmXRateChange().ShowDialog(),
                     "frmXRateChange", Sub(f)
-                                          J2Ui.fn_ctl(f, "rg").EditValue = 0
-                                          J2Ui.fn_ctl(f, "btnApply").PerformClick()
+                                          UiDriver.fn_ctl(f, "rg").EditValue = 0
+                                          UiDriver.fn_ctl(f, "btnApply").PerformClick()
                                       End Sub)
         Assert.Equal("4x22", fn_scalar("select group_concat(ii_quantity || 'x' || ii_rate, ';') from tblinvitem"))
         Assert.Equal(30, CInt(fn_scalar("select r_srv_rate from tblrate where r_date is not null")))
     End Sub
 
-    ' Job 88: unticking System Setup for a user stores the denial, and that user is refused the menu
+    ' unticking System Setup for a user stores the denial, and that user is refused the menu
     <Fact>
     Public Sub Security_denies_the_unticked_menu_to_that_user_only()
-        J2Ui.pr_fresh()
+        UiDriver.pr_fresh()
         common.fn_sql_write("insert into tbluser (u_init, u_name, u_password) values ('JB', 'Jo Bloggs', '')")
         Dim iUser As Integer = CInt(fn_scalar("select max(u_no) from tbluser"))
-        J2Ui.fn_run(Sub() Call New frmXSecurity().ShowDialog(iUser),
+        UiDriver.fn_run(Sub() Call New frmXSecurity().ShowDialog(iUser),
                     "frmXSecurity", Sub(f)
-                                        J2Ui.fn_ctl(f, "lstMenus").SetItemChecked(0, False)
-                                        J2Ui.fn_ctl(f, "btnOK").PerformClick()
+                                        UiDriver.fn_ctl(f, "lstMenus").SetItemChecked(0, False)
+                                        UiDriver.fn_ctl(f, "btnOK").PerformClick()
                                     End Sub)
         Assert.Equal("100", CStr(fn_scalar("select group_concat(sec_code) from tblsecurity where sec_u_no=" & iUser)))
         Try
             common.gUser = "JB"
             Dim bAllowed As Boolean = True
-            Dim aMsgs = J2Ui.fn_run(Sub() bAllowed = common.fn_access_allowed(common.access_index.C_ACCESS_SYSTEMSETUP, True))
+            Dim aMsgs = UiDriver.fn_run(Sub() bAllowed = common.fn_access_allowed(common.access_index.C_ACCESS_SYSTEMSETUP, True))
             Assert.False(bAllowed)
             Assert.Contains("Access denied - this option is disabled for 'JB'.", aMsgs)
             Assert.True(common.fn_access_allowed(common.access_index.C_ACCESS_PREFERENCES))
@@ -102,52 +102,52 @@ Public Class Issue22aTests
         End Try
     End Sub
 
-    ' Job 89: a collar layout placed cell by cell is saved with its fields, and printing it for a pet on the PDF printer
+    ' a collar layout placed cell by cell is saved with its fields, and printing it for a pet on the PDF printer
     ' keeps the size ticked as the pet's default
     <Fact>
     Public Sub Collar_layout_saved_and_printed_for_a_pet()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblpet (pet_name, pet_cust_no, pet_spec_no, pet_breed_no) values ('Rex', 1, 1, 1)")
-        J2Ui.fn_run(Sub() Call New frmXCollar().ShowDialog("Add", "C"),
+        UiDriver.fn_run(Sub() Call New frmXCollar().ShowDialog("Add", "C"),
                     "frmXCollar", Sub(f)
-                                      J2Ui.fn_ctl(f, "txtCollar").Text = "Standard"
-                                      J2Ui.fn_ctl(f, "chkDefault").Checked = True
-                                      J2Ui.fn_ctl(f, "cmbField").SelectedItem = "Pet Name"
-                                      f.GetType().GetMethod("pr_doubleclick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {J2Ui.fn_ctl(f, "lbl1")})
-                                      J2Ui.fn_ctl(f, "btnOK").PerformClick()
+                                      UiDriver.fn_ctl(f, "txtCollar").Text = "Standard"
+                                      UiDriver.fn_ctl(f, "chkDefault").Checked = True
+                                      UiDriver.fn_ctl(f, "cmbField").SelectedItem = "Pet Name"
+                                      f.GetType().GetMethod("pr_doubleclick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {UiDriver.fn_ctl(f, "lbl1")})
+                                      UiDriver.fn_ctl(f, "btnOK").PerformClick()
                                   End Sub)
         Assert.Equal("Standard|Y|C", fn_scalar("select collar_desc || '|' || collar_default || '|' || collar_type from tblcollar"))
         Assert.Equal("Pet Name|1", fn_scalar("select cf_desc || '|' || cf_position from tblcollarfields"))
         If Not Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String).Contains("PDF") Then Exit Sub
-        J2Ui.fn_run(Sub() Call New frmXPrintCollar().ShowDialog(1, "C"),
+        UiDriver.fn_run(Sub() Call New frmXPrintCollar().ShowDialog(1, "C"),
                     "frmXPrintCollar", Sub(f)
-                                           J2Ui.fn_ctl(f, "cmbPrinter").SelectedItem = "PDF"
-                                           J2Ui.fn_ctl(f, "cmbSize").SelectedIndex = 1
-                                           J2Ui.fn_ctl(f, "chkDefault").Checked = True
-                                           J2Ui.fn_ctl(f, "btnPrint").PerformClick()
+                                           UiDriver.fn_ctl(f, "cmbPrinter").SelectedItem = "PDF"
+                                           UiDriver.fn_ctl(f, "cmbSize").SelectedIndex = 1
+                                           UiDriver.fn_ctl(f, "chkDefault").Checked = True
+                                           UiDriver.fn_ctl(f, "btnPrint").PerformClick()
                                        End Sub)
         Assert.Equal(12, CInt(fn_scalar("select pet_collar_size from tblpet")))
     End Sub
 
-    ' Job 91: a run map loaded from an image keeps the picture and the runs placed on it, as fractions of its size
+    ' a run map loaded from an image keeps the picture and the runs placed on it, as fractions of its size
     <Fact>
     Public Sub Run_map_saved_with_its_picture_and_placed_runs()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_inactive) values ('K1', 1, 1, '')")
-        J2Ui.fn_run(Sub() Call New frmXRunMap().ShowDialog("Add"),
+        UiDriver.fn_run(Sub() Call New frmXRunMap().ShowDialog("Add"),
                     "frmXRunMap", Sub(f)
-                                      J2Ui.fn_ctl(f, "picMap").Image = New Drawing.Bitmap(400, 300)
-                                      J2Ui.fn_ctl(f, "txtName").Text = "Main block"
-                                      Dim cmb = J2Ui.fn_ctl(f, "cmbRunCode")
+                                      UiDriver.fn_ctl(f, "picMap").Image = New Drawing.Bitmap(400, 300)
+                                      UiDriver.fn_ctl(f, "txtName").Text = "Main block"
+                                      Dim cmb = UiDriver.fn_ctl(f, "cmbRunCode")
                                       For i As Integer = 0 To cmb.Properties.Items.Count - 1
                                           If cmb.Properties.Items(i).ToString() = "K1" Then cmb.SelectedIndex = i
                                       Next
-                                      J2Ui.fn_ctl(f, "btnAdd").PerformClick()
+                                      UiDriver.fn_ctl(f, "btnAdd").PerformClick()
                                       f.GetType().GetMethod("picMap_MouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 100, 60, 0)})
-                                      J2Ui.fn_ctl(f, "btnOK").PerformClick()
+                                      UiDriver.fn_ctl(f, "btnOK").PerformClick()
                                   End Sub)
         Assert.Equal("Main block", fn_scalar("select rm_name from tblrunmap"))
         Assert.True(CInt(fn_scalar("select length(rm_map) from tblrunmap")) > 0)

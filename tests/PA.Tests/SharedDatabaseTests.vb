@@ -1,8 +1,8 @@
-' Issue 30: two PCs on one database file, each seeing what the other writes while both run.
-Public Class Issue30Tests
+' Two PCs on one database file, each seeing what the other writes while both run.
+Public Class SharedDatabaseTests
 
     ' This copy leaves a reader open, as the program does in many places; the other PC's Shutdown, written
-    ' through its own connection, is seen by this copy's next heartbeat, which removes its row (job 110).
+    ' through its own connection, is seen by this copy's next heartbeat, which removes its row.
     <Fact>
     Public Sub AnotherPcsWriteIsSeenWhileAReaderStaysOpen()
         TestDb.pr_connect_fresh()

@@ -1,6 +1,6 @@
-' Issue 15: the start-up as the program runs it: the licence prompt, Logon, the workstation's row in
+' The start-up as the program runs it: the licence prompt, Logon, the workstation's row in
 ' tblsystem (connect, heartbeat, exit) and the remote close asked for from the Connections screen.
-Public Class Issue15Tests
+Public Class LicenceLogonAndWorkstationTests
 
     ' A stored unlock code that is not this machine's is refused; with no code entered at the prompt,
     ' which names the machine's serial, the program runs as the restricted version.

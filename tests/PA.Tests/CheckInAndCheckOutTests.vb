@@ -1,7 +1,7 @@
-' Jobs of issue 18 (check-in, check-out, invoices and payments), run through the forms the Check In
+' Check-in and check-out, run through the forms the Check In
 ' and Check Out screens open: the arrival time recorded, and check-out offering the next invoice
 ' number after those already given.
-Public Class Issue18Tests
+Public Class CheckInAndCheckOutTests
 
     'the form with the keys its ShowDialog(booking, customer, pet) would set, shown
     Private Shared Sub pr_show(ByVal f As Form, ByVal iBkNo As Integer, ByVal iCust As Integer)
@@ -15,11 +15,11 @@ Public Class Issue18Tests
     <Fact>
     Public Sub Check_in_records_the_arrival_time_on_the_booked_pet()
         pr_run_sta(Sub()
-                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
-                                    Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
+                                    Dim iBkNo As Integer = BookingTests.fn_booking(iCust)
                                     Dim f As New frmXCheckIn
                                     pr_show(f, iBkNo, iCust)
-                                    CType(Issue17Tests.fn_member(f, "btnCheckIn"), Button).PerformClick()
+                                    CType(BookingTests.fn_member(f, "btnCheckIn"), Button).PerformClick()
                                     Dim sTime As String = fn_scalar("select bi_checkin_time from tblbookingitem where bi_bk_no=" & iBkNo)
                                     Assert.NotEqual("", sTime)
                                     Assert.Equal(Today, CDate(fn_scalar("select bi_checkin_date from tblbookingitem where bi_bk_no=" & iBkNo)))
@@ -30,14 +30,14 @@ Public Class Issue18Tests
     <Fact>
     Public Sub Check_out_offers_the_invoice_number_after_the_highest_given()
         pr_run_sta(Sub()
-                                    Dim iCust As Integer = Issue17Tests.fn_customer_with_dog()
-                                    Dim iBkNo As Integer = Issue17Tests.fn_booking(iCust)
-                                    Dim iOther As Integer = Issue17Tests.fn_booking(iCust)
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
+                                    Dim iBkNo As Integer = BookingTests.fn_booking(iCust)
+                                    Dim iOther As Integer = BookingTests.fn_booking(iCust)
                                     Dim iMax As Integer = CInt(fn_scalar("select max(bk_inv_no) from tblbooking"))
                                     common.fn_sql_write("update tblbooking set bk_inv_no=" & (iMax + 40) & " where bk_no=" & iOther)
                                     Dim f As New frmXCheckOut
                                     pr_show(f, iBkNo, iCust)
-                                    Dim oInvNo As Control = Issue17Tests.fn_member(f, "txtInvNo")
+                                    Dim oInvNo As Control = BookingTests.fn_member(f, "txtInvNo")
                                     If oInvNo.Text = "" Or oInvNo.Text = "0" Then
                                         f.GetType().GetMethod("btnNextInvNo_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, Nothing)
                                     End If

@@ -1,6 +1,6 @@
-' Issue 21 (the report list), J8's part: reports picked in the Reports list, their parameters typed
+' The report list: reports picked in the Reports list, their parameters typed
 ' into the preview's panel and submitted, and the rows they show.
-Public Class Issue21bTests
+Public Class ReportParameterTests
 
     'the program's default instance of a form (My.Forms), as the program's own code reaches it
     Friend Shared Function fn_default_form(ByVal sName As String) As Object
@@ -14,12 +14,12 @@ Public Class Issue21bTests
     Friend Shared Function fn_run_report(ByVal sName As String, ByVal ParamArray sValues() As String) As String
         Dim fMain As Form = fn_default_form("frmXMainMDI")
         GetType(frmXMainMDI).GetField("bLoading", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fMain, False)
-        Dim oList = Issue17Tests.fn_member(fMain, "lstReports")
+        Dim oList = BookingTests.fn_member(fMain, "lstReports")
         If Not oList.Items.Contains(sName) Then oList.Items.Add(sName)
         oList.SelectedItem = Nothing
         oList.SelectedItem = sName
-        Dim oPc As DevExpress.XtraPrinting.Control.PrintControl = Issue17Tests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1")
-        Dim oSubmit As Button = J4Rep.fn_find_button(oPc, "Submit")
+        Dim oPc As DevExpress.XtraPrinting.Control.PrintControl = BookingTests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1")
+        Dim oSubmit As Button = ReportData.fn_find_button(oPc, "Submit")
         For Each sPair As String In sValues
             Dim sLabel As String = Split(sPair, "=")(0), sValue As String = Split(sPair, "=")(1)
             Dim oPanel As Control = oSubmit.Parent
@@ -36,16 +36,16 @@ Public Class Issue21bTests
         Next
         'the button is not on screen here, so its click is raised as a click on it raises it
         If oSubmit IsNot Nothing Then GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oSubmit, New Object() {EventArgs.Empty})
-        Return J4Rep.fn_text(oPc.PrintingSystem)
+        Return ReportData.fn_text(oPc.PrintingSystem)
     End Function
 
     <Fact>
     Public Sub New_customers_counts_those_created_in_the_period_with_their_first_bookings_spend()
         Dim sText As String = ""
         pr_run_sta(Sub()
-                                    J4Rep.pr_seed()
+                                    ReportData.pr_seed()
                                     preferences.pr_read_prefs()
-                                    common.fn_sql_write("update tblcustomer set cust_create_date=" & common.fn_SQLdate(Today) & " where cust_no=" & J4Rep.iCust)
+                                    common.fn_sql_write("update tblcustomer set cust_create_date=" & common.fn_SQLdate(Today) & " where cust_no=" & ReportData.iCust)
                                     sText = fn_run_report("New Customers", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(1), "yyyy-MM-dd"))
                                 End Sub)
         Assert.Contains(" 1 1 " & Format(60, "c"), sText)
@@ -54,8 +54,8 @@ Public Class Issue21bTests
     <Fact>
     Public Sub A_custom_report_added_in_Report_setup_and_given_location_O_is_listed_and_previews_its_rows()
         Dim sText As String = ""
-        Dim sFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pa_j8_" & Guid.NewGuid.ToString("N"))).FullName, "custom.repx") ' a folder of its own, as in Issue28Tests
-        J2Ui.pr_fresh()
+        Dim sFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pa_j8_" & Guid.NewGuid.ToString("N"))).FullName, "custom.repx") ' a folder of its own, as in GridCellClickTests
+        UiDriver.pr_fresh()
         preferences.pr_read_prefs()
         common.fn_sql_write("insert into tblsystem (sys_id, sys_value) values ('ZZ_NOTE', 'Custom layout row')")
         'a layout file: its "//" header line, then a detail row showing the data's sys_value
@@ -67,9 +67,9 @@ Public Class Issue21bTests
         Dim ms As New IO.MemoryStream : rpt.SaveLayout(ms)
         IO.File.WriteAllText(sFile, "// custom report" & vbLf & Text.Encoding.UTF8.GetString(ms.ToArray()))
         'Report setup: Custom > Add, the file picked in the open dialog
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXReports
-                        Dim oDlg As OpenFileDialog = Issue17Tests.fn_member(f, "dlgFind")
+                        Dim oDlg As OpenFileDialog = BookingTests.fn_member(f, "dlgFind")
                         oDlg.FileName = sFile
                         f.GetType().GetMethod("pr_load_custom_report", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {"Add", 0})
                         f.Dispose()
@@ -81,9 +81,9 @@ Public Class Issue21bTests
                                     Dim fMain As Form = fn_default_form("frmXMainMDI")
                                     GetType(frmXMainMDI).GetField("bLoading", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(fMain, False)
                                     GetType(frmXMainMDI).GetMethod("pr_load_custom", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(fMain, Nothing)
-                                    Dim oList = Issue17Tests.fn_member(fMain, "lstCustom")
+                                    Dim oList = BookingTests.fn_member(fMain, "lstCustom")
                                     oList.SelectedItem = "SystemList"
-                                    sText = J4Rep.fn_text(Issue17Tests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1").PrintingSystem)
+                                    sText = ReportData.fn_text(BookingTests.fn_member(fn_default_form("frmXMainReports"), "PrintControl1").PrintingSystem)
                                 End Sub)
         Assert.Contains("Custom layout row", sText)
     End Sub
@@ -91,9 +91,9 @@ Public Class Issue21bTests
     <Fact>
     Public Sub Unconfirmed_bookings_need_an_include_ticked_and_then_list_the_unconfirmed_booking()
         Dim sNone As String = "", sTicked As String = ""
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
-        Dim aMsgs As List(Of String) = J2Ui.fn_run(Sub()
+        Dim aMsgs As List(Of String) = UiDriver.fn_run(Sub()
                                                        sNone = fn_run_report("Bookings (Unconfirmed)", "Include =False", "Include=False")
                                                        sTicked = fn_run_report("Bookings (Unconfirmed)", "Include =True", "Include=False")
                                                    End Sub)
@@ -101,16 +101,16 @@ Public Class Issue21bTests
         Assert.Contains("Please tick at least one of the include options.", aMsgs)
         Assert.DoesNotContain("Smith", sNone)
         'unconfirmed ticked: the booking (status '') with its customer and amount
-        Assert.Contains(J4Rep.iBk & " " & J4Rep.iCust & " Smith", sTicked)
+        Assert.Contains(ReportData.iBk & " " & ReportData.iCust & " Smith", sTicked)
     End Sub
 
     <Fact>
     Public Sub Debtors_lists_the_booking_ending_in_the_period_with_its_outstanding_amount()
         Dim sText As String = ""
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
-        common.fn_sql_write("update tblbooking set bk_paid_amt=20, bk_amt_outstanding=40 where bk_no=" & J4Rep.iBk)
-        J2Ui.fn_run(Sub() sText = fn_run_report("Debtors", "Start Date=" & Format(Today.AddDays(-7), "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(7), "yyyy-MM-dd")))
+        common.fn_sql_write("update tblbooking set bk_paid_amt=20, bk_amt_outstanding=40 where bk_no=" & ReportData.iBk)
+        UiDriver.fn_run(Sub() sText = fn_run_report("Debtors", "Start Date=" & Format(Today.AddDays(-7), "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(7), "yyyy-MM-dd")))
         Assert.Contains("Smith", sText)
         Assert.Contains(Format(40, "c"), sText)
     End Sub
@@ -118,19 +118,19 @@ Public Class Issue21bTests
     <Fact>
     Public Sub A_listed_report_is_sent_by_e_mail_from_the_Reports_screen_with_its_export_attached()
         Dim sAttached As String = "", bSendShown As Boolean, bExitShown As Boolean = True
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
         preferences.gPrefs(661) = "D"
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         fn_run_report("Vets")
                         Dim fRep As Form = fn_default_form("frmXMainReports")
-                        For Each oItem As DevExpress.XtraBars.BarItem In CType(Issue17Tests.fn_member(fRep, "PrintBarManager1"), DevExpress.XtraBars.BarManager).Items
+                        For Each oItem As DevExpress.XtraBars.BarItem In CType(BookingTests.fn_member(fRep, "PrintBarManager1"), DevExpress.XtraBars.BarManager).Items
                             If oItem.Caption = "Send via E-Mail..." Then bSendShown = oItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                             If oItem.Caption = "E&xit" Then bExitShown = oItem.Visibility <> DevExpress.XtraBars.BarItemVisibility.Never
                         Next
-                        CType(Issue17Tests.fn_member(fRep, "PrintControl1"), DevExpress.XtraPrinting.Control.PrintControl).PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.SendPdf)
+                        CType(BookingTests.fn_member(fRep, "PrintControl1"), DevExpress.XtraPrinting.Control.PrintControl).PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.SendPdf)
                     End Sub, "frmXEmail", CType(Sub(f As Form)
-                                                    sAttached = String.Join("|", CType(J2Ui.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
+                                                    sAttached = String.Join("|", CType(UiDriver.fn_ctl(f, "lstAttachments"), DevExpress.XtraEditors.ListBoxControl).Items.Cast(Of Object)().Select(Function(o) o.ToString()))
                                                     f.Close()
                                                 End Sub, Action(Of Form)))
         Assert.True(bSendShown)
@@ -141,9 +141,9 @@ Public Class Issue21bTests
 
     <Fact>
     Public Sub Invoices_from_the_list_preview_the_invoices_of_the_bookings_invoiced_in_the_period()
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
-        Dim sText As String = J4Rep.fn_preview(Sub() fn_run_report("Invoices", "Using=Invoice Date", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today, "yyyy-MM-dd")))
+        Dim sText As String = ReportData.fn_preview(Sub() fn_run_report("Invoices", "Using=Invoice Date", "Start Date=" & Format(Today.AddDays(-1), "yyyy-MM-dd"), "End Date=" & Format(Today, "yyyy-MM-dd")))
         'the choice the submit remembers, put back for the tests after this one
         inifile.pr_ini_write("Reports_XtraBatchInvoices", "param_using", "")
         Assert.Contains("Jane Smith", sText)
@@ -153,7 +153,7 @@ Public Class Issue21bTests
     <Fact>
     Public Sub Run_view_summary_counts_pets_per_run_and_night_and_run_overload_lists_two_customers_bookings_in_a_one_place_run()
         Dim sSummary As String = "", sOverload As String = ""
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
         'the run for dogs, as System Setup's Runs saves it
         common.fn_sql_write("insert into tblrunspec (rsp_run_no, rsp_spec_no) values (1, 1)")
@@ -161,31 +161,31 @@ Public Class Issue21bTests
         common.fn_sql_write("insert into tblcustomer (cust_surname, cust_forename) values ('Brown', 'Tom')")
         Dim iCust2 As Integer = fn_scalar("select max(cust_no) from tblcustomer")
         common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_vet_no) values (" & iCust2 & ", 'Fido', 1, 1, 1)")
-        J2Ui.pr_booking(iCust2, fn_scalar("select max(pet_no) from tblpet"))
+        UiDriver.pr_booking(iCust2, fn_scalar("select max(pet_no) from tblpet"))
         common.fn_sql_write("update tblrunoccupancy set ro_run_no=1")
         Dim sFrom As String = "Start Date=" & Format(Today, "yyyy-MM-dd"), sTo As String = "End Date=" & Format(Today.AddDays(6), "yyyy-MM-dd")
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         sSummary = fn_run_report("Run View Summary", sFrom, sTo)
                         sOverload = fn_run_report("Run Overload", sFrom, sTo)
                     End Sub)
         'two dogs in R1 on each of the four nights: 8 pet-nights
         Assert.Contains("R1 2 2 2 2    8", sSummary)
         'each night the two bookings side by side
-        Assert.Contains("Smith Rex " & (J4Rep.iBk + 1) & " Brown Fido", sOverload)
+        Assert.Contains("Smith Rex " & (ReportData.iBk + 1) & " Brown Fido", sOverload)
     End Sub
 
     <Fact>
     Public Sub Movements_list_a_pet_moved_to_another_run_overnight_and_inoculation_expiry_a_pet_whose_inoculation_lapses_during_its_stay()
         Dim sMoves As String = "", sInocs As String = ""
-        J4Rep.pr_seed()
+        ReportData.pr_seed()
         preferences.pr_read_prefs()
         'the last two nights in a second run
         common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_inactive) values ('R2', 1, 1, '')")
         common.fn_sql_write("update tblrunoccupancy set ro_run_no=(select max(run_no) from tblrun) where ro_date>=" & common.fn_SQLdate(Today.AddDays(2)))
         'a 12-month inoculation given so that it lapses the day before the pet leaves
         common.fn_sql_write("insert into tblinnoculation (inn_desc, inn_duration_months, inn_spec_no) values ('Kennel Cough', 12, 1)")
-        common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (" & J4Rep.iPet & ", (select max(inn_no) from tblinnoculation), " & common.fn_SQLdate(Today.AddDays(2).AddMonths(-12)) & ")")
-        J2Ui.fn_run(Sub()
+        common.fn_sql_write("insert into tblpetinnoculation (pi_pet_no, pi_inn_no, pi_innoculation_date) values (" & ReportData.iPet & ", (select max(inn_no) from tblinnoculation), " & common.fn_SQLdate(Today.AddDays(2).AddMonths(-12)) & ")")
+        UiDriver.fn_run(Sub()
                         sMoves = fn_run_report("Movements", "Start Date=" & Format(Today, "yyyy-MM-dd"), "End Date=" & Format(Today.AddDays(3), "yyyy-MM-dd"))
                         sInocs = fn_run_report("Inoculation Expiry", "Kennel Cough=True")
                     End Sub)

@@ -1,13 +1,13 @@
 Imports System.Reflection
 
-' Issue 28: grid cells as a user clicks them. A document picked with a row's Browse… is saved with its path and
-' deleting one of two document rows leaves the other as it was (job 47); in the booking wizard a pet ticked, unticked
-' and ticked again is booked, with the pets grid still drawn (job 25).
-Public Class Issue28Tests
+' Grid cells as a user clicks them. A document picked with a row's Browse… is saved with its path and
+' deleting one of two document rows leaves the other as it was; in the booking wizard a pet ticked, unticked
+' and ticked again is booked, with the pets grid still drawn.
+Public Class GridCellClickTests
 
     ' a left click on a grid cell, as the mouse gives it to the grid
     Friend Shared Sub pr_click(ByVal f As Form, ByVal sGrid As String, ByVal sCol As String, ByVal iRow As Integer)
-        Dim dgv As DataGridView = CType(J2Ui.fn_ctl(f, sGrid), Control).Controls.OfType(Of DataGridView)().First()
+        Dim dgv As DataGridView = CType(UiDriver.fn_ctl(f, sGrid), Control).Controls.OfType(Of DataGridView)().First()
         Dim r As Rectangle = dgv.GetCellDisplayRectangle(dgv.Columns(sCol).Index, iRow, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         For Each sOn As String In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
@@ -15,28 +15,28 @@ Public Class Issue28Tests
         Next
     End Sub
 
-    ' job 47: two documents typed in, the second's file picked with Browse…, the first removed while its description is
+    ' two documents typed in, the second's file picked with Browse…, the first removed while its description is
     ' being edited
     <Fact>
     Public Sub CustomerDocumentPickedWithBrowseIsSavedWithItsPath()
-        J2Ui.pr_fresh()
+        UiDriver.pr_fresh()
         ' in a folder of its own: Mono's open dialog, shown in a folder with pictures, can deadlock when closed while it makes their thumbnails
         Dim sFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "pa_doc_" & Guid.NewGuid.ToString("N"))).FullName, "insurance.txt")
         IO.File.WriteAllText(sFile, "insurance")
-        J2Ui.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
+        UiDriver.fn_run(Sub() Call New frmXCustomer().ShowDialog("Add"), "frmXCustomer",
                     Sub(f)
-                        J2Ui.fn_ctl(f, "txtSurname").Text = "Smith"
-                        J2Ui.fn_ctl(f, "tab").SelectedTabPage = J2Ui.fn_ctl(f, "tabdocuments")
-                        Dim dgv As DataGridView = CType(J2Ui.fn_ctl(f, "gcDocs"), Control).Controls.OfType(Of DataGridView)().First()
-                        J2Ui.fn_ctl(f, "mnuDocsAdd").PerformClick() : J2Ui.fn_ctl(f, "mnuDocsAdd").PerformClick()
+                        UiDriver.fn_ctl(f, "txtSurname").Text = "Smith"
+                        UiDriver.fn_ctl(f, "tab").SelectedTabPage = UiDriver.fn_ctl(f, "tabdocuments")
+                        Dim dgv As DataGridView = CType(UiDriver.fn_ctl(f, "gcDocs"), Control).Controls.OfType(Of DataGridView)().First()
+                        UiDriver.fn_ctl(f, "mnuDocsAdd").PerformClick() : UiDriver.fn_ctl(f, "mnuDocsAdd").PerformClick()
                         pr_click(f, "gcDocs", "GridColumn25", 0) : dgv.EditingControl.Text = "Card"
                         pr_click(f, "gcDocs", "GridColumn25", 1) : dgv.EditingControl.Text = "Insurance"
                         ' Browse…: the open dialog (the next step) picks the file as its Open button does
-                        Issue17Tests.fn_member(f, "dlgFind").FileName = sFile
+                        BookingTests.fn_member(f, "dlgFind").FileName = sFile
                         pr_click(f, "gcDocs", "GridColumn24", 1)
                         pr_click(f, "gcDocs", "GridColumn25", 0)
-                        J2Ui.fn_ctl(f, "mnuDocsRemove").PerformClick()
-                        J2Ui.fn_ctl(f, "btnSave").PerformClick()
+                        UiDriver.fn_ctl(f, "mnuDocsRemove").PerformClick()
+                        UiDriver.fn_ctl(f, "btnSave").PerformClick()
                     End Sub,
                     "DialogForm", Sub(fd As Form)
                                       Dim oDlg As FileDialog = Application.OpenForms.OfType(Of frmXCustomer)().First().dlgFind
@@ -46,12 +46,12 @@ Public Class Issue28Tests
         Assert.Equal("Insurance|" & sFile, fn_scalar("select group_concat(cd_desc || '|' || cd_path) from tblcustdocument"))
     End Sub
 
-    ' job 25: on the wizard's pet step Bess is ticked, unticked and ticked again and Rex ticked and unticked, the grid
+    ' on the wizard's pet step Bess is ticked, unticked and ticked again and Rex ticked and unticked, the grid
     ' drawn after each click; Finish books Bess alone
     <Fact>
     Public Sub WizardBooksOnlyThePetsTickedAfterTickingAndUnticking()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblservice (srv_code, srv_desc, srv_bk_type, srv_bill_type, srv_inactive) values ('BOARD', 'Boarding', 'B', 'A', '')")
         common.fn_sql_write("insert into tblrate (r_key, r_srv_no, r_srv_rate, r_peak, r_billtype) values (1, 1, 15, '', 'A')")
         common.fn_sql_write("insert into tblrun (run_code, run_spec_no, run_max_no, run_rs_no, run_rt_no, run_inactive) values ('K1', 1, 2, -1, -1, '')")
@@ -61,11 +61,11 @@ Public Class Issue28Tests
             common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob) values (1, '" & sPet & "', 1, 1, 'F', " & common.fn_SQLdate(Today.AddYears(-3)) & ")")
         Next
         common.pr_set_rate_globals()
-        Dim fnNext As Action(Of Form) = Sub(f) J2Ui.fn_ctl(f, "btnNext").PerformClick()
-        Dim aMsgs = J2Ui.fn_run(Sub() common.pr_booking("Add", "Boarding", -1, 1, Today.AddDays(7), Today.AddDays(10), ""),
+        Dim fnNext As Action(Of Form) = Sub(f) UiDriver.fn_ctl(f, "btnNext").PerformClick()
+        Dim aMsgs = UiDriver.fn_run(Sub() common.pr_booking("Add", "Boarding", -1, 1, Today.AddDays(7), Today.AddDays(10), ""),
                                 "frmXBooking", fnNext,
                                 "frmXPet", Sub(f)
-                                               Dim dgv As DataGridView = CType(J2Ui.fn_ctl(f, "gcPets"), Control).Controls.OfType(Of DataGridView)().First()
+                                               Dim dgv As DataGridView = CType(UiDriver.fn_ctl(f, "gcPets"), Control).Controls.OfType(Of DataGridView)().First()
                                                For Each iRow As Integer In {0, 0, 0, 1, 1}
                                                    pr_click(f, "gcPets", "GridColumn3", iRow)
                                                    dgv.DrawToBitmap(New Bitmap(dgv.Width, dgv.Height), New Rectangle(0, 0, dgv.Width, dgv.Height))

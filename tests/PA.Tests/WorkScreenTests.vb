@@ -1,15 +1,15 @@
-' Issue 16 (the work screens), through the forms as the nav bar shows them; J2Ui is in Issue19Tests.vb.
-Public Class Issue16Tests
+' The work screens, through the forms as the nav bar shows them; UiDriver is in CustomerAndPetTests.vb.
+Public Class WorkScreenTests
 
-    ' job 23: the filing cabinet's Load creates its lists, so the tabs fill; the surname search narrows the list
+    ' the filing cabinet's Load creates its lists, so the tabs fill; the surname search narrows the list
     <Fact>
     Public Sub FilingCabinetTabsFillAndSearch()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Brown')")
-        J2Ui.pr_add_pet(fn_scalar("select min(cust_no) from tblcustomer"), "Rex")
-        J2Ui.fn_run(Sub()
+        UiDriver.pr_add_pet(fn_scalar("select min(cust_no) from tblcustomer"), "Rex")
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainFiling
                         f.Show()
                         Application.DoEvents()
@@ -17,64 +17,64 @@ Public Class Issue16Tests
                             f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = sTab)
                             Application.DoEvents()
                         Next
-                        Assert.Equal(1, J2Ui.fn_ctl(f, "viewVets").RowCount)
+                        Assert.Equal(1, UiDriver.fn_ctl(f, "viewVets").RowCount)
                         f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabcustomers")
-                        Assert.Equal(2, J2Ui.fn_ctl(f, "viewCustomers").RowCount)
-                        Dim txt = J2Ui.fn_ctl(f, "mnuCustomersSearch")
+                        Assert.Equal(2, UiDriver.fn_ctl(f, "viewCustomers").RowCount)
+                        Dim txt = UiDriver.fn_ctl(f, "mnuCustomersSearch")
                         txt.ForeColor = Color.Black
                         txt.Text = "Bro"
                         Application.DoEvents()
-                        Assert.Equal(1, J2Ui.fn_ctl(f, "viewCustomers").RowCount)
-                        Assert.Equal("Brown", J2Ui.fn_ctl(f, "viewCustomers").GetRowCellValue(0, "cust_surname"))
+                        Assert.Equal(1, UiDriver.fn_ctl(f, "viewCustomers").RowCount)
+                        Assert.Equal("Brown", UiDriver.fn_ctl(f, "viewCustomers").GetRowCellValue(0, "cust_surname"))
                         f.tabFiling.SelectedTabPage = f.tabFiling.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage).First(Function(p) p.Name = "tabpets")
-                        Assert.Equal("Rex (?)", J2Ui.fn_ctl(f, "viewPets").GetRowCellValue(0, "pet_name"))
+                        Assert.Equal("Rex (?)", UiDriver.fn_ctl(f, "viewPets").GetRowCellValue(0, "pet_name"))
                         f.Close()
                     End Sub)
     End Sub
 
-    ' job 16: the boarding grid has one row per day of the period chosen (kept in the ini), from today
+    ' the boarding grid has one row per day of the period chosen (kept in the ini), from today
     <Fact>
     Public Sub AvailabilityGridShowsThePeriodFromToday()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
-        J2Ui.fn_run(Sub()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainAvailability
                         f.Show()
                         Application.DoEvents()
-                        Dim v = J2Ui.fn_ctl(f, "viewAvail")
-                        J2Ui.fn_ctl(f, "cmbFor").SelectedItem = "1 month"
+                        Dim v = UiDriver.fn_ctl(f, "viewAvail")
+                        UiDriver.fn_ctl(f, "cmbFor").SelectedItem = "1 month"
                         Application.DoEvents()
                         Assert.Equal(DateDiff(DateInterval.Day, Date.Today, Date.Today.AddMonths(1)), CLng(v.RowCount))
                         Assert.Equal(Date.Today, CDate(v.GetRowCellValue(0, "avail_date")))
-                        J2Ui.fn_ctl(f, "cmbFor").SelectedItem = "2 weeks"
+                        UiDriver.fn_ctl(f, "cmbFor").SelectedItem = "2 weeks"
                         Application.DoEvents()
                         Assert.Equal(14, v.RowCount)
                         f.Close()
                     End Sub)
     End Sub
 
-    ' job 24: To Do starts its date ranges at today and lists the services of setup
+    ' To Do starts its date ranges at today and lists the services of setup
     <Fact>
     Public Sub ToDoDatesStartTodayAndServicesAreListed()
-        J2Ui.pr_fresh()
-        J2Ui.fn_run(Sub()
+        UiDriver.pr_fresh()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainToDo
                         f.Show()
                         Application.DoEvents()
-                        Assert.Equal(Date.Today, J2Ui.fn_ctl(f, "dtpPickup").DateTime.Date)
-                        Assert.Equal(Date.Today, J2Ui.fn_ctl(f, "dtpMovements2").DateTime.Date)
-                        Assert.Equal(CInt(fn_scalar("select count(*) from tblservice")), J2Ui.fn_ctl(f, "lstTodayServices").ItemCount)
+                        Assert.Equal(Date.Today, UiDriver.fn_ctl(f, "dtpPickup").DateTime.Date)
+                        Assert.Equal(Date.Today, UiDriver.fn_ctl(f, "dtpMovements2").DateTime.Date)
+                        Assert.Equal(CInt(fn_scalar("select count(*) from tblservice")), UiDriver.fn_ctl(f, "lstTodayServices").ItemCount)
                         f.Close()
                     End Sub)
     End Sub
 
     ' Smith's dog Rex booked for grooming today 10:00-11:00 on Table 1, with its diary row, and grooming shown; gives the booking
     Friend Shared Function fn_grooming_today() As Integer
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        J2Ui.pr_add_pet(iCust, "Rex")
+        UiDriver.pr_add_pet(iCust, "Rex")
         Dim iPet As Integer = fn_scalar("select max(pet_no) from tblpet"), sToday As String = common.fn_SQLdate(Date.Today)
         common.fn_sql_write("insert into tblresource (res_desc, res_bk_type, res_start_time, res_end_time, res_max, res_day, res_inactive) values ('Table 1', 'G', '09:00', '17:00', 0, '', '')")
         common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date) values (" & iCust & ", 'G', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ")")
@@ -85,17 +85,17 @@ Public Class Issue16Tests
         Return iBk
     End Function
 
-    ' job 18: an appointment moved in the grooming diary moves its diary row and the pet's booked times
+    ' an appointment moved in the grooming diary moves its diary row and the pet's booked times
     <Fact>
     Public Sub DiaryAppointmentMovedUpdatesDiaryAndBooking()
         fn_grooming_today()
-        J2Ui.fn_run(Sub()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainAvailability
                         f.Show()
                         Application.DoEvents()
                         f.pr_set_tab_page("Grooming")
                         Application.DoEvents()
-                        Dim oStorage = J2Ui.fn_ctl(f, "SchedulerStorage1")
+                        Dim oStorage = UiDriver.fn_ctl(f, "SchedulerStorage1")
                         Assert.Equal(1, oStorage.Appointments.Count)
                         Dim apt = oStorage.Appointments(0)
                         apt.Start = apt.Start.AddHours(2)
@@ -105,43 +105,43 @@ Public Class Issue16Tests
         Assert.Equal("12:00-13:00|12:00-13:00", fn_scalar("select (select d_start_time || '-' || d_end_time from tbldiary) || '|' || (select bi_est_checkin_time || '-' || bi_est_checkout_time from tblbookingitem)"))
     End Sub
 
-    ' jobs 21-22: the check-in list of the day shows the pet arriving; the check-out list of its leaving day shows it once checked in
+    ' the check-in list of the day shows the pet arriving; the check-out list of its leaving day shows it once checked in
     <Fact>
     Public Sub CheckInAndCheckOutListsOfTheDay()
-        J2Ui.pr_fresh()
-        J2Ui.pr_dog_and_vet()
+        UiDriver.pr_fresh()
+        UiDriver.pr_dog_and_vet()
         common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
         Dim iCust As Integer = fn_scalar("select max(cust_no) from tblcustomer")
-        J2Ui.pr_add_pet(iCust, "Rex")
-        J2Ui.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
-        J2Ui.fn_run(Sub()
+        UiDriver.pr_add_pet(iCust, "Rex")
+        UiDriver.pr_booking(iCust, fn_scalar("select max(pet_no) from tblpet"))
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainCheckIn
                         f.Show()
                         Application.DoEvents()
-                        J2Ui.fn_ctl(f, "dtpCheckIn").DateTime = Date.Today
+                        UiDriver.fn_ctl(f, "dtpCheckIn").DateTime = Date.Today
                         Application.DoEvents()
-                        Assert.Equal("in 1", "in " & J2Ui.fn_ctl(f, "viewCheckIn").RowCount)
+                        Assert.Equal("in 1", "in " & UiDriver.fn_ctl(f, "viewCheckIn").RowCount)
                         f.Close()
                         common.fn_sql_write("update tblbookingitem set bi_checkin_time='09:00'")
                         Dim g As New frmXMainCheckOut
                         g.Show()
                         Application.DoEvents()
-                        J2Ui.fn_ctl(g, "dtpCheckIn").DateTime = Date.Today.AddDays(3)
+                        UiDriver.fn_ctl(g, "dtpCheckIn").DateTime = Date.Today.AddDays(3)
                         Application.DoEvents()
-                        Assert.Equal("out 1", "out " & J2Ui.fn_ctl(g, "viewCheckIn").RowCount)
+                        Assert.Equal("out 1", "out " & UiDriver.fn_ctl(g, "viewCheckIn").RowCount)
                         g.Close()
                     End Sub)
     End Sub
 
-    ' job 24: a task added in the To Do scheduler is written to tblscheduletask, and a change to it too
+    ' a task added in the To Do scheduler is written to tblscheduletask, and a change to it too
     <Fact>
     Public Sub ToDoTaskAddedAndChangedIsSaved()
-        J2Ui.pr_fresh()
-        J2Ui.fn_run(Sub()
+        UiDriver.pr_fresh()
+        UiDriver.fn_run(Sub()
                         Dim f As New frmXMainToDo
                         f.Show()
                         Application.DoEvents()
-                        Dim oStorage = J2Ui.fn_ctl(f, "SchedulerStorage1")
+                        Dim oStorage = UiDriver.fn_ctl(f, "SchedulerStorage1")
                         Dim apt = oStorage.Appointments.CreateAppointment(DevExpress.XtraScheduler.AppointmentType.Normal)
                         apt.Subject = "Call the vet"
                         apt.Start = Date.Today.AddHours(10)

@@ -1,10 +1,10 @@
 Imports System.Reflection
 
-' Issue 35: the "Backup" item the main window's timer flashes in the top bar while a backup is overdue; a double-click
+' The "Backup" item the main window's timer flashes in the top bar while a backup is overdue; a double-click
 ' on it opens Backup/Restore.
-Public Class Issue35Tests
+Public Class BackupFlashTests
 
-    ' jobs 105 and 96: BACKUP_HOURS set and no backup made; the flashing item is double-clicked as the mouse gives it to
+    ' BACKUP_HOURS set and no backup made; the flashing item is double-clicked as the mouse gives it to
     ' the bar, the timer ticking after each click
     <Fact>
     Public Sub DoubleClickOnTheFlashingBackupItemOpensBackupRestore()
@@ -19,7 +19,7 @@ Public Class Issue35Tests
                          common.gBackupHours = 1
                          common.gLastBackup = ""
                          fnTick()
-                         Dim ms As MenuStrip = CType(J2Ui.fn_ctl(f, "barDockControlTop"), Control).Controls.OfType(Of MenuStrip)().First()
+                         Dim ms As MenuStrip = CType(UiDriver.fn_ctl(f, "barDockControlTop"), Control).Controls.OfType(Of MenuStrip)().First()
                          Dim r As Rectangle = ms.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Backup").Bounds
                          For iClicks As Integer = 1 To 2
                              Dim e As New MouseEventArgs(MouseButtons.Left, iClicks, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)

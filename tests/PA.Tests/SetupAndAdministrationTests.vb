@@ -1,6 +1,6 @@
-' Issue 22, setup and administration (JOBS.md I): each job run through the forms as the program opens
+' Setup and administration: each job run through the forms as the program opens
 ' them, on data entered through them, then the rules these jobs rest on.
-Public Class Issue22Tests
+Public Class SetupAndAdministrationTests
 
 #Region "the program's start and a driver for its dialogs"
 
@@ -172,7 +172,7 @@ Public Class Issue22Tests
 
 #End Region
 
-    ' Job 82: every list of System Setup shown with the starting preferences takes a new row through its
+    ' every list of System Setup shown with the starting preferences takes a new row through its
     ' editor, changes it, and removes it.
     <Fact>
     Public Sub System_setup_lists_add_modify_and_remove_rows()
@@ -249,7 +249,7 @@ Public Class Issue22Tests
         Assert.True(lFailed.Count = 0, String.Join(vbLf, lFailed))
     End Sub
 
-    ' Job 83: Breeds' "Remove" list removes every breed of the animal picked, and only of that animal.
+    ' Breeds' "Remove" list removes every breed of the animal picked, and only of that animal.
     <Fact>
     Public Sub Removing_all_breeds_of_an_animal_leaves_the_others()
         Dim iLeft, iOther As Integer
@@ -282,7 +282,7 @@ Public Class Issue22Tests
         Assert.Equal(1, iOther)
     End Sub
 
-    ' Job 84: the trading name typed on "Text - Letters" is saved with "Save" and shown again.
+    ' the trading name typed on "Text - Letters" is saved with "Save" and shown again.
     <Fact>
     Public Sub Trading_name_is_saved_and_read_back()
         Dim sShown As String = ""
@@ -307,7 +307,7 @@ Public Class Issue22Tests
         Assert.Equal("Holloway Kennels", sShown)
     End Sub
 
-    ' Job 96: "Backup" writes a backup file of the database into the backup folder, and the list shows it.
+    ' "Backup" writes a backup file of the database into the backup folder, and the list shows it.
     <Fact>
     Public Sub Backup_writes_a_file_the_list_shows()
         Dim iRows As Integer
@@ -330,7 +330,7 @@ Public Class Issue22Tests
         Assert.Equal(1, iRows)
     End Sub
 
-    ' Job 98: the query screen runs the SQL typed and shows its rows; a wrong query is reported, not thrown.
+    ' the query screen runs the SQL typed and shows its rows; a wrong query is reported, not thrown.
     <Fact>
     Public Sub Query_screen_runs_sql_and_reports_errors()
         Dim sRows As String = ""
@@ -358,7 +358,7 @@ Public Class Issue22Tests
         Assert.Contains(oDriver.Messages, Function(s) s.Contains("An error has occurred running your SQL query"))
     End Sub
 
-    ' Job 97: the audit trail filtered by user deletes only the entries it shows.
+    ' the audit trail filtered by user deletes only the entries it shows.
     <Fact>
     Public Sub Audit_trail_deletes_the_filtered_entries_only()
         Dim iShown, iAll As Integer
@@ -393,7 +393,7 @@ Public Class Issue22Tests
         Assert.Equal(10, iAll)
     End Sub
 
-    ' Job 99: another workstation in the connections list is told to close, then removed from the list.
+    ' another workstation in the connections list is told to close, then removed from the list.
     <Fact>
     Public Sub Connections_close_and_remove_another_workstation()
         Dim sValue As String = ""
@@ -420,7 +420,7 @@ Public Class Issue22Tests
         Assert.Equal(0, iLeft)
     End Sub
 
-    ' Job 85: the check-out time threshold is saved as it is changed, and OK re-checks the bookings.
+    ' the check-out time threshold is saved as it is changed, and OK re-checks the bookings.
     <Fact>
     Public Sub Threshold_time_is_saved_and_bookings_rechecked()
         Dim sSaved As String = ""
@@ -441,7 +441,7 @@ Public Class Issue22Tests
         Assert.Contains(oDriver.Messages, Function(s) s.Contains("The threshold time has been modified"))
     End Sub
 
-    ' Job 100: the Outlook export writes the customers to a CSV file and hands it to Outlook as an attachment.
+    ' the Outlook export writes the customers to a CSV file and hands it to Outlook as an attachment.
     <Fact>
     Public Sub Outlook_export_writes_the_customers()
         Dim sResult As String = ""
@@ -464,7 +464,7 @@ Public Class Issue22Tests
         Assert.Contains("""Rowntree""", IO.File.ReadAllText(sFile))
     End Sub
 
-    ' Job 95: an event is added, renamed and deleted on the events screen; a name is required.
+    ' an event is added, renamed and deleted on the events screen; a name is required.
     <Fact>
     Public Sub Events_added_renamed_and_deleted()
         Dim iAdded, iRenamed, iLeft As Integer
@@ -494,7 +494,7 @@ Public Class Issue22Tests
         Assert.True(iAdded = 1 And iRenamed = 1 And iLeft = 0, iAdded & iRenamed & iLeft & " " & oDriver.Report)
     End Sub
 
-    ' Job 92: values changed on the preferences' tabs are stored with "Save" and read back when the screen opens again.
+    ' values changed on the preferences' tabs are stored with "Save" and read back when the screen opens again.
     <Fact>
     Public Sub Preferences_saved_and_read_back()
         Dim sRate, sTraining, sServer, sShown As String
@@ -526,11 +526,11 @@ Public Class Issue22Tests
         Assert.Equal("Summer", sShown)
     End Sub
 
-    ' Job 93: an RTF report is added with its file opened in the RTF editor (the path stays when the editor saved
+    ' an RTF report is added with its file opened in the RTF editor (the path stays when the editor saved
     ' nothing new), and a report text translation is added.
     <Fact>
     Public Sub Report_setup_adds_rtf_report_and_translation()
-        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue22_welcome.rtf")
+        Dim sFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "setup_welcome.rtf")
         IO.File.WriteAllText(sFile, "{\rtf1 Welcome\par}")
         Dim sPath As String = ""
         Dim iTrans As Integer
@@ -566,7 +566,7 @@ Public Class Issue22Tests
         Assert.Equal(1, iTrans)
     End Sub
 
-    ' Job 94: a run of a training course is added from the course picked, and a day added to its schedule moves the
+    ' a run of a training course is added from the course picked, and a day added to its schedule moves the
     ' run's start to the first scheduled day.
     <Fact>
     Public Sub Training_run_added_and_scheduled()
@@ -598,7 +598,7 @@ Public Class Issue22Tests
         Assert.Equal(Today, dStart.Date)
     End Sub
 
-    ' Job 13: remote support with no support program in the system folder does nothing and raises nothing.
+    ' remote support with no support program in the system folder does nothing and raises nothing.
     <Fact>
     Public Sub Remote_support_without_its_program_does_nothing()
         Assert.False(IO.File.Exists(common.fn_folder("system").Replace("\", "/") & "/TeamViewerQS.exe"))

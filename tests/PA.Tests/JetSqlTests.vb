@@ -1,5 +1,5 @@
 ' Jet SQL on the OleDb stand-in: one test per rule group, each with statements taken from the program, through its own helpers.
-Public Class Issue12Tests
+Public Class JetSqlTests
     Private ReadOnly d1 As Date = #5/1/2024#, d2 As Date = #5/4/2024#
 
     ' A customer (no title on the second), a pet and two bookings, written as the program writes them.
