@@ -16,35 +16,33 @@ namespace PA
 		{
 			// The copy message puts the frame on the clipboard, so it must be sent before the
 			// clipboard is read.
-			modWebcam.SendMessage(modWebcam.hHwnd, 1054, 0, 0);
+			modWebcam.SendMessage(modWebcam.hHwnd, modWebcam.WM_CAP_EDIT_COPY, 0, 0);
 			Bitmap bitmap;
 			IDataObject dataObject = Clipboard.GetDataObject();
 			if (dataObject == null)
 			{
 				return null;
 			}
-			bitmap = (Bitmap)(object)(Image)dataObject.GetData(typeof(Bitmap));
+			bitmap = (Bitmap)dataObject.GetData(typeof(Bitmap));
 			if (bitmap == null)
 			{
 				return null;
 			}
 			checked
 			{
-				int num2 = default(int);
-				int num3 = default(int);
-				int num4 = default(int);
+				int red = default(int);
+				int green = default(int);
+				int blue = default(int);
 				for (int i = 0; i <= bitmap.Width - 1; i++)
 				{
-					int num = bitmap.Height - 1;
-					for (int j = 0; j <= num; j++)
+					for (int j = 0; j <= bitmap.Height - 1; j++)
 					{
-						num2 = 255 - bitmap.GetPixel(i, j).R;
-						num3 = 255 - bitmap.GetPixel(i, j).G;
-						num4 = 255 - bitmap.GetPixel(i, j).B;
-						bitmap.SetPixel(i, j, Color.FromArgb(num2, num3, num4));
+						red = 255 - bitmap.GetPixel(i, j).R;
+						green = 255 - bitmap.GetPixel(i, j).G;
+						blue = 255 - bitmap.GetPixel(i, j).B;
+						bitmap.SetPixel(i, j, Color.FromArgb(red, green, blue));
 					}
 				}
-				dataObject = null;
 				return bitmap;
 			}
 		}

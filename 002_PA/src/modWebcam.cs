@@ -179,7 +179,7 @@ namespace PA
 		/// </summary>
 		public static bool capSetVideoFormat(int hCapWnd, ref BITMAPINFO BmpFormat, int CapFormatSize)
 		{
-			return SendMessageAsBitMap(hCapWnd, 1069, CapFormatSize, ref BmpFormat) != 0;
+			return SendMessageAsBitMap(hCapWnd, WM_CAP_SET_VIDEOFORMAT, CapFormatSize, ref BmpFormat) != 0;
 		}
 
 		public static void ChangeTO640x480(int w, int h)
@@ -189,7 +189,7 @@ namespace PA
 			lParam.bmiHeader.biHeight = h;
 			// The result is only reported to the user in a message box; the format is not read
 			// back.
-			if (SendMessage(hHwnd, 1069, Strings.Len(lParam), lParam) != 0)
+			if (SendMessage(hHwnd, WM_CAP_SET_VIDEOFORMAT, Strings.Len(lParam), lParam) != 0)
 			{
 				Interaction.MsgBox("Supported");
 			}
@@ -203,9 +203,7 @@ namespace PA
 		{
 			// wParam carries the structure size in bytes, which the driver uses to know how much
 			// of lParam to read.
-			UIntPtr a = new UIntPtr((uint)Marshal.SizeOf(typeof(BITMAPINFO)));
-			IntPtr num = new IntPtr(SendMessage(hHwnd, 1069, checked((int)a.ToUInt32()), VideoFormat));
-			if (num == IntPtr.Zero)
+			if (SendMessage(hHwnd, WM_CAP_SET_VIDEOFORMAT, Marshal.SizeOf(typeof(BITMAPINFO)), VideoFormat) == 0)
 			{
 				Interaction.MsgBox("SendMessage WM_CAP_SET_VIDEOFORMAT");
 			}
@@ -219,10 +217,10 @@ namespace PA
 		{
 			bool result = default(bool);
 			BITMAPINFO lParam = default(BITMAPINFO);
-			result = SendMessageCapVideoFormat(hHwnd, 1068, Marshal.SizeOf(lParam), ref lParam);
+			result = SendMessageCapVideoFormat(hHwnd, WM_CAP_GET_VIDEOFORMAT, Marshal.SizeOf(lParam), ref lParam);
 			lParam.bmiHeader.biWidth = w;
 			lParam.bmiHeader.biHeight = h;
-			result = SendMessageCapVideoFormat(hHwnd, 1069, Marshal.SizeOf(lParam), ref lParam);
+			result = SendMessageCapVideoFormat(hHwnd, WM_CAP_SET_VIDEOFORMAT, Marshal.SizeOf(lParam), ref lParam);
 			return result;
 		}
 	}
