@@ -3,8 +3,9 @@
 the online bookings site (export/import pages, fed through an FTP upload folder), the SMS gateway, the postcode
 service and the vendor's licence server (which always refuses), plus an SMTP sink that keeps each mail.
 
-A tester queues what a pet owner books on the site with a POST of lines (OUTSIDE.md A1 formats) to
-/online/export.php, /online/export_newinfo.php or /checkin/export_checkin.php; the program fetches them with GET.
+A tester queues what a pet owner books on the site with a POST of lines (as online.vb's pr_get_bookings,
+pr_get_newinfo and pr_online_get_checkin read them) to /online/export.php, /online/export_newinfo.php or
+/checkin/export_checkin.php; the program fetches them with GET.
 Everything sent to the services is kept under --root."""
 import argparse, csv, json, os, threading, zipfile
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
