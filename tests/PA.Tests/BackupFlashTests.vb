@@ -13,12 +13,11 @@ Public Class BackupFlashTests
         Dim oDialogs As New Dialogs
         oDialogs.Run(Sub()
                          Dim f As New frmXMainMDI
-                         Dim fnTick As Action = Sub() f.GetType().GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, EventArgs.Empty})
                          f.Show()
-                         fnTick()
+                         MainTimerTests.pr_tick(f)
                          common.gBackupHours = 1
                          common.gLastBackup = ""
-                         fnTick()
+                         MainTimerTests.pr_tick(f)
                          Dim ms As MenuStrip = CType(UiDriver.fn_ctl(f, "barDockControlTop"), Control).Controls.OfType(Of MenuStrip)().First()
                          Dim r As Rectangle = ms.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Backup").Bounds
                          For iClicks As Integer = 1 To 2
@@ -26,7 +25,7 @@ Public Class BackupFlashTests
                              For Each sOn As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
                                  GetType(MenuStrip).GetMethod(sOn, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(ms, New Object() {e})
                              Next
-                             fnTick()
+                             MainTimerTests.pr_tick(f)
                          Next
                          f.Hide()
                      End Sub)

@@ -12,7 +12,7 @@ Public Class MainTimerTests
         preferences.gPrefs(iPref) = sValue
     End Sub
 
-    Private Shared Sub pr_tick(ByVal f As Form)
+    Friend Shared Sub pr_tick(ByVal f As Form)
         f.GetType().GetMethod("Timer1_Tick", C_FLAGS).Invoke(f, {f, EventArgs.Empty})
     End Sub
 
@@ -242,11 +242,9 @@ Public Class MainTimerTests
         common.fn_SetSystemValue("FIRST_TIME", "N")
         pr_pref(130, "N")
         Dim aTicks As New List(Of Integer), aPasswords As New List(Of String), aTimeouts As New List(Of Integer)
-        Dim oWM As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
-        Threading.Thread.Sleep(2000)
         Dim oDialogs As New Dialogs
         Try
-            oDialogs.Run(Sub()
+            oDialogs.RunUnderWindowManager(Sub()
                              common.gUser = "JB"
                              common.gTimeout = 3
                              Dim f As Form = New frmXMainMDI
@@ -283,7 +281,6 @@ Public Class MainTimerTests
                              Next
                          End Sub)
         Finally
-            oWM.Kill()
             common.gTimeout = 0
         End Try
         Assert.Equal(3, aTicks.Count)
