@@ -68,6 +68,12 @@ Partial Module reports
             link.PrintingSystem.ExecCommand(CType(41, PrintingSystemCommand))
         End If
 
+        PrintControl.Dispose()
+        Dim ps As PrintingSystem = link.PrintingSystem
+        link.Dispose()
+        ps.Dispose()
+        richEditControl.Dispose()
+
     End Sub
 
     Public Sub pr_outlook1(ByVal sPath As String)
