@@ -9,6 +9,7 @@ Public Class XtraCheckIn
     Private bLoaded As Boolean = False
     Private sInvTotalText As String = ""
     Private sUnpaidText As String = ""
+    Private sRunWarningText As String = ""
     Private bAlmetra As Boolean = False
 
     Sub New()
@@ -30,6 +31,8 @@ Public Class XtraCheckIn
         sInvTotalText = lblInvTotal.Text
 
         sUnpaidText = lblUnpaid.Text
+
+        sRunWarningText = lblRunWarning.Text
 
         'Is it Almetra?
         Dim strCompany As String = LCase(common.fn_GetSystemValue("TRADING_NAME"))
@@ -264,6 +267,8 @@ Public Class XtraCheckIn
             lblRunWarning.Text = ""
         ElseIf bAlmetra = True Then
             lblRunWarning.Text = "Update Required"
+        Else
+            lblRunWarning.Text = sRunWarningText
         End If
 
     End Sub
