@@ -175,7 +175,7 @@ Public Class XtraContract
 			End If
 			' Gives "Rex (Labrador/Black)", then a line break and the pickup tag. The colour and
 			' its slash are left out when the colour is empty. Any error keeps the bound text.
-			Me.cellPet.Text = Me.GetCurrentColumnValue("pet_name") & " (" & Me.GetCurrentColumnValue("breed_desc") & IIf(Me.GetCurrentColumnValue("pet_petcolour") = "", "", "/" & Me.GetCurrentColumnValue("pet_petcolour")) & ")" & vbCrLf & strPickup
+			Me.cellPet.Text = Me.GetCurrentColumnValue("pet_name") & " (" & Me.GetCurrentColumnValue("breed_desc") & IIf(Me.GetCurrentColumnValue("pet_petcolour").ToString = "", "", "/" & Me.GetCurrentColumnValue("pet_petcolour").ToString) & ")" & vbCrLf & strPickup
 
 		Catch ex As Exception
 		End Try
