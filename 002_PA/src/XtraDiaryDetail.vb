@@ -177,14 +177,22 @@ Public Class XtraDiaryDetail
         Me.DataSource = Nothing
         Me.DataSource = repList
         Me.DataMember = Me.DataMember
+        lblResource.DataBindings.Clear()
         lblResource.DataBindings.Add("Text", repList, "RES")
 
+        lbl1.DataBindings.Clear()
         lbl1.DataBindings.Add("Text", repList, "F1")
+        lbl2.DataBindings.Clear()
         lbl2.DataBindings.Add("Text", repList, "F2")
+        lbl3.DataBindings.Clear()
         lbl3.DataBindings.Add("Text", repList, "F3")
+        lbl4.DataBindings.Clear()
         lbl4.DataBindings.Add("Text", repList, "F4")
+        lbl5.DataBindings.Clear()
         lbl5.DataBindings.Add("Text", repList, "F5")
+        lbl6.DataBindings.Clear()
         lbl6.DataBindings.Add("Text", repList, "F6")
+        lbl7.DataBindings.Clear()
         lbl7.DataBindings.Add("Text", repList, "F7")
 
         ' Grouping on RES makes GroupHeader1 print the resource name and date row above each
@@ -192,6 +200,7 @@ Public Class XtraDiaryDetail
         Dim gf As New DevExpress.XtraReports.UI.GroupField
         gf.FieldName = "RES"
 
+        Me.GroupHeader1.GroupFields.Clear()
         Me.GroupHeader1.GroupFields.Add(gf)
         Me.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.Margins, New Object() {False})
     End Sub
