@@ -138,8 +138,8 @@ Public Class XtraFeedChart
 		Dim vFeedtype As String
 		Dim vFeedtype2 As String
 
-		vFeedtype = Me.GetCurrentColumnValue("pet_feedtype")
-		vFeedtype2 = Me.GetCurrentColumnValue("pet_feedtype2")
+		vFeedtype = Convert.ToString(Me.GetCurrentColumnValue("pet_feedtype"))
+		vFeedtype2 = Convert.ToString(Me.GetCurrentColumnValue("pet_feedtype2"))
 		' Both feed types are joined with " / " when both are present, otherwise whichever one is
 		' non-empty is shown.
 		If vFeedtype <> "" And vFeedtype2 <> "" Then
