@@ -104,6 +104,7 @@ Public Class XtraFeedChartExt
             sender.BackColor = Color.LightGray
         Else
             sender.text = ""
+            sender.BackColor = Color.Empty
         End If
     End Sub
 
