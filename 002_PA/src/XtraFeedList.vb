@@ -52,6 +52,7 @@ Public Class XtraFeedList
 
         ' This text must match the first item added to the group-by combo. The group field and the
         ' heading label are switched together so each group heading shows the value it groups on.
+        cellSpecDesc.DataBindings.Remove(cellSpecDesc.DataBindings("Text"))
         If param_groupby.Value = "Animal" Then
             GroupHeader1.GroupFields(0).FieldName = "spec_desc"
             cellSpecDesc.DataBindings.Add("Text", Me.DataSource, "spec_desc")
@@ -98,7 +99,7 @@ Public Class XtraFeedList
                 End While
 
                 reader.Close()
-                If combo.Properties.Items.Count > 1 Then combo.Properties.Items.Insert(0, New common.comboPair(-99, "All"))
+                If combo.Properties.Items.Count <> 1 Then combo.Properties.Items.Insert(0, New common.comboPair(-99, "All"))
                 info.Editor = combo
                 ' The species choice is not restored from the ini file. It always starts at the
                 ' first item, which is "All" whenever that entry was added.
@@ -165,7 +166,7 @@ Public Class XtraFeedList
             End If
         End If
 
-        ' -99 is the value of the "All" entry. That entry exists only when there is more than one
+        ' -99 is the value of the "All" entry. That entry is left out only when there is exactly one
         ' species, so a single species always filters by its own spec_no.
         nSpecies = CType(param_animal.Value, common.comboPair).Value
         If nSpecies <> -99 Then
