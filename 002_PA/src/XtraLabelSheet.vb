@@ -77,8 +77,8 @@ Public Class XtraLabelSheet
                 combo.Properties.Items.Add("A4")
                 combo.Properties.Items.Add("Letter")
                 info.Editor = combo
-                ' Each time the panel opens, the value is reset to the first item.
-                info.Parameter.Value = combo.Properties.Items(0)
+                ' The value is set to the first item only when no value has been loaded.
+                If Convert.ToString(info.Parameter.Value) = "" Then info.Parameter.Value = combo.Properties.Items(0)
 
             ElseIf info.Parameter.Name = "param_landscape" Then
                 Dim combo As New ComboBoxEdit()
@@ -86,7 +86,7 @@ Public Class XtraLabelSheet
                 combo.Properties.Items.Add("Portrait")
                 combo.Properties.Items.Add("Landscape")
                 info.Editor = combo
-                info.Parameter.Value = combo.Properties.Items(0)
+                If Convert.ToString(info.Parameter.Value) = "" Then info.Parameter.Value = combo.Properties.Items(0)
 
             ElseIf info.Parameter.Name = "param_lines" Then
                 Dim check As New CheckEdit
