@@ -541,7 +541,7 @@ Partial Class XtraMPSFinDetail
         Me.lblValueTotal.StylePriority.UseFont = False
         Me.lblValueTotal.StylePriority.UseTextAlignment = False
         XrSummary10.FormatString = "{0:c}"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblValueTotal.Summary = XrSummary10
         Me.lblValueTotal.Text = "lblValueTotal"
         Me.lblValueTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -556,7 +556,7 @@ Partial Class XtraMPSFinDetail
         Me.lblIncomeTotal.StylePriority.UseFont = False
         Me.lblIncomeTotal.StylePriority.UseTextAlignment = False
         XrSummary11.FormatString = "{0:c}"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblIncomeTotal.Summary = XrSummary11
         Me.lblIncomeTotal.Text = "lblIncomeTotal"
         Me.lblIncomeTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -580,7 +580,7 @@ Partial Class XtraMPSFinDetail
         Me.lblUnitsTotal.SizeF = New System.Drawing.SizeF(124.375!, 22.91667!)
         Me.lblUnitsTotal.StylePriority.UseFont = False
         Me.lblUnitsTotal.StylePriority.UseTextAlignment = False
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblUnitsTotal.Summary = XrSummary12
         Me.lblUnitsTotal.Text = "lblUnitsTotal"
         Me.lblUnitsTotal.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
