@@ -53,6 +53,7 @@ Public Class XtraMedicList
 
         ' GroupHeader1 breaks the page before each band, so each species or run group starts on a
         ' new page.
+        cellSpecDesc.DataBindings.Clear()
         If param_groupby.Value = "Animal" Then
             GroupHeader1.GroupFields(0).FieldName = "spec_desc"
             cellSpecDesc.DataBindings.Add("Text", Me.DataSource, "spec_desc")
