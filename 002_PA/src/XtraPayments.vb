@@ -116,6 +116,7 @@ Partial Public Class XtraPayments
 
         ' The group caption follows the field being grouped on; txtGroup_BeforePrint then adds the
         ' "Sub total" wording.
+        txtGroup.DataBindings.Clear()
         If param_groupby.Value = "Payment Type" Then
             txtGroup.DataBindings.Add("Text", Me.DataSource, "pay_type")
             GroupHeader2.Visible = True
