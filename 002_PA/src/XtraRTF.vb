@@ -43,7 +43,7 @@ Public Class XtraRTF
             CreateDocument()
             PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.Print, New Object() {False})
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
