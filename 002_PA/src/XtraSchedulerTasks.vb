@@ -196,9 +196,9 @@ Public Class XtraSchedulerTasks
     End Sub
 
     Private Sub XtraSchedulerTasks_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
-        ' Stretches the time cells from their top offset down to the bottom margin so the day
+        ' Stretches the time cells from their top offset down to the page footer so the day
         ' fills the page.
-        DayViewTimeCells1.HeightF = Me.PageHeight - Me.Margins.Top - Me.Margins.Bottom - DayViewTimeCells1.TopF
+        DayViewTimeCells1.HeightF = Me.PageHeight - Me.Margins.Top - Me.Margins.Bottom - PageFooter.HeightF - DayViewTimeCells1.TopF
         HorizontalDateHeaders1.WidthF = Me.PageWidth - Me.Margins.Left - Me.Margins.Right - HorizontalDateHeaders1.LeftF
         ' Keeps the cells as wide as the date headers so the columns line up.
         DayViewTimeCells1.WidthF = HorizontalDateHeaders1.WidthF
@@ -248,7 +248,7 @@ Public Class XtraSchedulerTasks
         ' any non-empty value as True.
         inifile.pr_ini_write("Reports_" & MyClass.Name, "param_all_day", IIf(param_all_day.Value = True, "Y", ""))
         ' The printed days come from the date parameters, which this dialog leaves unchanged.
-        SchedulerAdapter.TimeInterval = New DevExpress.XtraScheduler.TimeInterval(CDate(param_start_date.Value), CDate(param_end_date.Value))
+        SchedulerAdapter.TimeInterval = New DevExpress.XtraScheduler.TimeInterval(CDate(param_start_date.Value).Date, CDate(param_end_date.Value).Date.AddDays(1))
     End Sub
 
 End Class
