@@ -24,7 +24,7 @@ Public Class XtraTasks
     Private Sub XtraTasks_ParametersRequestSubmit(ByVal sender As Object, ByVal e As DevExpress.XtraReports.Parameters.ParametersRequestEventArgs) Handles Me.ParametersRequestSubmit
         ' Reloads rows for the chosen range on each submit, replacing the designer's data source.
         Me.DataSource = Me.DtRepTasksTableAdapter.GetData(param_from.Value, param_to.Value)
-        Me.DataMember = "DataTable"
+        Me.DataMember = "dtRepTasks"
         Me.PrintingSystem.ExecCommand(DevExpress.XtraPrinting.PrintingSystemCommand.Parameters, New Object() {False})
     End Sub
 
