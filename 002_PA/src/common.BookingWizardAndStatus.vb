@@ -398,13 +398,13 @@ Partial Public Module common
 
             If sBkType = "Boarding" Then
 
-                If gPrefs(135) <> "N" Then sMsg = "adjust the booking total and "
+                If gPrefs(178) <> "N" Then sMsg = "adjust the booking total and "
                 result = MsgBox("Marking a booking as 'no-show' will " & sMsg & "remove run allocations (if any exist)." & vbCrLf & _
                     "You will not be able to modify the booking but you can adjust the invoice." & vbCrLf & vbCrLf & _
                     "Are you sure you want to set it to 'no-show'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
 
             Else
-                If gPrefs(135) <> "N" Then sMsg = "Marking a booking as 'no-show' will adjust the booking total." & vbCrLf
+                If gPrefs(178) <> "N" Then sMsg = "Marking a booking as 'no-show' will adjust the booking total." & vbCrLf
                 result = MsgBox(sMsg & "If you mark a booking as 'no-show' then you will not be able to modify it but you can adjust the invoice." & vbCrLf & vbCrLf & _
                                 "Are you sure you want to set it to 'no-show'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
 
@@ -418,6 +418,8 @@ Partial Public Module common
                 result = MsgBox("Marking a booking as 'Provisional' will remove run allocations (if any exist)." & vbCrLf & vbCrLf & _
                                 "Are you sure you want to set it to 'Provisional'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
 
+            Else
+                result = MsgBox("Are you sure you want to set it to 'Provisional'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
             End If
 
         ElseIf sNewStatus = "S" Then
@@ -427,6 +429,8 @@ Partial Public Module common
                 result = MsgBox("Marking a booking as 'Stand By' will remove run allocations (if any exist)." & vbCrLf & vbCrLf & _
                                 "Are you sure you want to set it to 'Stand By'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
 
+            Else
+                result = MsgBox("Are you sure you want to set it to 'Stand By'?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
             End If
 
         Else
