@@ -113,11 +113,11 @@ Partial Module common
         Else
             If sLine <> "" Then sLine &= vbCrLf
             sLine &= String.Format("  Discounted {0} [{1:c}]", sVatTitle, -disc_vat_amt)
-            If disc_vat2_amt = 0 Or sVatTitle2 = "" Then
-            Else
-                If sLine <> "" Then sLine &= vbCrLf
-                sLine &= String.Format("  Discounted {0} [{1:c}]", sVatTitle2, -disc_vat2_amt)
-            End If
+        End If
+        If disc_vat2_amt = 0 Or sVatTitle2 = "" Then
+        Else
+            If sLine <> "" Then sLine &= vbCrLf
+            sLine &= String.Format("  Discounted {0} [{1:c}]", sVatTitle2, -disc_vat2_amt)
         End If
 
         Return (sLine)
@@ -141,9 +141,11 @@ Partial Module common
             Return (DialogResult.Abort)
         End If
 
+        Dim msg As MailMessage = Nothing
+        Dim sc As SmtpClient = Nothing
         Try
 
-            Dim msg As New MailMessage
+            msg = New MailMessage
 
             If Not sAttachments Is Nothing Then
                 For Each sFilePath As String In sAttachments
@@ -161,7 +163,7 @@ Partial Module common
             msg.Body = sBody
             msg.IsBodyHtml = bHTML
 
-            Dim sc As New SmtpClient(preferences.gPrefs(650))
+            sc = New SmtpClient(preferences.gPrefs(650))
             If preferences.gPrefs(651) <> "" Then
                 ' Set the network credentials for the SMTP client.
                 sc.UseDefaultCredentials = False
@@ -172,7 +174,7 @@ Partial Module common
 
                 ServicePointManager.ServerCertificateValidationCallback = AddressOf AcceptAllCertifications
 
-                ServicePointManager.SecurityProtocol = SecurityProtocolType.Ssl3 Or SecurityProtocolType.Tls
+                ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls
                 If preferences.gPrefs(664) = "Y" Then
                     ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or Tls11
                 End If
@@ -192,6 +194,9 @@ Partial Module common
         Catch ex As Exception
             MsgBox("Sending email reported the following error:" & vbCrLf & vbCrLf & ex.Message)
             Return (DialogResult.Abort)
+        Finally
+            If sc IsNot Nothing Then sc.Dispose()
+            If msg IsNot Nothing Then msg.Dispose()
         End Try
         Return (DialogResult.OK)
 
