@@ -190,9 +190,13 @@ Partial Module common
 
                 Dim assemblyPath As String = Reflection.Assembly.GetExecutingAssembly.Location
 
-                If assemblyPath = current.MainModule.FileName Then
-                    Return p
-                End If
+                Try
+                    If assemblyPath = p.MainModule.FileName Then
+                        Return p
+                    End If
+                Catch ex As Exception
+                    ' Another user's process cannot be read, so it is not this user's copy.
+                End Try
 
             End If
         Next
@@ -263,13 +267,17 @@ Partial Module common
     ''' makes the Bitmap constructor throw, so Nothing is returned. The caller owns the bitmap.
     ''' </summary>
     Function GetScreenCapture(ByVal TopLeft As Point, ByVal rect As Rectangle) As Bitmap
+        Dim _bitMap As Bitmap = Nothing
+        Dim _g As Graphics = Nothing
         Try
-            Dim _bitMap As New Bitmap(rect.Width, rect.Height)
-            Dim _g As Graphics = Graphics.FromImage(_bitMap)
+            _bitMap = New Bitmap(rect.Width, rect.Height)
+            _g = Graphics.FromImage(_bitMap)
             _g.CopyFromScreen(TopLeft, New Point(0, 0), rect.Size)
             _g.Dispose()
             Return _bitMap
         Catch ex As Exception
+            If _g IsNot Nothing Then _g.Dispose()
+            If _bitMap IsNot Nothing Then _bitMap.Dispose()
             Return Nothing
         End Try
     End Function
@@ -296,11 +304,12 @@ Partial Module common
                     ' The overwrite was already confirmed in the dialog. Delete does not fail when
                     ' the file is absent.
                     IO.File.Delete(dialog.FileName)
-                    _bitMap.Save(dialog.FileName)
+                    _bitMap.Save(dialog.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                     If SaveToClipboard = True Then My.Computer.Clipboard.SetImage(_bitMap)
                     strPicFile = dialog.FileName
                 End If
             End Using
+            _bitMap.Dispose()
         End If
         Return strPicFile
     End Function
