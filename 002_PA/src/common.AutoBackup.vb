@@ -143,6 +143,7 @@ Partial Public Module common
                     If Not gServer Then
                         'if sql server on network PC then defer backup & don't log
                         frmXMainMDI.AlertUrgent.Show(frmXMainMDI, "PetAdmin - Database", "WARNING: Automatic SQL backup does not work from network PC !!")
+                        Exit Sub
                     Else
                         sDBname = fn_folder("temp") & "\pa_sql_auto_backup.bak"
                         ' SQL Server BACKUP TO DISK appends to an existing file, so the temp file
