@@ -608,13 +608,15 @@ Partial Public Module common
         Try
             System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls11
             System.Net.ServicePointManager.SecurityProtocol = System.Net.ServicePointManager.SecurityProtocol Or Net.SecurityProtocolType.Tls12
-            Dim req1 As System.Net.WebResponse = req0.GetResponse()
-            Dim rd1 As System.IO.StreamReader = New System.IO.StreamReader(req1.GetResponseStream())
+            Using req1 As System.Net.WebResponse = req0.GetResponse()
+            Using rd1 As System.IO.StreamReader = New System.IO.StreamReader(req1.GetResponseStream())
             Dim ret1 As String = rd1.ReadToEnd()
 
             fn_send_sms = ret1
 
             rd1.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
             MsgBox("Error sending SMS: " & ex.Message, MsgBoxStyle.Exclamation)
