@@ -73,9 +73,6 @@ Partial Public Module common
                If MsgBox(sMessage, MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                   Exit Function
                End If
-               ' Allocations are kept but detached by setting their run number to -1 rather than
-               ' being deleted.
-               fn_sql_write("update tblrunoccupancy set ro_run_no=-1 where ro_run_no=" & lKey)
             End If
             ' These are cleared so the shared check below is skipped; the prompt above has already
             ' handled the linked rows.
@@ -295,6 +292,9 @@ Partial Public Module common
             pr_commit_transaction()
          ElseIf sTable = "tblrun" Then
             pr_begin_transaction()
+            ' Allocations are kept but detached by setting their run number to -1 rather than
+            ' being deleted.
+            fn_sql_write("update tblrunoccupancy set ro_run_no=-1 where ro_run_no=" & lKey)
             ' Run species links are deleted before the run itself.
             fn_sql_write("delete from tblrunspec where rsp_run_no=" & lKey)
             fn_sql_write("delete from tblrun where run_no=" & lKey)
