@@ -319,6 +319,7 @@ Partial Public Module common
             Next
 
         Catch ex As Exception
+            If mSerialPort IsNot Nothing Then mSerialPort.Dispose()
             MsgBox("Error writing to serial ports.")
         End Try
     End Sub
