@@ -572,7 +572,7 @@ Partial Public Module common
             & ControlChars.NewLine _
             & "If you save these changes you cannot then revert back to the original rates." _
             & ControlChars.NewLine _
-            & "Click ""OK"" to continue or cancel to go back.", vbCritical + vbQuestion + vbOKCancel + vbDefaultButton2)
+            & "Click ""OK"" to continue or cancel to go back.", vbCritical + vbOKCancel + vbDefaultButton2)
             If fn_rates_message = DialogResult.OK Then
                 fn_rates_message = DialogResult.No
             End If
