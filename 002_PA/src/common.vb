@@ -260,6 +260,7 @@ Partial Module common
         ' The database must be at the expected version before any system values are read.
         If Not fn_dbupgrade(False) Then
             Application.Exit()
+            Return
         End If
 
         gTradingName = LCase(fn_GetSystemValue("TRADING_NAME"))
@@ -347,11 +348,32 @@ Partial Module common
         ' The id is "PC_", the computer name, five underscores and the process id; for example,
         ' "FRONTDESK" with process 4312 gives 21 characters, of which sys_id keeps the first 20.
         gPAName = "PC_" & gPCName & "_____" & gPID
-        ' In LIKE each underscore matches any single character, so this clears rows left by
-        ' earlier processes on this computer before inserting the current one.
-        fn_sql_write("delete from tblsystem where sys_description like 'PC_" & Replace(gPCName, "'", "''") & "_____%'")
+        ' Rows for exactly this computer name are cleared before inserting the current one, unless
+        ' they belong to another copy of this program that is still running here.
+        Dim rsConn As OleDb.OleDbDataReader, sPrefix As String, sDesc As String, iOldPID As Integer
+        Dim lStale As New System.Collections.Generic.List(Of String)
+        sPrefix = "PC_" & gPCName & "_____"
+        rsConn = fn_command("select sys_description from tblsystem where sys_description like ?", sPrefix & "%").ExecuteReader
+        While rsConn.Read
+            sDesc = CStr(rsConn("sys_description"))
+            If sDesc.StartsWith(sPrefix, StringComparison.Ordinal) AndAlso Integer.TryParse(sDesc.Substring(sPrefix.Length), iOldPID) AndAlso (iOldPID = gPID OrElse Not fn_pa_running(iOldPID)) Then
+                lStale.Add(sDesc)
+            End If
+        End While
+        rsConn.Close()
+        For Each sDesc In lStale
+            fn_command("delete from tblsystem where sys_description = ?", sDesc).ExecuteNonQuery()
+        Next
         fn_sql_write("insert into tblsystem (sys_id, sys_type, sys_description, sys_value) values ('" & Replace(Left(gPAName, 20), "'", "''") & "','S','" & Replace(gPAName, "'", "''") & "', '" & Now.ToString & "' )")
     End Sub
+
+    Private Function fn_pa_running(iPID As Integer) As Boolean
+        Try
+            Return System.Diagnostics.Process.GetProcessById(iPID).ProcessName = System.Diagnostics.Process.GetCurrentProcess.ProcessName
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
     Public Sub pr_remove_connection()
         Try
