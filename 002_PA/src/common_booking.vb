@@ -50,7 +50,7 @@ Partial Public Module common
             If iPos = 0 Then Exit Do
             iLength = Len(sSrvCode)
             'END OF STRING
-            If Len(sText) = iPos + iLength Then
+            If Len(sText) = iPos + iLength - 1 Then
                 If iPos = iStart Then
                     fn_InStrService = iPos
                     Exit Do
@@ -308,7 +308,7 @@ Partial Public Module common
                   iBkNo & "," &
                   gBk.iCustNo & "," &
                   gBk.aPets(iPetIX).iPetno & "," &
-                  gBk.iPickupSrvNo & ")")
+                  If(sPickup = "Dropoff", gBk.iDropoffSrvNo, gBk.iPickupSrvNo) & ")")
 
     End Sub
 
