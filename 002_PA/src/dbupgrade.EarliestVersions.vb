@@ -77,7 +77,7 @@ Partial Module dbupgrade
         ' failures are ignored, so a rerun or a title already copied from tblcustomer does not add
         ' a second row.
         fn_upgradeSQL("create table tbltitle (title_no counter, title varchar(10) with compression default ''  CONSTRAINT myTitle UNIQUE)")
-        fn_upgradeSQL("insert into tbltitle (title) values select distinct cust_title from tblcustomer ")
+        fn_upgradeSQL("insert into tbltitle (title) select distinct cust_title from tblcustomer ")
         fn_upgradeSQL("insert into tbltitle (title) values ('Mr')")
         fn_upgradeSQL("insert into tbltitle (title) values ('Miss')")
         fn_upgradeSQL("insert into tbltitle (title) values ('Mrs')")
