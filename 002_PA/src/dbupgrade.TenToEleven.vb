@@ -139,9 +139,19 @@ Partial Module dbupgrade
 
         ' Only type 'B' bookings are matched here, and only on the pickup or dropoff date. Rows
         ' whose booking value is -1 keep their existing -1.
-        fn_upgradeSQL("update tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_pickup_date = tblrunoccupancy.ro_date set tblrunoccupancy.ro_pickup_no = x.bk_pickup_no where x.bk_pickup_no <> -1 ")
+        If gSQLServer = "" Then
 
-        fn_upgradeSQL("update tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_dropoff_date = tblrunoccupancy.ro_date set tblrunoccupancy.ro_dropoff_no = x.bk_dropoff_no where x.bk_dropoff_no <> -1 ")
+            fn_upgradeSQL("update tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_pickup_date = tblrunoccupancy.ro_date set tblrunoccupancy.ro_pickup_no = x.bk_pickup_no where x.bk_pickup_no <> -1 ")
+
+            fn_upgradeSQL("update tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_dropoff_date = tblrunoccupancy.ro_date set tblrunoccupancy.ro_dropoff_no = x.bk_dropoff_no where x.bk_dropoff_no <> -1 ")
+
+        Else
+
+            fn_upgradeSQL("update tblrunoccupancy set ro_pickup_no = x.bk_pickup_no from tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_pickup_date = tblrunoccupancy.ro_date where x.bk_pickup_no <> -1 ")
+
+            fn_upgradeSQL("update tblrunoccupancy set ro_dropoff_no = x.bk_dropoff_no from tblrunoccupancy inner join (select bk_pickup_no, bk_dropoff_no, bi_bk_no, bi_pet_no, bi_pickup_date, bi_dropoff_date From tblbooking, tblbookingitem Where bk_no = bi_bk_no And bk_type='B') x On x.bi_bk_no = tblrunoccupancy.ro_bk_no And x.bi_pet_no = tblrunoccupancy.ro_pet_no And x.bi_dropoff_date = tblrunoccupancy.ro_date where x.bk_dropoff_no <> -1 ")
+
+        End If
 
         Dim cont As Boolean = False
         ' Seeds the default resources only when no 'P' resource exists, so a rerun adds no
