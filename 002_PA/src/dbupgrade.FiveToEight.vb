@@ -731,8 +731,9 @@ udp_error2:
 
             On Error GoTo udp_error2
             msg = "Failed to add br_rt_no to tblbkrun"
-            ' T-SQL update-from form of the Access join update, using the aliases t1 and t2.
-            fn_upgradeSQL("update t1 set t1.br_rt_no = t2.run_rt_no from tblbkrun t1 inner join temp_v5_rt t2 on t1.br_spec_no = t2.rsp_spec_no where t1.br_rt_no is null")
+            ' T-SQL update-from form of the Access join update, using the aliases t1 and t2. Here
+            ' the column is added with 0 in every row, so rows still at 0 are filled.
+            fn_upgradeSQL("update t1 set t1.br_rt_no = t2.run_rt_no from tblbkrun t1 inner join temp_v5_rt t2 on t1.br_spec_no = t2.rsp_spec_no where t1.br_rt_no = 0")
 
             'run size
             On Error GoTo upd_error
@@ -740,7 +741,7 @@ udp_error2:
 
             On Error GoTo udp_error2
             msg = "Failed to add br_rs_no to tblbkrun"
-            fn_upgradeSQL("update t1 set t1.br_rs_no = t2.run_rs_no from tblbkrun t1 inner join temp_v5_rs t2 on t1.br_spec_no = t2.rsp_spec_no where t1.br_rs_no is null")
+            fn_upgradeSQL("update t1 set t1.br_rs_no = t2.run_rs_no from tblbkrun t1 inner join temp_v5_rs t2 on t1.br_spec_no = t2.rsp_spec_no where t1.br_rs_no = 0")
 
         End If
 
