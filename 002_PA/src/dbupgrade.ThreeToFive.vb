@@ -75,17 +75,16 @@ Partial Module dbupgrade
             Call fn_upgradeSQL("alter table tblpayment alter column pay_type nvarchar(30) not null")
             On Error GoTo ErrorHandler
             ' On the server, not null default '' fills existing rows with '' when the column is
-            ' added. The null-fill update below then matches no rows and only confirms that the
-            ' column exists.
+            ' added, so the update below fills the rows that hold ''.
             Call fn_upgradeSQL("alter table tblpetmedic add pm_frequency nvarchar(20) not null default ''")
             On Error GoTo Err_Msg
             msg = "Failed to add pm_frequency to tblpetmedic"
-            Call fn_upgradeSQL("update tblpetmedic set pm_frequency='Every Day' where pm_frequency is null")
+            Call fn_upgradeSQL("update tblpetmedic set pm_frequency='Every Day' where pm_frequency=''")
             On Error GoTo ErrorHandler
             Call fn_upgradeSQL("alter table tblpetmedic add pm_dates nvarchar(1) not null default ''")
             On Error GoTo Err_Msg
             msg = "Failed to add pm_dates to tblpetmedic"
-            Call fn_upgradeSQL("update tblpetmedic set pm_dates='N' where pm_dates is null")
+            Call fn_upgradeSQL("update tblpetmedic set pm_dates='N' where pm_dates=''")
             On Error GoTo ErrorHandler
             Call fn_upgradeSQL("alter table tblpetmedic add pm_start_date datetime")
             Call fn_upgradeSQL("alter table tblpetmedic add pm_end_date datetime")
@@ -101,7 +100,7 @@ Partial Module dbupgrade
             On Error GoTo Err_Msg
             msg = "Failed to add bk_alloc to tblbooking"
             ' Same quoting of gPrefs(133) as in the desktop branch.
-            Call fn_upgradeSQL("update tblbooking set bk_alloc='" & Replace(gPrefs(133), "'", "''") & "' where bk_alloc is null")
+            Call fn_upgradeSQL("update tblbooking set bk_alloc='" & Replace(gPrefs(133), "'", "''") & "' where bk_alloc=''")
         End If
 
         fn_upgrade_v50000 = True
@@ -440,9 +439,9 @@ Err_Msg:
 
             On Error GoTo ErrorHandler
             Call fn_upgradeSQL("alter table tblbookingitem add bi_pickup_date datetime")
-            Call fn_upgradeSQL("alter table tblbookingitem add bi_pickup_time datetime")
+            Call fn_upgradeSQL("alter table tblbookingitem add bi_pickup_time nvarchar(10) not null default ''")
             Call fn_upgradeSQL("alter table tblbookingitem add bi_dropoff_date datetime")
-            Call fn_upgradeSQL("alter table tblbookingitem add bi_dropoff_time datetime")
+            Call fn_upgradeSQL("alter table tblbookingitem add bi_dropoff_time nvarchar(10) not null default ''")
             On Error GoTo Err_Msg
             msg = "Failed to add bi_pickup_time/bi_dropoff_time to tblbookingitem"
             Call fn_upgradeSQL("update tblbookingitem set bi_pickup_time='' where bi_pickup_time is null")
@@ -451,19 +450,21 @@ Err_Msg:
             On Error GoTo ErrorHandler
             ' As in the desktop branch, the drop must precede the rebuild of tempx.
             Call fn_upgradeSQL("drop table tempx")
-            Call fn_upgradeSQL("create table tempx as select distinct si_bk_no, si_pet_no from tblservice, tblserviceitem where si_srv_no=srv_no and srv_code='PICKUP' ")
-            Call fn_upgradeSQL("update tblbookingitem inner join tempx x on tblbookingitem.bi_bk_no=x.si_bk_no " & _
-                                " and tblbookingitem.bi_pet_no=x.si_pet_no " & _
-                                " set tblbookingitem.bi_pickup_date = tblbookingitem.bi_checkin_date, " & _
-                                " tblbookingitem.bi_pickup_time = tblbookingitem.bi_est_checkin_time ")
+            Call fn_upgradeSQL("select distinct si_bk_no, si_pet_no into tempx from tblservice, tblserviceitem where si_srv_no=srv_no and srv_code='PICKUP' ")
+            Call fn_upgradeSQL("update tblbookingitem " & _
+                                " set bi_pickup_date = tblbookingitem.bi_checkin_date, " & _
+                                " bi_pickup_time = tblbookingitem.bi_est_checkin_time " & _
+                                " from tblbookingitem inner join tempx x on tblbookingitem.bi_bk_no=x.si_bk_no " & _
+                                " and tblbookingitem.bi_pet_no=x.si_pet_no ")
             On Error GoTo ErrorHandler
             Call fn_upgradeSQL("drop table tempx")
-            Call fn_upgradeSQL("create table tempx as select distinct si_bk_no, si_pet_no from tblservice, tblserviceitem where si_srv_no=srv_no and srv_code='DROPOFF' ")
-            Call fn_upgradeSQL("update tblbookingitem inner join tempx x " & _
+            Call fn_upgradeSQL("select distinct si_bk_no, si_pet_no into tempx from tblservice, tblserviceitem where si_srv_no=srv_no and srv_code='DROPOFF' ")
+            Call fn_upgradeSQL("update tblbookingitem " & _
+                                " set bi_dropoff_date = tblbookingitem.bi_checkout_date, " & _
+                                " bi_dropoff_time = tblbookingitem.bi_est_checkout_time " & _
+                                " from tblbookingitem inner join tempx x " & _
                                " on tblbookingitem.bi_bk_no=x.si_bk_no " & _
-                               " and tblbookingitem.bi_pet_no=x.si_pet_no " & _
-                                " set tblbookingitem.bi_dropoff_date = tblbookingitem.bi_checkout_date, " & _
-                                " tblbookingitem.bi_dropoff_time = tblbookingitem.bi_est_checkout_time ")
+                               " and tblbookingitem.bi_pet_no=x.si_pet_no ")
             Call fn_upgradeSQL("update tblservice set srv_bk_type='', srv_bill_type='' where srv_code in ('PICKUP','DROPOFF')")
 
             On Error GoTo ErrorHandler
