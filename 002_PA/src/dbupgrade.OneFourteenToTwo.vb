@@ -655,8 +655,8 @@ upgrade_error2:
 
     fn_upgradeSQL("create table tblsmshistory (smsh_no counter,smsh_date datetime,smsh_cust_no long default 0,smsh_phone_no varchar(30) default '',smsh_code varchar(15) default '',smsh_text memo)")
     On Error GoTo upgrade_error2
-    err_message = "Failed to create table tblsms"
-    RS = fn_select("select count(sms_no) from tblsms")
+    err_message = "Failed to create table tblsmshistory"
+    RS = fn_select("select count(smsh_no) from tblsmshistory")
     RS.Close()
 
     fn_upgrade_v1146 = True
@@ -785,8 +785,8 @@ upgrade_error2:
 
     fn_upgradeSQL("create table tblexclusion (exc_no counter,exc_res_no long default 0,exc_desc varchar(50) default '',exc_start_time varchar(5) default '',exc_end_time varchar(5) default '')")
     On Error GoTo upgrade_error2
-    err_message = "Failed to create table tblresource"
-    RS = fn_select("select count(res_no) from tblresource")
+    err_message = "Failed to create table tblexclusion"
+    RS = fn_select("select count(exc_no) from tblexclusion")
     RS.Close()
 
     On Error GoTo upgrade_error
