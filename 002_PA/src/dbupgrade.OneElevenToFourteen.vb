@@ -322,11 +322,11 @@ uperror_rollback:
         On Error GoTo uperror_resume
         fn_upgradeSQL("alter table tblrunrate add column rr_seq counter")
         On Error GoTo uperror_rollback
+        strErr = "Failed to add rr_seq to tblrunrate"
         RS = fn_select("select max(rr_seq) as maxseq from tblrunrate ")
         RS.Read()
-        ' An empty tblrunrate gives a null max here, and the conversion error takes the rollback
-        ' path.
-        Dim intSeq As Integer = RS!maxseq
+        ' An empty tblrunrate gives a null max here, which is taken as 0.
+        Dim intSeq As Integer = IIf(IsDBNull(RS!maxseq), 0, RS!maxseq)
         RS.Close()
         'add current indicator for run rates 
         On Error GoTo uperror_resume
