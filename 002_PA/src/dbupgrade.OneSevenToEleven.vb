@@ -921,7 +921,7 @@ L1:
 
     tmp_last_step = "Failed to create table tblrunview"
 
-    RS = common.fn_select("select count(rr_run_code) from tblrunreport")
+    RS = common.fn_select("select count(rv_run_code) from tblrunview")
     RS.Close()
 
     On Error GoTo L0
