@@ -922,6 +922,9 @@ Namespace System.Data.OleDb
                 Dim sName As String = fn_unbracket(lstDefs(i).Split(" "c)(0))
                 lstCols.Add(sName)
                 If String.Equals(sName, sColumn, StringComparison.OrdinalIgnoreCase) Then
+                    ' SQL Server keeps a column's default (a constraint of its own) through ALTER COLUMN
+                    Dim mDefault As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(lstDefs(i), "\sDEFAULT\s+('(?:[^']|'')*'|\S+)", Text.RegularExpressions.RegexOptions.IgnoreCase)
+                    If bTSql AndAlso mDefault.Success AndAlso sDef.IndexOf(" DEFAULT ", StringComparison.OrdinalIgnoreCase) < 0 Then sDef &= mDefault.Value
                     lstDefs(i) = sDef
                     bFound = True
                 End If
