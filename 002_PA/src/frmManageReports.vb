@@ -28,7 +28,7 @@ Public Class frmManageReports
     Private Sub btnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
         dlgFind.Title = "Import REPX Report"
         dlgFind.Filter = "PetAdmin Report Files (*.REPX)|*.REPX|All Files (*.*)|*.*"
-        dlgFind.ShowDialog()
+        If dlgFind.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If dlgFind.FileName = "" Then Exit Sub
         Dim x As MsgBoxResult
         x = MsgBox("Do you want to load the report file " & dlgFind.FileName, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
@@ -75,6 +75,7 @@ Public Class frmManageReports
         repData = fn_select("select * from tblreport where rep_no=" & repNo)
         repData.Read()
         frmXEditor.rtfEdit.RtfText = repData("rep_data")
+        repData.Close()
         ' ShowDialog blocks until the editor closes. The text is then read back from the same
         ' editor instance before saving.
         frmXEditor.ShowDialog()
@@ -91,7 +92,7 @@ Public Class frmManageReports
     Private Sub btnImportRTF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportRTF.Click
         dlgFind.Title = "Import RTF Report"
         dlgFind.Filter = "RTF Report Files (*.RTF)|*.RTF|All Files (*.*)|*.*"
-        dlgFind.ShowDialog()
+        If dlgFind.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If dlgFind.FileName = "" Then Exit Sub
         Dim x As MsgBoxResult
         x = MsgBox("Do you want to load the report file " & dlgFind.FileName, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
@@ -112,7 +113,7 @@ Public Class frmManageReports
     Private Sub btnImportDOC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImportDOC.Click
         dlgFind.Title = "Import DOC Report"
         dlgFind.Filter = "DOC Report Files (*.DOC)|*.DOC|All Files (*.*)|*.*"
-        dlgFind.ShowDialog()
+        If dlgFind.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If dlgFind.FileName = "" Then Exit Sub
         Dim x As MsgBoxResult
         x = MsgBox("Do you want to load the report file " & dlgFind.FileName, MsgBoxStyle.Question + MsgBoxStyle.YesNo)
@@ -120,14 +121,17 @@ Public Class frmManageReports
 
         Dim wrd, doc As Object
         wrd = CreateObject("Word.Application")
-        doc = wrd.Documents.Open(dlgFind.FileName)
-        doc.SaveAs(dlgFind.FileName & ".rtf", 6)    '6=rtf type
-        doc.Close(0)
-        doc = Nothing   'free memory
-        ' The document is closed before Word quits. The Word instance is started only for this
-        ' conversion.
-        wrd.Quit()
-        wrd = Nothing
+        Try
+            doc = wrd.Documents.Open(dlgFind.FileName)
+            doc.SaveAs(dlgFind.FileName & ".rtf", 6)    '6=rtf type
+            doc.Close(0)
+            doc = Nothing   'free memory
+            ' The document is closed before Word quits. The Word instance is started only for this
+            ' conversion.
+        Finally
+            wrd.Quit()
+            wrd = Nothing
+        End Try
         Dim f As IO.StreamReader
         f = New IO.StreamReader(dlgFind.FileName & ".rtf")
         Dim repText As String
