@@ -193,6 +193,8 @@ Public Class frmXAddBatchExtras
         Dim intBkNoLast As Integer = -1
 
         lblUpdating.Text = "Update starting ..."
+        Me.Enabled = False
+        Try
         For i = 0 To arBkNo.Count - 1
             ' The label is refreshed every 10 rows, with DoEvents, while the transaction is still
             ' open.
@@ -209,6 +211,9 @@ Public Class frmXAddBatchExtras
                 intBkNoLast = arBkNo(i)
             End If
         Next
+        Finally
+            Me.Enabled = True
+        End Try
         ' This count is booking items (pets), not distinct bookings.
         lblUpdating.Text = sAction & " " & arBkNo.Count & " extras."
         lblUpdating.Visible = True
