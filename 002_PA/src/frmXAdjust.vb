@@ -477,8 +477,8 @@ Public Class frmXAdjust
         pr_insert_invitems(iBkNo, iPetno, Nothing, Nothing, Nothing, Nothing)
         If gBk.bOriginalRates Then
             For iCount = 0 To aRateCode.Count - 1
-                fn_sql_write("update tblinvitem set ii_rate=" & CType(aRateCode.Item(iCount), rec_ii).rate & _
-                ",ii_net_amt = ii_quantity * " & CType(aRateCode.Item(iCount), rec_ii).rate & " where ii_bk_no=" & _
+                fn_sql_write("update tblinvitem set ii_rate=" & CType(aRateCode.Item(iCount), rec_ii).rate.ToString(System.Globalization.CultureInfo.InvariantCulture) & _
+                ",ii_net_amt = ii_quantity * " & CType(aRateCode.Item(iCount), rec_ii).rate.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where ii_bk_no=" & _
                 iBkNo & " and ii_peak='" & CType(aRateCode.Item(iCount), rec_ii).peak & "' and ii_srv_no=" & CType(aRateCode.Item(iCount), rec_ii).srv_no & _
                 " and ii_pet_no=" & CType(aRateCode.Item(iCount), rec_ii).pet_no)
             Next
@@ -526,7 +526,7 @@ Public Class frmXAdjust
                 'if multiple day and the leaving time is after the time threshold, update run occupancy: ignore the run on the new leaving date
                 'if multiple day and the leaving time is before the time threshold, update run occupancy: do nothing
                 If gPrefs(137) = "Y" Then
-                    If DateDiff(DateInterval.Second, CDate(sOldTime), CDate(gTimeThreshold)) > 0 Then
+                    If DateDiff(DateInterval.Second, CDate(sNewTime), CDate(gTimeThreshold)) > 0 Then
                         fn_sql_write("update tblrunoccupancy set ro_ignore='Y' where ro_bk_no=" & _
                           CStr(iBkNo) & " and ro_date=" & fn_SQLdate(sNewDate) & " and ro_pet_no=" & CStr(iPetno))
                     End If
