@@ -261,13 +261,13 @@ Partial Public Class frmXBooking
         '
         If (pAction = "Modify" And common.gBk.sBookingType = "Events") Then
             ' Editing an event booking leaves only the place count to change: the customer grid,
-            ' its buttons and the event choice are locked and pages 0 to 6 are hidden.
+            ' its buttons and the event choice are locked and pages 0 to 5 are hidden.
             Me.mnuAdd.Enabled = False
             Me.mnuModify.Enabled = False
             Me.mnuRemove.Enabled = False
             gcCustomers.Enabled = False
             Me.cmbEvents.Properties.ReadOnly = True
-            For i = 0 To 6
+            For i = 0 To 5
                 tab.TabPages(i).PageVisible = False
             Next
             txtEventPlaces.Focus()
