@@ -294,11 +294,11 @@ Public Class frmXCheckIn
 
 
     Private Sub pr_interim_update()
-        ' CDec fails if the weight text is not numeric. Flags are stored as "Y" or an empty
-        ' string.
+        ' A weight text that is not numeric (e.g. a cleared box) is stored as 0. Flags are stored
+        ' as "Y" or an empty string.
         common.fn_sql_write("update tblpet set " &
                      "pet_inventory='" & common.fn_Quotes(memoInventory.Text) & "'," &
-                     "pet_weight=" & common.fn_SQLNum(CDec(txtWeight.Text)) & " where pet_no=" & iPetno)
+                     "pet_weight=" & common.fn_SQLNum(If(IsNumeric(txtWeight.Text), CDec(txtWeight.Text), 0)) & " where pet_no=" & iPetno)
         common.fn_sql_write("update tblbookingitem set " &
                      "bi_in_season='" & IIf(chkInSeason.Checked = True, "Y", "") & "', " &
                      "bi_heating='" & IIf(chkHeating.Checked = True, "Y", "") & "', " &
@@ -475,6 +475,9 @@ Public Class frmXCheckIn
                         ' No checks in only this pet; Cancel leaves without the check-in writes.
                         iCount = 1
                     ElseIf iAdjust = DialogResult.Cancel Then
+                        If gInsideTrans = True Then
+                            common.pr_rollback_transaction()
+                        End If
                         Exit Sub
                     End If
 
@@ -626,7 +629,9 @@ Public Class frmXCheckIn
 
     Private Sub txtWeight_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtWeight.Validating
         ' Negative weights are made positive; for example -2.5 becomes 2.5.
-        txtWeight.Text = IIf(txtWeight.Text < 0, (-txtWeight.Text), txtWeight.Text)
+        If IsNumeric(txtWeight.Text) Then
+            txtWeight.Text = IIf(txtWeight.Text < 0, (-txtWeight.Text), txtWeight.Text)
+        End If
     End Sub
 
 
