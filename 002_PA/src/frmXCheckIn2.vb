@@ -90,7 +90,7 @@ Public Class frmXCheckIn2
             dtrBooking = fn_select("select bk_type, pet_name, pet_warning from tblbookingitem, tblbooking, tblpet where bk_no=bi_bk_no and bi_bk_no=" & iBkNo & " and pet_no=" & iPetno & " and bi_pet_no=" & iPetno)
             dtrBooking.Read()
             sfCheckIn.Text = "Check " & IIf(sParent = "frmXMainCheckIn", "In", "Out") & " for " & dtrBooking.Item("pet_name")
-            If dtrBooking.Item("pet_warning") <> "" Then
+            If dtrBooking.Item("pet_warning").ToString() <> "" Then
                 ssPetWarning.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
                 ssPetWarning.Caption = "Pet warning: " & dtrBooking.Item("pet_warning")
             End If
@@ -155,6 +155,12 @@ Public Class frmXCheckIn2
             If dCustBal > 0 Then
                 btnBalance.Appearance.Font = New Font(btnBalance.Appearance.Font, FontStyle.Bold)
                 btnBalance.Appearance.ForeColor = Color.Red
+            ElseIf dCustBal < 0 Then
+                btnBalance.Appearance.Font = New Font(btnBalance.Appearance.Font, FontStyle.Bold)
+                btnBalance.Appearance.ForeColor = Color.Green
+            Else
+                btnBalance.Appearance.Font = New Font(btnBalance.Appearance.Font, FontStyle.Regular)
+                btnBalance.Appearance.ForeColor = Color.Empty
             End If
         End If
 
