@@ -535,7 +535,6 @@ Public Class frmXCheckOut
         End If
         If IsDBNull(drBooking("bk_memo_flag_out")) Then
             bHasFlag = ""
-            sAllNotes = ""
         Else
             bHasFlag = drBooking("bk_memo_flag_out")
         End If
