@@ -34,10 +34,11 @@ Partial Public Class frmXCustomer
             aString = aString + Trim(txtForename.Text) + " "
         End If
         If txtSurname.Text <> "" Then
-            ' Only the surname ends the name line; with a title of "Mr", a forename of "Tom" and
-            ' no surname, the text begins "Mr Tom " and the first address line follows on that
-            ' same line.
+            ' The name line ends after the surname, or after the title or forename when there is
+            ' no surname, so the first address line always starts on a line of its own.
             aString = aString + Trim(txtSurname.Text) + vbCrLf
+        ElseIf aString <> "" Then
+            aString = RTrim(aString) + vbCrLf
         End If
         If txtAddr1.Text <> "" Then
             aString = aString + Trim(txtAddr1.Text) + vbCrLf
