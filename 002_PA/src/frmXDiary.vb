@@ -368,6 +368,7 @@ Public Class frmXDiary
             If dTempStart = "00:00" Then
 
                 If sGroupText = "Grooming (Boarding)" And gBk.aPets(i).bGroom = False Then
+                    Continue For
                 Else
                     MsgBox("No diary entry has been made for " & gBk.aPets(i).sPetName, MsgBoxStyle.Exclamation)
                     Exit Sub
