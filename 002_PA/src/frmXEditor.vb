@@ -63,7 +63,9 @@ Partial Public Class frmXEditor
             Exit Sub
         End If
         Try
-            rtfEdit.Document.Images.Insert(rtfEdit.Document.CaretPosition, Image.FromFile(pimage))
+            Using img As Image = Image.FromFile(pimage)
+                rtfEdit.Document.Images.Insert(rtfEdit.Document.CaretPosition, New Bitmap(img))
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -81,13 +83,12 @@ Partial Public Class frmXEditor
     End Sub
     ''' <summary>
     ''' Runs only when printing actually starts from the dialog or preview, so a cancelled dialog
-    ''' logs nothing; the output always goes to sPrinter.
+    ''' logs nothing; the output goes to the printer chosen by the user (sPrinter is preselected).
     ''' </summary>
     Private Sub pr_start_print(sender As Object, e As PrintDocumentEventArgs)
         If sMode = "Run" Then
             pr_history("Print", sReportName, "", "", "", "")
         End If
-        e.PrintDocument.PrinterSettings.PrinterName = sPrinter
     End Sub
     Private Sub paQuickPrint_ItemClick(sender As Object, e As ItemClickEventArgs) Handles paQuickPrint.ItemClick
         If sMode = "Run" Then
@@ -101,6 +102,7 @@ Partial Public Class frmXEditor
     Private Sub paPrint_ItemClick(sender As Object, e As ItemClickEventArgs) Handles paPrint.ItemClick
         Dim pcl As New PrintableComponentLink(New PrintingSystem)
         pcl.Component = rtfEdit
+        pcl.PrintingSystem.PageSettings.PrinterName = sPrinter
         AddHandler pcl.PrintingSystemBase.StartPrint, AddressOf pr_start_print
 
         pcl.PrintDlg()
@@ -109,6 +111,7 @@ Partial Public Class frmXEditor
     Private Sub paPrintPreview_ItemClick(sender As Object, e As ItemClickEventArgs) Handles paPrintPreview.ItemClick
         Dim pcl As New PrintableComponentLink(New PrintingSystem)
         pcl.Component = rtfEdit
+        pcl.PrintingSystem.PageSettings.PrinterName = sPrinter
 
         AddHandler pcl.PrintingSystemBase.StartPrint, AddressOf pr_start_print
         pcl.ShowPreviewDialog()
