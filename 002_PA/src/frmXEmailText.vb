@@ -127,6 +127,7 @@ Public Class frmXEmailText
         Try
             Process.Start(lstAttachments.SelectedItem)
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Warning)
         End Try
     End Sub
 
