@@ -43,7 +43,9 @@ Public Class frmXMSWord
             objWord.quit()
             objWord = Nothing
         End If
-        Me.Dispose()
+        If Not e.Cancel Then
+            Me.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf Me.Dispose))
+        End If
     End Sub
 
     Private Sub frmXMSWord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -195,11 +197,14 @@ Public Class frmXMSWord
                 'get the email subject from template
                 Dim oData As OleDb.OleDbDataReader
                 oData = common.fn_select("select * from tblemail where email_no=" & gEmailNo)
-                oData.Read()
-                sSubject = oData("email_subject")
-                sBody = oData("email_body")
-
-                oData.Close()
+                Try
+                    If oData.Read() Then
+                        If Not IsDBNull(oData("email_subject")) Then sSubject = oData("email_subject")
+                        If Not IsDBNull(oData("email_body")) Then sBody = oData("email_body")
+                    End If
+                Finally
+                    oData.Close()
+                End Try
 
                 sSubject = msword.fn_scan_email(sSubject)
                 sBody = msword.fn_scan_email(sBody)
