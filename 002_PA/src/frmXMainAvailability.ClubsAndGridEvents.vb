@@ -265,6 +265,12 @@ Partial Public Class frmXMainAvailability
                 Case Else
                     e.Column.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Near
             End Select
+            ' A repeated club date stays blank whichever CustomDrawCell handler runs last.
+            If e.Column.Name = "colDateOthers" AndAlso e.RowHandle > 0 Then
+                If viewOthers.GetRowCellValue(e.RowHandle - 1, "avail_date") = e.CellValue Then
+                    e.DisplayText = ""
+                End If
+            End If
         ElseIf e.Column.FieldName = "unalloc_pets" AndAlso e.CellValue <> 0 Then
             e.Appearance.BackColor = fn_get_local_colour("colBgOccStart", Color.Salmon)
             e.Appearance.BackColor2 = fn_get_local_colour("colBgOccEnd", Color.Red)
