@@ -118,7 +118,7 @@ Partial Public Class frmXMainAvailability
     End Sub
 
     ''' <summary>
-    ''' Only the first changed appointment is handled. The stored row is read before it is
+    ''' Each changed appointment is handled in turn. The stored row is read before it is
     ''' overwritten, because service items are matched on the old date.
     ''' </summary>
     Private Sub SchedulerStorage1_AppointmentsChanged(sender As Object, e As PersistentObjectsEventArgs) Handles SchedulerStorage1.AppointmentsChanged
@@ -132,7 +132,8 @@ Partial Public Class frmXMainAvailability
         Dim dEndTime As Date
         Dim rsDiary As OleDbDataReader
 
-        Dim apt As Appointment = CType(e.Objects(0), Appointment)
+        For Each oChanged As Object In e.Objects
+        Dim apt As Appointment = CType(oChanged, Appointment)
         iBkNo = CType(apt.GetValue(SchedulerStorage1, "bk_no"), Integer)
         iPetNo = CType(apt.GetValue(SchedulerStorage1, "pet_no"), Integer)
         iDNo = CType(apt.GetValue(SchedulerStorage1, "d_no"), Integer)
@@ -178,6 +179,7 @@ Partial Public Class frmXMainAvailability
         End If
 
         common.pr_commit_transaction()
+        Next
 
     End Sub
 
