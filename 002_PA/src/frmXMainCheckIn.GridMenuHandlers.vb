@@ -184,23 +184,35 @@ Partial Public Class frmXMainCheckIn
     End Sub
 
     ''------------------------------------------------------------------------------------------------------------------------------
+    Private Shared ReadOnly cellStyleFonts As New Dictionary(Of String, Font)
+
+    Private Shared Function fn_cell_style_font(ByVal baseFont As Font, ByVal style As FontStyle) As Font
+        Dim sKey As String = baseFont.Name & "|" & baseFont.Size & "|" & baseFont.Unit & "|" & baseFont.GdiCharSet & "|" & baseFont.GdiVerticalFont & "|" & style
+        Dim f As Font = Nothing
+        If Not cellStyleFonts.TryGetValue(sKey, f) Then
+            f = New Font(baseFont, style)
+            cellStyleFonts.Add(sKey, f)
+        End If
+        Return f
+    End Function
+
     Private Sub viewCheckIn_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles viewCheckIn.RowCellStyle
 
         If e.Column.FieldName = "cust_surname" Then
             ' The "Y" test uses the display text of bk_new. "Y" colours only the surname red,
             ' while "O" below colours both surname and pet name blue.
             If viewCheckIn.GetRowCellDisplayText(e.RowHandle, "bk_new") = "Y" Then
-                ' Each rule below builds a new Font from the current appearance with one style, so
+                ' Each rule below sets a Font made from the current appearance with one style, so
                 ' only the last matching rule's style shows. For example, a new "Y" customer with
                 ' status "C" ends up struck through, not bold.
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                 e.Appearance.ForeColor = Color.Red
             End If
         End If
 
         If (e.Column.FieldName = "cust_surname" Or e.Column.FieldName = "pet_name") Then
             If viewCheckIn.GetRowCellDisplayText(e.RowHandle, "bk_new") = "O" Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                 e.Appearance.ForeColor = Color.Blue
             End If
         End If
@@ -208,7 +220,7 @@ Partial Public Class frmXMainCheckIn
         If e.Column.FieldName = "inoculation" Then
             ' Any value other than exactly "OK", blank included, is flagged in red.
             If e.CellValue <> "OK" Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                 e.Appearance.ForeColor = Color.Red
             End If
         End If
@@ -216,33 +228,33 @@ Partial Public Class frmXMainCheckIn
         If e.Column.FieldName = "balance" Then
             ' Only a positive balance is flagged; zero and credit balances stay plain.
             If e.CellValue > 0 Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                 e.Appearance.ForeColor = Color.Red
             End If
         End If
 
         If e.Column.FieldName = "pickup" Then
             If e.CellValue = "Yes" Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                 e.Appearance.ForeColor = Color.Red
             End If
         End If
 
         If e.Column.FieldName = "pet_isolate" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
         End If
 
         Dim Status As String = viewCheckIn.GetRowCellValue(e.RowHandle, "bk_status")
 
         ' The condition reduces to "status is C, N, P or S"; such rows are struck through in every
-        ' column. Because each New Font sets the style outright, this replaces any bold set above,
+        ' column. Because each Font set here carries one style outright, this replaces any bold set above,
         ' and the italic rules below replace the strikeout.
         If Not (Status <> "C" And Status <> "N" And Status <> "P") Or Status = "S" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)
+            e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Strikeout)
         End If
 
         If e.Column.FieldName = "bk_memo" And viewCheckIn.GetRowCellValue(e.RowHandle, "bk_memo_flag_in") = "Y" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
             e.Appearance.ForeColor = Color.Red
         End If
 
@@ -263,14 +275,14 @@ Partial Public Class frmXMainCheckIn
         If tabCheckIn.Visible Then
             If tabCheckIn.SelectedTabPage.Text = "Clubs" Then
                 If viewCheckIn.GetRowCellValue(e.RowHandle, "bk_no") = -1 Then
-                    e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Italic)
+                    e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Italic)
                 End If
             End If
         End If
 
         ' Day bookings are italic on every tab, replacing any strikeout or bold set above.
         If viewCheckIn.GetRowCellValue(e.RowHandle, "bk_day") = "Y" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Italic)
+            e.Appearance.Font = fn_cell_style_font(e.Appearance.Font, FontStyle.Italic)
         End If
 
     End Sub
