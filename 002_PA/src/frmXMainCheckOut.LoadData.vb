@@ -288,7 +288,7 @@ Partial Public Class frmXMainCheckOut
                 & "  and bk_type='" & fn_dbbktype(tabCheckIn.SelectedTabPage.Text) & "' and cust_no=bk_cust_no and bk_ev_no=ev_no and bk_status <> 'A' " & strAllow
             If chkShow.Checked = False Then
                 strSQL = strSQL _
-                    & " and -99 not in (select co_pet_no from tblcheckout where co_date= " & fn_SQLdate(dtpCheckIn.EditValue) & " )"
+                    & " and bk_no not in (select co_bk_no from tblcheckout where co_pet_no = -99 and co_date= " & fn_SQLdate(dtpCheckIn.EditValue) & " )"
             End If
             strSQL = strSQL & "order by " & strSelect
         End If
