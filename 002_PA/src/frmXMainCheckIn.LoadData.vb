@@ -363,7 +363,7 @@ Partial Public Class frmXMainCheckIn
                     "  and bk_type='" & fn_dbbktype(tabCheckIn.SelectedTabPage.Text) & "' " & _
                      "and cust_no=bk_cust_no and bk_ev_no=ev_no and bk_status <> 'A' " & sSQLCond
             If chkShow.Checked = False Then
-                s += " and -99 not in (select ci_pet_no from tblcheckin where ci_date= " & fn_SQLdate(dtpCheckIn.EditValue) & " )"
+                s += " and bk_no not in (select ci_bk_no from tblcheckin where ci_pet_no = -99 and ci_date= " & fn_SQLdate(dtpCheckIn.EditValue) & " )"
             End If
             s += "order by " & sOrder
         End If
@@ -504,15 +504,25 @@ Partial Public Class frmXMainCheckIn
         'update balances
         Dim n As Integer
         ' Balance is the customer's total unpaid amount minus this booking's own outstanding
-        ' amount, so it shows what else is owed. For example, a total of 120 with 50 outstanding
+        ' amount when the booking is part of that total, so it shows what else is owed. For
+        ' example, a total of 120 with 50 outstanding
         ' on this booking shows 70. Customers with no entry in dhBal keep the record's default
         ' balance.
         If arCheckIn.Count > 0 Then
+            Dim dhLater As New Dictionary(Of Integer, Boolean)()
+            s = "select bk_no from tblbooking where bk_start_date > ? and bk_amt_outstanding <> 0 "
+            If gPrefs(120) = "Y" Then s += " and bk_status not in ('C','N') "
+            dbs = common.fn_select_param(s, Today.Date)
+            Do While dbs.Read = True
+                dhLater.Add(dbs("bk_no"), True)
+            Loop
+            dbs.Close()
             For n = 0 To arCheckIn.Count - 1
                 Dim s1 As search.SearchRecord = arCheckIn.Item(n)
 
                 If dhBal.ContainsKey(s1.cust_no) Then
-                    s1.balance = dhBal(s1.cust_no) - s1.bk_amt_outstanding
+                    s1.balance = dhBal(s1.cust_no)
+                    If Not dhLater.ContainsKey(s1.bk_no) Then s1.balance -= s1.bk_amt_outstanding
                 End If
 
 
