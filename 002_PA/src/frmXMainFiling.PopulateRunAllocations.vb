@@ -101,6 +101,7 @@ Partial Public Class frmXMainFiling
         "order by run_code, cust_surname, pet_name, ro_date")
 
 
+        Try
         While oReader.Read
             ' Day offset of this occupancy from the first shown day, which picks the column.
             ' ToShortDateString drops the time part, so whole calendar days are counted. With a
@@ -380,7 +381,9 @@ Partial Public Class frmXMainFiling
 
         End While 'While oReader.Read()
 
+        Finally
         oReader.Close()
+        End Try
 
         ' Alternates odd/even between runs so the rows of one run all share a shade. When the
         ' previous run is "odd" the next becomes "even". Otherwise the row keeps the value it was
