@@ -194,7 +194,7 @@ Partial Public Class frmXMainFiling
                         sB4 = viewDaily.GetRowCellValue(row, viewDaily.Columns(col))
                     End If
                 Next
-                viewDaily.RefreshRow(1)
+                viewDaily.RefreshRow(row)
             Next
         End If
 
