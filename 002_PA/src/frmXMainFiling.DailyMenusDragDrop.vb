@@ -213,7 +213,7 @@ Partial Public Class frmXMainFiling
         ' CalcRowHeight fires for every row. Comparing against the cached height means the ini
         ' file is written only when the height actually changes. The value is stored per animal
         ' type.
-        If Not CDbl(sRunViewRowHeight) = viewDaily.RowHeight Then
+        If Not CDbl(sRunViewRowHeight) = viewDaily.RowHeight AndAlso cmbDailyViewAnimal.SelectedItem IsNot Nothing Then
             Call pr_ini_write(MyBase.Name, "runViewRowHeight_" & DirectCast(cmbDailyViewAnimal.SelectedItem, comboPair).Value, viewDaily.RowHeight)
             sRunViewRowHeight = viewDaily.RowHeight
         End If
