@@ -263,7 +263,7 @@ Partial Public Class frmXMainFiling
                     If e.CellValue = "" Or e.CellValue = "CLOSED" Then
                         e.Appearance.BackColor = colBgClosed
                         e.Appearance.ForeColor = colFgClosed
-                        e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+                        e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
                     End If
                 End If
             End If
