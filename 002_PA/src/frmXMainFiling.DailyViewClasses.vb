@@ -769,7 +769,7 @@ Partial Public Class frmXMainFiling
             ' The late-bound compare can throw, for example on DBNull or an invalid row handle.
             ' The empty Catch then leaves the cell in its normal font. Only "Y" gives italics.
             If viewBookings.GetRowCellValue(e.RowHandle, "bk_day") = "Y" Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Italic)
+                e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Italic)
             End If
         Catch ex As Exception
         End Try
@@ -778,7 +778,7 @@ Partial Public Class frmXMainFiling
     Private Sub viewInvoices_RowCellStyle(sender As Object, e As RowCellStyleEventArgs) Handles viewInvoices.RowCellStyle
         Try
             If viewInvoices.GetRowCellValue(e.RowHandle, "bk_day") = "Y" Then
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Italic)
+                e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Italic)
             End If
         Catch ex As Exception
         End Try
