@@ -210,7 +210,7 @@ Partial Public Class frmXMainFiling
     Private Sub viewCustomers_CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs) Handles viewCustomers.CustomDrawCell
         ' Customers with status "H" are drawn struck through in every cell.
         If viewCustomers.GetRowCellValue(e.RowHandle, "cust_status") = "H" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Strikeout)
         End If
 
         If e.Column.FieldName = "cust_activity" Then
