@@ -168,6 +168,7 @@ Partial Public Class frmXMainFiling
         If MsgBox("Please select the customer record that you wish to merge with this one.", vbOKCancel) = vbCancel Then Exit Sub
         ' On OK the list dialog leaves the chosen customer number in gParamKey.
         If frmXCustList.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If gParamKey = nNewCust Then Exit Sub
             'get new customer details
             Dim result As OleDbDataReader = fn_select("select cust_surname from tblcustomer where cust_no=" & gParamKey)
             result.Read()
@@ -198,8 +199,8 @@ Partial Public Class frmXMainFiling
                 nTopRow = viewCustomers.TopRowIndex
                 nHandle = viewCustomers.FocusedRowHandle
                 pr_populate_customers(False)
-                'find row added
-                If fn_find_row(viewCustomers, "cust_no", gParamKey) = False Then
+                'find merged row
+                If fn_find_row(viewCustomers, "cust_no", nNewCust) = False Then
                     viewCustomers.FocusedRowHandle = nHandle
                     viewCustomers.TopRowIndex = nTopRow
                 End If
