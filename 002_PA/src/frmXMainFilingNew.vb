@@ -118,9 +118,9 @@ Partial Public Class frmXMainFiling
                         ' The run view shows one day, so its picked date fills all three dates.
                         pr_run_custom_report(e.Item.Caption, dtpDailyView.DateTime, dtpDailyView.DateTime, dtpDailyView.DateTime, keys.bk_no, keys.cust_no, keys.pet_no, "", -1, sMenuAction)
                     Case "tabvets"
-                        pr_run_custom_report(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAdhocs.GetFocusedRowCellValue("vet_no"), sMenuAction)
+                        pr_run_custom_report(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewVets.GetFocusedRowCellValue("vet_no"), sMenuAction)
                     Case "tabaddressbook"
-                        pr_run_custom_report(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAdhocs.GetFocusedRowCellValue("abk_no"), sMenuAction)
+                        pr_run_custom_report(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAddress.GetFocusedRowCellValue("abk_no"), sMenuAction)
                 End Select
 
             Case "Template", "Template_bookings", "Template_provisional"
@@ -143,9 +143,9 @@ Partial Public Class frmXMainFiling
                         Dim keys As DailyView._keys = fn_get_keys()
                         pr_run_email_template(e.Item.Caption, dtpDailyView.DateTime, dtpDailyView.DateTime, dtpDailyView.DateTime, keys.bk_no, keys.cust_no, keys.pet_no, "", -1, sMenuAction)
                     Case "tabvets"
-                        pr_run_email_template(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAdhocs.GetFocusedRowCellValue("vet_no"), sMenuAction)
+                        pr_run_email_template(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewVets.GetFocusedRowCellValue("vet_no"), sMenuAction)
                     Case "tabaddressbook"
-                        pr_run_email_template(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAdhocs.GetFocusedRowCellValue("abk_no"), sMenuAction)
+                        pr_run_email_template(e.Item.Caption, Today, Today, Today, 0, 0, 0, "", viewAddress.GetFocusedRowCellValue("abk_no"), sMenuAction)
                 End Select
         End Select
 
