@@ -267,8 +267,8 @@ Partial Public Class frmXMainMDI
             End If
         End If
         iOnlineSecs += 1
-        ' The counter resets on reaching 61, so each counted minute spans 61 ticks.
-        If iOnlineSecs > 60 Then
+        ' The counter resets on reaching 60, so each counted minute spans 60 ticks.
+        If iOnlineSecs >= 60 Then
             iOnlineSecs = 0
             iOnlineMins += 1
         End If
