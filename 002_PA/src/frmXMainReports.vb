@@ -29,6 +29,7 @@ Public Class frmXMainReports
         If Not PrintControl1.PrintingSystem Is Nothing Then
             PrintControl1.ExecCommand(PrintingSystemCommand.Parameters, New Object() {False})
             PrintControl1.PrintingSystem.Document.Dispose()
+            PrintControl1.PrintingSystem = Nothing
 
         End If
     End Sub
@@ -338,19 +339,21 @@ Public Class frmXMainReports
                 ' the panel with inn_desc as the prompt and an empty starting value.
                 Dim dsvac As OleDb.OleDbDataReader = fn_select("select * from tblinnoculation order by 1")
                 Dim p As DevExpress.XtraReports.Parameters.Parameter
-                Do While dsvac.Read
-                    p = New DevExpress.XtraReports.Parameters.Parameter
+                Try
+                    Do While dsvac.Read
+                        p = New DevExpress.XtraReports.Parameters.Parameter
 
-                    p.Name = "p_" & dsvac("inn_no")
-                    p.Type = GetType(String)
-                    p.Description = dsvac("inn_desc")
-                    p.Visible = True
-                    p.Value = ""
-                    rptVaccine.Parameters.Add(p)
-                Loop
-                ' The reader is closed only after the loop finishes. An exception while reading a
-                ' row leaves it open.
-                dsvac.Close()
+                        p.Name = "p_" & dsvac("inn_no")
+                        p.Type = GetType(String)
+                        p.Description = dsvac("inn_desc")
+                        p.Visible = True
+                        p.Value = ""
+                        rptVaccine.Parameters.Add(p)
+                    Loop
+                Finally
+                    ' The reader is closed whether or not reading a row throws.
+                    dsvac.Close()
+                End Try
 
                 rptVaccine.Margins = fn_report_margins(rptVaccine)
                 pr_report_logo(rptVaccine.logo, rptVaccine.lblTitle.WidthF)
