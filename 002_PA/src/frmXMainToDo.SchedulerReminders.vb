@@ -35,7 +35,7 @@ Partial Public Class frmXMainToDo
 
     Private Sub schTasks_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles schTasks.PopupMenuShowing
         With e.Menu
-            If .Id = SchedulerMenuItemId.DefaultMenu Then
+            If .Id = SchedulerMenuItemId.AppointmentMenu Then
                 ' Recurring appointments keep the default scheduler menu unchanged.
                 If (IsNothing(schTasks.SelectedAppointments(0).RecurrenceInfo) = False) Then
                     Exit Sub
