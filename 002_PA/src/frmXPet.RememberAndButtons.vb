@@ -79,6 +79,10 @@ Partial Public Class frmXPet
             ' With no matching training item, iRemaining stays 0.
             If rData.Read Then iRemaining = rData("avail")
             rData.Close()
+            ' ti_taken already counts the pets of this booking when it is being modified.
+            rData = fn_select_param("select count(bi_pet_no) as mine from tblbooking, tblbookingitem where bk_no=bi_bk_no and bk_status in ('','V','O') and bk_ti_no=? and bk_no=?", gBk.iTrainItemNo, gBk.iBkNo)
+            If rData.Read Then iRemaining = iRemaining + rData("mine")
+            rData.Close()
         End If
 
         ' Unlike the club check, this block runs for Back as well as Next. A wrong date order or a
@@ -334,8 +338,8 @@ Partial Public Class frmXPet
 
 
         If gBk.sBookingType = "Training" Then
-            If iRemaining - (iIndex - 1) < 0 Then
-                aResult = MsgBox("You are trying to book " & iIndex - 1 & " places but there are " & iRemaining & " available." & vbCrLf &
+            If iRemaining - iIndex < 0 Then
+                aResult = MsgBox("You are trying to book " & iIndex & " places but there are " & iRemaining & " available." & vbCrLf &
                                  "Is it OK to continue?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
                 If aResult = MsgBoxResult.No Then Return False
             End If
