@@ -180,8 +180,8 @@ Partial Public Class frmXPet
     Private Sub pr_get_medic_notes()
         Dim read As OleDbDataReader
         read = common.fn_select("select pet_medic_notes from tblpet where pet_no= " & viewPets.GetFocusedRowCellValue("pet_no"))
-        read.Read()
-        txtMedicNotes.Text = read.Item(0)
+        txtMedicNotes.Text = ""
+        If read.Read() AndAlso Not IsDBNull(read.Item(0)) Then txtMedicNotes.Text = read.Item(0)
         read.Close()
         ' Empty notes show a placeholder rather than a blank box.
         If txtMedicNotes.Text = "" Then txtMedicNotes.Text = "(No medication notes)"
