@@ -138,6 +138,7 @@ Partial Public Class frmXPetDetails
             Dim dr As OleDbDataReader
             dr = common.fn_select("select sv_st_no, sv_no, sv_value from tblpetscore, tblscorevalue where ps_sv_no=sv_no and ps_pet_no=" & iPetNo)
             Dim iTotalScore As Integer = 0
+            Dim bFirstScore As Boolean = True
             While dr.Read
                 For i As Integer = 0 To cmbScoreType.Properties.Items.Count - 1
                     ' The score type is matched on the comboPair value. Exit For stops at the
@@ -148,11 +149,11 @@ Partial Public Class frmXPetDetails
                         If gPrefs(129) = "A" Then
                             iTotalScore += dr.Item("sv_value")
                         Else
-                            ' In multiply mode a running total of 0 means no value has been taken
-                            ' yet, so the first value seeds the total. Example: values 2, 3 and 4
-                            ' give 9 when added and 24 when multiplied.
-                            If iTotalScore = 0 Then 'first time
+                            ' In multiply mode the first value taken seeds the total. Example:
+                            ' values 2, 3 and 4 give 9 when added and 24 when multiplied.
+                            If bFirstScore Then 'first time
                                 iTotalScore = dr.Item("sv_value")
+                                bFirstScore = False
                             Else
                                 iTotalScore *= dr.Item("sv_value")
                             End If
