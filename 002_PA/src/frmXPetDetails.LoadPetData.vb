@@ -76,9 +76,9 @@ Partial Public Class frmXPetDetails
         iSpecNo = reader.Item("pet_spec_no")
         iBreedNo = reader.Item("pet_breed_no")
 
-        Dim sFeedNotes As String
-        Dim sFeedtype As String
-        Dim sFeedtype2 As String
+        Dim sFeedNotes As Object
+        Dim sFeedtype As Object
+        Dim sFeedtype2 As Object
         Dim sGroomer As String
 
         ' 1/1/1970 is treated as no date of birth. The checkbox is cleared and the picker shows
@@ -395,11 +395,16 @@ Partial Public Class frmXPetDetails
         End If
         Return photo
     End Function
+    Private Sub pr_replace_photo(ByVal newImage As Image)
+        Dim oldImage As Image = pbPhoto.Image
+        pbPhoto.Image = newImage
+        If oldImage IsNot Nothing AndAlso oldImage IsNot newImage Then oldImage.Dispose()
+    End Sub
     Private Sub pr_set_image()
 
         Try
             If txtImage.Text = "" Then
-                pbPhoto.Image = Nothing ' don't show an image eg. in the list on left
+                pr_replace_photo(Nothing) ' don't show an image eg. in the list on left
             Else
 
                 Dim sFilePath As String = txtImage.Text
@@ -421,12 +426,12 @@ Partial Public Class frmXPetDetails
                                   vbNewLine & sFound & vbNewLine & vbNewLine & "OK to set the image path to the alternative ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) _
                                         = MsgBoxResult.Yes Then
                             txtImage.Text = sFound
-                            pbPhoto.Image = TestRotate(sFound)
+                            pr_replace_photo(TestRotate(sFound))
                         End If
 
                     End If
                 Else
-                    pbPhoto.Image = TestRotate(sFilePath)
+                    pr_replace_photo(TestRotate(sFilePath))
                 End If
 
 
