@@ -314,6 +314,9 @@ Partial Public Class frmXPetDetails
             End If
         Next i
 
+        Dim dWeight As Double = CDbl(txtWeight.Text)
+        Dim dCollarSize As Double = CDbl(CStr(cmbCollarSize.SelectedItem))
+
         ' The transaction starts only after every check and prompt above, so any Exit Sub up to
         ' here leaves the database untouched.
         Call pr_begin_transaction()
@@ -346,7 +349,7 @@ Partial Public Class frmXPetDetails
                                 "pet_groom_notes, pet_groomer, pet_image_file, pet_groom_frequency, pet_collar_size, pet_score, pet_score_desc " & _
                             ") " & _
                             "values (" & _
-                            iCustNo & ",'" & fn_Quotes(txtName.Text) & "'," & iSpecNo & "," & iBreedNo & "," & fn_SQLNum(CDbl(txtWeight.Text)) & ",'" & fn_Quotes(sColour) & "', " & _
+                            iCustNo & ",'" & fn_Quotes(txtName.Text) & "'," & iSpecNo & "," & iBreedNo & "," & fn_SQLNum(dWeight) & ",'" & fn_Quotes(sColour) & "', " & _
                                 sDoB & " ,'" & fn_Quotes(txtWarning.Text) & "','" & _
                                 fn_Quotes(sSex) & "'," & _
                                 iVetNo & ",'" & _
@@ -366,7 +369,7 @@ Partial Public Class frmXPetDetails
                                 "'" & fn_Quotes(cmbFeedType.Text) & "','" & fn_Quotes(cmbFeedType2.Text) & "','" & fn_Quotes(Trim(txtFeedNotes.Text)) & "','" & sFeedAM & "','" & sFeedNoon & "','" & sFeedPM & "','" & sFeedNight & "'," & _
                              "'','','','','',''," & _
                              "'" & fn_Quotes(Trim(txtGroomNotes.Text)) & "','" & fn_Quotes(Trim(sGroomer)) & "','" & _
-                                fn_Quotes(Trim(sImage)) & "',0," & fn_SQLNum(CDbl(CStr(cmbCollarSize.SelectedItem))) & "," & fn_SQLNum(CDbl(txtTotalScore.Text)) & ",'" & fn_Quotes(txtScoreText.Text) & "'" & _
+                                fn_Quotes(Trim(sImage)) & "',0," & fn_SQLNum(dCollarSize) & "," & fn_SQLNum(CDbl(txtTotalScore.Text)) & ",'" & fn_Quotes(txtScoreText.Text) & "'" & _
                                  ")")
 
                 ' The identity is read straight after the pet insert and before the child inserts
@@ -381,7 +384,7 @@ Partial Public Class frmXPetDetails
                 Call pr_insert_scores(iPetNo)
 
             Case "Modify"
-                fn_sql_write("update tblpet set pet_name='" & fn_Quotes(txtName.Text) & "',pet_spec_no=" & iSpecNo & ",pet_breed_no=" & iBreedNo & ",pet_weight=" & fn_SQLNum(CDbl(txtWeight.Text)) & _
+                fn_sql_write("update tblpet set pet_name='" & fn_Quotes(txtName.Text) & "',pet_spec_no=" & iSpecNo & ",pet_breed_no=" & iBreedNo & ",pet_weight=" & fn_SQLNum(dWeight) & _
                         ",pet_petcolour='" & fn_Quotes(sColour) & "',pet_dob= " & sDoB & " ,pet_warning='" & fn_Quotes(txtWarning.Text) & _
                         "',pet_sex='" & fn_Quotes(sSex) & "',pet_vet_no=" & iVetNo & ",pet_pins_no=" & iPinsNo & _
                         ",pet_custom1='" & fn_Quotes(txtCustom1.Text) & _
@@ -402,7 +405,7 @@ Partial Public Class frmXPetDetails
                         "',pet_feed_am='" & sFeedAM & "',pet_feed_noon='" & sFeedNoon & "',pet_feed_pm='" & sFeedPM & "',pet_feed_night='" & sFeedNight & _
                          "',pet_score=" & fn_SQLNum(CDbl(txtTotalScore.Text)) & ",pet_score_desc='" & fn_Quotes(txtScoreText.Text) & _
                          "',pet_groom_notes='" & fn_Quotes(Trim(txtGroomNotes.Text)) & "',pet_groomer='" & fn_Quotes(Trim(sGroomer)) & "',pet_groom_frequency=0,pet_collar_size=" & _
-                         fn_SQLNum(CDbl(CStr(cmbCollarSize.SelectedItem))) & ",pet_image_file='" & fn_Quotes(Trim(sImage)) & "' where pet_no=" & iPetNo)
+                         fn_SQLNum(dCollarSize) & ",pet_image_file='" & fn_Quotes(Trim(sImage)) & "' where pet_no=" & iPetNo)
 
                 ' A change to the isolation setting is also copied to every run occupancy row for
                 ' this pet.
