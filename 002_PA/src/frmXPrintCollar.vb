@@ -169,9 +169,9 @@ Public Class frmXPrintCollar
                                     sPrint = sOutput.Item("pet_microchip")
 
                                 Case "Vet Name"
-                                    sPrint = sOutput.Item("vet_practice_name")
+                                    sPrint = sOutput.Item("vet_practice_name").ToString()
                                 Case "Vet Phone"
-                                    sPrint = sOutput.Item("vet_telno_1")
+                                    sPrint = sOutput.Item("vet_telno_1").ToString()
 
                                 Case "Owner Full Name"
                                     sPrint = sOutput.Item("cust_title") & " " & sOutput.Item("cust_forename") & " " & sOutput.Item("cust_surname")
@@ -228,11 +228,11 @@ Public Class frmXPrintCollar
                     ' rest centred. With a width of 1050 and text 150 wide, right aligned text
                     ' starts at x 900 and centred text at 450.
                     If ((iIndex - 1) Mod 3 = 0) Then
-                        args.Graphics.DrawString(sPrint, New Font(fontText, FontStyle.Regular), Brushes.Black, 0, fontY)
+                        args.Graphics.DrawString(sPrint, fontText, Brushes.Black, 0, fontY)
                     ElseIf iIndex Mod 3 = 0 Then
-                        args.Graphics.DrawString(sPrint, New Font(fontText, FontStyle.Regular), Brushes.Black, 0 + (iPrintWidth - sizePrint.Width), fontY)
+                        args.Graphics.DrawString(sPrint, fontText, Brushes.Black, 0 + (iPrintWidth - sizePrint.Width), fontY)
                     Else
-                        args.Graphics.DrawString(sPrint, New Font(fontText, FontStyle.Regular), Brushes.Black, 0 + ((iPrintWidth - sizePrint.Width) / 2), fontY)
+                        args.Graphics.DrawString(sPrint, fontText, Brushes.Black, 0 + ((iPrintWidth - sizePrint.Width) / 2), fontY)
                     End If
                 Else
                     If iIndex Mod 3 = 0 Then
@@ -241,6 +241,7 @@ Public Class frmXPrintCollar
             Next
         Next
         sOutput.Close()
+        fontText.Dispose()
         ' Everything is drawn on one page.
         args.HasMorePages = False
     End Sub
@@ -328,9 +329,10 @@ Public Class frmXPrintCollar
         aData.Close()
 
         aData = fn_select("select pet_name, pet_collar_size from tblpet where pet_no=" & iPetNo)
-        aData.Read()
-        sf.Text = aData.Item("pet_name")
-        lblSize.Text = aData.Item("pet_collar_size")
+        If aData.Read() Then
+            sf.Text = aData.Item("pet_name")
+            lblSize.Text = aData.Item("pet_collar_size")
+        End If
         aData.Close()
         ' A stored size of "0" means no size is set. Sizes match as text against the list 6 to 72,
         ' so a value that is not in the list selects nothing.
