@@ -75,9 +75,10 @@ Public Class frmXQuery
             '
             ' check for duplicates
             '
+            pr_load_queries()
             For i = 0 To listQuery.ItemCount - 1
-                ' The check only sees names already in listQuery, which is filled when the
-                ' saved-queries popup opens.
+                ' The check sees the names in listQuery, which is reloaded from the table
+                ' just before it.
                 If query_name = listQuery.Items(i) Then
                     If MsgBox("This name is already being used, overwrite ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         ' The old row is deleted before the insert, so each name has one row.
