@@ -292,6 +292,7 @@ Public Class frmXQuote
         Call pr_set_days()
     End Sub
     Private Sub cmbAnimal_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAnimal.SelectedIndexChanged
+        If cmbService.SelectedIndex < 0 Then Exit Sub
         Call cmbService_SelectedIndexChanged(sender, e)
     End Sub
     Private Sub cmbService_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbService.SelectedIndexChanged
