@@ -94,7 +94,7 @@ Partial Public Class frmXRecurring
                     ' 8:00 on the same date gives no pass and a count of 0.
                     Do While Not dtDate > dtpEnd.DateTime
                         iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
-                        dtDate = DateAdd(DateInterval.Day, 1, dtDate)
+                        dtDate = DateAdd(DateInterval.Day, Math.Max(1, Convert.ToDouble(Me.txtDailyDays.Value)), dtDate)
                     Loop
                     Me.txtOccurrences.Value = iTotalDays
                 Else
@@ -215,13 +215,13 @@ Partial Public Class frmXRecurring
                         iMonth = DatePart(DateInterval.Month, dtDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
 
                         ' An exact day number matches first. After that, a day number past the
-                        ' month's length falls back to the month's last day: above 28 falls back
-                        ' to February 28, and above 30 falls back to the 30th of April, June,
-                        ' September and November. Example: day 31 matches Jan 31, Feb 28 and Apr
-                        ' 30.
+                        ' month's length falls back to the month's last day: past February's
+                        ' length it falls back to February's last day, and above 30 falls back to
+                        ' the 30th of April, June, September and November. Example: day 31
+                        ' matches Jan 31, Feb 28 (29 in a leap year) and Apr 30.
                         If Me.txtMonthlyDay.Value = iDay Then
                             iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
-                        ElseIf Me.txtMonthlyDay.Value > 28 And iDay = 28 And iMonth = 2 Then
+                        ElseIf Me.txtMonthlyDay.Value > iDay And iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                             iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
                         ElseIf Me.txtMonthlyDay.Value > 30 And iDay = 30 And (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) Then
                             iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
@@ -256,7 +256,7 @@ Partial Public Class frmXRecurring
 
                         If Me.txtMonthlyDay.Value = iDay Then
                             iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
-                        ElseIf Me.txtMonthlyDay.Value > 28 And iDay = 28 And iMonth = 2 Then
+                        ElseIf Me.txtMonthlyDay.Value > iDay And iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                             iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
                         ElseIf Me.txtMonthlyDay.Value > 30 And iDay = 30 And (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) Then
                             iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
@@ -307,10 +307,10 @@ Partial Public Class frmXRecurring
                                 If cmbMonthlyFreq.SelectedItem = "fourth" And iDay = 4 Then
                                     iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
                                 End If
-                                ' "last" means the 28th in February, the 30th in April, June,
+                                ' "last" means the last day of February, the 30th in April, June,
                                 ' September and November, and the 31st in every other month.
                                 If cmbMonthlyFreq.SelectedItem = "last" Then
-                                    If iMonth = 2 And iDay = 28 Then
+                                    If iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                                         iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
                                     End If
                                     If (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) And iDay = 30 Then
@@ -324,6 +324,8 @@ Partial Public Class frmXRecurring
                             Case "weekday"
                                 If Not iWeekDay = 7 And Not iWeekDay = 1 Then
                                     iFreqPosition = iFreqPosition + 1
+                                Else
+                                    Exit Select
                                 End If
                                 If cmbMonthlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                     iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
@@ -360,6 +362,8 @@ Partial Public Class frmXRecurring
                             Case "weekend day"
                                 If iWeekDay = 7 Or iWeekDay = 1 Then
                                     iFreqPosition = iFreqPosition + 1
+                                Else
+                                    Exit Select
                                 End If
                                 If Me.cmbMonthlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                     iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
@@ -506,7 +510,7 @@ Partial Public Class frmXRecurring
                                     iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
                                 End If
                                 If cmbMonthlyFreq.SelectedItem = "last" Then
-                                    If iMonth = 2 And iDay = 28 Then
+                                    If iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                                         iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
                                     End If
                                     If (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) And iDay = 30 Then
@@ -520,6 +524,8 @@ Partial Public Class frmXRecurring
                             Case "weekday"
                                 If Not iWeekDay = 7 And Not iWeekDay = 1 Then
                                     iFreqPosition = iFreqPosition + 1
+                                Else
+                                    Exit Select
                                 End If
                                 If cmbMonthlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                     iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
@@ -550,6 +556,8 @@ Partial Public Class frmXRecurring
                             Case "weekend day"
                                 If iWeekDay = 7 Or iWeekDay = 1 Then
                                     iFreqPosition = iFreqPosition + 1
+                                Else
+                                    Exit Select
                                 End If
                                 If cmbMonthlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                     iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
@@ -658,7 +666,7 @@ Partial Public Class frmXRecurring
                         ' Only an exact day number in the month named by cmbYearlyMonth1 matches.
                         ' Unlike the monthly branch, there is no fallback to a shorter month's
                         ' last day. The item must be one of these exact English month names.
-                        If iDay = Me.txtYearlyDay.Value Then
+                        If iDay = Me.txtYearlyDay.Value Or (iDay < Me.txtYearlyDay.Value And iDay = Date.DaysInMonth(dtDate.Year, iMonth)) Then
                             'true for up to 28 days
                             If (cmbYearlyMonth1.SelectedItem = "January" And iMonth = 1) _
                             Or (cmbYearlyMonth1.SelectedItem = "February" And iMonth = 2) _
@@ -676,7 +684,15 @@ Partial Public Class frmXRecurring
                                 ' reaches 0, so dtDate is left on that occurrence. There is no
                                 ' year skip: every day of every year is scanned, so occurrences
                                 ' fall one year apart.
-                                iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
+                                If iDay < Me.txtYearlyDay.Value Then
+                                    ' The selected month ends before the wanted day. Only a
+                                    ' February 29 can still be reached, in a leap year.
+                                    If iMonth <> 2 Or Me.txtYearlyDay.Value > 29 Then
+                                        Exit Do
+                                    End If
+                                Else
+                                    iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
+                                End If
 
                                 If iDaysToAdd = 0 Then
                                     Exit Do
@@ -783,6 +799,8 @@ Partial Public Class frmXRecurring
                                 Case "weekday"
                                     If Not iWeekDay = 7 And Not iWeekDay = 1 Then
                                         iFreqPosition = iFreqPosition + 1
+                                    Else
+                                        Exit Select
                                     End If
                                     If cmbYearlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                         iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
@@ -813,6 +831,8 @@ Partial Public Class frmXRecurring
                                 Case "weekend day"
                                     If iWeekDay = 7 Or iWeekDay = 1 Then
                                         iFreqPosition = iFreqPosition + 1
+                                    Else
+                                        Exit Select
                                     End If
                                     If Me.cmbYearlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                         iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
@@ -967,6 +987,8 @@ Partial Public Class frmXRecurring
                                 Case "weekday"
                                     If Not iWeekDay = 7 And Not iWeekDay = 1 Then
                                         iFreqPosition = iFreqPosition + 1
+                                    Else
+                                        Exit Select
                                     End If
                                     If cmbYearlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                         iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
@@ -997,6 +1019,8 @@ Partial Public Class frmXRecurring
                                 Case "weekend day"
                                     If iWeekDay = 7 Or iWeekDay = 1 Then
                                         iFreqPosition = iFreqPosition + 1
+                                    Else
+                                        Exit Select
                                     End If
                                     If cmbYearlyFreq.SelectedItem = "first" And iFreqPosition = 1 Then
                                         iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
