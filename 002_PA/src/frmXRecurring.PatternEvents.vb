@@ -56,17 +56,17 @@ Partial Public Class frmXRecurring
     End Sub
 
     Private Sub txtMonthlyDay_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtMonthlyDay.EditValueChanged
-        rgDaily.EditValue = "day"
+        rgMonthly.EditValue = "day"
         pr_calc_end_date()
     End Sub
 
     Private Sub cmbMonthlyFreq_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbMonthlyFreq.SelectedIndexChanged
-        rgDaily.EditValue = "frequency"
+        rgMonthly.EditValue = "frequency"
         pr_calc_end_date()
     End Sub
 
     Private Sub cmbMonthlyDay_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbMonthlyDay.SelectedIndexChanged
-        rgDaily.EditValue = "frequency"
+        rgMonthly.EditValue = "frequency"
         pr_calc_end_date()
     End Sub
 
