@@ -59,7 +59,7 @@ Partial Public Class frmXReports
             End If
         End If
 
-        Dim Wordapp, Wordfile As Object
+        Dim Wordapp As Object = Nothing, Wordfile As Object
 
         Try
             Wordapp = CreateObject("word.application")
@@ -69,7 +69,15 @@ Partial Public Class frmXReports
             Wordapp.Visible = True
 
         Catch ex As Exception
-            MsgBox("Cannot create MS Word object, please check that MS Word is installed.", MsgBoxStyle.Critical)
+            If Wordapp IsNot Nothing Then
+                Try
+                    Wordapp.Quit(False)
+                Catch
+                End Try
+                MsgBox("Cannot open file in MS Word: " & sPath, MsgBoxStyle.Critical)
+            Else
+                MsgBox("Cannot create MS Word object, please check that MS Word is installed.", MsgBoxStyle.Critical)
+            End If
         End Try
 
     End Sub
@@ -79,7 +87,7 @@ Partial Public Class frmXReports
     Private Sub pr_load_custom_report(sAction As String, iCustomNo As Integer)
         dlgFind.Title = sAction & " Custom Report"
         dlgFind.Filter = "PetAdmin Report Files (*.REPX)|*.REPX|All Files (*.*)|*.*"
-        dlgFind.ShowDialog()
+        If dlgFind.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         If dlgFind.FileName = "" Then Exit Sub
 
@@ -92,7 +100,7 @@ Partial Public Class frmXReports
 
         sr.Close()
 
-        If cTest(0) <> "/" And cTest(1) <> "/" And cTest(2) <> "/" Then
+        If cTest(0) <> "/" Or cTest(1) <> "/" Then
             MsgBox("Import halted - this file does not look like a custom report, please check and try again.", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -111,6 +119,7 @@ Partial Public Class frmXReports
 
         If iReports > 0 Then
             MsgBox("This report (" & report.Name & ") has already been imported.", MsgBoxStyle.Information)
+            report.Dispose()
             Exit Sub
         End If
 

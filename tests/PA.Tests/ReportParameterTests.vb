@@ -66,14 +66,18 @@ Public Class ReportParameterTests
         oDetail.Controls.Add(lbl) : rpt.Bands.Add(oDetail)
         Dim ms As New IO.MemoryStream : rpt.SaveLayout(ms)
         IO.File.WriteAllText(sFile, "// custom report" & vbLf & Text.Encoding.UTF8.GetString(ms.ToArray()))
-        'Report setup: Custom > Add, the file picked in the open dialog
+        'Report setup: Custom > Add, the file picked in the open dialog as its Open button picks it
+        Dim oDlg As OpenFileDialog = Nothing
         UiDriver.fn_run(Sub()
                         Dim f As New frmXReports
-                        Dim oDlg As OpenFileDialog = BookingTests.fn_member(f, "dlgFind")
+                        oDlg = BookingTests.fn_member(f, "dlgFind")
                         oDlg.FileName = sFile
                         f.GetType().GetMethod("pr_load_custom_report", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {"Add", 0})
                         f.Dispose()
-                    End Sub, "DialogForm", CType(Sub(fd As Form) fd.DialogResult = DialogResult.OK, Action(Of Form)))
+                    End Sub, "DialogForm", CType(Sub(fd As Form)
+                                                     GetType(FileDialog).GetMethod("CleanupOnClose", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(oDlg, Nothing)
+                                                     fd.DialogResult = DialogResult.OK
+                                                 End Sub, Action(Of Form)))
         Assert.Equal("SystemList", fn_scalar("select custom_name from tblcustom"))
         'its locations (Report setup's Modify) with O: the Reports screen lists it; picked, it previews
         common.fn_sql_write("update tblcustom set custom_locations2='O'")
