@@ -479,7 +479,7 @@ Partial Public Class frmXRun
 
             iCol = iDate + C_MARGIN + 1
 
-            If aiSet(iDate).iRun < 0 Then
+            If aiSet(iDate).iRun < 0 And aiSet(iDate).sGap <> "Y" Then
                 Call pr_increment(r, iCol)
                 Call pr_set_current(r, iCol)
                 aiSet(iDate).iRun = iRun
