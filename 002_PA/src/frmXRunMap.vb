@@ -57,6 +57,9 @@ Public Class frmXRunMap
         If pAction = "View" Then
             Exit Sub
         End If
+        If txtName.ContainsFocus Then
+            Exit Sub
+        End If
         Dim selectedControl As Control = Nothing
         For Each c As Control In scrollPanel.Controls
             ' Run-code labels are recognised by their "xxx" name prefix. A red fore colour marks
@@ -170,7 +173,11 @@ Public Class frmXRunMap
         Dim ds As New DataSet
         lDataAdapter.Fill(ds, "tblrunmap")
         Dim bytearray As Byte() = CType(ds.Tables("tblrunmap").Rows(0)("rm_map"), Byte())
+        Dim oldImage As Image = picMap.Image
         picMap.Image = Image.FromStream(New MemoryStream(bytearray))
+        If oldImage IsNot Nothing Then
+            oldImage.Dispose()
+        End If
 
         'delete the previous run code labels
         Dim i As Integer = scrollPanel.Controls.Count - 1
@@ -539,7 +546,7 @@ Public Class frmXRunMap
                             lLabel.Text = CType(arPets(x), comboPair).Description
                             lLabel.Visible = True
                         End If
-                        If chkBreed.Checked Then
+                        If chkBreed.Checked AndAlso x < arBreeds.Count Then
                             ' The breed follows each pet using the same separator, so "Same Line"
                             ' keeps the pet and the breed on one line.
                             lLabel.Text = lLabel.Text & sAddEntry & "(" & arBreeds(x) & ")"
