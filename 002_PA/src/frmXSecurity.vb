@@ -208,10 +208,10 @@ Public Class frmXSecurity
         ' Each stored row unticks every item carrying its code. A code that matches nothing leaves
         ' the lists unchanged.
         Do While rs.Read
-            ' Codes are routed by range: below 200 goes to menus, 200 to 299 goes to functions,
-            ' and 300 and above goes to reports. A code is compared only against the list its
-            ' range selects.
-            If rs("sec_code") < 200 Then
+            ' Codes are routed by range: below 200 and 216 to 220 go to menus, the rest of 200 to
+            ' 299 goes to functions, and 300 and above goes to reports. A code is compared only
+            ' against the list its range selects.
+            If rs("sec_code") < 200 OrElse (rs("sec_code") >= 216 AndAlso rs("sec_code") <= 220) Then
                 For i = 0 To lstMenus.Items.Count - 1
                     If rs("sec_code") = CType(lstMenus.Items(i).Value, MyList).ID Then
                         lstMenus.SetItemChecked(i, False)
