@@ -239,10 +239,11 @@ Partial Class frmXService
                                 If bMorningOnlyEnd AndAlso sv = UBound(gBk.aPets(pet).aServices) - 1 Then
                                 ElseIf iUnits = 1 Then
                                     gBk.aPets(pet).aServices(sv).sSrvCodes &= gBk.avServices(srv).srv_code & "  "
+                                    bAdded = True
                                 Else
                                     gBk.aPets(pet).aServices(sv).sSrvCodes &= gBk.avServices(srv).srv_code & "(" & iUnits & ")  "
+                                    bAdded = True
                                 End If
-                                bAdded = True
                             End If
                         End If
                     Next sv
