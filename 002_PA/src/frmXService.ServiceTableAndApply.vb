@@ -170,7 +170,7 @@ Partial Public Class frmXService
         iKey = lstPet.SelectedIndex
         With gBk.aPets(iKey)
             ' The caption is also read by pr_apply as the flag to skip the last day, so it is only
-            ' set or cleared for multi-day overnight boarding.
+            ' set for multi-day overnight boarding, and cleared for other overnight boarding.
             If gBk.sBookingType = "Boarding" And gBk.sDay <> "Y" Then
                 If .idays > 1 Then
                     If gPrefs(138) = "Y" Then
@@ -182,6 +182,8 @@ Partial Public Class frmXService
                     Else
                         ssLastDay.Caption = ""
                     End If
+                Else
+                    ssLastDay.Caption = ""
                 End If
             End If
         End With
