@@ -668,7 +668,8 @@ Partial Public Class frmXService
 
         Dim s As String
 
-        s = CType(cmbPickup.EditValue, comboPair).Description
+        s = ""
+        If IsNothing(cmbPickup.EditValue) = False Then s = CType(cmbPickup.EditValue, comboPair).Description
         If s <> "" Then
             mnuPickupMain.Caption = "Pickup (" & s & ")"
         Else
