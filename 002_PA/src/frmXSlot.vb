@@ -92,12 +92,12 @@ Public Class frmXSlot
 
         ' Round opening and closing times down to the half hour, dropping the date, e.g. 08:45
         ' becomes 08:30 and 08:20 becomes 08:00.
-        If dStartTime.Minute > 30 Then
+        If dStartTime.Minute >= 30 Then
             dStartTime = string.Format("{0:t}", DateAdd(DateInterval.Minute, -(dStartTime.Minute - 30), dStartTime))
         Else
             dStartTime = string.Format("{0:t}", DateAdd(DateInterval.Minute, -(dStartTime.Minute), dStartTime))
         End If
-        If dEndTime.Minute > 30 Then
+        If dEndTime.Minute >= 30 Then
             dEndTime = string.Format("{0:t}", DateAdd(DateInterval.Minute, -(dEndTime.Minute - 30), dEndTime))
         Else
             dEndTime = string.Format("{0:t}", DateAdd(DateInterval.Minute, -(dEndTime.Minute), dEndTime))
