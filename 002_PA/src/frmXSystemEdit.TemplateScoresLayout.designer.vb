@@ -197,7 +197,7 @@ Partial Class frmXSystemEdit
         Me.sfScoreResult.Name = "sfScoreResult"
         Me.sfScoreResult.Size = New System.Drawing.Size(420, 250)
         Me.sfScoreResult.TabIndex = 64
-        Me.sfScoreResult.Text = "Score Value"
+        Me.sfScoreResult.Text = "Score Result"
         '
         'udMinScoreResult
         '
