@@ -928,7 +928,7 @@ Partial Public Class frmXSystemEdit
                 sfSurcharge.Visible = True
                 Me.Text = sAction + " Surcharge"
                 inifile.pr_version(Me)
-                sfPayment.Text = "Payment Surcharge"
+                sfSurcharge.Text = "Payment Surcharge"
                 txtSurPercent.EditValue = 0.0
                 txtSurAmount.EditValue = 0.0
                 txtSurDesc.Text = ""
