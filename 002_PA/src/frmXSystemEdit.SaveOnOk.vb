@@ -62,7 +62,7 @@ Partial Public Class frmXSystemEdit
                     Exit Sub
                 End If
                 ' IsNumeric accepts text such as "12.5" or " 12", so the checks that follow
-                ' convert with CInt rather than reading the text directly.
+                ' convert with CDbl or CInt rather than reading the text directly.
                 If IsNumeric(txtCategory.Text) = False Then
                     MsgBox("Please enter a numeric value for weight limit.", MsgBoxStyle.Exclamation)
                     txtCategory.Focus()
@@ -72,9 +72,8 @@ Partial Public Class frmXSystemEdit
                     txtCategory.Focus()
                     Exit Sub
                 End If
-                ' CInt rounds to the nearest even integer, so "12.5" is treated as 12 and "13.5"
-                ' as 14.
-                If CInt(txtCategory.Text) > 99999999 Then
+                ' CDbl keeps any fraction, so "12.5" is compared as 12.5 and "13.5" as 13.5.
+                If CDbl(txtCategory.Text) > 99999999 Then
                     MsgBox("Please enter a numeric value less than 99,999,999.", MsgBoxStyle.Exclamation)
                     txtCategory.Focus()
                     Exit Sub
@@ -345,6 +344,16 @@ Partial Public Class frmXSystemEdit
                         Exit Sub
                     End If
                 End If
+                If IsNumeric(cmbVat.Text) = False Then
+                    MsgBox("Please enter a numeric value for the tax rate.", MsgBoxStyle.Exclamation)
+                    cmbVat.Focus()
+                    Exit Sub
+                End If
+                If IsNumeric(cmbVat2.Text) = False Then
+                    MsgBox("Please enter a numeric value for the second tax rate.", MsgBoxStyle.Exclamation)
+                    cmbVat2.Focus()
+                    Exit Sub
+                End If
                 ' The trimmed code is written back to the text box because the save step reads
                 ' txtSrvCode.Text.
                 txtSrvCode.Text = Trim(txtSrvCode.Text)
@@ -487,6 +496,16 @@ Partial Public Class frmXSystemEdit
                     cmbSurPayType.Focus()
                     Exit Sub
                 End If
+                If IsNumeric(txtSurPercent.Text) = False Then
+                    MsgBox("Please enter a numeric value for the percentage.", MsgBoxStyle.Exclamation)
+                    txtSurPercent.Focus()
+                    Exit Sub
+                End If
+                If IsNumeric(txtSurAmount.Text) = False Then
+                    MsgBox("Please enter a numeric value for the amount.", MsgBoxStyle.Exclamation)
+                    txtSurAmount.Focus()
+                    Exit Sub
+                End If
 
             Case Is = "tblpayment"
                 If cmbPayType.Text = "" Then
@@ -514,7 +533,7 @@ Partial Public Class frmXSystemEdit
                     txtPmtAmt.Focus()
                     Exit Sub
                 End If
-                If txtPmtAmt.Text = "0" Then
+                If CDbl(txtPmtAmt.Text) = 0 Then
                     MsgBox("Please enter a non-zero amount.", MsgBoxStyle.Exclamation)
                     txtPmtAmt.Focus()
                     Exit Sub
@@ -844,6 +863,7 @@ Partial Public Class frmXSystemEdit
                 common.pr_begin_transaction()
                 If pAction = "Add" Then
                     common.fn_sql_write("insert into tblweight (weight_max) values (" + common.fn_SQLInt(txtCategory.Text) + ")")
+                    pKey = common.fn_GetIdentity()
                 Else
                     common.fn_sql_write("update tblweight set weight_max=" + common.fn_SQLInt(txtCategory.Text) + " where weight_no=" + CStr(pKey))
                 End If
@@ -1394,6 +1414,7 @@ Partial Public Class frmXSystemEdit
                 Select Case pAction
                     Case Is = "Add"
                         common.fn_sql_write("insert into tblpickupstatus (ps_status) values ('" + common.fn_Quotes(txtCategory.Text) + "')")
+                        pKey = common.fn_GetIdentity()
                     Case Is = "Modify"
                         common.fn_sql_write("update tblpickupstatus set ps_status='" + common.fn_Quotes(txtCategory.Text) + "' where ps_no=" + CStr(pKey))
                 End Select
