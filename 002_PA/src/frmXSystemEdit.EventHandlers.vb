@@ -266,11 +266,13 @@ Partial Public Class frmXSystemEdit
         Dim dPercent As Double
         Dim ParmList() As String
         Dim i As Integer
+        Dim dAmount As Double = 0
 
         dSurcharge = 0
+        If IsNumeric(txtPmtAmt.Text) Then dAmount = CDbl(txtPmtAmt.Text)
         ' The label first shows the bare amount, and dSurcharge is reset to 0. This keeps both
         ' correct when no surcharge is selected and the method exits early.
-        lblPlusSurcharge.Text = String.Format("+ surcharge = {0:c}", txtPmtAmt.Text)
+        lblPlusSurcharge.Text = String.Format("+ surcharge = {0:c}", dAmount)
         If cmbSurcharge.SelectedIndex < 0 Then
             Exit Sub
         End If
@@ -278,16 +280,15 @@ Partial Public Class frmXSystemEdit
         i = System.Linq.Enumerable.Count(ParmList) - 1
         If InStr(ParmList(i), "%") > 0 Then
             dPercent = CDbl(Mid$(ParmList(i), 1, Len(ParmList(i)) - 1))
-            ' The payment text must convert with CDbl; an empty or non-numeric entry raises an
-            ' exception here.
-            dSurcharge = (CDbl(txtPmtAmt.Text) * dPercent) / 100
+            ' An empty or non-numeric payment entry counts as zero here.
+            dSurcharge = (dAmount * dPercent) / 100
         Else
             dPercent = CDbl(ParmList(i))
             dSurcharge = dPercent
         End If
 
         dSurcharge = Math.Round(dSurcharge, 2)
-        lblPlusSurcharge.Text = String.Format("+ surcharge = {0:c}", CDbl(txtPmtAmt.Text) + dSurcharge)
+        lblPlusSurcharge.Text = String.Format("+ surcharge = {0:c}", dAmount + dSurcharge)
     End Sub
 
     Private Sub cmbSurcharge_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSurcharge.SelectedIndexChanged
