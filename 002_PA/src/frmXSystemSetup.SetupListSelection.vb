@@ -514,6 +514,7 @@ Partial Class frmXSystemSetup
 
             ' SetRowCellValue writes into the bound rows. After these loops the rows hold the
             ' labels, not the stored codes.
+            viewSetup.BeginDataUpdate()
             If lstSetup.SelectedItem = C_SETUP_SERVICES Then
                 Dim strX As String
                 For a = 0 To viewSetup.RowCount - 1
@@ -536,6 +537,7 @@ Partial Class frmXSystemSetup
                     viewSetup.SetRowCellValue(a, "sms_bk_type", fn_bktype(strX, ""))
                 Next
             End If
+            viewSetup.EndDataUpdate()
         End If
     End Sub
 
