@@ -40,7 +40,7 @@ Public Class frmXTrainingDays
         Me.Cursor = Cursors.WaitCursor
 
         'Load the dates
-        strSQL = "select td_no, td_ti_no, td_tr_no, td_day, td_time, td_date, '' as holiday, '' as closed from tbltrainday where td_ti_no=" & iTiNo & " order by td_date"
+        strSQL = "select td_no, td_ti_no, td_tr_no, td_day, td_time, td_date, '' as holiday, '' as closed, '' as empty from tbltrainday where td_ti_no=" & iTiNo & " order by td_date"
 
         ' The source is cleared before the new table is assigned so the grid rebinds on every
         ' reload.
