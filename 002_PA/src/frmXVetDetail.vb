@@ -150,28 +150,32 @@ Public Class frmXVetDetail
     Private Sub pr_load_data()
         Dim dt As OleDb.OleDbDataReader
         dt = common.fn_select("select * from tblvet where vet_no = " & pKey)
-        dt.Read()
+        Try
+            If dt.Read() Then
 
-        txtPractice.Text = dt("vet_practice_name")
+                txtPractice.Text = dt("vet_practice_name").ToString()
 
-        txtAddr1.Text = dt("vet_addr1")
-        txtAddr2.Text = dt("vet_addr2")
+                txtAddr1.Text = dt("vet_addr1").ToString()
+                txtAddr2.Text = dt("vet_addr2").ToString()
 
-        txtAddr2a.Text = dt("vet_addr2a")
-        txtAddr2b.Text = dt("vet_addr2b")
+                txtAddr2a.Text = dt("vet_addr2a").ToString()
+                txtAddr2b.Text = dt("vet_addr2b").ToString()
 
-        txtCounty.Text = dt("vet_addr3")
-        txtPostcode.Text = dt("vet_postcode")
+                txtCounty.Text = dt("vet_addr3").ToString()
+                txtPostcode.Text = dt("vet_postcode").ToString()
 
-        txtPhone1.Text = dt("vet_telno_1")
-        txtPhone2.Text = dt("vet_telno_2")
-        txtFax.Text = dt("vet_faxno")
+                txtPhone1.Text = dt("vet_telno_1").ToString()
+                txtPhone2.Text = dt("vet_telno_2").ToString()
+                txtFax.Text = dt("vet_faxno").ToString()
 
-        txtNotes.Text = dt("vet_notes")
+                txtNotes.Text = dt("vet_notes").ToString()
 
-        txtEmail.Text = dt("vet_email")
-        txtWeb.Text = dt("vet_website")
-        dt.Close()
+                txtEmail.Text = dt("vet_email").ToString()
+                txtWeb.Text = dt("vet_website").ToString()
+            End If
+        Finally
+            dt.Close()
+        End Try
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
