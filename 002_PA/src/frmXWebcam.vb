@@ -18,6 +18,7 @@ Public Class frmXWebcam
         ' camera is Nothing when the device dialog was cancelled; the Try absorbs that.
         Try
             camera.SignalToStop()
+            camera.WaitForStop()
         Catch ex As Exception
             Me.Dispose()
         End Try
@@ -62,8 +63,20 @@ Public Class frmXWebcam
     Private Sub dzoCapture(ByVal sender As Object, ByVal eventArgs As AForge.Video.NewFrameEventArgs)
         ' NewFrame is raised on the capture thread with a frame only valid during the event, so
         ' each use takes its own copy.
+        Dim oldBmp As Bitmap = bmp
         bmp = CType(eventArgs.Frame.Clone(), Bitmap)
-        Me.pView.Image = CType(eventArgs.Frame.Clone(), Bitmap)
+        If oldBmp IsNot Nothing Then oldBmp.Dispose()
+        Me.BeginInvoke(New Action(Of Bitmap)(AddressOf ShowFrame), CType(eventArgs.Frame.Clone(), Bitmap))
+    End Sub
+
+    Private Sub ShowFrame(ByVal frame As Bitmap)
+        If Me.IsDisposed Then
+            frame.Dispose()
+            Return
+        End If
+        Dim oldImage As Image = Me.pView.Image
+        Me.pView.Image = frame
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub btnPhoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPhoto.Click

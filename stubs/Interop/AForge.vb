@@ -69,6 +69,10 @@ Namespace AForge.Video.DirectShow
             If oThread IsNot Nothing Then oThread.Join(1000)
         End Sub
 
+        Public Sub WaitForStop()
+            If oThread IsNot Nothing Then oThread.Join()
+        End Sub
+
         ' Generates about ten frames a second: a shaded picture with the time on it.
         Private Sub pr_capture()
             Dim iFrame As Integer
