@@ -81,10 +81,12 @@ Module inifile
 
         ' All four values are saved for every form, but pr_load_form applies the size only to
         ' sizable forms.
-        pr_ini_write(frm.Name, "locationX", CStr(frm.Location.X))
-        pr_ini_write(frm.Name, "locationY", CStr(frm.Location.Y))
-        pr_ini_write(frm.Name, "sizeWidth", CStr(frm.Size.Width))
-        pr_ini_write(frm.Name, "sizeHeight", CStr(frm.Size.Height))
+        Dim rBounds As System.Drawing.Rectangle = frm.Bounds
+        If frm.WindowState = FormWindowState.Minimized Then rBounds = frm.RestoreBounds
+        pr_ini_write(frm.Name, "locationX", CStr(rBounds.X))
+        pr_ini_write(frm.Name, "locationY", CStr(rBounds.Y))
+        pr_ini_write(frm.Name, "sizeWidth", CStr(rBounds.Width))
+        pr_ini_write(frm.Name, "sizeHeight", CStr(rBounds.Height))
         pr_ini_savefile()
 
     End Sub
