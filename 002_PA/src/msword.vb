@@ -46,6 +46,7 @@ Module msword
         Dim sngSize As SizeF
         Dim iCount As Integer
         Dim sImageFile As String
+        Dim aFileImages As New Global.System.Collections.Generic.List(Of Image)
 
         If Not File.Exists(sRTFFile) Then
             Exit Sub
@@ -96,6 +97,7 @@ Module msword
 
                         If File.Exists(sImageFile) Then
                             Dim iFileImage As Image = Image.FromFile(sImageFile)
+                            aFileImages.Add(iFileImage)
                             documentImage = docZoom.Document.Images.Insert(position, iFileImage)
                             ' The new photo takes the placeholder's displayed size, whatever the
                             ' photo's own pixel size.
@@ -109,6 +111,11 @@ Module msword
                     Exit For
                 End If
             Next
+        Next
+
+        docZoom.Dispose()
+        For Each oFileImage As Image In aFileImages
+            oFileImage.Dispose()
         Next
 
     End Sub
@@ -251,8 +258,10 @@ Module msword
             ' A batch has no single recipient, so the recipient is cleared.
             reports.pr_set_email_recipient(0, 0, 0)
             ' The combined document overwrites the temp file before it is shown.
-            docZoomAll.SaveDocument(sNewFile, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
-            reports.pr_show_RTF_advanced(sReportName, sNewFile, sAction, sPrinter)
+            If sNewFile <> "" Then
+                docZoomAll.SaveDocument(sNewFile, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
+                reports.pr_show_RTF_advanced(sReportName, sNewFile, sAction, sPrinter)
+            End If
         Else
 
             Dim r As XtraRTF = Nothing
@@ -329,6 +338,7 @@ Module msword
         sDataFile = common.fn_folder("temp") + "\msdata.txt"
         If File.Exists(sDataFile) Then File.Delete(sDataFile)
         oFile = New StreamWriter(sDataFile)
+        Try
         sLogFile = common.fn_folder("temp") + "\msdata.log"
 
         If iBkNo > 0 And iCustNo <= 0 Then
@@ -623,8 +633,10 @@ Module msword
             pr_dump(sSQLdata, C_SERVICELIST, oFile)
         End If
 
-        ' The file must be closed, and so flushed, before the native library reads it.
-        oFile.Close()
+        Finally
+            ' The file must be closed, and so flushed, before the native library reads it.
+            oFile.Close()
+        End Try
 
         Try
             ' The legacy library is used when configured; otherwise the library matching the
@@ -739,7 +751,7 @@ Module msword
         While iReader.Read()
             For iField = 0 To iReader.FieldCount - 1
                 If IsDBNull(iReader(iField)) Then
-                    If TypeOf (iReader(iField)) Is Decimal Or TypeOf (iReader(iField)) Is Integer Then
+                    If iReader.GetFieldType(iField) Is GetType(Decimal) Or iReader.GetFieldType(iField) Is GetType(Integer) Then
                         v = "0"
                     Else
                         v = ""
