@@ -82,7 +82,7 @@ Public Class MyGridPainter
         Dim bFocused As Boolean = False
         Dim i As Integer
         If View.FocusedRowHandle = cell.RowHandle Then
-            For i = cell.Column1.VisibleIndex To cell.Column2.VisibleIndex
+            For i = Math.Min(cell.Column1.VisibleIndex, cell.Column2.VisibleIndex) To Math.Max(cell.Column1.VisibleIndex, cell.Column2.VisibleIndex)
 				If View.FocusedColumn.Name = View.VisibleColumns.Item(i).Name Then bFocused = True
             Next
         End If
@@ -110,10 +110,11 @@ Public Class MyGridPainter
 
         'stop drawgraphics getting stuck in a loop
         IsCustomPainting = True
-        Dim Canvas As New GraphicsCache(e.Graphics)
-        If bFocused Then ci1.Appearance.BackColor = Color.WhiteSmoke
-        ci1.Appearance.FillRectangle(Canvas, ci1.Bounds)
-        DrawRowCell(New GridViewDrawArgs(Canvas, Vi, Vi.ViewRects.Bounds), ci1)
+        Using Canvas As New GraphicsCache(e.Graphics)
+            If bFocused Then ci1.Appearance.BackColor = Color.WhiteSmoke
+            ci1.Appearance.FillRectangle(Canvas, ci1.Bounds)
+            DrawRowCell(New GridViewDrawArgs(Canvas, Vi, Vi.ViewRects.Bounds), ci1)
+        End Using
         IsCustomPainting = False
 
     End Sub
