@@ -595,7 +595,7 @@ Module online
                         ElseIf petArray.Count = 5 And sh5 Then '4
                             serv = a(4)
                         Else
-                            serv = a(spec)
+                            serv = a(Math.Min(spec, a.Length - 1))
                         End If
                     Case "2s1o"
                         If sh2 And spec = 0 Or spec = 1 Then
@@ -1342,6 +1342,7 @@ Module online
             bk_start_date_old = dr.Item("bk_start_date")
             bk_end_date_old = dr.Item("bk_end_date")
             bk_paid_amt_old = dr.Item("bk_paid_amt")
+            bk_notes_old = fn_mysql_newline(dr.Item("bk_notes").ToString())
             bk_start_time = dr.Item("bk_start_time")
             bk_end_time = dr.Item("bk_end_time")
             bk_pet_nos_old &= IIf(bk_pet_nos_old = "", dr.Item("pet_no"), " " & dr.Item("pet_no"))
@@ -1801,7 +1802,6 @@ Module online
             Catch exc As Exception
                 gOnlineError = "FTP send failed: retry: " & i & ": " & exc.Message
                 pr_debug(gOnlineError)
-                i = i + 1
                 If i > 4 Then Exit Try
             End Try
         Next
