@@ -121,6 +121,7 @@ Partial Public Module reports
 
                     .Email.RecipientAddress = gToEmail
                     ' A second recipient is added only when gToEmail2 is not empty.
+                    .Email.AdditionalRecipients.Clear()
                     If gToEmail2 <> "" Then
                         .Email.AddRecipient(New Recipient(gToEmail2))
                     End If
@@ -130,10 +131,13 @@ Partial Public Module reports
                     ' text is then passed through fn_scan_email.
                     If gEmailNo > 0 Then
                         Dim dr_email As OleDbDataReader = fn_select("select * from tblemail where email_no=" & gEmailNo)
-                        dr_email.Read()
-                        .Email.Subject = dr_email("email_subject")
-                        .Email.Body = dr_email("email_body")
-                        dr_email.Close()
+                        Try
+                            dr_email.Read()
+                            .Email.Subject = dr_email("email_subject")
+                            .Email.Body = dr_email("email_body")
+                        Finally
+                            dr_email.Close()
+                        End Try
                         .Email.Subject = fn_scan_email(.Email.Subject)
                         .Email.Body = fn_scan_email(.Email.Body)
                     End If
