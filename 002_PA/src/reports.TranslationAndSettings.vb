@@ -282,6 +282,7 @@ Partial Public Module reports
         rtf.Margins = New System.Drawing.Printing.Margins(rt.Document.Sections(0).Margins.Left / 3, rt.Document.Sections(0).Margins.Right / 3, rt.Document.Sections(0).Margins.Top / 3, rt.Document.Sections(0).Margins.Bottom / 3)
 
         gRTFText = rt.RtfText
+        rt.Dispose()
 
         rtf.CreateDocument()
 
@@ -307,6 +308,7 @@ Partial Public Module reports
         rtf.Margins = New System.Drawing.Printing.Margins(rt.Document.Sections(0).Margins.Left / 3, rt.Document.Sections(0).Margins.Right / 3, rt.Document.Sections(0).Margins.Top / 3, rt.Document.Sections(0).Margins.Bottom / 3)
 
         gRTFText = rt.RtfText
+        rt.Dispose()
 
         rtf.CreateDocument()
 
