@@ -25,7 +25,11 @@ Partial Public Module reports
         ' dStart is the earlier of the two dates, so the opening balance stops there whichever
         ' order the range is passed in.
         dStart = dDate
-        If dDate > dDate2 Then dStart = dDate2
+        If dDate > dDate2 Then
+            dStart = dDate2
+            dDate2 = dDate
+            dDate = dStart
+        End If
 
         ' The opening balance is invoices dated before dStart minus payments on those same
         ' bookings, whenever those payments were made. Example: 500 invoiced earlier and 300 paid
@@ -168,7 +172,7 @@ Partial Public Module reports
 
             ' This is the Access form of the same age text and must yield the same pet_age column.
             sPetDOB = "int(DateDiff('d', pet_dob, Now) / 365) & 'y ' & " &
-                    "DateDiff('m', DateAdd('yyyy', DateDiff('d', pet_dob, Now) / 365, pet_dob), Now ) & 'm' as pet_age "
+                    "DateDiff('m', DateAdd('yyyy', int(DateDiff('d', pet_dob, Now) / 365), pet_dob), Now ) & 'm' as pet_age "
 
         Else
 
