@@ -113,6 +113,12 @@ Partial Module search
                     pr_check(arResult, c, LCase(c.bi_checkout_date), s)
                 Next
 
+            Case "bi_checkout_date_day"
+                For i = 0 To arData.Count - 1
+                    c = arData(i)
+                    pr_check(arResult, c, LCase(Format(c.bi_checkout_date, "ddd")), s)
+                Next
+
             Case "pickup"
                 For i = 0 To arData.Count - 1
                     c = arData(i)
