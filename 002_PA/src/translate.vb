@@ -110,7 +110,7 @@ Module translate
         phrases.Add(New Translation("Reconnect failed:", "Reconnecter échoué:"))
         ' BACKUPS
         phrases.Add(New Translation("Setting the backup hours to '0' means you will not be prompted to backup. ", "Réglage des heures de sauvegarde à '0' signifie que vous ne serez pas invité à sauvegarder. "))
-        phrases.Add(New Translation("Backups are essential in case of system failure. ", "Les sauvegardes sont essentielles en cas de défaillance du système."))
+        phrases.Add(New Translation("Backups are essential in case of system failure. ", "Les sauvegardes sont essentielles en cas de défaillance du système. "))
         phrases.Add(New Translation("Are you sure you do NOT want to be prompted?", "Etes-vous sûr que vous ne voulez pas être invité ?"))
         phrases.Add(New Translation("Error updating number of retained backups !", "Il ya eu une erreur de mise à jour du nombre de sauvegardes conservées !"))
         phrases.Add(New Translation("Error updating backup hours prompt !", "Il ya eu une erreur de mise à jour de l'invite pour la sauvegarde !"))
@@ -149,8 +149,8 @@ Module translate
         ' side has three separators here. A filter with an even count of "|" is rejected by the
         ' dialog's Filter property with an ArgumentException, so any change to the French must
         ' keep the pairs intact.
-        phrases.Add(New Translation("Backup files (bup_*.mdb)|bup_*.mdb|All Files (*.*)|*.*", "Les fichiers de sauvegarde ( BUP _ * mdb . ) | . BUP _ * mdb | Tous les fichiers ( * . *) | *. *"))
-        phrases.Add(New Translation("SQL databases (sql_*.bak)|sql_*.bak|All Files (*.*)|*.*", "Bases de données SQL (SQL _ * bak . ) | . Sql _ * bak | Tous les fichiers ( * . *) | *. *"))
+        phrases.Add(New Translation("Backup files (bup_*.mdb)|bup_*.mdb|All Files (*.*)|*.*", "Les fichiers de sauvegarde (bup_*.mdb)|bup_*.mdb|Tous les fichiers (*.*)|*.*"))
+        phrases.Add(New Translation("SQL databases (sql_*.bak)|sql_*.bak|All Files (*.*)|*.*", "Bases de données SQL (sql_*.bak)|sql_*.bak|Tous les fichiers (*.*)|*.*"))
         phrases.Add(New Translation("Do you want to restore the database from ", "Voulez-vous restaurer la base de données de "))
         phrases.Add(New Translation("PLEASE NOTE: THIS DELETES YOUR CURRENT DATABASE", "S'IL VOUS PLAÎT NOTE : Cela supprime votre base de données"))
         phrases.Add(New Translation("You have not selected the most recent backup, are you sure you want to restore the database from ", "Vous avez pas sélectionné la sauvegarde la plus récente , êtes-vous sûr que vous voulez restaurer la base de données de "))
