@@ -159,8 +159,8 @@ Public Class XtraFeedChartExt
     End Sub
 
     Private Sub cellPetFeedtype_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellPetFeedtype.BeforePrint
-        Dim sType As String = GetCurrentColumnValue("pet_feedtype")
-        Dim sType2 As String = GetCurrentColumnValue("pet_feedtype2")
+        Dim sType As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype"))
+        Dim sType2 As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype2"))
 
         ' Both feed types are joined with " / ". If only one is set, that one is shown alone.
         If sType <> "" And sType2 <> "" Then
