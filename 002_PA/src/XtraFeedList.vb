@@ -248,8 +248,8 @@ Public Class XtraFeedList
     End Sub
 
     Private Sub cellPetFeedtype_BeforePrint(sender As Object, e As PrintEventArgs) Handles cellPetFeedtype.BeforePrint
-        Dim arr As String = GetCurrentColumnValue("pet_feedtype")
-        Dim arr2 As String = GetCurrentColumnValue("pet_feedtype2")
+        Dim arr As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype"))
+        Dim arr2 As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype2"))
         ' Both types print as "A / B", one alone prints by itself, and neither prints as empty.
         If arr <> "" And arr2 <> "" Then
             sender.text = arr & " / " & arr2
