@@ -97,6 +97,7 @@ Public Class XtraPaymentSummary
         bLoaded = True
 
         ' Any value other than "Payment Type" groups and labels by pay_ref.
+        grpPayType.DataBindings.Clear()
         If param_groupby.Value = "Payment Type" Then
             hdrPayType.Text = "Payment Type"
             grpPayType.DataBindings.Add("Text", Me.DataSource, "pay_type")
