@@ -127,11 +127,15 @@ Partial Module reports
         ' the recipients and sPath are sent.
         If gEmailNo > 0 Then
             rs = fn_select("select * from tblemail where email_no=" & gEmailNo)
-            rs.Read()
-            sSubject = rs.Item("email_subject")
-            sBody = rs.Item("email_body")
-            Dim bHTML As Boolean = IIf(rs.Item("email_html") = "Y", True, False)
-            rs.Close()
+            Dim bHTML As Boolean
+            Try
+                rs.Read()
+                sSubject = rs.Item("email_subject")
+                sBody = rs.Item("email_body")
+                bHTML = IIf(rs.Item("email_html") = "Y", True, False)
+            Finally
+                rs.Close()
+            End Try
 
             sSubject = fn_scan_email(sSubject)
             sBody = fn_scan_email(sBody)
@@ -319,10 +323,13 @@ Partial Module reports
             sBody = ""
             If gEmailNo > 0 Then
                 rs = fn_select("select * from tblemail where email_no=" & gEmailNo)
-                rs.Read()
-                sSubject = rs.Item("email_subject")
-                sBody = rs.Item("email_body")
-                rs.Close()
+                Try
+                    rs.Read()
+                    sSubject = rs.Item("email_subject")
+                    sBody = rs.Item("email_body")
+                Finally
+                    rs.Close()
+                End Try
 
                 sSubject = fn_scan_email(sSubject)
                 sBody = fn_scan_email(sBody)
