@@ -190,6 +190,17 @@ Public Class DocumentAndMessageTests
     End Sub
 
     <Fact>
+    Public Sub ALabelSheetOnLetterInLandscapeKeepsItsPaperWhenItsLayoutIsSubmitted()
+        ReportData.pr_seed()
+        common.fn_sql_write("insert into tbllabelsheet (ls_name, ls_height, ls_width, ls_vertical, ls_horizontal, ls_top_margin, ls_left_margin, ls_top_indent, ls_left_indent, ls_paper_kind, ls_orientation) values ('US', 300, 500, 310, 510, 20, 10, 25, 25, 'Letter', 'Landscape')")
+        Dim iLs As Integer = fn_scalar("select max(ls_no) from tbllabelsheet")
+        ' Modify: the stored sheet's parameters are submitted unchanged; a save, if asked, is answered Yes
+        ReportData.fn_preview(Sub() reports.fn_runreport_label_sheet("Modify", iLs), Sub(pc) ReportData.fn_find_button(pc, "Submit").PerformClick())
+        Assert.Equal("Letter", fn_scalar("select ls_paper_kind from tbllabelsheet where ls_no=" & iLs))
+        Assert.Equal("Landscape", fn_scalar("select ls_orientation from tbllabelsheet where ls_no=" & iLs))
+    End Sub
+
+    <Fact>
     Public Sub LogsListTheMessagesOfTheirKind()
         ReportData.pr_seed()
         For Each sType As String In {"SMS", "Print", "Email Direct"}
