@@ -73,6 +73,13 @@ Public Class DocumentAndMessageTests
     End Sub
 
     <Fact>
+    Public Sub AStatementWhoseEndDateIsBeforeItsStartListsThePeriodsInvoice()
+        ReportData.pr_seed()
+        Dim s = ReportData.fn_preview(Sub() reports.pr_runreport_statement(ReportData.iCust, Date.Today.AddDays(7), Date.Today.AddDays(-7), "Preview"), bParameters:=True)
+        Assert.Contains("Invoice (", s)
+    End Sub
+
+    <Fact>
     Public Sub DayListsAndCareSheetsListTheDaysPet()
         ReportData.pr_seed()
         Assert.Contains("Rex", ReportData.fn_preview(Sub() reports.pr_runreport_checkin(Date.Today, "Boarding", "Preview")))
