@@ -86,6 +86,18 @@ Public Class MainTimerTests
         Assert.True(bFiling)
     End Sub
 
+    ' An event held yesterday that nobody checked in counts as overdue for checking in on Events.
+    <Fact>
+    Public Sub EventNotCheckedInCountsAsOverdue()
+        TestDb.pr_connect_fresh()
+        pr_pref(806, "Y")
+        pr_pref(822, "Y")
+        common.fn_sql_write("insert into tblevent (ev_name, ev_date, ev_time) values ('Agility', " & common.fn_SQLdate(Today.AddDays(-1)) & ", '10:00')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_status, bk_type, bk_ev_no, bk_ev_places) values (1, '', 'E', " & CInt(fn_scalar("select max(ev_no) from tblevent")) & ", 1)")
+        common.pr_checkin_noshows()
+        Assert.Equal(1, common.gInNoShowsE)
+    End Sub
+
     ' The daily backup runs only on the PC preference 139 names, once a day: a compacted copy in the
     ' backup folder and LAST_BACKUP.
     <Fact>
