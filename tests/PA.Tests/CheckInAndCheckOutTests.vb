@@ -46,4 +46,17 @@ Public Class CheckInAndCheckOutTests
                                 End Sub)
     End Sub
 
+    ' a search of the check-in list's "Out Day" column keeps only the rows leaving on that weekday
+    <Fact>
+    Public Sub Out_day_search_keeps_the_rows_leaving_that_weekday()
+        Dim arData As New ArrayList, arResult As New ArrayList
+        For Each dOut As Date In {Today, Today.AddDays(1)}
+            Dim r As New search.SearchRecord
+            r.bi_checkout_date = dOut
+            arData.Add(r)
+        Next
+        search.pr_search_cols(arData, arResult, "Out Day", "bi_checkout_date", Format(Today, "ddd"), "Search starts")
+        Assert.Single(arResult)
+    End Sub
+
 End Class
