@@ -89,7 +89,7 @@ Module online
                 dbConn.ConnectionString = ""
                 Call pr_connect(dbConn, False)
             End If
-            ServicePointManager.SecurityProtocol = SecurityProtocolType.Ssl3 Or SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls12
             If ipParam = "" Or ipParam = "get" Then Call pr_online_get()
             If ipParam = "" Or ipParam = "put" Then Call pr_online_put()
             If gPrefs(49) = "Y" Then
