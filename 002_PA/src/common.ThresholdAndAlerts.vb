@@ -64,6 +64,16 @@ Partial Public Module common
             drNoShows.Close()
         End If
 
+        '** events
+        If gPrefs(806) = "Y" And gPrefs(830) = "Y" Then
+            Dim drNoShows As OleDb.OleDbDataReader
+            drNoShows = fn_select_param("select count(bk_no) as noshows from tblbooking, tblevent where bk_status in ('','V','O') and bk_ev_no=ev_no and ev_date < ? and ev_date >= ? and bk_no not in (select co_bk_no from tblcheckout where co_pet_no=-99 and co_date < ? and co_date >= ?) and bk_type ='E' ", DateTime.Today, DateTime.Today.AddDays(-2), DateTime.Today, DateTime.Today.AddDays(-2))
+            If drNoShows.Read Then
+                gOutNoShowsE = drNoShows.Item("noshows")
+            End If
+            drNoShows.Close()
+        End If
+
         '** daily training
         If gPrefs(803) = "Y" And gPrefs(827) = "Y" Then
             Dim drNoShows As OleDb.OleDbDataReader
