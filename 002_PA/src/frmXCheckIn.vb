@@ -647,11 +647,10 @@ Public Class frmXCheckIn
         Else
             sNotesIn = oData("bk_memo")
         End If
-        ' The booking memo shows only when bk_memo_flag_in is not null; its value, or any flagged
-        ' pet comment, decides whether the notes turn red.
+        ' The flag's value, or any flagged pet comment, decides whether the notes turn red; a null
+        ' flag counts as not flagged.
         If IsDBNull(oData("bk_memo_flag_in")) Then
             sText = ""
-            sNotesIn = ""
         Else
             sText = oData("bk_memo_flag_in")
         End If
