@@ -313,7 +313,7 @@ Partial Public Class frmXInvoice
             For i = 0 To arRates.Count - 1
                 ' Net amount is recomputed from the kept rate; for example, a quantity of 3 at
                 ' 15.00 gives 45.00.
-                fn_sql_write("update tblinvitem set ii_rate=" & CType(arRates(i), tRates).ii_rate & ",ii_net_amt = ii_quantity * " & CType(arRates(i), tRates).ii_rate & " where ii_bk_no=" & iBkNo & " and ii_peak='" & fn_Quotes(CType(arRates(i), tRates).ii_peak) & "' and ii_srv_no=" & CType(arRates(i), tRates).ii_srv_no & " and ii_pet_no=" & CType(arRates(i), tRates).ii_pet_no)
+                fn_sql_write("update tblinvitem set ii_rate=" & CType(arRates(i), tRates).ii_rate.ToString(System.Globalization.CultureInfo.InvariantCulture) & ",ii_net_amt = ii_quantity * " & CType(arRates(i), tRates).ii_rate.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where ii_bk_no=" & iBkNo & " and ii_peak='" & fn_Quotes(CType(arRates(i), tRates).ii_peak) & "' and ii_srv_no=" & CType(arRates(i), tRates).ii_srv_no & " and ii_pet_no=" & CType(arRates(i), tRates).ii_pet_no)
             Next
         End If
 
