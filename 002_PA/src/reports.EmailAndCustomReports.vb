@@ -127,15 +127,13 @@ Partial Module reports
         ' the recipients and sPath are sent.
         If gEmailNo > 0 Then
             rs = fn_select("select * from tblemail where email_no=" & gEmailNo)
-            Dim bHTML As Boolean
-            Try
-                rs.Read()
+            Dim bHTML As Boolean = False
+            If rs.Read() Then
                 sSubject = rs.Item("email_subject")
                 sBody = rs.Item("email_body")
                 bHTML = IIf(rs.Item("email_html") = "Y", True, False)
-            Finally
-                rs.Close()
-            End Try
+            End If
+            rs.Close()
 
             sSubject = fn_scan_email(sSubject)
             sBody = fn_scan_email(sBody)
@@ -323,13 +321,11 @@ Partial Module reports
             sBody = ""
             If gEmailNo > 0 Then
                 rs = fn_select("select * from tblemail where email_no=" & gEmailNo)
-                Try
-                    rs.Read()
+                If rs.Read() Then
                     sSubject = rs.Item("email_subject")
                     sBody = rs.Item("email_body")
-                Finally
-                    rs.Close()
-                End Try
+                End If
+                rs.Close()
 
                 sSubject = fn_scan_email(sSubject)
                 sBody = fn_scan_email(sBody)
