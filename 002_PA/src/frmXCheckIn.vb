@@ -224,7 +224,7 @@ Public Class frmXCheckIn
             chkInSeason.Checked = False
 
         End If
-        If oData("pet_warning") = "" Then
+        If oData("pet_warning").ToString() = "" Then
             ssPetWarning.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         Else
             ssPetWarning.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
