@@ -99,7 +99,7 @@ Public Class frmXCheckOut
             ' editor may be changed.
             sCheckOutDate = CDate(drPetRow("bi_checkout_date"))
             sEstCheckOutTime = drPetRow("bi_est_checkout_time")
-            If drPetRow("pet_warning") = "" Then
+            If drPetRow("pet_warning").ToString() = "" Then
                 Me.ssPetWarning.Visibility = BarItemVisibility.Never
             Else
                 Me.ssPetWarning.Visibility = BarItemVisibility.Always
