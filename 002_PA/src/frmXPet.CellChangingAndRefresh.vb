@@ -127,7 +127,7 @@ Partial Public Class frmXPet
         ' case the labels stay blank.
         If viewPets.FocusedRowHandle < 0 Then Exit Sub
 
-        If viewPets.GetFocusedRowCellValue("pet_warning") <> "" Then
+        If viewPets.GetFocusedRowCellValue("pet_warning") & "" <> "" Then
             lblWarning.Text = "Warning: " & viewPets.GetFocusedRowCellValue("pet_warning")
             ' sWarning is not reset above, so it keeps the last non-empty warning shown.
             sWarning = "Warning: " & viewPets.GetFocusedRowCellValue("pet_warning")
