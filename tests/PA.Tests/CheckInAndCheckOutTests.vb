@@ -27,6 +27,44 @@ Public Class CheckInAndCheckOutTests
                                 End Sub)
     End Sub
 
+    'the weight box cleared before Check In: the arrival is still recorded, the weight stored as 0
+    <Fact>
+    Public Sub Check_in_with_the_weight_box_cleared_records_the_arrival()
+        pr_run_sta(Sub()
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
+                                    Dim iBkNo As Integer = BookingTests.fn_booking(iCust)
+                                    Dim f As New frmXCheckIn
+                                    pr_show(f, iBkNo, iCust)
+                                    CType(BookingTests.fn_member(f, "txtWeight"), Control).Text = ""
+                                    CType(BookingTests.fn_member(f, "btnCheckIn"), Button).PerformClick()
+                                    Assert.NotEqual("", fn_scalar("select bi_checkin_time from tblbookingitem where bi_bk_no=" & iBkNo))
+                                    Assert.Equal(0D, CDec(fn_scalar("select max(pet_weight) from tblpet")))
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
+    'two dogs due in today; Cancel on "check them all in now?" leaves no transaction open
+    <Fact>
+    Public Sub Check_in_cancelled_at_the_other_pets_prompt_leaves_no_transaction_open()
+        pr_run_sta(Sub()
+                                    Dim iCust As Integer = BookingTests.fn_customer_with_dog()
+                                    Dim iBkNo As Integer = BookingTests.fn_booking(iCust)
+                                    common.fn_sql_write("insert into tblpet (pet_cust_no, pet_name, pet_spec_no, pet_breed_no, pet_sex, pet_dob, pet_inventory, pet_microchip, pet_warning, pet_medic_notes, pet_vet_no, pet_pins_no, pet_weight) select pet_cust_no, 'Max', pet_spec_no, pet_breed_no, 'M', pet_dob, '', '', '', '', 0, 0, 0 from tblpet where pet_cust_no=" & iCust)
+                                    common.fn_sql_write("insert into tblbookingitem (bi_bk_no, bi_pet_no, bi_checkin_date, bi_est_checkin_time, bi_checkin_time, bi_checkout_date, bi_est_checkout_time, bi_checkout_time) values (" & iBkNo & ", " & fn_scalar("select max(pet_no) from tblpet") & ", " & common.fn_SQLdate(Today) & ", '08:00', '', " & common.fn_SQLdate(Today.AddDays(3)) & ", '18:00', '')")
+                                    Dim f As New frmXCheckIn
+                                    pr_show(f, iBkNo, iCust)
+                                    Dim lMessages As New List(Of String)
+                                    Dim oTimer As Timer = BookingTests.fn_answering("Cancel", lMessages)
+                                    CType(BookingTests.fn_member(f, "btnCheckIn"), Button).PerformClick()
+                                    oTimer.Stop()
+                                    Dim bOpen As Boolean = common.gInsideTrans
+                                    If bOpen Then common.pr_rollback_transaction()
+                                    Assert.Contains(lMessages, Function(m) m.Contains("check them all in now"))
+                                    Assert.False(bOpen)
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
     <Fact>
     Public Sub Check_out_offers_the_invoice_number_after_the_highest_given()
         pr_run_sta(Sub()
