@@ -403,13 +403,21 @@ Partial Public Class frmXMainCheckOut
 
         ' Balance is what the customer owes apart from this booking. Example: total unpaid 80.00
         ' and this booking 30.00 gives 50.00. Customers with no unpaid total keep the record's
-        ' default balance.
+        ' default balance. A booking starting after today is outside the total and takes nothing off.
         If arCheckIn.Count > 0 Then
+            Dim dictLater As New Dictionary(Of Integer, Boolean)
+            strSQL = "select bk_no from tblbooking where bk_start_date > ? and bk_amt_outstanding <> 0 "
+            If gPrefs(120) = "Y" Then strSQL = strSQL & " and bk_status not in ('C','N') "
+            result = fn_select_param(strSQL, Today.Date)
+            Do While result.Read
+                dictLater.Add(result("bk_no"), True)
+            Loop
+            result.Close()
             dsSearch = arCheckIn.Count - 1
             For ctr = 0 To dsSearch
                 Dim editSearch As search.SearchRecord
                 editSearch = arCheckIn(ctr)
-                If dictBalance.ContainsKey(editSearch.cust_no) Then editSearch.balance = dictBalance(editSearch.cust_no) - editSearch.bk_amt_outstanding
+                If dictBalance.ContainsKey(editSearch.cust_no) Then editSearch.balance = dictBalance(editSearch.cust_no) - IIf(dictLater.ContainsKey(editSearch.bk_no), 0, editSearch.bk_amt_outstanding)
             Next
         End If
 
