@@ -394,10 +394,10 @@ Partial Public Class frmXMainFiling
 
         'strikeout deceased pet
         If viewPets.GetRowCellValue(e.RowHandle, "pet_deceased") = "Y" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Strikeout)
         Else
             'strikeout customer if marked as deceased
-            If viewPets.GetRowCellValue(e.RowHandle, "cust_status") = "H" Then e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)
+            If viewPets.GetRowCellValue(e.RowHandle, "cust_status") = "H" Then e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Strikeout)
         End If
 
         If e.Column.FieldName = "pet_dob" Then
