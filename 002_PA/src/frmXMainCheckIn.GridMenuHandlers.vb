@@ -186,7 +186,7 @@ Partial Public Class frmXMainCheckIn
     ''------------------------------------------------------------------------------------------------------------------------------
     Private Shared ReadOnly cellStyleFonts As New Dictionary(Of String, Font)
 
-    Private Shared Function fn_cell_style_font(ByVal baseFont As Font, ByVal style As FontStyle) As Font
+    Friend Shared Function fn_cell_style_font(ByVal baseFont As Font, ByVal style As FontStyle) As Font
         Dim sKey As String = baseFont.Name & "|" & baseFont.Size & "|" & baseFont.Unit & "|" & baseFont.GdiCharSet & "|" & baseFont.GdiVerticalFont & "|" & style
         Dim f As Font = Nothing
         If Not cellStyleFonts.TryGetValue(sKey, f) Then

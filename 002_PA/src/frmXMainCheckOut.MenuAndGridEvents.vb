@@ -148,21 +148,21 @@ Partial Public Class frmXMainCheckOut
 
         ' The new-booking flag is read as display text, so it must show exactly "Y".
         If e.Column.FieldName = "cust_surname" AndAlso viewCheckIn.GetRowCellDisplayText(e.RowHandle, "bk_new") = "Y" Then
-            ' Each New Font(font, style) replaces the style rather than adding to it. When several
+            ' Each font set here carries one style, replacing the style rather than adding to it. When several
             ' rules match a cell, the last one wins; for example, a day booking (bk_day "Y") shows
             ' italic only and loses bold or strikeout.
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
             e.Appearance.ForeColor = System.Drawing.Color.Red
         End If
 
         ' Only a positive balance is highlighted. Zero and credit balances are not.
         If e.Column.FieldName = "balance" AndAlso e.CellValue > 0 Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
             e.Appearance.ForeColor = System.Drawing.Color.Red
         End If
 
         If e.Column.FieldName = "dropoff" AndAlso e.CellValue = "Yes" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
             e.Appearance.ForeColor = System.Drawing.Color.Red
         End If
 
@@ -170,12 +170,12 @@ Partial Public Class frmXMainCheckOut
         ' every column.
         Select Case CStr(viewCheckIn.GetRowCellValue(e.RowHandle, "bk_status"))
             Case "C", "N", "P", "S"
-                e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Strikeout)
+                e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Strikeout)
         End Select
 
         ' Memo text is highlighted only when its checkout flag is "Y".
         If e.Column.FieldName = "bk_memo" And viewCheckIn.GetRowCellValue(e.RowHandle, "bk_memo_flag_out") = "Y" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Bold)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Bold)
             e.Appearance.ForeColor = System.Drawing.Color.Red
         End If
 
@@ -191,7 +191,7 @@ Partial Public Class frmXMainCheckOut
         End If
 
         If viewCheckIn.GetRowCellValue(e.RowHandle, "bk_day") = "Y" Then
-            e.Appearance.Font = New Font(e.Appearance.Font, FontStyle.Italic)
+            e.Appearance.Font = frmXMainCheckIn.fn_cell_style_font(e.Appearance.Font, FontStyle.Italic)
         End If
 
     End Sub
