@@ -154,4 +154,30 @@ Public Class WorkScreenTests
                     End Sub)
         Assert.Equal("Call the vet again", fn_scalar("select Subject from tblscheduletask"))
     End Sub
+
+    ' two event bookings today, one of them checked in: with Show Checked In off the other still shows
+    <Fact>
+    Public Sub CheckInEventsListKeepsTheBookingsNotCheckedIn()
+        UiDriver.pr_fresh()
+        Dim sToday As String = common.fn_SQLdate(Date.Today)
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        common.fn_sql_write("insert into tblevent (ev_name, ev_date, ev_time) values ('Show', " & sToday & ", '10:00')")
+        For i As Integer = 1 To 2
+            common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date, bk_ev_no) values (1, 'E', '', " & sToday & ", " & sToday & ", '', 0, " & sToday & ", 1)")
+        Next
+        common.fn_sql_write("insert into tblcheckin (ci_bk_no, ci_pet_no, ci_date, ci_time) values (1, -99, " & sToday & ", '10:05')")
+        preferences.gPrefs(816) = ""
+        preferences.gPrefs(822) = "Y"
+        UiDriver.fn_run(Sub()
+                        Dim f As New frmXMainCheckIn
+                        f.Show()
+                        Application.DoEvents()
+                        UiDriver.fn_ctl(f, "chkShow").Checked = False
+                        Application.DoEvents()
+                        Assert.Equal("Events", f.tabCheckIn.SelectedTabPage.Text)
+                        Assert.Equal(2, CInt(UiDriver.fn_ctl(f, "viewCheckIn").GetRowCellValue(0, "bk_no")))
+                        Assert.Equal(1, UiDriver.fn_ctl(f, "viewCheckIn").RowCount)
+                        f.Close()
+                    End Sub)
+    End Sub
 End Class
