@@ -180,4 +180,26 @@ Public Class WorkScreenTests
                         f.Close()
                     End Sub)
     End Sub
+
+    ' an event booking in five days owing 50, and 30 owed on a booking started before today: its row shows 30 still owed
+    <Fact>
+    Public Sub CheckInBalanceOfAFutureBookingIsWhatElseIsOwed()
+        UiDriver.pr_fresh()
+        Dim sDay As String = common.fn_SQLdate(Date.Today.AddDays(5)), sBefore As String = common.fn_SQLdate(Date.Today.AddDays(-2))
+        common.fn_sql_write("insert into tblcustomer (cust_surname) values ('Smith')")
+        common.fn_sql_write("insert into tblevent (ev_name, ev_date, ev_time) values ('Show', " & sDay & ", '10:00')")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date, bk_ev_no, bk_amt_outstanding) values (1, 'E', '', " & sBefore & ", " & sBefore & ", '', 0, " & sBefore & ", 0, 30)")
+        common.fn_sql_write("insert into tblbooking (bk_cust_no, bk_type, bk_status, bk_start_date, bk_end_date, bk_day, bk_inv_no, bk_inv_date, bk_ev_no, bk_amt_outstanding) values (1, 'E', '', " & sDay & ", " & sDay & ", '', 0, " & sDay & ", 1, 50)")
+        preferences.gPrefs(816) = ""
+        preferences.gPrefs(822) = "Y"
+        UiDriver.fn_run(Sub()
+                        Dim f As New frmXMainCheckIn
+                        f.Show()
+                        Application.DoEvents()
+                        UiDriver.fn_ctl(f, "dtpCheckIn").DateTime = Date.Today.AddDays(5)
+                        Application.DoEvents()
+                        Assert.Equal(30.0, CDbl(UiDriver.fn_ctl(f, "viewCheckIn").GetRowCellValue(0, "balance")))
+                        f.Close()
+                    End Sub)
+    End Sub
 End Class
