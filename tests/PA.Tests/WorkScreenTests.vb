@@ -202,4 +202,19 @@ Public Class WorkScreenTests
                         f.Close()
                     End Sub)
     End Sub
+
+    ' a right-click on an empty cell of the To Do scheduler, with no task selected, gets the default menu
+    <Fact>
+    Public Sub ToDoRightClickOnAnEmptyCellGivesTheDefaultMenu()
+        UiDriver.pr_fresh()
+        UiDriver.fn_run(Sub()
+                        Dim f As New frmXMainToDo
+                        f.Show()
+                        Application.DoEvents()
+                        Dim menu As New DevExpress.XtraScheduler.SchedulerPopupMenu(DevExpress.XtraScheduler.SchedulerMenuItemId.DefaultMenu)
+                        GetType(frmXMainToDo).GetMethod("schTasks_PopupMenuShowing", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, New Object() {Nothing, New DevExpress.XtraScheduler.PopupMenuShowingEventArgs(menu)})
+                        Assert.Equal(0, menu.Items.Count)
+                        f.Close()
+                    End Sub)
+    End Sub
 End Class
