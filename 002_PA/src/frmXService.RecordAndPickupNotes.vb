@@ -108,7 +108,8 @@ Partial Public Class frmXService
 
         ' A Description of Nothing compares equal to "" in Visual Basic, so it also falls through
         ' to the plain "Dropoff" caption.
-        Dim sDescription As String = CType(cmbDropoff.EditValue, comboPair).Description
+        Dim sDescription As String = ""
+        If IsNothing(cmbDropoff.EditValue) = False Then sDescription = CType(cmbDropoff.EditValue, comboPair).Description
 
         If sDescription <> "" Then
 
