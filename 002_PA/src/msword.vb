@@ -143,6 +143,7 @@ Module msword
             pr_dump_data_all(sTempRTFEmail, reports.gEmailBkNo, reports.gEmailCustNo, reports.gEmailPetNo)
             docZoom.LoadDocument(sTempRTFEmail)
             fn_scan_email = docZoom.Text
+            docZoom.Dispose()
         End If
 
     End Function
@@ -262,6 +263,7 @@ Module msword
                 docZoomAll.SaveDocument(sNewFile, DevExpress.XtraRichEdit.DocumentFormat.Rtf)
                 reports.pr_show_RTF_advanced(sReportName, sNewFile, sAction, sPrinter)
             End If
+            docZoomAll.Dispose()
         Else
 
             Dim r As XtraRTF = Nothing
