@@ -318,6 +318,21 @@ Public Class CustomerAndPetTests
         Assert.Equal("Leeds Vets|vet@example.com|Groomer|PetCover", fn_scalar("select (select vet_practice_name || '|' || vet_email from tblvet) || '|' || (select abk_surname from tbladdressbook) || '|' || (select pins_name from tblpetinsurer)"))
     End Sub
 
+    ' a vet saved before the email and website columns were added opens to modify with its practice shown
+    <Fact>
+    Public Sub VetWithoutEmailOpensToModify()
+        UiDriver.pr_fresh()
+        common.fn_sql_write("insert into tblvet (vet_practice_name, vet_email, vet_website) values ('Old Vets', null, null)")
+        Dim iVet As Integer = fn_scalar("select max(vet_no) from tblvet")
+        Dim sShown As String = ""
+        UiDriver.fn_run(Sub() Call New frmXVetDetail().ShowDialog("Modify", iVet), "frmXVetDetail",
+                    Sub(f)
+                        sShown = fn_ctl(f, "txtPractice").Text
+                        fn_ctl(f, "btnSave").PerformClick()
+                    End Sub)
+        Assert.Equal("Old Vets", sShown)
+    End Sub
+
     ' a value ticked for each score type adds up into the pet's score, whose band names it
     <Fact>
     Public Sub PetScoresAddUpAndTheirBandIsSaved()
