@@ -141,6 +141,30 @@ Public Class InvoiceAndPaymentTests
                                 End Sub)
     End Sub
 
+    'Payments "Add" by card with a 2.5% surcharge: the amount box emptied, then 40.00 typed, shows 41.00 with the surcharge
+    <Fact>
+    Public Sub Payment_amount_emptied_and_retyped_with_a_card_surcharge_shows_the_total()
+        pr_run_sta(Sub()
+                                    Dim iBkNo As Integer = fn_booked()
+                                    Dim iCust As Integer = fn_scalar("select bk_cust_no from tblbooking where bk_no=" & iBkNo)
+                                    common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Card')")
+                                    common.fn_sql_write("insert into tblsurcharge (sur_pay_type, sur_type, sur_percentage, sur_amount, sur_desc) values ('Card', 'P', 2.5, 0, 'Card fee')")
+                                    Dim sTotal As String = ""
+                                    Dim f As frmXInvoice = fn_invoice("Invoice", iBkNo, iCust)
+                                    Dim lTexts As List(Of String) = fn_answering(Sub() pr_call(f, "mnuPaymentsAdd_ItemClick", f, Nothing), "frmXSystemEdit",
+                                                 Sub(fPay)
+                                                     BookingTests.fn_member(fPay, "cmbPayType").Text = "Card"
+                                                     BookingTests.fn_member(fPay, "txtPmtAmt").Text = ""
+                                                     BookingTests.fn_member(fPay, "txtPmtAmt").Text = "40"
+                                                     sTotal = BookingTests.fn_member(fPay, "lblPlusSurcharge").Text
+                                                     CType(BookingTests.fn_member(fPay, "btnCancel"), Button).PerformClick()
+                                                 End Sub)
+                                    Assert.Equal(String.Format("+ surcharge = {0:c}", 41.0), sTotal)
+                                    Assert.DoesNotContain(lTexts, Function(s) s.StartsWith("error on"))
+                                    f.Dispose()
+                                End Sub)
+    End Sub
+
     'Filing Payments "Modify": the payment changed to 40.00 by cheque; then "Delete" takes it away
     <Fact>
     Public Sub Payment_modified_then_deleted_follows_on_the_booking_and_the_audit()
