@@ -785,7 +785,7 @@ Partial Public Class frmXRecurring
                                         iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
                                     End If
                                     If cmbYearlyFreq.SelectedItem = "last" Then
-                                        If iMonth = 2 And iDay = 28 Then
+                                        If iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                                             iDaysToAdd = fn_add_date(dtDate, iDaysToAdd - 1)
                                         End If
                                         If (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) And iDay = 30 Then
@@ -973,7 +973,7 @@ Partial Public Class frmXRecurring
                                     End If
 
                                     If cmbYearlyFreq.SelectedItem = "last" Then
-                                        If iMonth = 2 And iDay = 28 Then
+                                        If iMonth = 2 And iDay = Date.DaysInMonth(dtDate.Year, iMonth) Then
                                             iTotalDays = fn_add_date(dtDate, iTotalDays + 1)
                                         End If
                                         If (iMonth = 4 Or iMonth = 6 Or iMonth = 9 Or iMonth = 11) And iDay = 30 Then
