@@ -111,6 +111,7 @@ Partial Public Class frmXPetDetails
         End If
 
         iTot = 0
+        Dim bFirstScore As Boolean = True
         For i = 0 To UBound(aScoreValues) - 1
             ' A value of -1 marks a score type with nothing checked, and it is left out of the
             ' total.
@@ -121,8 +122,9 @@ Partial Public Class frmXPetDetails
                 If gPrefs(eSystemPreferences.Score_type) = "A" Then
                     iTot = iTot + aScoreValues(i)
                 Else
-                    If iTot = 0 Then
+                    If bFirstScore Then
                         iTot = aScoreValues(i)
+                        bFirstScore = False
                     Else
                         iTot = iTot * aScoreValues(i)
                     End If
