@@ -210,4 +210,18 @@ Public Class BookingTests
                    End Sub)
     End Sub
 
+    'a booking repeated every 2 days up to an end date 6 days on falls on every other day: 4 dates, not 7
+    <Fact>
+    Public Sub Recurring_every_two_days_up_to_an_end_date_lists_every_other_day()
+        pr_run_sta(Sub()
+                       Dim f As New frmXRecurring
+                       fn_member(f, "rgWhen").EditValue = "by"
+                       fn_member(f, "txtDailyDays").Value = 2
+                       fn_member(f, "dtpNewStartDate").DateTime = #3/2/2026#
+                       fn_member(f, "dtpEnd").DateTime = #3/8/2026#
+                       Assert.Equal(4, CInt(fn_member(f, "txtOccurrences").Value))
+                       f.Dispose()
+                   End Sub)
+    End Sub
+
 End Class
