@@ -102,6 +102,18 @@ Public Class RatesRightsAndLayoutTests
         End Try
     End Sub
 
+    ' a stored denial of the Query menu (code 217) shows unticked when the screen opens again, so saving keeps it
+    <Fact>
+    Public Sub Security_keeps_a_denied_Query_menu_when_saved_again()
+        UiDriver.pr_fresh()
+        common.fn_sql_write("insert into tbluser (u_init, u_name, u_password) values ('JB', 'Jo Bloggs', '')")
+        Dim iUser As Integer = CInt(fn_scalar("select max(u_no) from tbluser"))
+        common.fn_sql_write("insert into tblsecurity (sec_u_no, sec_code) values (" & iUser & ", 217)")
+        UiDriver.fn_run(Sub() Call New frmXSecurity().ShowDialog(iUser),
+                    "frmXSecurity", Sub(f) UiDriver.fn_ctl(f, "btnOK").PerformClick())
+        Assert.Equal(1, CInt(fn_scalar("select count(*) from tblsecurity where sec_code=217 and sec_u_no=" & iUser)))
+    End Sub
+
     ' a collar layout placed cell by cell is saved with its fields, and printing it for a pet on the PDF printer
     ' keeps the size ticked as the pet's default
     <Fact>
