@@ -248,15 +248,15 @@ Public Class XtraFeedList
     End Sub
 
     Private Sub cellPetFeedtype_BeforePrint(sender As Object, e As PrintEventArgs) Handles cellPetFeedtype.BeforePrint
-        Dim arr As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype"))
-        Dim arr2 As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype2"))
+        Dim sType As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype"))
+        Dim sType2 As String = Convert.ToString(GetCurrentColumnValue("pet_feedtype2"))
         ' Both types print as "A / B", one alone prints by itself, and neither prints as empty.
-        If arr <> "" And arr2 <> "" Then
-            sender.text = arr & " / " & arr2
-        ElseIf arr <> "" Then
-            sender.text = arr
+        If sType <> "" And sType2 <> "" Then
+            sender.text = sType & " / " & sType2
+        ElseIf sType <> "" Then
+            sender.text = sType
         Else
-            sender.text = arr2
+            sender.text = sType2
         End If
     End Sub
 
