@@ -76,9 +76,9 @@ Partial Public Class frmXPetDetails
         iSpecNo = reader.Item("pet_spec_no")
         iBreedNo = reader.Item("pet_breed_no")
 
-        Dim sFeedNotes As Object
-        Dim sFeedtype As Object
-        Dim sFeedtype2 As Object
+        Dim oFeedNotes As Object
+        Dim oFeedtype As Object
+        Dim oFeedtype2 As Object
         Dim sGroomer As String
 
         ' 1/1/1970 is treated as no date of birth. The checkbox is cleared and the picker shows
@@ -177,9 +177,9 @@ Partial Public Class frmXPetDetails
         pr_set_combo_value(cmbPins, reader.Item("pet_pins_no"), -9)
 
 
-        sFeedNotes = reader.Item("pet_feed_notes")
-        sFeedtype = reader.Item("pet_feedtype")
-        sFeedtype2 = reader.Item("pet_feedtype2")
+        oFeedNotes = reader.Item("pet_feed_notes")
+        oFeedtype = reader.Item("pet_feedtype")
+        oFeedtype2 = reader.Item("pet_feedtype2")
 
         chkFeedAM.Checked = IIf(reader.Item("pet_feed_am") = "Y", True, False)
         chkFeedNoon.Checked = IIf(reader.Item("pet_feed_noon") = "Y", True, False)
@@ -202,13 +202,13 @@ Partial Public Class frmXPetDetails
         pr_set_combo_value(cmbBreed, iBreedNo, -9)
 
 
-        If Not IsDBNull(sFeedNotes) Then
-            txtFeedNotes.Text = sFeedNotes
+        If Not IsDBNull(oFeedNotes) Then
+            txtFeedNotes.Text = oFeedNotes
         End If
 
-        If Not IsDBNull(sFeedtype) Then
+        If Not IsDBNull(oFeedtype) Then
             For iLoop = 0 To cmbFeedType.Properties.Items.Count - 1
-                If CType(cmbFeedType.Properties.Items.Item(iLoop), comboPair).Description = sFeedtype Then
+                If CType(cmbFeedType.Properties.Items.Item(iLoop), comboPair).Description = oFeedtype Then
                     cmbFeedType.SelectedIndex = iLoop
                     Exit For
                 End If
@@ -217,14 +217,14 @@ Partial Public Class frmXPetDetails
             ' and no match iLoop is 5. The stored feed type is then inserted at the top with id
             ' -66 and selected, so it is never lost.
             If iLoop = cmbFeedType.Properties.Items.Count Then
-                cmbFeedType.Properties.Items.Insert(0, New comboPair(-66, sFeedtype))
+                cmbFeedType.Properties.Items.Insert(0, New comboPair(-66, oFeedtype))
                 cmbFeedType.SelectedIndex = 0
             End If
         End If
 
-        If Not IsDBNull(sFeedtype2) Then
+        If Not IsDBNull(oFeedtype2) Then
             For iLoop = 0 To cmbFeedType2.Properties.Items.Count - 1
-                If CType(cmbFeedType2.Properties.Items.Item(iLoop), comboPair).Description = sFeedtype2 Then
+                If CType(cmbFeedType2.Properties.Items.Item(iLoop), comboPair).Description = oFeedtype2 Then
                     cmbFeedType2.SelectedIndex = iLoop
                     Exit For
                 End If
@@ -233,7 +233,7 @@ Partial Public Class frmXPetDetails
             ' Same rule as the first feed type. When no item matches, the loop counter equals
             ' Count.
             If iLoop = cmbFeedType2.Properties.Items.Count Then
-                cmbFeedType2.Properties.Items.Insert(0, New comboPair(-66, sFeedtype2))
+                cmbFeedType2.Properties.Items.Insert(0, New comboPair(-66, oFeedtype2))
                 cmbFeedType2.SelectedIndex = 0
             End If
         End If
