@@ -32,7 +32,7 @@ Public Class frmXWebcam
 
     Private Sub lst1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         camera = New VideoCaptureDevice(CStr(lst1.SelectedItem))
-        AddHandler camera.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf Me.dzoCapture)
+        AddHandler camera.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf Me.camera_NewFrame)
         camera.Start()
     End Sub
 
@@ -51,7 +51,7 @@ Public Class frmXWebcam
         Dim form As New VideoCaptureDeviceForm
         If form.ShowDialog() = DialogResult.OK Then
             camera = form.VideoDevice
-            AddHandler camera.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf Me.dzoCapture)
+            AddHandler camera.NewFrame, New AForge.Video.NewFrameEventHandler(AddressOf Me.camera_NewFrame)
             camera.Start()
         Else
             Me.Close()
@@ -60,7 +60,7 @@ Public Class frmXWebcam
         sTempBMP = common.fn_folder("temp") & "\webcam.bmp"
     End Sub
 
-    Private Sub dzoCapture(ByVal sender As Object, ByVal eventArgs As AForge.Video.NewFrameEventArgs)
+    Private Sub camera_NewFrame(ByVal sender As Object, ByVal eventArgs As AForge.Video.NewFrameEventArgs)
         ' NewFrame is raised on the capture thread with a frame only valid during the event, so
         ' each use takes its own copy.
         Dim oldBmp As Bitmap = bmp
