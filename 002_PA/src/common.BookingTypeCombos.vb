@@ -297,12 +297,12 @@ Partial Public Module common
             ' The query returns one row per booking type. Every row that comes back is stored,
             ' even for a type whose own settings are off, as long as any one pair above is
             ' enabled.
-            d = fn_select("select count(d_pet_no) as noshows, bk_type from tbldiary, tblbooking, tblpet where bk_status in ('','V','O') and d_bk_no=bk_no and pet_no=d_pet_no and pet_deceased<>'Y' and d_date <  " & fn_SQLdate(Date.Today) & "  and d_date >=  " & fn_SQLdate(DateAdd(Microsoft.VisualBasic.DateInterval.Day, -2, Date.Today)) & "  and d_pet_no not in (select ci_pet_no from tblcheckin where      ci_date <  " & fn_SQLdate(Date.Today) & "  and ci_date >= " & fn_SQLdate(DateAdd(Microsoft.VisualBasic.DateInterval.Day, -2, Date.Today)) & " ) and bk_type in ('G','H','E','P','W') group by bk_type")
+            d = fn_select("select count(d_pet_no) as noshows, bk_type from tbldiary, tblbooking, tblpet where bk_status in ('','V','O') and d_bk_no=bk_no and pet_no=d_pet_no and pet_deceased<>'Y' and d_date <  " & fn_SQLdate(Date.Today) & "  and d_date >=  " & fn_SQLdate(DateAdd(Microsoft.VisualBasic.DateInterval.Day, -2, Date.Today)) & "  and d_pet_no not in (select ci_pet_no from tblcheckin where      ci_date <  " & fn_SQLdate(Date.Today) & "  and ci_date >= " & fn_SQLdate(DateAdd(Microsoft.VisualBasic.DateInterval.Day, -2, Date.Today)) & " ) and bk_type in ('G','H','D','P','W') group by bk_type")
             While d.Read
                 If d("bk_type") = "G" Then gInNoShowsG = d("noshows")
                 If d("bk_type") = "H" Then gInNoShowsH = d("noshows")
                 If d("bk_type") = "P" Then gInNoShowsD = d("noshows")
-                If d("bk_type") = "E" Then gInNoShowsE = d("noshows")
+                If d("bk_type") = "D" Then gInNoShowsE = d("noshows")
                 If d("bk_type") = "W" Then gInNoShowsW = d("noshows")
             End While
             d.Close()
