@@ -509,14 +509,7 @@ Partial Public Class frmXMainCheckIn
         ' on this booking shows 70. Customers with no entry in dhBal keep the record's default
         ' balance.
         If arCheckIn.Count > 0 Then
-            Dim dhLater As New Dictionary(Of Integer, Boolean)()
-            s = "select bk_no from tblbooking where bk_start_date > ? and bk_amt_outstanding <> 0 "
-            If gPrefs(120) = "Y" Then s += " and bk_status not in ('C','N') "
-            dbs = common.fn_select_param(s, Today.Date)
-            Do While dbs.Read = True
-                dhLater.Add(dbs("bk_no"), True)
-            Loop
-            dbs.Close()
+            Dim dhLater As Dictionary(Of Integer, Boolean) = fn_later_bookings()
             For n = 0 To arCheckIn.Count - 1
                 Dim s1 As search.SearchRecord = arCheckIn.Item(n)
 
@@ -646,6 +639,20 @@ Partial Public Class frmXMainCheckIn
         Me.Cursor = Cursors.Default
 
     End Sub
+
+    ' Bookings starting after today with an amount outstanding that the customer's unpaid total leaves out
+    ' (with gPrefs(120) set, cancelled and no-show bookings after today are in that total).
+    Friend Shared Function fn_later_bookings() As Dictionary(Of Integer, Boolean)
+        Dim dhLater As New Dictionary(Of Integer, Boolean)()
+        Dim s As String = "select bk_no from tblbooking where bk_start_date > ? and bk_amt_outstanding <> 0 "
+        If gPrefs(120) = "Y" Then s += " and bk_status not in ('C','N') "
+        Dim dbs As OleDb.OleDbDataReader = common.fn_select_param(s, Today.Date)
+        Do While dbs.Read = True
+            dhLater.Add(dbs("bk_no"), True)
+        Loop
+        dbs.Close()
+        Return dhLater
+    End Function
 
 
 #End Region

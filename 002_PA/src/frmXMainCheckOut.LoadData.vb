@@ -405,14 +405,7 @@ Partial Public Class frmXMainCheckOut
         ' and this booking 30.00 gives 50.00. Customers with no unpaid total keep the record's
         ' default balance. A booking starting after today is outside the total and takes nothing off.
         If arCheckIn.Count > 0 Then
-            Dim dictLater As New Dictionary(Of Integer, Boolean)
-            strSQL = "select bk_no from tblbooking where bk_start_date > ? and bk_amt_outstanding <> 0 "
-            If gPrefs(120) = "Y" Then strSQL = strSQL & " and bk_status not in ('C','N') "
-            result = fn_select_param(strSQL, Today.Date)
-            Do While result.Read
-                dictLater.Add(result("bk_no"), True)
-            Loop
-            result.Close()
+            Dim dictLater As Dictionary(Of Integer, Boolean) = frmXMainCheckIn.fn_later_bookings()
             dsSearch = arCheckIn.Count - 1
             For ctr = 0 To dsSearch
                 Dim editSearch As search.SearchRecord
