@@ -132,9 +132,10 @@ Partial Public Module reports
                     If gEmailNo > 0 Then
                         Dim dr_email As OleDbDataReader = fn_select("select * from tblemail where email_no=" & gEmailNo)
                         Try
-                            dr_email.Read()
-                            .Email.Subject = dr_email("email_subject")
-                            .Email.Body = dr_email("email_body")
+                            If dr_email.Read() Then
+                                .Email.Subject = dr_email("email_subject")
+                                .Email.Body = dr_email("email_body")
+                            End If
                         Finally
                             dr_email.Close()
                         End Try
