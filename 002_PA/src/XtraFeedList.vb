@@ -52,7 +52,7 @@ Public Class XtraFeedList
 
         ' This text must match the first item added to the group-by combo. The group field and the
         ' heading label are switched together so each group heading shows the value it groups on.
-        cellSpecDesc.DataBindings.Remove(cellSpecDesc.DataBindings("Text"))
+        cellSpecDesc.DataBindings.Clear()
         If param_groupby.Value = "Animal" Then
             GroupHeader1.GroupFields(0).FieldName = "spec_desc"
             cellSpecDesc.DataBindings.Add("Text", Me.DataSource, "spec_desc")

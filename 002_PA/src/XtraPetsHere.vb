@@ -45,7 +45,7 @@ Public Class XtraPetsHere
 
         ' Any value other than "Animal" groups by run group, and the group header shows the same
         ' field it groups on.
-        cellSpecDesc.DataBindings.Remove(cellSpecDesc.DataBindings("Text"))
+        cellSpecDesc.DataBindings.Clear()
         If param_groupby.Value = "Animal" Then
             GroupHeader1.GroupFields(0).FieldName = "spec_desc"
             cellSpecDesc.DataBindings.Add("Text", DataSource, "spec_desc")
