@@ -220,8 +220,9 @@ Public Class frmXMainReports
             Case "Customer Retention", "Daily Log"
 
             Case "Deferred Income Detail"
+                If fn_access_allowed(access_index.C_ACCESS_RPT_INCOME_DETAIL, True) = False Then Exit Sub
                 ' The deferred reports all use XtraMPSFinDetail, and the Tag string is what
-                ' carries the variant name to it. These branches skip the access check, logo,
+                ' carries the variant name to it. These branches skip the logo,
                 ' translation and timestamp that the other reports apply.
                 Dim rpt_deferredDetail As New XtraMPSFinDetail
 
@@ -235,6 +236,7 @@ Public Class frmXMainReports
                 rpt_deferredDetail.Tag = "Deferred Income Detail"
                 rpt_deferredDetail.CreateDocument()
             Case "Deferred Income Summary"
+                If fn_access_allowed(access_index.C_ACCESS_RPT_INCOME_SUMMARY, True) = False Then Exit Sub
                 Dim rpt_deferredIncDetail As New XtraMPSFinDetail
 
                 If gPrinter <> "" Then rpt_deferredIncDetail.PrinterName = gPrinter
@@ -246,6 +248,7 @@ Public Class frmXMainReports
                 rpt_deferredIncDetail.Tag = "Deferred Income Summary"
                 rpt_deferredIncDetail.CreateDocument()
             Case "Deferred Revenue Detail"
+                If fn_access_allowed(access_index.C_ACCESS_RPT_REVENUE_DETAIL, True) = False Then Exit Sub
                 Dim rpt_deferredRevDetail As New XtraMPSFinDetail
 
                 If gPrinter <> "" Then rpt_deferredRevDetail.PrinterName = gPrinter
@@ -258,6 +261,7 @@ Public Class frmXMainReports
 
                 rpt_deferredRevDetail.CreateDocument()
             Case "Deferred Revenue Summary"
+                If fn_access_allowed(access_index.C_ACCESS_RPT_REVENUE_SUMMARY, True) = False Then Exit Sub
                 Dim rpt_deferredRevSummary As New XtraMPSFinDetail
 
                 If gPrinter <> "" Then rpt_deferredRevSummary.PrinterName = gPrinter
@@ -269,6 +273,7 @@ Public Class frmXMainReports
                 rpt_deferredRevSummary.Tag = "Deferred Revenue Summary"
                 rpt_deferredRevSummary.CreateDocument()
             Case "Deferred Discount"
+                If fn_access_allowed(access_index.C_ACCESS_RPT_DISCOUNT, True) = False Then Exit Sub
                 Dim rpt_DeferredDiscount As New XtraMPSFinDetail
 
                 If gPrinter <> "" Then rpt_DeferredDiscount.PrinterName = gPrinter
