@@ -34,7 +34,14 @@ Public Class frmXRateChange
             ' Disabling the form stops a second Apply while DoEvents pumps messages.
             MyBase.Enabled = False
             Cursor = Cursors.WaitCursor
-            Call pr_update_rates()
+            Try
+                Call pr_update_rates()
+            Catch ex As Exception
+                ' A failed write or rebuild undoes the whole update, and the form is enabled again
+                ' below.
+                If gInsideTrans Then Call pr_rollback_transaction()
+                MsgBox("An error occurred updating the bookings: " & vbCrLf & ex.Message)
+            End Try
             Cursor = Cursors.Default
             MyBase.Enabled = True
             Timer1.Enabled = False
