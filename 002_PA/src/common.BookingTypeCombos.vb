@@ -265,7 +265,7 @@ Partial Public Module common
         gInNoShowsG = 0
         gInNoShowsH = 0
         gInNoShowsT = 0
-        gInNoShowsD = 0
+        gInNoShowsP = 0
         gInNoShowsC = 0
         gInNoShowsE = 0
         gInNoShowsQ = 0
@@ -301,7 +301,7 @@ Partial Public Module common
             While d.Read
                 If d("bk_type") = "G" Then gInNoShowsG = d("noshows")
                 If d("bk_type") = "H" Then gInNoShowsH = d("noshows")
-                If d("bk_type") = "P" Then gInNoShowsD = d("noshows")
+                If d("bk_type") = "P" Then gInNoShowsP = d("noshows")
                 If d("bk_type") = "D" Then gInNoShowsE = d("noshows")
                 If d("bk_type") = "W" Then gInNoShowsW = d("noshows")
             End While
