@@ -420,6 +420,7 @@ Public Class frmXDatabase
                 gSQLServer = txtUDL.Text
 
                 pr_click_connect(sender, e)
+                If gConn.State <> ConnectionState.Open Then Exit Sub
                 Dim da As OleDbDataReader
                 da = common.fn_select("select @@servername, db_name(), system_user")
                 da.Read()

@@ -116,6 +116,28 @@ Public Class SqlServerTests
         Assert.Equal("110800", common.fn_GetSystemValue("DB_VERSION"))
     End Sub
 
+    ' Connect through a .udl file whose database is not there: the error is shown and the screen stays, with nothing thrown
+    <Fact>
+    Public Sub ConnectThroughAUdlFileThatFailsShowsTheError()
+        Dim sDb As String = fn_db_name()
+        Dim sUdl As String = IO.Path.Combine(IO.Path.GetTempPath(), sDb & ".udl")
+        IO.File.WriteAllText(sUdl, "[oledb]" & vbCrLf & "Provider=SQLOLEDB.1;Initial Catalog=" & sDb & ";Data Source=.\SQLEXPRESS" & vbCrLf, Text.Encoding.Unicode)
+        common.gConn.Close()
+        Try
+            pr_run_answering(Sub()
+                                 Dim f As New frmXDatabase
+                                 f.cmbSQL.SelectedItem = "UDL"
+                                 f.txtUDL.Text = sUdl
+                                 f.GetType().GetMethod("btnConnectSQL_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.btnConnectSQL, EventArgs.Empty})
+                                 f.Dispose()
+                             End Sub)
+        Finally
+            common.gSQLUDL = ""
+            common.gSQLServer = ""
+        End Try
+        Assert.Equal({"Error connecting to database: Cannot open database """ & sDb & """ requested by the login. The login failed."}, lstMessages)
+    End Sub
+
     ' UPDATE ... SET ... FROM t LEFT JOIN, isnull(a, b) and T-SQL's division of money (common.BookingTotals.vb pr_update_booking_totals)
     <Fact>
     Public Sub UpdateFromLeftJoinWithIsnull()
