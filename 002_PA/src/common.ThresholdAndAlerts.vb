@@ -9,7 +9,7 @@ Partial Public Module common
         gOutNoShowsG = 0
         gOutNoShowsH = 0
         gOutNoShowsT = 0
-        gOutNoShowsD = 0
+        gOutNoShowsP = 0
         gOutNoShowsC = 0
         gOutNoShowsE = 0
         gOutNoShowsQ = 0
@@ -50,9 +50,9 @@ Partial Public Module common
                 If drNoShows.Item("bk_type") = "H" Then
                     gOutNoShowsH = drNoShows.Item("noshows")
                 End If
-                ' Type P is stored in gOutNoShowsD and type D in gOutNoShowsE.
+                ' Type P is stored in gOutNoShowsP and type D in gOutNoShowsE.
                 If drNoShows.Item("bk_type") = "P" Then
-                    gOutNoShowsD = drNoShows.Item("noshows")
+                    gOutNoShowsP = drNoShows.Item("noshows")
                 End If
                 If drNoShows.Item("bk_type") = "D" Then
                     gOutNoShowsE = drNoShows.Item("noshows")

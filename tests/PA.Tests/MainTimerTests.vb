@@ -98,12 +98,13 @@ Public Class MainTimerTests
         Assert.Equal(1, common.gInNoShowsE)
     End Sub
 
-    ' A Day Camp day yesterday that the pet was not checked in for counts as overdue on Day Camp.
+    ' A Day Camp day yesterday that the pet was not checked in (then not checked out) for counts as overdue on Day Camp.
     <Fact>
     Public Sub DayCampNotCheckedInCountsAsOverdue()
         TestDb.pr_connect_fresh()
         pr_pref(832, "Y")
         pr_pref(834, "Y")
+        pr_pref(835, "Y")
         Dim iBk As Integer = fn_booking(Today.AddDays(-1), Today.AddDays(-1))
         common.fn_sql_write("update tblbooking set bk_type='P' where bk_no=" & iBk)
         common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date) values (" & iBk & ", " & CInt(fn_scalar("select max(pet_no) from tblpet")) & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ")")
@@ -113,6 +114,9 @@ Public Class MainTimerTests
         common.fn_sql_write("insert into tblcheckin (ci_bk_no, ci_pet_no, ci_date, ci_time) values (" & iBk & ", " & CInt(fn_scalar("select max(pet_no) from tblpet")) & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ", '09:00')")
         common.pr_checkin_noshows()
         Assert.Equal(0, common.gInNoShowsP)
+        ' and not checked out: overdue checking out
+        common.pr_checkout_noshows()
+        Assert.Equal(1, common.gOutNoShowsP)
     End Sub
 
     ' The daily backup runs only on the PC preference 139 names, once a day: a compacted copy in the
