@@ -107,11 +107,12 @@ Public Class MainTimerTests
         pr_pref(835, "Y")
         Dim iBk As Integer = fn_booking(Today.AddDays(-1), Today.AddDays(-1))
         common.fn_sql_write("update tblbooking set bk_type='P' where bk_no=" & iBk)
-        common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date) values (" & iBk & ", " & CInt(fn_scalar("select max(pet_no) from tblpet")) & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ")")
+        Dim iPet As Integer = CInt(fn_scalar("select max(pet_no) from tblpet"))
+        common.fn_sql_write("insert into tbldiary (d_bk_no, d_pet_no, d_date) values (" & iBk & ", " & iPet & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ")")
         common.pr_checkin_noshows()
         Assert.Equal(1, common.gInNoShowsP)
         ' checked in: the count goes back to nought
-        common.fn_sql_write("insert into tblcheckin (ci_bk_no, ci_pet_no, ci_date, ci_time) values (" & iBk & ", " & CInt(fn_scalar("select max(pet_no) from tblpet")) & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ", '09:00')")
+        common.fn_sql_write("insert into tblcheckin (ci_bk_no, ci_pet_no, ci_date, ci_time) values (" & iBk & ", " & iPet & ", " & common.fn_SQLdate(Today.AddDays(-1)) & ", '09:00')")
         common.pr_checkin_noshows()
         Assert.Equal(0, common.gInNoShowsP)
         ' and not checked out: overdue checking out
