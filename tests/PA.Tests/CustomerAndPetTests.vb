@@ -34,7 +34,8 @@ Module UiDriver
                     Sub()
                         Dim fTop As Form = Nothing
                         For Each f As Form In Application.OpenForms
-                            If f.Visible Then fTop = f
+                            ' only this thread's forms: forms of earlier tests' threads stay in Application.OpenForms
+                            If f.Visible AndAlso Not f.InvokeRequired Then fTop = f
                         Next
                         If fTop Is Nothing Then Exit Sub
                         If fTop.GetType().Name.Contains("MessageBox") Then
@@ -202,7 +203,7 @@ Public Class CustomerAndPetTests
                     "frmXCustList", Sub(f)
                                         Dim v = fn_ctl(f, "viewCustomers")
                                         For i As Integer = 0 To v.RowCount - 1
-                                            If v.GetRowCellValue(i, "cust_surname") = "Brown" Then v.FocusedRowHandle = i
+                                            If v.GetRowCellValue(i, "cust_no") = iBrown Then v.FocusedRowHandle = i
                                         Next
                                         fn_ctl(f, "btnOK").PerformClick()
                                     End Sub,
