@@ -238,14 +238,21 @@ Partial Public Class frmXRecurring
 
         common.pr_begin_transaction()
 
-        For i As Integer = 0 To lstRecurDates.Count - 1
+        Try
+            For i As Integer = 0 To lstRecurDates.Count - 1
 
-            ' All bookings are created inside one transaction, which is committed only after the
-            ' loop finishes.
-            pr_create_booking(lStartDate(i), lEndDate(i), lDays(i))
+                ' All bookings are created inside one transaction, which is committed only after
+                ' the loop finishes.
+                pr_create_booking(lStartDate(i), lEndDate(i), lDays(i))
 
-        Next
-        common.pr_commit_transaction()
+            Next
+            common.pr_commit_transaction()
+        Catch ex As Exception
+            ' A failed copy undoes every booking made so far, and the dialog stays open.
+            If common.gInsideTrans Then common.pr_rollback_transaction()
+            MsgBox("An error occurred creating the recurring bookings: " & vbCrLf & ex.Message)
+            Return
+        End Try
 
         ' ask to preview run overload report for checking
         If (rgBoarding1.EditValue = "allocate") Then
