@@ -224,4 +224,59 @@ Public Class BookingTests
                    End Sub)
     End Sub
 
+    'a weekday or weekend-day pattern counted up to an end date counts each month's match once: the
+    'first weekday of May and June 2026 (Friday the 1st, Monday the 1st) gives 2 dates, and the
+    'second weekend day of August 2026 (Sunday the 2nd) gives 1
+    <Fact>
+    Public Sub Recurring_weekday_patterns_up_to_an_end_date_count_each_match_once()
+        pr_run_sta(Sub()
+                       Dim f As New frmXRecurring
+                       fn_member(f, "rgWhen").EditValue = "by"
+                       fn_member(f, "dtpNewStartDate").DateTime = #5/1/2026#
+                       fn_member(f, "dtpEnd").DateTime = #6/30/2026#
+                       fn_member(f, "tab").SelectedTabPageIndex = 2
+                       fn_member(f, "cmbMonthlyFreq").SelectedItem = "first"
+                       fn_member(f, "cmbMonthlyDay").SelectedItem = "weekday"
+                       Assert.Equal(2, CInt(fn_member(f, "txtOccurrences").Value))
+
+                       fn_member(f, "dtpNewStartDate").DateTime = #8/1/2026#
+                       fn_member(f, "dtpEnd").DateTime = #8/31/2026#
+                       fn_member(f, "tab").SelectedTabPageIndex = 3
+                       fn_member(f, "cmbYearlyFreq").SelectedItem = "second"
+                       fn_member(f, "cmbYearlyDay").SelectedItem = "weekend day"
+                       fn_member(f, "cmbYearlyMonth2").SelectedItem = "August"
+                       Assert.Equal(1, CInt(fn_member(f, "txtOccurrences").Value))
+                       f.Dispose()
+                   End Sub)
+    End Sub
+
+    'a recurring copy that fails part way is rolled back and shown, and the dialog stays open: with
+    'only the starter database's PICKUP and DROPOFF services no rate type is billed, so the copy's
+    'invoice-item query fails
+    <Fact>
+    Public Sub Recurring_create_that_fails_rolls_back_and_keeps_the_dialog_open()
+        pr_run_sta(Sub()
+                       Dim iBkNo As Integer = fn_booking(fn_customer_with_dog())
+                       common.pr_set_rate_globals()
+                       Dim f As New frmXRecurring
+                       f.GetType().GetField("iBkNo", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, iBkNo)
+                       f.Show()
+                       fn_member(f, "rgWhen").EditValue = "after"
+                       fn_member(f, "txtDailyDays").Value = 7
+                       fn_member(f, "txtOccurrences").Value = 2
+                       fn_member(f, "dtpNewStartDate").DateTime = Today.AddDays(14)
+                       Dim lMessages As New List(Of String)
+                       Dim oYes As Timer = fn_answering("Yes", lMessages)
+                       Dim oOK As Timer = fn_answering("OK", lMessages)
+                       CType(fn_member(f, "btnCreate"), Button).PerformClick()
+                       oYes.Stop()
+                       oOK.Stop()
+                       Assert.False(common.gInsideTrans)
+                       Assert.Contains(lMessages, Function(m) m.Contains("An error occurred creating the recurring bookings"))
+                       Assert.Equal(1, CInt(fn_scalar("select count(*) from tblbooking")))
+                       Assert.NotEqual(DialogResult.OK, f.DialogResult)
+                       f.Dispose()
+                   End Sub)
+    End Sub
+
 End Class
