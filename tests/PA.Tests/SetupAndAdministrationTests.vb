@@ -249,6 +249,45 @@ Public Class SetupAndAdministrationTests
         Assert.True(lFailed.Count = 0, String.Join(vbLf, lFailed))
     End Sub
 
+    ' a service with a blank tax rate and a surcharge with a blank amount are asked for again, and
+    ' neither is saved.
+    <Fact>
+    Public Sub Blank_tax_rate_and_surcharge_amount_are_asked_for()
+        Dim iSaved As Integer
+        Dim oDriver As New Driver
+        oDriver.Add("frmXSystemEdit", Sub(f)
+                                          pr_fill(f, {"txtSrvCode", "BATH", "txtSrvDesc", "Bath"})
+                                          fn_ctl(f, "cmbVat").Text = ""
+                                          pr_click(f, "btnOK")
+                                          pr_click(f, "btnCancel")
+                                      End Sub)
+        oDriver.Add("frmXSystemEdit", Sub(f)
+                                          pr_fill(f, {"txtSurDesc", "Card fee"})
+                                          fn_ctl(f, "txtSurAmount").Text = ""
+                                          pr_click(f, "btnOK")
+                                          pr_click(f, "btnCancel")
+                                      End Sub)
+        pr_run_sta(Sub()
+                       pr_start()
+                       common.fn_sql_write("insert into tblpaymenttype (pt_desc) values ('Card')")
+                       oDriver.Run(Sub()
+                                       Dim f As New frmXSystemSetup
+                                       f.Show()
+                                       Application.DoEvents()
+                                       Dim lst As Object = fn_ctl(f, "lstSetup")
+                                       lst.SelectedItem = "Services"
+                                       pr_handler(f, "mnuAdd_Click")
+                                       lst.SelectedItem = "Payment Surcharges"
+                                       pr_handler(f, "mnuAdd_Click")
+                                       f.Close()
+                                   End Sub)
+                       iSaved = fn_count("tblservice where srv_code='BATH'") + fn_count("tblsurcharge")
+                   End Sub)
+        Assert.True(oDriver.Messages.Exists(Function(s) s.Contains("numeric value for the tax rate")), oDriver.Report)
+        Assert.True(oDriver.Messages.Exists(Function(s) s.Contains("numeric value for the amount")), oDriver.Report)
+        Assert.Equal(0, iSaved)
+    End Sub
+
     ' Breeds' "Remove" list removes every breed of the animal picked, and only of that animal.
     <Fact>
     Public Sub Removing_all_breeds_of_an_animal_leaves_the_others()
